@@ -1,0 +1,4 @@
+Partial Class frmNetWork
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmSecDrvProgram
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ResetAdvAntiMalProgram As System.Windows.Forms.Button
+    Friend WithEvents ForceWriteProtection As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents StrongCryptoAlgorithm As PresentationControls.CheckBoxComboBox
+    Friend WithEvents AlgorithmAllowed As PresentationControls.CheckBoxComboBox
+    Friend WithEvents BlockAuthenticode As PresentationControls.CheckBoxComboBox
+    Friend WithEvents EnforceFileHash As System.Windows.Forms.CheckBox
+    Friend WithEvents EncryptionFileInformationKey As System.Windows.Forms.CheckBox
+    Friend WithEvents EncryptionFileInformationType As System.Windows.Forms.CheckBox
+    Friend WithEvents AntiMalProgramStartupBoundary As System.Windows.Forms.Button
+    Friend WithEvents EnableAntiMalwareSignLevel As System.Windows.Forms.Button
+    Friend WithEvents AdvEnSupport As System.Windows.Forms.CheckBox
+    Friend WithEvents EnableStrongCrypto As System.Windows.Forms.CheckBox
+    Friend WithEvents WriteProtection As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents AdvAntiMalProgramService As System.Windows.Forms.Button
+    Friend WithEvents AdvAntiMalProgramBootstartService As System.Windows.Forms.Button
+    Friend WithEvents AntiMalProgramServiceBootstartBoundary As System.Windows.Forms.Button
+    Friend WithEvents AntiMalProgramBootstartBoundary As System.Windows.Forms.Button
+    Friend WithEvents ResetAntiMalProgramService As System.Windows.Forms.Button
+    Friend WithEvents ListView2 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ApplyServiceOptions As System.Windows.Forms.Button
+    Friend WithEvents ServiceOption1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ServiceOption2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ServiceOption3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip3 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip4 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip5 As System.Windows.Forms.ToolTip
+    Friend WithEvents pb_on4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_off4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pb_unsup4 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents WpCsdData As System.Windows.Forms.Panel
+    Friend WithEvents EnableWpCsdData As System.Windows.Forms.CheckBox
+    Friend WithEvents pb_enabwpdata As System.Windows.Forms.PictureBox
+    Friend WithEvents WpLnkData As System.Windows.Forms.LinkLabel
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ExportListView As System.Windows.Forms.Button
+    Friend WithEvents ListView_Enable As System.Windows.Forms.Button
+    Friend WithEvents TabItem9 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+
+End Class

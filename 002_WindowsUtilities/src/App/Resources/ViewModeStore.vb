@@ -1,0 +1,37 @@
+Namespace App.Resources
+
+Module ViewModeStore
+    ''' <summary>
+    ''' The product name must contain a hyphen, since part 1 of the split is read. For example,
+    ''' "Tools - Utilities" gives "Software\&lt;company&gt;\Tools\Utilities".
+    ''' </summary>
+    Dim RegistryPath As String = "Software\" & Trim(My.Application.Info.CompanyName) _
+                                & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(0)) _
+                                & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(1))
+    Public Property ViewMode As View
+        Get
+            Dim viewName As String = ""
+            Try
+                ' A missing key makes OpenSubKey return Nothing; the error is swallowed and the
+                ' empty name falls through to LargeIcon.
+                viewName = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryPath).GetValue("DefaultExplorerView", "")
+            Catch ex As Exception
+            End Try
+            ' Only "List" restores List view; any other stored value opens as LargeIcon.
+            Select Case viewName
+                Case "List"
+                    Return View.List
+                Case Else : Return View.LargeIcon
+            End Select
+        End Get
+        Set(value As View)
+            Try
+                ' Stores the enum name, such as "List", which the getter matches.
+                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath).SetValue("DefaultExplorerView", value.ToString)
+            Catch ex As Exception
+            End Try
+        End Set
+    End Property
+End Module
+
+End Namespace
