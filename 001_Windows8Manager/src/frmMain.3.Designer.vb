@@ -42,4 +42,6 @@ Partial Class frmMain
     Friend WithEvents NextButton As DevComponents.DotNetBar.ButtonX
     Friend WithEvents BackButton As DevComponents.DotNetBar.ButtonX
     Friend WithEvents MenuButtonItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RunSystemToolItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExtraActionButton As DevComponents.DotNetBar.ButtonX
 End Class

@@ -121,6 +121,14 @@ Partial Public Class frmMain
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Sub Main runs the message loop with no main form, so closing the main window ends the
+    ''' program here, as closing the trial window does.
+    ''' </summary>
+    Private Sub frmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Application.Exit()
+    End Sub
+
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

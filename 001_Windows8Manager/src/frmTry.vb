@@ -88,9 +88,9 @@ Public Class frmTry
 
     Private Sub TrialCountdownTimer_Tick(sender As Object, e As EventArgs) Handles TrialCountdownTimer.Tick
         TrialCountdownTimer.Enabled = False
-        ' The button is enabled only when its text reads "Continue Trial". Every other tick
-        ' subtracts one and re-arms the 1000 ms timer.
-        If TryItButton.Text = "Continue Trial" Then
+        ' The button is enabled when the countdown reaches "0". Every other tick subtracts one
+        ' and re-arms the 1000 ms timer.
+        If TryItButton.Text = "0" Then
             TryItButton.Text = "Try It..."
             TryItButton.Enabled = True
             TrialCountdownTimer.Dispose()

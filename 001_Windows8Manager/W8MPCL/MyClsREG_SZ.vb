@@ -1,0 +1,17 @@
+Imports Microsoft.Win32
+
+''' <summary>Text kept as a REG_SZ or REG_EXPAND_SZ value; a missing value reads as the default.</summary>
+Public NotInheritable Class MyClsREG_SZ
+
+    Private Sub New()
+    End Sub
+
+    Public Shared Function GetRegValue(ByVal root As RegistryKey, ByVal keyPath As String, ByVal valueName As String, ByVal defaultValue As String) As String
+        Using key As RegistryKey = root.OpenSubKey(keyPath)
+            If key Is Nothing Then Return defaultValue
+            Dim value As Object = key.GetValue(valueName)
+            Return If(value Is Nothing, defaultValue, value.ToString)
+        End Using
+    End Function
+
+End Class

@@ -1,0 +1,84 @@
+Imports Windows8Manager
+
+''' <summary>The start path of the main program: trial screen, splash and main window.</summary>
+Public Class StartupTests
+
+    Private Const ProductKey As String = "Software\Windows8Manager"
+
+    Private Shared Sub SetFirstRun(daysAgo As Integer)
+        Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(ProductKey)
+            key.SetValue("FirstRun", Date.Today.AddDays(-daysAgo).ToString("yyyy-MM-dd"))
+        End Using
+    End Sub
+
+    Private Shared Function OpenTrial() As frmTry
+        Dim trial As New frmTry
+        trial.Show()
+        Application.DoEvents()
+        Return trial
+    End Function
+
+    <Fact>
+    Public Sub RegistrationCheckRefusesAndTrialStarts()
+        App.AppSettings.RegistrationStatus = W8MPCL.MyClsDetermineRegister.DetermineRegistered()
+        Assert.NotEqual(App.StringTable.GetString(147763), App.AppSettings.RegistrationStatus)
+        Assert.False(App.AppSettings.IsRegistered)
+        Assert.NotEqual("R", App.AppSettings.Register)
+    End Sub
+
+    <Fact>
+    Public Sub FreshFirstRunRecordShowsTheWholeTrial()
+        DeleteUserValue(ProductKey, "FirstRun")
+        Dim trial = OpenTrial()
+        Try
+            Assert.Equal("15", trial.TrialDayLabel.Text)
+            Assert.Equal(0, trial.TrialProgressBar.Value)
+            Assert.Equal("15", trial.TryItButton.Text)
+            Assert.False(trial.TryItButton.Enabled)
+            Assert.NotNull(Microsoft.Win32.Registry.CurrentUser.OpenSubKey(ProductKey).GetValue("FirstRun"))
+        Finally
+            trial.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OlderRecordCountsTheDaysUsed()
+        SetFirstRun(5)
+        Dim trial = OpenTrial()
+        Try
+            Assert.Equal(5, trial.TrialProgressBar.Value)
+            Assert.StartsWith("5 days", trial.RemainDayLabel.Text)
+            Assert.Equal("10", trial.TryItButton.Text)
+        Finally
+            trial.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CountdownEnablesTryItAndTryItOpensTheMainWindow()
+        SetFirstRun(14)
+        Dim trial = OpenTrial()
+        Assert.Equal("1", trial.TryItButton.Text)
+        Assert.False(trial.TryItButton.Enabled)
+        Assert.True(PumpUntil(Function() trial.TryItButton.Enabled))
+        Assert.Equal("Try It...", trial.TryItButton.Text)
+
+        trial.TryItButton.PerformClick()
+        Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of frmMain)().Any()))
+        Dim main = Application.OpenForms.OfType(Of frmMain)().First()
+        Assert.NotNull(frmMain.ObjfrmSplash)
+        Assert.True(trial.IsDisposed)
+
+        Dim exited As Boolean
+        Dim onExit As EventHandler = Sub(s, e) exited = True
+        AddHandler Application.ApplicationExit, onExit
+        Try
+            main.Close()
+            PumpUntil(Function() exited, 1000)
+        Finally
+            RemoveHandler Application.ApplicationExit, onExit
+        End Try
+        Assert.True(exited)
+    End Sub
+
+End Class
