@@ -10,7 +10,40 @@ Imports W8MPCL.KnownFolderManager
 Namespace Global.App
     Partial Module RegistrySettings
         Partial Public Class DrivePolicy
-            Private _iconImages As ImageList
+            Private _iconImages As New ImageList
+            ''' <summary>The key the members last opened or created.</summary>
+            Private currentKey As RegistryKey
+
+            ''' <summary>The drive letters' bits in the NoDrives and NoViewOnDrive masks: A is 1, B is 2, C is 4 ... Z is 2^25.</summary>
+            <Flags>
+            Public Enum EnumNoDrivesOrNoViewOnDrive
+                A = 1 << 0
+                B = 1 << 1
+                C = 1 << 2
+                D = 1 << 3
+                E = 1 << 4
+                F = 1 << 5
+                G = 1 << 6
+                H = 1 << 7
+                I = 1 << 8
+                J = 1 << 9
+                K = 1 << 10
+                L = 1 << 11
+                M = 1 << 12
+                N = 1 << 13
+                O = 1 << 14
+                P = 1 << 15
+                Q = 1 << 16
+                R = 1 << 17
+                S = 1 << 18
+                T = 1 << 19
+                U = 1 << 20
+                V = 1 << 21
+                W = 1 << 22
+                X = 1 << 23
+                Y = 1 << 24
+                Z = 1 << 25
+            End Enum
 
             Sub LoadStartupEntries(ByVal lvw As ListView)
                 ' A 32-bit depth keeps the icons' alpha channel.
@@ -245,6 +278,18 @@ Namespace Global.App
                     AddFolderItem(lvw, lsItem, cols(1), cols(3), StringTable.GetString(175674), folderImages, cols(0))
                 Catch
                 End Try
+            End Sub
+
+            ''' <summary>
+            ''' Adds a known-folder row with the folder's icon. The icon comes from the folder path,
+            ''' or from iconPath where the path has none. tag is the User Shell Folders value name
+            ''' that the row stands for ("" for the shell's own folders).
+            ''' </summary>
+            Private Sub AddFolderItem(ByVal lvw As ListView, ByVal lsItem As ListViewItem, ByVal folderPath As String, ByVal defaultPath As String, ByVal iconPath As String, ByVal folderImages As ImageList, ByVal tag As String)
+                folderImages.Images.Add(GetDefaultIconByDPI(folderPath, iconPath))
+                lsItem.ImageIndex = folderImages.Images.Count - 1
+                lsItem.Tag = tag
+                lvw.Items.Add(lsItem)
             End Sub
 
         End Class
