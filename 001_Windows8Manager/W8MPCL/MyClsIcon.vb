@@ -17,6 +17,11 @@ Public NotInheritable Class MyClsIcon
         Return New Icon(ico, size, size)
     End Function
 
+    ''' <summary>A copy of the image drawn at the given size.</summary>
+    Public Shared Function ResizeImage(ByVal image As Image, ByVal width As Integer, ByVal height As Integer) As Image
+        Return New Bitmap(image, width, height)
+    End Function
+
     Private Shared Function AssociatedIcon(ByVal path As String) As Icon
         If String.IsNullOrEmpty(path) OrElse Not IO.File.Exists(path) Then Return Nothing
         Try

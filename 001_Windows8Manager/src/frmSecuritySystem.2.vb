@@ -174,7 +174,7 @@ Partial Public Class frmSecuritySystem
         SetCheckbox.UncheckAllCheckbox(SystemSecurityPanel, False)
     End Sub
 
-    Private Sub ResetSettingsLinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ResetSettingsLink.LinkClicked
+    Private Sub ResetSettingsLinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel02.LinkClicked
         _policyStore.OpenExternalPage()
     End Sub
 
@@ -277,7 +277,7 @@ Partial Public Class frmSecuritySystem
         ShellMenuEntryExists = OptionCheckBox29.Checked
     End Sub
 
-    Private Sub OpenAppFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdaterButton.Click
+    Private Sub OpenAppFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton04.Click
         Try
             ' The enum's ToString gives its member name, so the helper receives the argument
             ' "Download". The helper must sit in the application's own start folder, and a start
@@ -287,4 +287,24 @@ Partial Public Class frmSecuritySystem
             MessageBox.Show(exp.Message)
         End Try
     End Sub
+
+    ''' <summary>OptionCheckBox28's setting, stored at once when the box changes.</summary>
+    Private Property StartupEnabled As Boolean
+        Get
+            Return _policyStore.StartupEnabled
+        End Get
+        Set(value As Boolean)
+            _policyStore.StartupEnabled = value
+        End Set
+    End Property
+
+    ''' <summary>OptionCheckBox29's setting, stored at once when the box changes.</summary>
+    Private Property ShellMenuEntryExists As Boolean
+        Get
+            Return _policyStore.ShellMenuEntryExists
+        End Get
+        Set(value As Boolean)
+            _policyStore.ShellMenuEntryExists = value
+        End Set
+    End Property
 End Class

@@ -214,7 +214,7 @@ Partial Public Class frmSecuritySystem
         End If
     End Sub
 
-    Private Sub OpenSystemDirectory(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles SystemDirectoryLink.LinkClicked
+    Private Sub OpenSystemDirectory(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelHelp1.LinkClicked
         ' Launch failures are shown as a message instead of ending the form.
         Try
             Process.Start(Environment.SystemDirectory & StringTable.GetString(139813))
@@ -223,7 +223,7 @@ Partial Public Class frmSecuritySystem
         End Try
     End Sub
 
-    Private Sub OpenSystemExecutable(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles SystemExecutableLink.LinkClicked
+    Private Sub OpenSystemExecutable(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelHelp2.LinkClicked
         Try
             Process.Start(Environment.SystemDirectory & StringTable.GetString(107409), StringTable.GetString(139836))
         Catch ex As Exception
@@ -231,7 +231,7 @@ Partial Public Class frmSecuritySystem
         End Try
     End Sub
 
-    Private Sub RunShellCommand(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ShellCommandLink.LinkClicked
+    Private Sub RunShellCommand(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles HelpLink.LinkClicked
         Try
             Shell(StringTable.GetString(139903), AppWinStyle.MinimizedFocus)
         Catch ex As Exception
@@ -304,7 +304,7 @@ Partial Public Class frmSecuritySystem
     ''' Saves every tab in turn. Controls disabled by their toggles are skipped inside each save
     ''' method.
     ''' </summary>
-    Private Sub ApplyAndSave(sender As Object, e As EventArgs) Handles ApplyButton.Click
+    Private Sub ApplyAndSave(sender As Object, e As EventArgs) Handles ActionButton02.Click
         Me.Cursor = Cursors.WaitCursor
         SaveSettings()
         SaveUacSettings()
@@ -317,7 +317,7 @@ Partial Public Class frmSecuritySystem
         AppSettings.NotifyApplied()
     End Sub
 
-    Private Sub ConfirmAndReset(sender As Object, e As EventArgs) Handles ResetButton.Click
+    Private Sub ConfirmAndReset(sender As Object, e As EventArgs) Handles ActionButton01.Click
         Dim iResultMessage As DialogResult = MessageBox.Show(StringTable.GetString(42587), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         ' Any answer other than Yes is impossible with YesNo, so only No needs handling.
         If iResultMessage = DialogResult.No Then Exit Sub
@@ -342,8 +342,235 @@ Partial Public Class frmSecuritySystem
         End Try
     End Sub
 
-    Private Sub OnCloseClicked(sender As Object, e As EventArgs) Handles CloseButton.Click
+    Private Sub OnCloseClicked(sender As Object, e As EventArgs) Handles ActionButton03.Click
         Me.Close()
     End Sub
 
+    Private Sub LoadSettings2()
+        Dim objSecuritySetting = _policyStore
+        'Edit GUI here
+        CredentialOneBox.Text = objSecuritySetting.LocalMachineStringValueD
+        CredentialTwoBox.Text = objSecuritySetting.LocalMachineStringValueE
+        ' No auto-logon flag is stored here; the checkbox is turned on whenever either stored
+        ' password is non-empty.
+        If CredentialOneBox.Text <> "" OrElse CredentialTwoBox.Text <> "" Then
+            CheckBoxSetting2.Checked = True
+        End If
+        CheckBoxSetting3.Checked = objSecuritySetting.MachineFlagWritable
+        CheckBoxSetting5.Checked = objSecuritySetting.MachineFlag
+        CheckBoxSetting4.Checked = objSecuritySetting.DisableUpdates
+        ' NumericUpDown.Value raises ArgumentOutOfRangeException for a value outside
+        ' Minimum..Maximum, and this line has no Try around it.
+        NumericLimit.Value = New Decimal(objSecuritySetting.ProcessValue)
+        CheckBoxSetting1.Checked = objSecuritySetting.RegisteredFlag
+        ' Each combo block is caught on its own, so a failure in one leaves that combo as far as
+        ' it got and loading goes on with the next.
+        Try
+            Dim arrPromptLogon As New ArrayList
+            arrPromptLogon.Add(Language.GetText("idProvideCA"))
+            arrPromptLogon.Add(Language.GetText("idHideIEC"))
+            ComboBoxSetting.AddDataToComboBox(ComboBoxSetting2, arrPromptLogon)
+            Dim val As Boolean = objSecuritySetting.RegistryScriptRunner
+            ' Falls back to the "idDisable" entry when the stored value matches no item.
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting2, True, False, val.ToString, Language.GetText("idDisable"))
+        Catch ex As Exception
+
+        End Try
+        Try
+            Dim arrDontDisplayUserName As New ArrayList
+            arrDontDisplayUserName.Add(Language.GetText("idDisable"))
+            arrDontDisplayUserName.Add(Language.GetText("idEnable"))
+            ComboBoxSetting.AddDataToComboBox(ComboBoxSetting1, arrDontDisplayUserName)
+            Dim val As Boolean = objSecuritySetting.AppStartupEnabled
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting1, True, False, val.ToString, Language.GetText("idDisable"))
+        Catch ex As Exception
+
+        End Try
+        Try
+            Dim arrEnableshutdownwithoutlogon As New ArrayList
+            arrEnableshutdownwithoutlogon.Add(Language.GetText("idEnable"))
+            arrEnableshutdownwithoutlogon.Add(Language.GetText("idDisable"))
+            ComboBoxSetting.AddDataToComboBox(ComboBoxSetting4, arrEnableshutdownwithoutlogon)
+            Dim val As Integer = objSecuritySetting.RegistryLevel
+            ' This option is held as an Integer, unlike its Boolean neighbours, so its fallback is
+            ' 0 rather than display text.
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting4, True, False, val.ToString(), 0)
+        Catch ex As Exception
+
+        End Try
+
+        LoadProcessList()
+
+        Try
+            Dim arrDontDisplayUserName As New ArrayList
+            arrDontDisplayUserName.Add(Language.GetText("idDisable"))
+            arrDontDisplayUserName.Add(Language.GetText("idEnable"))
+            ComboBoxSetting.AddDataToComboBox(ComboBoxSetting3, arrDontDisplayUserName)
+            Dim val As Boolean = objSecuritySetting.UserSessionFlag
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting3, True, False, val.ToString, Language.GetText("idDisable"))
+        Catch ex As Exception
+
+        End Try
+
+        CheckBoxSetting12.Checked = objSecuritySetting.LocalMachineDwordFlagG
+        CheckBoxSetting13.Checked = objSecuritySetting.SecondaryFlag
+        CheckBoxSetting11.Checked = objSecuritySetting.InvertedFlag
+        CustomTextEnabledCheckBox.Checked = objSecuritySetting.LocalMachineStringFlagA
+        CustomTextOneTextBox.Text = objSecuritySetting.LocalMachineStringValueA
+        DetailTextBox.Text = objSecuritySetting.LocalMachineStringValueB
+        CustomTextThreeTextBox.Text = objSecuritySetting.LocalMachineStringValueC
+        ' With no stored user name, the field is prefilled with the current Windows account.
+        If DetailTextBox.Text = "" Then
+            DetailTextBox.Text = Environment.UserName
+        End If
+        LogonCheckBox.Checked = objSecuritySetting.LocalMachineStringFlagB
+        OptionSevenCheckBox.Checked = objSecuritySetting.LocalMachineStringFlagC
+        ' An out-of-range stored value is dropped and the control keeps its previous value.
+        Try
+            ExpiryDaysNumeric.Value = New Decimal(objSecuritySetting.LocalMachineIntValue)
+        Catch : End Try
+        ' Setting Checked to the value it already has raises no CheckedChanged, so the group's
+        ' enabled state is set here directly.
+        CustomTextGroupBox.Enabled = CustomTextEnabledCheckBox.Checked
+
+        '-----user account control----'
+        Try
+            '-----UAC------'
+            Dim arrEnableUAC As New ArrayList
+            ' The order of these entries matters: index 2 ("idNever") is what disables the UAC
+            ' options panel.
+            arrEnableUAC.Add(Language.GetText("idAlwaysNotify"))
+            arrEnableUAC.Add(Language.GetText("idNotifyMe"))
+            arrEnableUAC.Add(Language.GetText("idNever"))
+            ComboBoxSetting.AddDataToComboBox(ModeCombo, arrEnableUAC)
+            Dim val As String = objSecuritySetting.RegistryText
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ModeCombo, True, False, val, "")
+            '-----end UAC------'
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Besides the help tips, this loads the zone settings ZoneCheckEnabled to ZoneMode.
+    ''' </summary>
+    Private Sub InitializeHelpAndSettings()
+        Dim strTip As String = StringTable.GetString(84335)
+        W8MPCL.ShowHelpTip.SetControlToolTip(BalloonTipNotice, Me.HelpPictureBox, StringTable.GetString(85571), strTip, 120)
+        Dim strTip1 As String = StringTable.GetString(85604)
+        W8MPCL.ShowHelpTip.SetControlToolTip(BalloonTipNotice, Me.PictureBoxIcon3, StringTable.GetString(86630), strTip1, 120)
+        With _policyStore
+            Me.CheckBoxSetting15.Checked = .ZoneCheckEnabled
+            Me.CheckBoxSetting16.Checked = .ZoneFlagOne
+            Me.CheckBoxSetting17.Checked = .ZoneFlagTwo
+            Me.CheckBoxSetting18.Checked = .ZoneFlagThree
+            Me.CheckBoxSetting19.Checked = .ZoneFlagFour
+            ' If ZoneMode matches none of the three strings, the radio buttons keep their current
+            ' state.
+            If .ZoneMode = StringTable.GetString(86671) Then
+                Me.ModeDefaultRadioButton.Checked = True
+            ElseIf .ZoneMode = StringTable.GetString(86678) Then
+                Me.ModeLooseRadioButton.Checked = True
+            ElseIf .ZoneMode = StringTable.GetString(86691) Then
+                Me.ModeStrictRadioButton.Checked = True
+            End If
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Writes the zone settings and is the counterpart of the zone part of InitializeHelpAndSettings.
+    ''' </summary>
+    Private Sub SaveSettings3()
+        With _policyStore
+            .ZoneCheckEnabled = Me.CheckBoxSetting15.Checked
+            .ZoneFlagOne = Me.CheckBoxSetting16.Checked
+            .ZoneFlagTwo = Me.CheckBoxSetting17.Checked
+            .ZoneFlagThree = Me.CheckBoxSetting18.Checked
+            .ZoneFlagFour = Me.CheckBoxSetting19.Checked
+            If Me.ModeDefaultRadioButton.Checked Then
+                .ZoneMode = StringTable.GetString(86671)
+            ElseIf Me.ModeLooseRadioButton.Checked Then
+                .ZoneMode = StringTable.GetString(86678)
+            Else
+                .ZoneMode = StringTable.GetString(86691)
+            End If
+        End With
+    End Sub
+
+    Private Sub ClearProcessSelection()
+        W8MPCL.SetCheckbox.UncheckAllCheckbox(Me.GroupBoxSetting6, False)
+        ' Sets the same value that SaveSettings3 writes when neither of the first two radio
+        ' buttons is checked.
+        _policyStore.ZoneMode = StringTable.GetString(86691)
+    End Sub
+
+    Private Sub lbSetting_Click(sender As Object, e As EventArgs) Handles ActionButton05.Click
+        Dim proc As New Process
+        proc.StartInfo.FileName = Environment.SystemDirectory & StringTable.GetString(86754)
+        ' There is no Try here, so a failed start throws from the click handler.
+        proc.Start()
+    End Sub
+
+    Private Sub chkCheckUrl2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxSetting15.CheckedChanged
+        ' While CheckBoxSetting15 is checked, every control inside GroupBoxSetting6 is disabled.
+        GroupBoxSetting6.Enabled = Not CheckBoxSetting15.Checked
+    End Sub
+
+    Private Sub llCompatibleManager_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelHelp3.LinkClicked
+        Dim startTimeFrm As New frmCompatibleManager
+        ' The dialog is modal, so this form waits until the compatibility manager is closed.
+        startTimeFrm.ShowDialog()
+    End Sub
+
+    Private Sub LoadProcessList()
+        Dim strValue As String
+        Try
+            CheckBoxComboBoxList.CheckBoxProperties.AutoEllipsis = True
+
+            ' An exception at any point ends the loop, and the remaining extensions are not
+            ' listed.
+            For Each strValue In _policyStore.FilternameInreg()
+                CheckBoxComboBoxList.Items.Add(strValue)
+                ' The item has to be added first, because its check box only exists after
+                ' Items.Add.
+                DirectCast(CheckBoxComboBoxList.CheckBoxItems(strValue), CheckBox).Checked = _policyStore.CheckextensionInRegistrySet(strValue)
+            Next
+        Catch generatedExceptionName As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Syncs every extension to the registry, setting checked ones and deleting unchecked ones.
+    ''' </summary>
+    Private Sub SaveProcessList()
+        ' A disabled list is skipped completely, so the registry is left as it was.
+        If Me.CheckBoxComboBoxList.Enabled Then
+            For Each item As PresentationControls.CheckBoxComboBoxItem In Me.CheckBoxComboBoxList.CheckBoxItems
+                ' Each item has its own Try, so one failing extension does not stop the rest.
+                Try
+                    If item.Checked Then
+                        _policyStore.SetextensionInRegistrySet(item.Text)
+                    Else
+                        _policyStore.DeletextensionInRegistrySet(item.Text)
+                    End If
+                Catch generatedExceptionName As Exception
+
+                End Try
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Unchecks the list items only; the registry changes only when SaveProcessList runs.
+    ''' </summary>
+    Private Sub ClearProcessCheckboxes()
+        For Each item As PresentationControls.CheckBoxComboBoxItem In Me.CheckBoxComboBoxList.CheckBoxItems
+            If item.Checked Then
+                item.Checked = False
+            End If
+        Next
+        Me.CheckBoxSetting10.Enabled = True
+    End Sub
 End Class
