@@ -60,25 +60,33 @@ Public Class StartupTests
         Dim trial = OpenTrial()
         Assert.Equal("1", trial.TryItButton.Text)
         Assert.False(trial.TryItButton.Enabled)
-        Assert.True(PumpUntil(Function() trial.TryItButton.Enabled))
+        Assert.True(PumpUntil(Function() trial.TryItButton.Enabled), "countdown ended")
         Assert.Equal("Try It...", trial.TryItButton.Text)
 
         trial.TryItButton.PerformClick()
-        Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of frmMain)().Any()))
+        Assert.True(PumpUntil(Function() Application.OpenForms.OfType(Of frmMain)().Any()), "main window shown")
         Dim main = Application.OpenForms.OfType(Of frmMain)().First()
         Assert.NotNull(frmMain.ObjfrmSplash)
         Assert.True(trial.IsDisposed)
 
-        Dim exited As Boolean
-        Dim onExit As EventHandler = Sub(s, e) exited = True
-        AddHandler Application.ApplicationExit, onExit
-        Try
-            main.Close()
-            PumpUntil(Function() exited, 1000)
-        Finally
-            RemoveHandler Application.ApplicationExit, onExit
-        End Try
-        Assert.True(exited)
+        ' Sub Main runs the message loop with no main form; closing the main window must end it.
+        Dim endedByProgram As Boolean = True
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    main.Close()
+                                End Sub
+        Dim guard As New Timer With {.Interval = 10000}
+        AddHandler guard.Tick, Sub()
+                                   guard.Stop()
+                                   endedByProgram = False
+                                   Application.ExitThread()
+                               End Sub
+        closer.Start()
+        guard.Start()
+        Application.Run()
+        guard.Dispose()
+        Assert.True(endedByProgram, "closing the main window ends the message loop")
     End Sub
 
 End Class
