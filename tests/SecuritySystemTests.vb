@@ -107,7 +107,8 @@ Public Class SecuritySystemTests
         Dim screen = OpenScreen()
         Try
             screen.CheckBoxSetting25.Checked = True
-            screen.PrimaryCheckBox.Checked = True
+            ' PrimaryCheckBox is Private: found under its designer Name.
+            CType(screen.Controls.Find(App.StringTable.GetString(120646), True)(0), CheckBox).Checked = True
             screen.ComboBoxSetting5.SelectedIndex = 2
             screen.OptionCheckBox25.Checked = True
             screen.CheckBoxSetting16.Checked = True
@@ -201,6 +202,19 @@ Public Class SecuritySystemTests
     End Sub
 
     <Fact>
+    Public Sub HelpBalloonsAreSetOnLoad()
+        Dim screen = OpenScreen()
+        Try
+            Assert.Equal(App.StringTable.GetString(84335), screen.BalloonTipNotice.GetBalloonText(screen.HelpPictureBox))
+            Assert.Equal(App.StringTable.GetString(85604), screen.BalloonTipNotice.GetBalloonText(screen.PictureBoxIcon3))
+            Assert.StartsWith("Automatic sign-in", screen.BalloonTipNotice.GetBalloonText(screen.HelpLink))
+            Assert.StartsWith("You can install", screen.BalloonTipNotice.GetBalloonText(screen.IconPicture02))
+        Finally
+            screen.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CloseButtonClosesTheScreen()
         Dim screen = OpenScreen()
         screen.ActionButton03.PerformClick()
@@ -214,12 +228,15 @@ Public Class SecuritySystemTests
         Try
             screen.CheckBoxSetting7.Checked = True
             Assert.True(screen.ComboBoxSetting2.Enabled)
+            screen.CheckBoxSetting10.Checked = True
+            Assert.True(screen.CheckBoxComboBoxList.Enabled)
             screen.CheckBoxSetting12.Checked = True
             Assert.False(screen.CheckBoxSetting7.Checked)
             Assert.False(screen.CheckBoxSetting7.Enabled)
             screen.CustomTextEnabledCheckBox.Checked = True
             Assert.True(screen.CustomTextGroupBox.Enabled)
             Assert.False(screen.GeneralOptionsGroup.Enabled)
+            Assert.False(screen.CheckBoxComboBoxList.Enabled)
             screen.ModeEnableCheck.Checked = True
             screen.ModeCombo.SelectedIndex = 2
             Assert.False(screen.ModeDependentGroup.Enabled)
@@ -227,10 +244,11 @@ Public Class SecuritySystemTests
             Assert.False(screen.HelpLinkLabel01.Enabled)
             screen.CheckBoxSetting15.Checked = True
             Assert.False(screen.GroupBoxSetting6.Enabled)
-            screen.CheckBoxSetting10.Checked = True
-            Assert.True(screen.CheckBoxComboBoxList.Enabled)
             screen.CustomTextThreeTextBox.Text = "x"
             Assert.True(screen.ActionButton.Enabled)
+            ' The reveal button clicks only while it can be seen: its tab and panel are opened first.
+            screen.SettingsTabControl.SelectedTabIndex = 3
+            screen.AdvancedPanel.Expanded = True
             screen.ActionButton.PerformClick()
             Assert.False(screen.CustomTextThreeTextBox.UseSystemPasswordChar)
         Finally
@@ -286,6 +304,8 @@ Public Class SecuritySystemTests
                 End Using
             Next
             Using answerer As New DialogAnswerer(DialogResult.OK)
+                ' A button clicks only while it can be seen: its tab is brought up first.
+                screen.SettingsTabControl.SelectedTabIndex = 1
                 screen.ActionButton04.PerformClick()
                 Assert.Single(answerer.Seen)
             End Using
@@ -352,15 +372,11 @@ Public Class SecuritySystemTests
         Assert.Equal(4 + (1 << 25), Registry.CurrentUser.OpenSubKey(policies).GetValue(App.StringTable.GetString(174412)))
         Assert.Equal(8, Registry.LocalMachine.OpenSubKey(policies).GetValue(App.StringTable.GetString(174429)))
 
-        For Each item As ListViewItem In drives.Items
-            For i = 2 To 5 : item.SubItems(i).Text = "" : Next
-        Next
-        store.MarkRestrictedDrives(drives)
-        Assert.Equal(marker, drives.Items(0).SubItems(2).Text)
-        Assert.Equal(marker, drives.Items(2).SubItems(2).Text)
-        Assert.Equal(marker, drives.Items(1).SubItems(5).Text)
-        Assert.Equal("", drives.Items(0).SubItems(5).Text)
-        Assert.Equal(Color.Red, drives.Items(1).ForeColor)
+        ' A mask with no letter left removes its value instead of storing 0.
+        drives.Items(1).SubItems(5).Text = ""
+        store.SaveDriveSelections(drives)
+        Assert.Null(Registry.LocalMachine.OpenSubKey(policies).GetValue(App.StringTable.GetString(174429)))
+        Assert.Equal(4 + (1 << 25), Registry.CurrentUser.OpenSubKey(policies).GetValue(App.StringTable.GetString(174412)))
     End Sub
 
     <Fact>

@@ -16,4 +16,11 @@ Public NotInheritable Class ShowHelpTip
 
     Public Shared Property AutoCloseTimeOut As Integer = 10
 
+    ''' <summary>Gives a control its help balloon: caption, text and the seconds it stays open.</summary>
+    Public Shared Sub SetControlToolTip(ByVal tip As BalloonTip, ByVal control As Control, ByVal caption As String, ByVal text As String, ByVal timeOut As Integer)
+        tip.SetBalloonCaption(control, caption)
+        tip.SetBalloonText(control, text)
+        tip.AutoCloseTimeOut = timeOut
+    End Sub
+
 End Class
