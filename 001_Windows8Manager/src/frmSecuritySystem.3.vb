@@ -367,29 +367,29 @@ Partial Public Class frmSecuritySystem
         ' it got and loading goes on with the next.
         Try
             Dim arrPromptLogon As New ArrayList
-            arrPromptLogon.Add(Language.GetText("idProvideCA"))
-            arrPromptLogon.Add(Language.GetText("idHideIEC"))
+            arrPromptLogon.Add(StringTable.GetString("idProvideCA"))
+            arrPromptLogon.Add(StringTable.GetString("idHideIEC"))
             ComboBoxSetting.AddDataToComboBox(ComboBoxSetting2, arrPromptLogon)
             Dim val As Boolean = objSecuritySetting.RegistryScriptRunner
             ' Falls back to the "idDisable" entry when the stored value matches no item.
-            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting2, True, False, val.ToString, Language.GetText("idDisable"))
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting2, True, False, val.ToString, StringTable.GetString("idDisable"))
         Catch ex As Exception
 
         End Try
         Try
             Dim arrDontDisplayUserName As New ArrayList
-            arrDontDisplayUserName.Add(Language.GetText("idDisable"))
-            arrDontDisplayUserName.Add(Language.GetText("idEnable"))
+            arrDontDisplayUserName.Add(StringTable.GetString("idDisable"))
+            arrDontDisplayUserName.Add(StringTable.GetString("idEnable"))
             ComboBoxSetting.AddDataToComboBox(ComboBoxSetting1, arrDontDisplayUserName)
             Dim val As Boolean = objSecuritySetting.AppStartupEnabled
-            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting1, True, False, val.ToString, Language.GetText("idDisable"))
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting1, True, False, val.ToString, StringTable.GetString("idDisable"))
         Catch ex As Exception
 
         End Try
         Try
             Dim arrEnableshutdownwithoutlogon As New ArrayList
-            arrEnableshutdownwithoutlogon.Add(Language.GetText("idEnable"))
-            arrEnableshutdownwithoutlogon.Add(Language.GetText("idDisable"))
+            arrEnableshutdownwithoutlogon.Add(StringTable.GetString("idEnable"))
+            arrEnableshutdownwithoutlogon.Add(StringTable.GetString("idDisable"))
             ComboBoxSetting.AddDataToComboBox(ComboBoxSetting4, arrEnableshutdownwithoutlogon)
             Dim val As Integer = objSecuritySetting.RegistryLevel
             ' This option is held as an Integer, unlike its Boolean neighbours, so its fallback is
@@ -403,11 +403,11 @@ Partial Public Class frmSecuritySystem
 
         Try
             Dim arrDontDisplayUserName As New ArrayList
-            arrDontDisplayUserName.Add(Language.GetText("idDisable"))
-            arrDontDisplayUserName.Add(Language.GetText("idEnable"))
+            arrDontDisplayUserName.Add(StringTable.GetString("idDisable"))
+            arrDontDisplayUserName.Add(StringTable.GetString("idEnable"))
             ComboBoxSetting.AddDataToComboBox(ComboBoxSetting3, arrDontDisplayUserName)
             Dim val As Boolean = objSecuritySetting.UserSessionFlag
-            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting3, True, False, val.ToString, Language.GetText("idDisable"))
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxSetting3, True, False, val.ToString, StringTable.GetString("idDisable"))
         Catch ex As Exception
 
         End Try
@@ -439,9 +439,9 @@ Partial Public Class frmSecuritySystem
             Dim arrEnableUAC As New ArrayList
             ' The order of these entries matters: index 2 ("idNever") is what disables the UAC
             ' options panel.
-            arrEnableUAC.Add(Language.GetText("idAlwaysNotify"))
-            arrEnableUAC.Add(Language.GetText("idNotifyMe"))
-            arrEnableUAC.Add(Language.GetText("idNever"))
+            arrEnableUAC.Add(StringTable.GetString("idAlwaysNotify"))
+            arrEnableUAC.Add(StringTable.GetString("idNotifyMe"))
+            arrEnableUAC.Add(StringTable.GetString("idNever"))
             ComboBoxSetting.AddDataToComboBox(ModeCombo, arrEnableUAC)
             Dim val As String = objSecuritySetting.RegistryText
             ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ModeCombo, True, False, val, "")
