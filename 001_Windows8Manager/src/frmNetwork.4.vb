@@ -228,7 +228,7 @@ Partial Public Class frmNetwork
         UpdateItemButtons(Nothing, Nothing)
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles btnRefreshIpV4.Click
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles ButtonItemApply.Click
         ListViewNetworks.Items.Clear()
         PopulateNetworkList()
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class frmNetwork
     Private Sub LoadGeneralSettings()
         Dim v As Integer
         With _config
-            AutomaticCheckBox.Checked = .AutomaticEnabled
+            AutomaticCheckBox.Checked = .NetworkAutomatic
             Try
                 Dim elements As New ArrayList
                 elements.Add("Windows XP Cable")
@@ -335,11 +335,11 @@ Partial Public Class frmNetwork
                 ComboBoxSetting.AddDataToComboBox(ComboBoxDnsMode, elements)
 
                 ' The stored integer is matched as text against the combo entries.
-                v = .NetworkTaskOffload
+                v = .DnsMode
                 ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxDnsMode, True, False, v.ToString, "")
             Catch ex As Exception
             End Try
-            LevelSlider.Value = CInt(.TcpAckFrequency)
+            LevelSlider.Value = CInt(.Ipv6Level)
             ' Runs the slider handler once with Nothing arguments so dependent state follows the
             ' loaded slider value. That handler must accept a Nothing sender and e.
             SliderCheckChanged(Nothing, Nothing)

@@ -62,7 +62,7 @@ Handles CheckBoxIpv6.CheckedChanged
     End Sub
 
     Private Sub LoadForm(sender As Object, e As EventArgs) _
-Handles ButtonApply.Click
+Handles ButtonAction2.Click
         Me.Cursor = Cursors.WaitCursor
 
         SaveSettings()
@@ -75,7 +75,7 @@ Handles ButtonApply.Click
     End Sub
 
     Private Sub ConfirmAndApply(sender As Object, e As EventArgs) _
-Handles ButtonDefaults.Click
+Handles ButtonAction1.Click
         Dim res = MessageBox.Show(App.StringTable.GetString(42587), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         ' The dialog offers only Yes or No, so only Yes continues to the reset.
@@ -95,7 +95,7 @@ Handles ButtonDefaults.Click
     End Sub
 
     Private Sub CloseForm(sender As Object, e As EventArgs) _
-Handles ButtonClose.Click
+Handles ButtonAction3.Click
 
         Me.Close()
 
