@@ -198,6 +198,7 @@ Partial Public Class frmNetwork
 
         ' Rows are appended and never cleared here, so callers must clear ListViewNetworks first
         ' or rows will be duplicated.
+        Try
         Dim objWMIService As New System.Management.ManagementObjectSearcher("select * from win32_networkadapter")
         For Each objItem As Object In objWMIService.Get()
             arr(0) = objItem("Name").ToString
@@ -223,6 +224,11 @@ Partial Public Class frmNetwork
             LvItem.Tag = "Running"
             ListViewNetworks.Items.Add(LvItem)
         Next
+
+        Catch ex As Exception
+            ' Without WMI, or when a query fails, the list keeps the rows read so far and the
+            ' rest of the form still loads.
+        End Try
 
         ' Sets the button state after reload, since the list may now have no selection.
         UpdateItemButtons(Nothing, Nothing)
