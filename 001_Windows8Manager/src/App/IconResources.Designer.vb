@@ -145,6 +145,15 @@ Namespace Global.App
         End Property
         
         '''<summary>
+        '''  Търси локализиран низ, подобен на .
+        '''</summary>
+        Friend ReadOnly Property DiskCheckIsCancel() As String
+            Get
+                Return ResourceManager.GetString("DiskCheckIsCancel", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
         '''  Търси локализиран ресурс от тип System.Drawing.Bitmap.
         '''</summary>
         Friend ReadOnly Property DiskImmunity32() As System.Drawing.Bitmap
@@ -191,6 +200,33 @@ Namespace Global.App
             Get
                 Dim obj As Object = ResourceManager.GetObject(StringTable.GetString(184274), resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Търси локализиран низ, подобен на Auto (2).
+        '''</summary>
+        Friend ReadOnly Property LitteStr_Auto() As String
+            Get
+                Return ResourceManager.GetString("LitteStr_Auto", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Търси локализиран низ, подобен на High (38).
+        '''</summary>
+        Friend ReadOnly Property LitteStr_High() As String
+            Get
+                Return ResourceManager.GetString("LitteStr_High", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Търси локализиран низ, подобен на Low (24).
+        '''</summary>
+        Friend ReadOnly Property LitteStr_Low() As String
+            Get
+                Return ResourceManager.GetString("LitteStr_Low", resourceCulture)
             End Get
         End Property
         
@@ -321,6 +357,24 @@ Namespace Global.App
             Get
                 Dim obj As Object = ResourceManager.GetObject(StringTable.GetString(184607), resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Търси локализиран низ, подобен на .
+        '''</summary>
+        Friend ReadOnly Property Restore_Confirm() As String
+            Get
+                Return ResourceManager.GetString("Restore_Confirm", resourceCulture)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Търси локализиран низ, подобен на .
+        '''</summary>
+        Friend ReadOnly Property Save_Successful() As String
+            Get
+                Return ResourceManager.GetString("Save_Successful", resourceCulture)
             End Get
         End Property
         
