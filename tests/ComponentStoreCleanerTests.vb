@@ -39,7 +39,9 @@ Public Class ComponentStoreCleanerTests
         cleaner.Show()
         Application.DoEvents()
         Try
-            Dim button = DirectCast(CallByName(cleaner, buttonName, CallType.Get), DevComponents.DotNetBar.ButtonX)
+            Dim button = New Dictionary(Of String, DevComponents.DotNetBar.ButtonX) From {
+                {"AnalyzeButton", cleaner.AnalyzeButton}, {"CleanupComponentsButton", cleaner.CleanupComponentsButton},
+                {"ResetBaseButton", cleaner.ResetBaseButton}, {"RemoveBackupButton", cleaner.RemoveBackupButton}}(buttonName)
             Dim shown = AnswerMessageBoxes(Sub() button.PerformClick(), DialogResult.OK)
             Assert.Equal(arguments, IO.File.ReadAllText(IO.Path.Combine(_dir, "args")).Trim())
             Assert.Equal(1, shown.Count)

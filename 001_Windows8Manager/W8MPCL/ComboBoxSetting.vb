@@ -31,6 +31,8 @@ Public NotInheritable Class ComboBoxSetting
         Dim index As Integer = FindItem(combo, matchValueMember, matchDisplayMember, value)
         If index < 0 Then index = FindItem(combo, True, True, defaultValue)
         combo.SelectedIndex = index
+        ' A bound list can move back to its first item on the first -1; the second one holds.
+        If index < 0 Then combo.SelectedIndex = -1
     End Sub
 
     Private Shared Function FindItem(ByVal combo As ComboBox, ByVal byValue As Boolean, ByVal byText As Boolean, ByVal text As String) As Integer
