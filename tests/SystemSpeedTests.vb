@@ -61,11 +61,11 @@ Public Class SystemSpeedTests
     Public Sub SavedChoicesShowOnTheNextLoad()
         Dim speed = OpenSpeed()
         Try
-            Assert.Equal("Auto (2)", speed.Win32PrioritySeparationCombo.Text)
+            Assert.Equal("High", speed.Win32PrioritySeparationCombo.Text)
             speed.AutoRestartShell.Checked = True
             speed.CloseZip.Checked = True
             speed.Win32PrioritySeparation.Checked = True
-            speed.Win32PrioritySeparationCombo.SelectedIndex = 2
+            speed.Win32PrioritySeparationCombo.SelectedIndex = 0
             speed.EnablePrefetcher.Checked = True
             speed.AutoChkTimeOutEnabled.Checked = True
             speed.AutoChkTimeOutValue.Value = 30
@@ -82,7 +82,7 @@ Public Class SystemSpeedTests
             Assert.True(speed.AutoRestartShell.Checked)
             Assert.True(speed.CloseZip.Checked)
             Assert.False(speed.DisablePca.Checked)
-            Assert.Equal("High (38)", speed.Win32PrioritySeparationCombo.Text)
+            Assert.Equal("Low", speed.Win32PrioritySeparationCombo.Text)
             Assert.True(speed.EnablePrefetcher.Checked)
             Assert.Equal(30D, speed.AutoChkTimeOutValue.Value)
             Assert.True(speed.GoDesktop.Checked)
@@ -96,21 +96,22 @@ Public Class SystemSpeedTests
 
     <Fact>
     Public Sub PriorityAndTimeOutAreSavedOnlyWhileTicked()
-        Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\PriorityControl").SetValue("Win32PrioritySeparation", 38, RegistryValueKind.DWord)
+        Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\PriorityControl").SetValue("Win32PrioritySeparation", 1, RegistryValueKind.DWord)
         Registry.LocalMachine.CreateSubKey("SYSTEM\CurrentControlSet\Control\Session Manager").SetValue("AutoChkTimeout", 5, RegistryValueKind.DWord)
         Dim speed = OpenSpeed()
         Try
             Assert.False(speed.Win32PrioritySeparationCombo.Enabled)
-            speed.Win32PrioritySeparationCombo.SelectedIndex = 0
+            Assert.Equal("Auto", speed.Win32PrioritySeparationCombo.Text)
+            speed.Win32PrioritySeparationCombo.SelectedIndex = 2
             speed.AutoChkTimeOutValue.Value = 60
             Save(speed)
-            Assert.Equal(38, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation"))
+            Assert.Equal(1, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation"))
             Assert.Equal(5, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\Session Manager", "AutoChkTimeout"))
 
             speed.Win32PrioritySeparation.Checked = True
             speed.AutoChkTimeOutEnabled.Checked = True
             Save(speed)
-            Assert.Equal(24, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation"))
+            Assert.Equal(2, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation"))
             Assert.Equal(60, ReadValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\Session Manager", "AutoChkTimeout"))
         Finally
             speed.Dispose()

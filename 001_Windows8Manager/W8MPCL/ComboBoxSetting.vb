@@ -1,46 +1,36 @@
-''' <summary>Fills the forms' choice lists from text items and selects their stored values.</summary>
+''' <summary>
+''' Lists whose entries carry a number: the first entry added is 0, the next 1, and so on. A
+''' Boolean setting is shown against the entries 0 (False) and 1 (True).
+''' </summary>
 Public NotInheritable Class ComboBoxSetting
 
     Private Sub New()
     End Sub
 
-    ''' <summary>
-    ''' Binds the items to the combo box. Each item shows as written. An item "Text (value)" has the
-    ''' text in its last brackets as its value (the closing bracket may be left off); any other item
-    ''' is its own value.
-    ''' </summary>
-    Public Shared Sub AddDataToComboBox(ByVal combo As ComboBox, ByVal items As ArrayList)
-        Dim entries As New List(Of KeyValuePair(Of String, String))
-        For Each item As Object In items
-            Dim text As String = CStr(item)
-            Dim open As Integer = text.LastIndexOf(" (")
-            entries.Add(New KeyValuePair(Of String, String)(text, If(open < 0, text, text.Substring(open + 2).TrimEnd(")"c))))
+    ''' <summary>Fills the list with the entries; SelectedValue gives the chosen entry's number.</summary>
+    Public Shared Sub AddDataToComboBox(ByVal combo As ComboBox, ByVal items As Collections.IList)
+        Dim entries As New List(Of KeyValuePair(Of Integer, String))
+        For i As Integer = 0 To items.Count - 1
+            entries.Add(New KeyValuePair(Of Integer, String)(i, CStr(items(i))))
         Next
         combo.DataSource = Nothing
-        combo.DisplayMember = "Key"
-        combo.ValueMember = "Value"
+        combo.DisplayMember = "Value"
+        combo.ValueMember = "Key"
         combo.DataSource = entries
     End Sub
 
     ''' <summary>
-    ''' Selects the first item whose value (matchValueMember) or shown text (matchDisplayMember)
-    ''' equals value. When none does, the item whose value or text equals defaultValue is selected,
-    ''' and when none does either, no item is.
+    ''' Selects the entry whose number (matchValue) or text (matchDisplay) equals value ("True" and
+    ''' "False" stand for 1 and 0); where none does, the entry whose text or number equals
+    ''' defaultValue.
     ''' </summary>
-    Public Shared Sub MatchComboBoxValueMemberOrDisplayMember(ByVal combo As ComboBox, ByVal matchValueMember As Boolean, ByVal matchDisplayMember As Boolean, ByVal value As String, ByVal defaultValue As String)
-        Dim index As Integer = FindItem(combo, matchValueMember, matchDisplayMember, value)
-        If index < 0 Then index = FindItem(combo, True, True, defaultValue)
+    Public Shared Sub MatchComboBoxValueMemberOrDisplayMember(ByVal combo As ComboBox, ByVal matchValue As Boolean, ByVal matchDisplay As Boolean, ByVal value As String, ByVal defaultValue As String)
+        Dim flag As Boolean
+        If Boolean.TryParse(value, flag) Then value = If(flag, "1", "0")
+        Dim entries = CType(combo.DataSource, List(Of KeyValuePair(Of Integer, String)))
+        Dim index As Integer = entries.FindIndex(Function(p) (matchValue AndAlso p.Key.ToString = value) OrElse (matchDisplay AndAlso p.Value = value))
+        If index < 0 Then index = entries.FindIndex(Function(p) p.Value = defaultValue OrElse p.Key.ToString = defaultValue)
         combo.SelectedIndex = index
-        ' A bound list can move back to its first item on the first -1; the second one holds.
-        If index < 0 Then combo.SelectedIndex = -1
     End Sub
-
-    Private Shared Function FindItem(ByVal combo As ComboBox, ByVal byValue As Boolean, ByVal byText As Boolean, ByVal text As String) As Integer
-        For i As Integer = 0 To combo.Items.Count - 1
-            Dim entry As KeyValuePair(Of String, String) = DirectCast(combo.Items(i), KeyValuePair(Of String, String))
-            If (byValue AndAlso entry.Value = text) OrElse (byText AndAlso entry.Key = text) Then Return i
-        Next
-        Return -1
-    End Function
 
 End Class

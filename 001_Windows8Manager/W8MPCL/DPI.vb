@@ -1,4 +1,4 @@
-''' <summary>The screen's DPI scale, for sizing images and columns.</summary>
+''' <summary>The screen's DPI scale, for sizing icons and columns.</summary>
 Public NotInheritable Class DPI
 
     Private Sub New()

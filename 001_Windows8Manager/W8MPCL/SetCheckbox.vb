@@ -1,14 +1,17 @@
-''' <summary>Sets the check boxes of a form area at once.</summary>
+''' <summary>Sets every check box of a container at once.</summary>
 Public NotInheritable Class SetCheckbox
 
     Private Sub New()
     End Sub
 
-    ''' <summary>Gives every check box inside the container, at any depth, the Checked state value.</summary>
+    ''' <summary>Sets Checked on every check box inside the container, at any depth.</summary>
     Public Shared Sub UncheckAllCheckbox(ByVal container As Control, ByVal value As Boolean)
         For Each child As Control In container.Controls
-            If TypeOf child Is CheckBox Then DirectCast(child, CheckBox).Checked = value
-            UncheckAllCheckbox(child, value)
+            If TypeOf child Is CheckBox Then
+                CType(child, CheckBox).Checked = value
+            Else
+                UncheckAllCheckbox(child, value)
+            End If
         Next
     End Sub
 

@@ -204,7 +204,7 @@ Namespace Global.App
         End Property
         
         '''<summary>
-        '''  Търси локализиран низ, подобен на Auto (2).
+        '''  Търси локализиран низ, подобен на Auto.
         '''</summary>
         Friend ReadOnly Property LitteStr_Auto() As String
             Get
@@ -213,7 +213,7 @@ Namespace Global.App
         End Property
         
         '''<summary>
-        '''  Търси локализиран низ, подобен на High (38).
+        '''  Търси локализиран низ, подобен на High.
         '''</summary>
         Friend ReadOnly Property LitteStr_High() As String
             Get
@@ -222,7 +222,7 @@ Namespace Global.App
         End Property
         
         '''<summary>
-        '''  Търси локализиран низ, подобен на Low (24).
+        '''  Търси локализиран низ, подобен на Low.
         '''</summary>
         Friend ReadOnly Property LitteStr_Low() As String
             Get

@@ -102,7 +102,10 @@ Partial Module RegistrySettings
             End Set
         End Property
 
-        ''' <summary>Win32PrioritySeparation; a missing value reads as the Windows default 2.</summary>
+        ''' <summary>
+        ''' Win32PrioritySeparation's foreground boost: the form's Low, Auto and High are 0, 1 and 2. A
+        ''' missing value reads as the Windows default 2.
+        ''' </summary>
         Public Property prioritychoose() As Integer
             Get
                 Return MyClsREG_DWORD.GetRegValue(Registry.LocalMachine, "SYSTEM\CurrentControlSet\Control\PriorityControl", "Win32PrioritySeparation", 2)
