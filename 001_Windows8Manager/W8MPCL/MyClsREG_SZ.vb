@@ -14,4 +14,10 @@ Public NotInheritable Class MyClsREG_SZ
         End Using
     End Function
 
+    Public Shared Sub SetRegValue(ByVal root As RegistryKey, ByVal keyPath As String, ByVal valueName As String, ByVal value As String)
+        Using key As RegistryKey = root.CreateSubKey(keyPath)
+            key.SetValue(valueName, value, RegistryValueKind.String)
+        End Using
+    End Sub
+
 End Class

@@ -265,7 +265,7 @@ Partial Public Class frmCustomSystem
 
 
 #Region "Link labels"
-    Private Sub OnRunSystemToolLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles RunSystemToolLinkLabel.LinkClicked
+    Private Sub OnRunSystemToolLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkHelp.LinkClicked
 
         If MessageBox.Show(App.StringTable.GetString(38555), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' If the tool cannot be started, the failure is swallowed and nothing is shown.
@@ -290,7 +290,7 @@ Partial Public Class frmCustomSystem
         End If
     End Sub
 
-    Private Sub OnDragFileLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles DragFileLinkLabel.LinkClicked
+    Private Sub OnDragFileLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkSupport.LinkClicked
         Try
             Dim frm As New frmDragFileAction
             ' The window opens modeless, so each click opens a new one.

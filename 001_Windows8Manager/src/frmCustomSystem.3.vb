@@ -36,7 +36,7 @@ Partial Public Class frmCustomSystem
         LanguageComboBox.Enabled = NotifyCheckBox.Checked
     End Sub
 
-    Private Sub LaunchLinkedSystemTool(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblOpenHiddenDevice.LinkClicked
+    Private Sub LaunchLinkedSystemTool(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles WebsiteLinkLabel.LinkClicked
         Try
             Dim myhiddenDevice As New Process
             ' Environment.SystemDirectory has no trailing separator, so the translated file part
@@ -166,7 +166,80 @@ Partial Public Class frmCustomSystem
         customize = Nothing
     End Sub
 
-    Private Sub ConfirmAndResetSettings(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lblHelpSystemCleaningSup.LinkClicked
+    ''' <summary>
+    ''' Writes the General tab back to the store, the inverse of LoadSettingsIntoControls. A value
+    ''' inside a disabled control or group is not written, so the store keeps its earlier value.
+    ''' </summary>
+    Private Sub SaveOtherSettings()
+        Dim customize As RegistrySettings.FlagHolder = _customSystemStore
+        customize.BinaryPreference = MinimizeToTrayCheckBox.Checked
+
+        ' Each item is matched by the tag it was given at load.
+        If CheckableComboBox.Enabled Then
+            For Each cbo As CheckBoxComboBoxItem In CheckableComboBox.CheckBoxItems
+                Try
+                    If cbo.Tag IsNot Nothing Then
+                        Select Case cbo.Tag.ToString
+                            Case StringTable.GetTranslate(39110)
+                                customize.CurrentUserDwordFlag = cbo.Checked
+                            Case StringTable.GetTranslate(39188)
+                                customize(StringTable.GetTranslate(39233)) = cbo.Checked
+                            Case StringTable.GetTranslate(39339)
+                                customize.ShellFlag = cbo.Checked
+                            Case StringTable.GetTranslate(39411)
+                                customize(StringTable.GetTranslate(39452)) = cbo.Checked
+                            Case StringTable.GetTranslate(39560)
+                                customize(StringTable.GetTranslate(39603)) = cbo.Checked
+                            Case StringTable.GetTranslate(39713)
+                                customize(StringTable.GetTranslate(39758)) = cbo.Checked
+                        End Select
+                    End If
+                Catch ex As Exception
+
+                End Try
+            Next
+        End If
+
+        If CheckBoxHideDesktop.Enabled Then
+            customize.ClassesRootToggle = CheckBoxHideDesktop.Checked
+        End If
+
+        If ShadowGroupBox.Enabled Then
+            customize.UserPolicyFlag2 = AnimationSpeedCheckBox.Checked
+            customize.UserSettingFlag = AnimationCheckBox.Checked
+        End If
+
+        If ThemeComboBox.Enabled Then
+            customize.UserStringValue2 = ThemeComboBox.SelectedValue.ToString
+        End If
+
+        ' The list is matched by text at load, so the Boolean is on only for the entry that load
+        ' selects when it is on.
+        If BackupComboBox.Enabled Then
+            customize.SystemTweakEnabled = (BackupComboBox.SelectedValue.ToString = StringTable.GetTranslate(338))
+        End If
+
+        customize.UserDwordFlag11 = ShadowCheckBox.Checked
+        customize.UserDwordFlag1 = CloseToTrayCheckBox.Checked
+
+        If TrayGroupBox.Enabled Then
+            customize.UserDwordFlag2 = BackupCheckBox.Checked
+            customize.UserDwordFlag3 = DebugCheckBox.Checked
+            customize.UserDwordFlag4 = LogCheckBox.Checked
+        End If
+
+        If TrayComboBox.Enabled Then
+            customize.ClassesRootValue = CInt(TrayComboBox.SelectedValue)
+        End If
+
+        If StartupComboBox.Enabled Then
+            customize.UserIntSetting = CInt(StartupComboBox.SelectedValue)
+        End If
+
+        customize = Nothing
+    End Sub
+
+    Private Sub ConfirmAndResetSettings(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
         If MessageBox.Show(StringTable.GetTranslate(40715), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Clear the stored keys before restarting, so the restarted program reads the cleared
             ' state. Nothing happens unless the user answers Yes.

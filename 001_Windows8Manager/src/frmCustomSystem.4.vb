@@ -125,11 +125,11 @@ Partial Public Class frmCustomSystem
         OptionsGroupBox.Enabled = Not CheckBoxScheduleEnabled.Checked
     End Sub
 
-    Private Sub ExportRegistryToFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNetworkBackupRegistryKey.Click
+    Private Sub ExportRegistryToFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
         If FolderBrowser.ShowDialog() = DialogResult.OK Then
             ' The backup is written to a fixed file name, ComputerSystem.reg, joined to the chosen
             ' path.
-            Dim savePath As String = FolderBrowser.SelectedPath & "ComputerSystem.reg"
+            Dim savePath As String = IO.Path.Combine(FolderBrowser.SelectedPath, "ComputerSystem.reg")
 
             ' The user is asked about opening the folder only when the export succeeds.
             If W8MPCL.BackupRestoreRegistryKey.ExportRegKey(savePath, Constants.ComputerSystemRegistryKey, False) = True Then
@@ -145,7 +145,7 @@ Partial Public Class frmCustomSystem
         End If
     End Sub
 
-    Private Sub ImportRegistryFromFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNetworkImportRegistryKey.Click
+    Private Sub ImportRegistryFromFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonApply.Click
         OpenFileDialogPicker.Filter = Constants.ImportKeyFileExtension
         If OpenFileDialogPicker.ShowDialog() = DialogResult.OK Then
 
@@ -157,7 +157,7 @@ Partial Public Class frmCustomSystem
         End If
     End Sub
 
-    Private Sub ClearSettingsAndNotify(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNetworkReset.Click
+    Private Sub ClearSettingsAndNotify(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         ' This removes the managed values from the store. The form's controls are not reloaded
         ' afterwards, so they keep showing their current state.
         _customSystemStore.DeleteUserValue()

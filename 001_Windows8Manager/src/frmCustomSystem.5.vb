@@ -158,7 +158,7 @@ Partial Public Class frmCustomSystem
         NoteTextBox.Text = ""
     End Sub
 
-    Private Sub OnInsertButtonClick(sender As System.Object, e As System.EventArgs) Handles InsertPathButton.Click
+    Private Sub OnInsertButtonClick(sender As System.Object, e As System.EventArgs) Handles ActionButton1.Click
 
         ' Separators count as items too, so after the first build the count is never zero and the
         ' menu is reused.
@@ -321,7 +321,7 @@ Partial Public Class frmCustomSystem
         End Try
     End Sub
 
-    Private Sub OnEditorEnter(sender As System.Object, e As System.EventArgs) Handles CheckBoxComboList.Click, CheckBoxComboList2.Click, CheckBoxComboList3.Click
+    Private Sub OnEditorEnter(sender As System.Object, e As System.EventArgs) Handles CheckBoxComboList.Click, CheckableComboBox.Click, ComboBoxProfiles.Click
         Try
             ' Gives focus to the clicked combo. A sender that is not a CheckBoxComboBox is
             ' ignored.

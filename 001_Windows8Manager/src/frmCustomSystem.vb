@@ -203,7 +203,7 @@ Partial Public Class frmCustomSystem
     Friend WithEvents cbcbRemoveNavPaneItems As PresentationControls.CheckBoxComboBox
     Friend WithEvents chkRemoveNavPaneItems As System.Windows.Forms.CheckBox
     Friend WithEvents cbDisableDragFromMaximize As System.Windows.Forms.CheckBox
-    Private _customSystemStore As App.RegistrySettings.FlagHolder
+    Private _customSystemStore As New App.RegistrySettings.FlagHolder
     ''' <summary>
     ''' An Image holds unmanaged GDI+ resources that are not freed promptly just by dropping the
     ''' reference. Dispose the previous image before assigning a new one here.

@@ -11,5 +11,15 @@ Namespace Global.App
             Return id.ToString(Globalization.CultureInfo.InvariantCulture)
         End Function
 
+        ''' <summary>The same lookup under another name the forms use.</summary>
+        Public Shared Function GetTranslate(ByVal id As Integer) As String
+            Return GetString(id)
+        End Function
+
+        ''' <summary>The same lookup under another name the forms use.</summary>
+        Public Shared Function Translate(ByVal id As Integer) As String
+            Return GetString(id)
+        End Function
+
     End Class
 End Namespace
