@@ -39,16 +39,16 @@ Public NotInheritable Class MyClsIcon
     ''' when the file holds no such icon or the shell cannot be called.
     ''' </summary>
     Public Shared Function ExtractIcons(ByVal file As String, ByVal index As Integer, ByVal large As Boolean) As Icon
-        Dim handles(0) As IntPtr
+        Dim iconHandles(0) As IntPtr
         Try
             If large Then
-                ExtractIconEx(file, index, handles, Nothing, 1)
+                ExtractIconEx(file, index, iconHandles, Nothing, 1)
             Else
-                ExtractIconEx(file, index, Nothing, handles, 1)
+                ExtractIconEx(file, index, Nothing, iconHandles, 1)
             End If
-            If handles(0) = IntPtr.Zero Then Return Nothing
-            Dim result As Icon = CType(Icon.FromHandle(handles(0)).Clone(), Icon)
-            DestroyIcon(handles(0))
+            If iconHandles(0) = IntPtr.Zero Then Return Nothing
+            Dim result As Icon = CType(Icon.FromHandle(iconHandles(0)).Clone(), Icon)
+            DestroyIcon(iconHandles(0))
             Return result
         Catch ex As Exception
             Return Nothing

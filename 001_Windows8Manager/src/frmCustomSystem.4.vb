@@ -58,20 +58,20 @@ Partial Public Class frmCustomSystem
                         If Not checkBoxItem.Tag Is Nothing Then
                             Select Case checkBoxItem.Tag.ToString()
 
-                                Case "IPv4"
+                                Case StringTable.GetTranslate(25953)
                                     .UserPrimaryFlag = checkBoxItem.Checked
 
-                                Case "UDPv4"
+                                Case StringTable.GetTranslate(41140)
                                     .ClassKeyAbsent = checkBoxItem.Checked
 
-                                Case "IPv6"
+                                Case StringTable.GetTranslate(41155)
                                     .UserSecondaryFlag = checkBoxItem.Checked
 
-                                Case "UDPv6"
+                                Case StringTable.GetTranslate(41174)
                                     .UserTertiaryFlag = checkBoxItem.Checked
 
 
-                                Case "TCP"
+                                Case StringTable.GetTranslate(5270)
                                     .MachineFlag = checkBoxItem.Checked
 
                             End Select

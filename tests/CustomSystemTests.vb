@@ -1,0 +1,436 @@
+Imports Microsoft.Win32
+Imports Windows8Manager
+
+''' <summary>
+''' The Customize System screen as frmMain opens it (New frmCustomSystem, then shown), and the
+''' drag-file dialog that its link opens. Message boxes are answered by a timer that clicks the
+''' named button of Mono's message box form while the box is up.
+''' </summary>
+Public Class CustomSystemTests
+
+    Private Const Explorer As String = "Software\Microsoft\Windows\CurrentVersion\Explorer"
+    Private Const Advanced As String = Explorer & "\Advanced"
+    Private Const PolicyExplorer As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+    Private Const Desktop As String = "Control Panel\Desktop"
+    Private Const Ribbon As String = Explorer & "\Ribbon"
+
+    ''' <summary>Every value a test here writes, removed again after each test.</summary>
+    Private Shared ReadOnly Touched As String()() = {
+        New String() {"HKCU", "Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\EdgeUI", "DisableTLCorner"},
+        New String() {"HKCU", "Control Panel\Mouse", "MouseHoverTime"},
+        New String() {"HKCU", "Control Panel\Accessibility", "MessageDuration"},
+        New String() {"HKCU", "Software\Classes\CLSID\{323CA680-C24D-4099-B94D-446DD2D7249E}", "System.IsPinnedToNameSpaceTree"},
+        New String() {"HKCU", "Software\Classes\CLSID\39233", "System.IsPinnedToNameSpaceTree"},
+        New String() {"HKCU", Advanced, "NavPaneShowAllFolders"},
+        New String() {"HKCR", "SystemFileAssociations\image\Treatment", "Treatment"},
+        New String() {"HKCU", Advanced, "ShowSuperHidden"},
+        New String() {"HKCU", Explorer & "\AutoComplete", "Append Completion"},
+        New String() {"HKCU", PolicyExplorer, "NoPreviousVersionsPage"},
+        New String() {"HKLM", Explorer, "ShowDriveLettersFirst"},
+        New String() {"HKCU", Desktop, "WindowArrangementActive"},
+        New String() {"HKCU", Desktop, "PaintDesktopVersion"},
+        New String() {"HKCU", Explorer, "link"},
+        New String() {"HKCU", "Software\Policies\Microsoft\Windows\Explorer", "NoWindowMinimizingShortcuts"},
+        New String() {"HKCU", Advanced, "Start_JumpListItems"},
+        New String() {"HKCU", Advanced, "ExtendedUIHoverTime"},
+        New String() {"HKCU", Advanced, "TaskbarGlomLevel"},
+        New String() {"HKCU", Advanced, "TaskbarSmallIcons"},
+        New String() {"HKCU", PolicyExplorer, "41850"},
+        New String() {"HKCU", PolicyExplorer, "NoAutoTrayNotify"},
+        New String() {"HKCU", "Control Panel\International", "s1159"},
+        New String() {"HKCU", "Control Panel\International", "s2359"},
+        New String() {"HKCU", "Control Panel\International", "sTimeFormat"},
+        New String() {"HKCU", "Control Panel\International", "sShortDate"},
+        New String() {"HKCU", Ribbon, "QatItems"}}
+
+    Public Sub New()
+        CleanUp()
+    End Sub
+
+    Private Shared Sub CleanUp()
+        For Each entry In Touched
+            Dim root As RegistryKey = If(entry(0) = "HKLM", Registry.LocalMachine, If(entry(0) = "HKCR", Registry.ClassesRoot, Registry.CurrentUser))
+            Using key As RegistryKey = root.OpenSubKey(entry(1), True)
+                If key IsNot Nothing Then key.DeleteValue(entry(2), False)
+            End Using
+        Next
+    End Sub
+
+    Private Shared Function OpenForm() As frmCustomSystem
+        Dim form As New frmCustomSystem
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>Saves, closes and opens the screen again, as a user reopening it would.</summary>
+    Private Shared Function SaveAndReopen(form As frmCustomSystem) As frmCustomSystem
+        form.SaveButton.PerformClick()
+        form.Dispose()
+        Return OpenForm()
+    End Function
+
+    Private Shared Function Item(list As PresentationControls.CheckBoxComboBox, tag As String) As PresentationControls.CheckBoxComboBoxItem
+        Return list.CheckBoxItems.Cast(Of PresentationControls.CheckBoxComboBoxItem)().First(Function(i) tag.Equals(i.Tag))
+    End Function
+
+    Private Shared Function UserValue(keyPath As String, name As String) As Object
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(keyPath)
+            Return If(key Is Nothing, Nothing, key.GetValue(name))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button whose text (without "&amp;") is buttonText on each modal form (message
+    ''' box or common dialog) that comes up while the returned timer runs; records their types.
+    ''' </summary>
+    Private Shared Function AnswerDialogs(buttonText As String, seen As List(Of String)) As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not dialog.Modal Then Continue For
+                    Dim button As Button = FindButton(dialog, buttonText)
+                    If button IsNot Nothing Then
+                        seen.Add(dialog.GetType().Name)
+                        button.PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Private Shared Function FindButton(parent As Control, text As String) As Button
+        For Each child As Control In parent.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = text Then Return DirectCast(child, Button)
+            Dim inner As Button = FindButton(child, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Sub ClickLink(link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub ScreenShowsSixTabsWithTheirControls()
+        Dim form = OpenForm()
+        Try
+            Assert.Equal(6, form.MainTabControl.Tabs.Count)
+            Assert.Same(form.AdvancedTabPanel, form.GroupPower.Parent)
+            Assert.Same(form.StartupTabPanel, form.CheckBoxOption11.Parent)
+            Assert.Equal(6, form.CheckableComboBox.CheckBoxItems.Count)
+            Assert.Equal(5, form.ComboBoxProfiles.CheckBoxItems.Count)
+            Assert.Equal(4, form.CheckBoxComboList.CheckBoxItems.Count)
+            Assert.Equal(3, form.SelectionList2.Items.Count)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SystemTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.CheckBoxUseProxy.Checked = True
+        form.EnableThresholdCheckBox.Checked = True
+        form.ThresholdUpDown.Value = 777
+        form.CheckBoxScheduleBackup.Checked = True
+        form.NumericIdleMinutes.Value = 9
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(form.CheckBoxUseProxy.Checked)
+            Assert.Equal(777D, form.ThresholdUpDown.Value)
+            Assert.Equal(9D, form.NumericIdleMinutes.Value)
+            Assert.Equal("777", UserValue("Control Panel\Mouse", "MouseHoverTime"))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExplorerTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.SecondaryOptionCheckBox.Checked = True
+        Item(form.CheckableComboBox, "39110").Checked = True
+        Item(form.CheckableComboBox, "39188").Checked = True
+        form.AnimationCheckBox.Checked = True
+        form.UpdateCheckBox.Checked = True
+        form.TrayComboBox.SelectedIndex = 2
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(Item(form.CheckableComboBox, "39110").Checked)
+            Assert.True(Item(form.CheckableComboBox, "39188").Checked)
+            Assert.False(Item(form.CheckableComboBox, "39339").Checked)
+            Assert.True(form.AnimationCheckBox.Checked)
+            Assert.Equal("2", form.TrayComboBox.SelectedValue)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SecondExplorerTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.CheckBoxTrayOnly.Checked = True
+        form.CheckBoxConfirmDelete.Checked = True
+        form.AutoStartCheckBox.Checked = True
+        form.ServiceComboBox.SelectedIndex = 2
+        form.CheckBoxPortable.Checked = True
+        Item(form.ComboBoxProfiles, "41155").Checked = True
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(form.CheckBoxTrayOnly.Checked)
+            Assert.True(form.CheckBoxConfirmDelete.Checked)
+            Assert.Equal("2", form.ServiceComboBox.SelectedValue)
+            Assert.True(Item(form.ComboBoxProfiles, "41155").Checked)
+            Assert.Equal(1, UserValue(PolicyExplorer, "NoPreviousVersionsPage"))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DesktopTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.CheckBoxDeleteOld.Checked = True
+        form.CheckBoxEncryptBackups.Checked = True
+        form.CheckBoxCompressBackups.Checked = True
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(form.CheckBoxDeleteOld.Checked)
+            Assert.True(form.CheckBoxEncryptBackups.Checked)
+            Assert.True(form.CheckBoxCompressBackups.Checked)
+            Assert.False(form.CheckBoxBackupOnExit.Enabled)
+            Assert.Equal("0", UserValue(Desktop, "WindowArrangementActive"))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TaskbarTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.CheckBoxOption23.Checked = True
+        form.CheckBoxOption24.Checked = True
+        form.NumericInput8.Value = 15
+        form.CheckBoxOption17.Checked = True
+        form.NumericInput4.Value = 500
+        form.CheckBoxOption13.Checked = True
+        form.SelectionList2.SelectedIndex = 2
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(form.CheckBoxOption23.Checked)
+            Assert.Equal(15D, form.NumericInput8.Value)
+            Assert.Equal(500D, form.NumericInput4.Value)
+            Assert.Equal(2, form.SelectionList2.SelectedIndex)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NotificationTabSurvivesSaveAndReopen()
+        Dim form = OpenForm()
+        form.CheckBoxOption5.Checked = True
+        form.CheckBoxOption3.Checked = True
+        Item(form.CheckBoxComboList, "41850").Checked = True
+        form.KeyTextBox.Text = "am"
+        form.KeyCombo.Text = "HH:mm:ss"
+        form.NoteTextBox.Text = "yyyy-MM-dd"
+        form = SaveAndReopen(form)
+        Try
+            Assert.True(form.CheckBoxOption5.Checked)
+            Assert.True(Item(form.CheckBoxComboList, "41850").Checked)
+            Assert.Equal("am", form.KeyTextBox.Text)
+            Assert.Equal("HH:mm:ss", form.KeyCombo.Text)
+            Assert.Equal("yyyy-MM-dd", form.NoteTextBox.Text)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeepsAGatedValueWhileItsBoxIsOff()
+        Using key = Registry.CurrentUser.CreateSubKey(Advanced)
+            key.SetValue("Start_JumpListItems", 12, RegistryValueKind.DWord)
+        End Using
+        Dim form = OpenForm()
+        Try
+            Assert.False(form.NumericInput8.Enabled)
+            form.NumericInput8.Value = 30
+            form.SaveButton.PerformClick()
+            Assert.Equal(12, UserValue(Advanced, "Start_JumpListItems"))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RestoreDefaultsAsksThenResetsAndSaves()
+        Using key = Registry.CurrentUser.CreateSubKey(Desktop)
+            key.SetValue("PaintDesktopVersion", 1, RegistryValueKind.DWord)
+        End Using
+        Using key = Registry.CurrentUser.CreateSubKey(Advanced)
+            key.SetValue("Start_JumpListItems", 15, RegistryValueKind.DWord)
+        End Using
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim timer = AnswerDialogs("Yes", seen)
+        Try
+            Assert.True(form.CheckBoxDeleteOld.Checked)
+            form.ResetButton.PerformClick()
+            Assert.Equal(1, seen.Count)
+            Assert.False(form.CheckBoxDeleteOld.Checked)
+            Assert.Equal(0, UserValue(Desktop, "PaintDesktopVersion"))
+            Assert.Null(UserValue(Advanced, "Start_JumpListItems"))
+        Finally
+            timer.Dispose()
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuickAccessToolbarBackupGoesIntoTheChosenFolder()
+        Using key = Registry.CurrentUser.CreateSubKey(Ribbon)
+            key.SetValue("QatItems", New Byte() {1, 2, 3}, RegistryValueKind.Binary)
+        End Using
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "i8-qat-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim okTimer = AnswerDialogs("OK", seen)
+        Dim noTimer = AnswerDialogs("No", seen)
+        Try
+            form.FolderBrowser.SelectedPath = folder
+            form.ApplyButton.PerformClick()
+            Dim file As String = IO.Path.Combine(folder, "ComputerSystem.reg")
+            Assert.True(IO.File.Exists(file))
+            Assert.Contains("""QatItems""=hex:01,02,03", IO.File.ReadAllText(file))
+            Assert.Equal(2, seen.Count)
+        Finally
+            okTimer.Dispose()
+            noTimer.Dispose()
+            form.Dispose()
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuickAccessToolbarRestoreImportsTheChosenFile()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "i8-qat-" & Guid.NewGuid().ToString("N") & ".reg")
+        IO.File.WriteAllText(file, "Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf &
+                             "[HKEY_CURRENT_USER\" & Ribbon & "]" & vbCrLf & """QatItems""=hex:0a,0b,\" & vbCrLf & "  0c" & vbCrLf, Text.Encoding.Unicode)
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim openTimer = AnswerDialogs("Open", seen)
+        Dim okTimer = AnswerDialogs("OK", seen)
+        Try
+            form.OpenFileDialogPicker.FileName = file
+            form.ButtonApply.PerformClick()
+            Assert.Equal(New Byte() {10, 11, 12}, UserValue(Ribbon, "QatItems"))
+            Assert.Equal(2, seen.Count)
+        Finally
+            openTimer.Dispose()
+            okTimer.Dispose()
+            form.Dispose()
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QuickAccessToolbarResetRemovesItsItems()
+        Using key = Registry.CurrentUser.CreateSubKey(Ribbon)
+            key.SetValue("QatItems", New Byte() {1}, RegistryValueKind.Binary)
+        End Using
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim timer = AnswerDialogs("OK", seen)
+        Try
+            form.CloseButton.PerformClick()
+            Assert.Null(UserValue(Ribbon, "QatItems"))
+            Assert.Equal(1, seen.Count)
+        Finally
+            timer.Dispose()
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CheckingTheLastNavigationItemDisablesLibrariesAbove()
+        Dim form = OpenForm()
+        Try
+            form.SecondaryOptionCheckBox.Checked = True
+            Item(form.CheckableComboBox, "39713").Checked = True
+            Assert.False(form.CheckBoxHideDesktop.Enabled)
+            Item(form.CheckableComboBox, "39713").Checked = False
+            Assert.True(form.CheckBoxHideDesktop.Enabled)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DateFormatMenuAppendsTheChosenToken()
+        Dim form = OpenForm()
+        Try
+            form.CheckBoxOption2.Checked = False
+            form.NoteTextBox.Text = "d"
+            form.ActionButton1.PerformClick()
+            form.InsertMenu.Items(0).PerformClick()
+            Assert.Equal("d42092", form.NoteTextBox.Text)
+            form.InsertMenu.Close()
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MouseToolLinkShowsTheStartFailure()
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim timer = AnswerDialogs("OK", seen)
+        Try
+            ClickLink(form.WebsiteLinkLabel)
+            Assert.Equal(1, seen.Count)
+        Finally
+            timer.Dispose()
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ResetAllFoldersAnsweredNoKeepsTheFolderViews()
+        Const Bags As String = "Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags\AllFolders\Shell"
+        Using key = Registry.CurrentUser.CreateSubKey(Bags)
+            key.SetValue("FolderType", "Documents")
+        End Using
+        Dim form = OpenForm()
+        Dim seen As New List(Of String)
+        Dim timer = AnswerDialogs("No", seen)
+        Try
+            ClickLink(form.HelpLinkLabel)
+            Assert.Equal(1, seen.Count)
+            Assert.Equal("Documents", UserValue(Bags, "FolderType"))
+        Finally
+            timer.Dispose()
+            form.Dispose()
+            DeleteUserValue(Bags, "FolderType")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DragFileLinkOpensTheDragFileDialog()
+        Dim form = OpenForm()
+        Try
+            ClickLink(form.LinkSupport)
+            Dim dialog = Application.OpenForms.OfType(Of frmDragFileAction)().FirstOrDefault()
+            Assert.NotNull(dialog)
+            dialog.Dispose()
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+End Class
