@@ -210,13 +210,13 @@ Partial Public Class frmCustomSystem
         End If
 
         If ThemeComboBox.Enabled Then
-            customize.UserStringValue2 = ThemeComboBox.SelectedValue.ToString
+            customize.UserStringValue2 = Convert.ToString(ThemeComboBox.SelectedValue)
         End If
 
         ' The list is matched by text at load, so the Boolean is on only for the entry that load
         ' selects when it is on.
         If BackupComboBox.Enabled Then
-            customize.SystemTweakEnabled = (BackupComboBox.SelectedValue.ToString = StringTable.GetTranslate(338))
+            customize.SystemTweakEnabled = (Convert.ToString(BackupComboBox.SelectedValue) = StringTable.GetTranslate(338))
         End If
 
         customize.UserDwordFlag11 = ShadowCheckBox.Checked

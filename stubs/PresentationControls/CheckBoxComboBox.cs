@@ -79,8 +79,9 @@ namespace PresentationControls
         /// <summary>Text used for the summary when exactly one entry is checked (stored; the entry text is shown).</summary>
         public string DisplayMemberSingleItem { get; set; }
 
-        /// <summary>The check boxes, one for each entry of Items (kept in step with Items).</summary>
-        public CheckBoxComboBoxItemList CheckBoxItems { get { return new CheckBoxComboBoxItemList(Sync()); } }
+        /// <summary>The check boxes, one for each entry of Items (kept in step with Items). A copy, so that
+        /// a handler may read it again while the caller is going through it.</summary>
+        public CheckBoxComboBoxItemList CheckBoxItems { get { return new CheckBoxComboBoxItemList(new List<CheckBoxComboBoxItem>(Sync())); } }
 
         /// <summary>Unchecks every entry.</summary>
         public void ClearSelection()

@@ -3,7 +3,7 @@ Namespace Global.App
 
         ''' <summary>Persists the program's own settings after a screen has written its changes.</summary>
         Public Sub Save()
-            Global.Windows8Manager.My.Settings.Save()
+            Settings.Save()
         End Sub
 
         ''' <summary>
