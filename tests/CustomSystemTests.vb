@@ -7,6 +7,7 @@ Imports Windows8Manager
 ''' named button of Mono's message box form while the box is up.
 ''' </summary>
 Public Class CustomSystemTests
+    Implements IDisposable
 
     Private Const Explorer As String = "Software\Microsoft\Windows\CurrentVersion\Explorer"
     Private Const Advanced As String = Explorer & "\Advanced"
@@ -14,47 +15,65 @@ Public Class CustomSystemTests
     Private Const Desktop As String = "Control Panel\Desktop"
     Private Const Ribbon As String = Explorer & "\Ribbon"
 
-    ''' <summary>Every value a test here writes, removed again after each test.</summary>
-    Private Shared ReadOnly Touched As String()() = {
-        New String() {"HKCU", "Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\EdgeUI", "DisableTLCorner"},
-        New String() {"HKCU", "Control Panel\Mouse", "MouseHoverTime"},
-        New String() {"HKCU", "Control Panel\Accessibility", "MessageDuration"},
-        New String() {"HKCU", "Software\Classes\CLSID\{323CA680-C24D-4099-B94D-446DD2D7249E}", "System.IsPinnedToNameSpaceTree"},
-        New String() {"HKCU", "Software\Classes\CLSID\39233", "System.IsPinnedToNameSpaceTree"},
-        New String() {"HKCU", Advanced, "NavPaneShowAllFolders"},
-        New String() {"HKCR", "SystemFileAssociations\image\Treatment", "Treatment"},
-        New String() {"HKCU", Advanced, "ShowSuperHidden"},
-        New String() {"HKCU", Explorer & "\AutoComplete", "Append Completion"},
-        New String() {"HKCU", PolicyExplorer, "NoPreviousVersionsPage"},
-        New String() {"HKLM", Explorer, "ShowDriveLettersFirst"},
-        New String() {"HKCU", Desktop, "WindowArrangementActive"},
-        New String() {"HKCU", Desktop, "PaintDesktopVersion"},
-        New String() {"HKCU", Explorer, "link"},
-        New String() {"HKCU", "Software\Policies\Microsoft\Windows\Explorer", "NoWindowMinimizingShortcuts"},
-        New String() {"HKCU", Advanced, "Start_JumpListItems"},
-        New String() {"HKCU", Advanced, "ExtendedUIHoverTime"},
-        New String() {"HKCU", Advanced, "TaskbarGlomLevel"},
-        New String() {"HKCU", Advanced, "TaskbarSmallIcons"},
-        New String() {"HKCU", PolicyExplorer, "41850"},
-        New String() {"HKCU", PolicyExplorer, "NoAutoTrayNotify"},
-        New String() {"HKCU", "Control Panel\International", "s1159"},
-        New String() {"HKCU", "Control Panel\International", "s2359"},
-        New String() {"HKCU", "Control Panel\International", "sTimeFormat"},
-        New String() {"HKCU", "Control Panel\International", "sShortDate"},
-        New String() {"HKCU", Ribbon, "QatItems"}}
+    ''' <summary>The keys whose values the screen writes; each test puts their values back afterwards.</summary>
+    Private Shared ReadOnly WrittenKeys As String()() = {
+        New String() {"HKCU", Explorer}, New String() {"HKCU", Advanced}, New String() {"HKCU", Explorer & "\Taskband"},
+        New String() {"HKCU", Explorer & "\StartPage"}, New String() {"HKCU", Ribbon}, New String() {"HKCU", PolicyExplorer},
+        New String() {"HKCU", Explorer & "\AutoComplete"}, New String() {"HKCU", Explorer & "\CabinetState"},
+        New String() {"HKCU", Explorer & "\Modules\GlobalSettings\Sizer"}, New String() {"HKCU", "Software\Policies\Microsoft\Windows\Explorer"},
+        New String() {"HKCU", "Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\Launcher"},
+        New String() {"HKCU", "Software\Microsoft\Windows\CurrentVersion\ImmersiveShell\EdgeUI"},
+        New String() {"HKCU", "Software\Classes\Local Settings\Software\Microsoft\Windows\Shell\Bags\AllFolders\Shell"},
+        New String() {"HKCU", Desktop}, New String() {"HKCU", "Control Panel\Mouse"}, New String() {"HKCU", "Control Panel\International"},
+        New String() {"HKCU", "Control Panel\Accessibility"}, New String() {"HKCU", "Software\Microsoft\Multimedia\Audio"},
+        New String() {"HKCU", "Software\Microsoft\Windows\DWM"}, New String() {"HKCU", "Software\Microsoft\TabletTip\1.7"},
+        New String() {"HKCU", "Software\Classes\CLSID\{323CA680-C24D-4099-B94D-446DD2D7249E}"},
+        New String() {"HKCU", "Software\Classes\CLSID\{B4FB3F98-C1EA-428d-A78A-D1F5659CBA93}"},
+        New String() {"HKCU", "Software\Classes\CLSID\39233"}, New String() {"HKCU", "Software\Classes\CLSID\39452"},
+        New String() {"HKCU", "Software\Classes\CLSID\39603"}, New String() {"HKCU", "Software\Classes\CLSID\39758"},
+        New String() {"HKLM", "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System"}, New String() {"HKLM", PolicyExplorer},
+        New String() {"HKLM", "SOFTWARE\Policies\Microsoft\Windows\Device Metadata"}, New String() {"HKLM", Explorer},
+        New String() {"HKLM", "SYSTEM\CurrentControlSet\Control\FileSystem"}, New String() {"HKLM", "SYSTEM\CurrentControlSet\Control\Power"},
+        New String() {"HKLM", "SYSTEM\CurrentControlSet\Control\Session Manager\Power"},
+        New String() {"HKLM", "SYSTEM\CurrentControlSet\Control\Keyboard Layout"},
+        New String() {"HKCR", "CLSID\{031E4825-7B94-4dc3-B131-E946B44C8DD5}"}, New String() {"HKCR", "SystemFileAssociations\image\Treatment"},
+        New String() {"HKCR", "lnkfile"}, New String() {"HKU", ".DEFAULT\Control Panel\Keyboard"}}
+
+    Private ReadOnly _saved As New List(Of Tuple(Of RegistryKey, String, String, Object, RegistryValueKind))
 
     Public Sub New()
-        CleanUp()
-    End Sub
-
-    Private Shared Sub CleanUp()
-        For Each entry In Touched
-            Dim root As RegistryKey = If(entry(0) = "HKLM", Registry.LocalMachine, If(entry(0) = "HKCR", Registry.ClassesRoot, Registry.CurrentUser))
-            Using key As RegistryKey = root.OpenSubKey(entry(1), True)
-                If key IsNot Nothing Then key.DeleteValue(entry(2), False)
+        For Each entry In WrittenKeys
+            Using key As RegistryKey = RootOf(entry(0)).OpenSubKey(entry(1))
+                If key Is Nothing Then Continue For
+                For Each name In key.GetValueNames()
+                    _saved.Add(Tuple.Create(RootOf(entry(0)), entry(1), name, key.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), key.GetValueKind(name)))
+                Next
             End Using
         Next
     End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each entry In WrittenKeys
+            Using key As RegistryKey = RootOf(entry(0)).OpenSubKey(entry(1), True)
+                If key Is Nothing Then Continue For
+                For Each name In key.GetValueNames()
+                    key.DeleteValue(name, False)
+                Next
+                For Each value In _saved.Where(Function(v) v.Item1 Is RootOf(entry(0)) AndAlso v.Item2 = entry(1))
+                    key.SetValue(value.Item3, value.Item4, value.Item5)
+                Next
+            End Using
+        Next
+    End Sub
+
+    Private Shared Function RootOf(name As String) As RegistryKey
+        Select Case name
+            Case "HKLM" : Return Registry.LocalMachine
+            Case "HKCR" : Return Registry.ClassesRoot
+            Case "HKU" : Return Registry.Users
+        End Select
+        Return Registry.CurrentUser
+    End Function
 
     Private Shared Function OpenForm() As frmCustomSystem
         Dim form As New frmCustomSystem

@@ -1,0 +1,145 @@
+Imports Microsoft.Win32
+Imports DevComponents.AdvTree
+Imports Windows8Manager
+
+''' <summary>
+''' The drag-file dialog, opened as frmCustomSystem's link opens it (New, then Show), on a file type
+''' made for the test: HKCR\.i8t whose ProgID i8tfile has EditFlags 2.
+''' </summary>
+Public Class DragFileActionTests
+    Implements IDisposable
+
+    Private ReadOnly _madeXmlFile As Boolean
+
+    Public Sub New()
+        Using xml = Registry.ClassesRoot.OpenSubKey("xmlfile")
+            _madeXmlFile = xml Is Nothing
+        End Using
+        Registry.ClassesRoot.CreateSubKey("xmlfile").Close()
+        Using ext = Registry.ClassesRoot.CreateSubKey(".i8t")
+            ext.SetValue("", "i8tfile")
+        End Using
+        Using progId = Registry.ClassesRoot.CreateSubKey("i8tfile")
+            progId.SetValue("", "I8 test file")
+            progId.SetValue("EditFlags", 2, RegistryValueKind.DWord)
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Registry.ClassesRoot.DeleteSubKeyTree(".i8t", False)
+        Registry.ClassesRoot.DeleteSubKeyTree("i8tfile", False)
+        If _madeXmlFile Then Registry.ClassesRoot.DeleteSubKeyTree("xmlfile", False)
+    End Sub
+
+    Private Shared Function OpenDialog() As frmDragFileAction
+        Dim dialog As New frmDragFileAction
+        dialog.Show()
+        Assert.True(PumpUntil(Function() dialog.FileTree.Nodes.Count > 0))
+        Return dialog
+    End Function
+
+    Private Shared Function Row(dialog As frmDragFileAction, extension As String) As Node
+        Return dialog.FileTree.Nodes(0).Nodes.Cast(Of Node)().FirstOrDefault(Function(n) n.Text = extension)
+    End Function
+
+    Private Shared Function EditFlags() As Object
+        Using progId = Registry.ClassesRoot.OpenSubKey("i8tfile")
+            Return progId.GetValue("EditFlags")
+        End Using
+    End Function
+
+    ''' <summary>Clicks the named button of each modal box that comes up while the timer runs.</summary>
+    Private Shared Function Answer(buttonText As String, seen As List(Of String)) As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not box.Modal Then Continue For
+                    Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttonText)
+                    If button IsNot Nothing Then
+                        seen.Add(box.Text)
+                        button.PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    <Fact>
+    Public Sub ListShowsTheFileTypeAndOkWritesTheChosenAction()
+        Dim dialog = OpenDialog()
+        Dim seen As New List(Of String)
+        Dim timer = Answer("OK", seen)
+        Try
+            Dim node = Row(dialog, ".i8t")
+            Assert.NotNull(node)
+            Assert.Equal("I8 test file", node.Cells(1).Text)
+            Dim action = DirectCast(node.Cells(2).HostedControl, ComboBox)
+            Assert.Equal(1, action.SelectedIndex)
+            Assert.False(dialog.OkButton.Enabled)
+            action.SelectedIndex = 2
+            Assert.True(dialog.OkButton.Enabled)
+            dialog.OkButton.PerformClick()
+            Assert.Equal(4, EditFlags())
+            Assert.Equal(1, seen.Count)
+        Finally
+            timer.Dispose()
+            dialog.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksThenRemovesEditFlagsAndTheRow()
+        Dim dialog = OpenDialog()
+        Dim seen As New List(Of String)
+        Dim timer = Answer("Yes", seen)
+        Try
+            dialog.FileTree.SelectedNode = Row(dialog, ".i8t")
+            Assert.True(dialog.DeleteButton.Enabled)
+            dialog.DeleteButton.PerformClick()
+            Assert.Null(EditFlags())
+            Assert.Null(Row(dialog, ".i8t"))
+            Assert.Equal(1, seen.Count)
+        Finally
+            timer.Dispose()
+            dialog.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Sub TypeNewExtension(dialog As frmDragFileAction, extension As String)
+        dialog.AddButton.PerformClick()
+        Dim tree As Type = GetType(AdvTree)
+        Dim editor = DirectCast(tree.GetProperty("Editor", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog.FileTree), TextBox)
+        editor.Text = extension
+        tree.GetMethod("CommitEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog.FileTree, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub AddedExtensionIsResolvedToItsProgId()
+        Dim dialog = OpenDialog()
+        Try
+            dialog.FileTree.Nodes(0).Nodes.Remove(Row(dialog, ".i8t"))
+            TypeNewExtension(dialog, ".i8t")
+            Dim node = Row(dialog, ".i8t")
+            Assert.Equal("i8tfile", node.Cells(3).Text)
+            Assert.Equal("UserChanged", DirectCast(node.Cells(2).HostedControl, ComboBox).Tag)
+            Assert.True(dialog.OkButton.Enabled)
+        Finally
+            dialog.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddedUnknownExtensionIsDropped()
+        Dim dialog = OpenDialog()
+        Try
+            Dim rows As Integer = dialog.FileTree.Nodes(0).Nodes.Count
+            TypeNewExtension(dialog, ".i8-none")
+            Assert.Equal(rows, dialog.FileTree.Nodes(0).Nodes.Count)
+        Finally
+            dialog.Dispose()
+        End Try
+    End Sub
+
+End Class
