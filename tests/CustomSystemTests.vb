@@ -183,7 +183,7 @@ Public Class CustomSystemTests
             Assert.True(Item(form.CheckableComboBox, "39188").Checked)
             Assert.False(Item(form.CheckableComboBox, "39339").Checked)
             Assert.True(form.AnimationCheckBox.Checked)
-            Assert.Equal("2", form.TrayComboBox.SelectedValue)
+            Assert.Equal(2, form.TrayComboBox.SelectedValue)
         Finally
             form.Dispose()
         End Try
@@ -202,7 +202,7 @@ Public Class CustomSystemTests
         Try
             Assert.True(form.CheckBoxTrayOnly.Checked)
             Assert.True(form.CheckBoxConfirmDelete.Checked)
-            Assert.Equal("2", form.ServiceComboBox.SelectedValue)
+            Assert.Equal(2, form.ServiceComboBox.SelectedValue)
             Assert.True(Item(form.ComboBoxProfiles, "41155").Checked)
             Assert.Equal(1, UserValue(PolicyExplorer, "NoPreviousVersionsPage"))
         Finally

@@ -1,42 +1,36 @@
-''' <summary>Fills the forms' setting lists and selects the stored choice in them.</summary>
+''' <summary>
+''' Lists whose entries carry a number: the first entry added is 0, the next 1, and so on. A
+''' Boolean setting is shown against the entries 0 (False) and 1 (True).
+''' </summary>
 Public NotInheritable Class ComboBoxSetting
 
     Private Sub New()
     End Sub
 
-    ''' <summary>
-    ''' Binds the entries to the list. Each entry is shown as it is; its value (SelectedValue) is
-    ''' its position as text: "0" for the first, "1" for the second, and so on.
-    ''' </summary>
-    Public Shared Sub AddDataToComboBox(ByVal combo As ComboBox, ByVal entries As ArrayList)
-        Dim data As New List(Of KeyValuePair(Of String, String))
-        For i As Integer = 0 To entries.Count - 1
-            data.Add(New KeyValuePair(Of String, String)(CStr(entries(i)), i.ToString(Globalization.CultureInfo.InvariantCulture)))
+    ''' <summary>Fills the list with the entries; SelectedValue gives the chosen entry's number.</summary>
+    Public Shared Sub AddDataToComboBox(ByVal combo As ComboBox, ByVal items As Collections.IList)
+        Dim entries As New List(Of KeyValuePair(Of Integer, String))
+        For i As Integer = 0 To items.Count - 1
+            entries.Add(New KeyValuePair(Of Integer, String)(i, CStr(items(i))))
         Next
         combo.DataSource = Nothing
-        combo.DisplayMember = "Key"
-        combo.ValueMember = "Value"
-        combo.DataSource = data
+        combo.DisplayMember = "Value"
+        combo.ValueMember = "Key"
+        combo.DataSource = entries
     End Sub
 
     ''' <summary>
-    ''' Selects the entry whose value (byValue) or shown text (byDisplay) equals value. When none
-    ''' does, the entry that equals defaultValue the same way is selected; when none does either,
-    ''' the selection stays as it was.
+    ''' Selects the entry whose number (matchValue) or text (matchDisplay) equals value ("True" and
+    ''' "False" stand for 1 and 0); where none does, the entry whose text or number equals
+    ''' defaultValue.
     ''' </summary>
-    Public Shared Sub MatchComboBoxValueMemberOrDisplayMember(ByVal combo As ComboBox, ByVal byValue As Boolean, ByVal byDisplay As Boolean, ByVal value As String, ByVal defaultValue As String)
-        Dim index As Integer = FindEntry(combo, byValue, byDisplay, value)
-        If index < 0 Then index = FindEntry(combo, byValue, byDisplay, defaultValue)
-        If index >= 0 Then combo.SelectedIndex = index
+    Public Shared Sub MatchComboBoxValueMemberOrDisplayMember(ByVal combo As ComboBox, ByVal matchValue As Boolean, ByVal matchDisplay As Boolean, ByVal value As String, ByVal defaultValue As String)
+        Dim flag As Boolean
+        If Boolean.TryParse(value, flag) Then value = If(flag, "1", "0")
+        Dim entries = CType(combo.DataSource, List(Of KeyValuePair(Of Integer, String)))
+        Dim index As Integer = entries.FindIndex(Function(p) (matchValue AndAlso p.Key.ToString = value) OrElse (matchDisplay AndAlso p.Value = value))
+        If index < 0 Then index = entries.FindIndex(Function(p) p.Value = defaultValue OrElse p.Key.ToString = defaultValue)
+        combo.SelectedIndex = index
     End Sub
-
-    Private Shared Function FindEntry(ByVal combo As ComboBox, ByVal byValue As Boolean, ByVal byDisplay As Boolean, ByVal text As String) As Integer
-        For i As Integer = 0 To combo.Items.Count - 1
-            Dim entry As Object = combo.Items(i)
-            If byValue AndAlso TypeOf entry Is KeyValuePair(Of String, String) AndAlso DirectCast(entry, KeyValuePair(Of String, String)).Value = text Then Return i
-            If byDisplay AndAlso combo.GetItemText(entry) = text Then Return i
-        Next
-        Return -1
-    End Function
 
 End Class

@@ -1,10 +1,10 @@
-''' <summary>Screen DPI scaling for sizes that the forms set in code.</summary>
+''' <summary>The screen's DPI scale, for sizing icons and columns.</summary>
 Public NotInheritable Class DPI
 
     Private Sub New()
     End Sub
 
-    ''' <summary>The screen's DPI over 96: 1.0 at 96 DPI, 1.25 at 120 DPI.</summary>
+    ''' <summary>The screen's horizontal DPI over 96: 1 at 100 %, 1.5 at 150 %.</summary>
     Public Shared Function GetDPIScale() As Single
         Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
             Return g.DpiX / 96.0F

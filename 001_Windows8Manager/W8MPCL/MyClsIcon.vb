@@ -1,19 +1,25 @@
-Imports System.Runtime.InteropServices
-
-''' <summary>Icons and images for the forms: resizing, and icons taken out of files.</summary>
+''' <summary>Icons and images sized for the screen's DPI.</summary>
 Public NotInheritable Class MyClsIcon
 
     Private Sub New()
     End Sub
 
-    ''' <summary>A new bitmap of the given size holding the image drawn to fit it.</summary>
+    ''' <summary>
+    ''' The icon of a file, 16 pixels scaled by the DPI. Where the file has none (a missing file,
+    ''' a folder), the icon of defaultIconPath ("file" or "file,index"; environment variables are
+    ''' expanded), else the system's application icon.
+    ''' </summary>
+    Public Shared Function GetDefaultIconByDPI(ByVal path As String, ByVal defaultIconPath As String) As Icon
+        Dim size As Integer = CInt(16 * DPI.GetDPIScale())
+        Dim ico As Icon = AssociatedIcon(path)
+        If ico Is Nothing AndAlso defaultIconPath <> "" Then ico = AssociatedIcon(Environment.ExpandEnvironmentVariables(defaultIconPath.Split(","c)(0)))
+        If ico Is Nothing Then ico = SystemIcons.Application
+        Return New Icon(ico, size, size)
+    End Function
+
+    ''' <summary>A copy of the image drawn at the given size.</summary>
     Public Shared Function ResizeImage(ByVal image As Image, ByVal width As Integer, ByVal height As Integer) As Image
-        Dim result As New Bitmap(width, height)
-        Using g As Graphics = Graphics.FromImage(result)
-            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
-            g.DrawImage(image, 0, 0, width, height)
-        End Using
-        Return result
+        Return New Bitmap(image, width, height)
     End Function
 
     ''' <summary>
@@ -26,11 +32,11 @@ Public NotInheritable Class MyClsIcon
         Return New String() {pathIndex.Substring(0, comma).Trim(""""c), pathIndex.Substring(comma + 1).Trim()}
     End Function
 
-    <DllImport("shell32.dll", CharSet:=CharSet.Unicode)>
+    <Runtime.InteropServices.DllImport("shell32.dll", CharSet:=Runtime.InteropServices.CharSet.Unicode)>
     Private Shared Function ExtractIconEx(ByVal file As String, ByVal index As Integer, ByVal large As IntPtr(), ByVal small As IntPtr(), ByVal count As Integer) As Integer
     End Function
 
-    <DllImport("user32.dll")>
+    <Runtime.InteropServices.DllImport("user32.dll")>
     Private Shared Function DestroyIcon(ByVal handle As IntPtr) As Boolean
     End Function
 
@@ -50,6 +56,15 @@ Public NotInheritable Class MyClsIcon
             Dim result As Icon = CType(Icon.FromHandle(iconHandles(0)).Clone(), Icon)
             DestroyIcon(iconHandles(0))
             Return result
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
+    Private Shared Function AssociatedIcon(ByVal path As String) As Icon
+        If String.IsNullOrEmpty(path) OrElse Not IO.File.Exists(path) Then Return Nothing
+        Try
+            Return Icon.ExtractAssociatedIcon(path)
         Catch ex As Exception
             Return Nothing
         End Try

@@ -1,19 +1,16 @@
-''' <summary>Clears the check boxes of a form's panel or group.</summary>
+''' <summary>Sets every check box of a container at once.</summary>
 Public NotInheritable Class SetCheckbox
 
     Private Sub New()
     End Sub
 
-    ''' <summary>
-    ''' Unchecks each check box placed on the container. With recursive, the check boxes inside its
-    ''' groups and panels are unchecked too.
-    ''' </summary>
-    Public Shared Sub UncheckAllCheckbox(ByVal container As Control, ByVal recursive As Boolean)
+    ''' <summary>Sets Checked on every check box inside the container, at any depth.</summary>
+    Public Shared Sub UncheckAllCheckbox(ByVal container As Control, ByVal value As Boolean)
         For Each child As Control In container.Controls
             If TypeOf child Is CheckBox Then
-                DirectCast(child, CheckBox).Checked = False
-            ElseIf recursive Then
-                UncheckAllCheckbox(child, True)
+                CType(child, CheckBox).Checked = value
+            Else
+                UncheckAllCheckbox(child, value)
             End If
         Next
     End Sub

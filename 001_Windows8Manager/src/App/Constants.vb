@@ -9,7 +9,7 @@ Namespace Global.App
         End Sub
 
         ''' <summary>The value of the first (default) entry of a setting list.</summary>
-        Public Const Metro As String = "0"
+        Public Const Metro As Integer = 0
 
         Public Const SelectionItem1 As String = "Always combine, hide labels"
         Public Const SelectionItem2 As String = "Combine when taskbar is full"
