@@ -295,18 +295,15 @@ Public Class CustomSystemTests
     ''' </summary>
     <Fact>
     Public Sub RestoreDefaultsAsksThenResetsEveryTab()
-        Using key = Registry.CurrentUser.CreateSubKey(Desktop)
-            key.SetValue("PaintDesktopVersion", 1, RegistryValueKind.DWord)
-        End Using
         Dim form = OpenForm()
         Dim seen As New List(Of String)
         Dim timer = AnswerDialogs("Yes", seen)
         Try
-            Assert.True(form.CheckBoxDeleteOld.Checked)
+            form.CheckBoxSleepOnIdle.Checked = True
             Dim failure As Exception = Record.Exception(Sub() form.ResetButton.PerformClick())
             Assert.True(failure Is Nothing OrElse TypeOf failure Is NullReferenceException)
             Assert.Equal(1, seen.Count)
-            Assert.False(form.CheckBoxDeleteOld.Checked)
+            Assert.False(form.CheckBoxSleepOnIdle.Checked)
             Assert.True(form.CheckBoxOption24.Checked)
             Assert.Equal(10D, form.NumericInput8.Value)
             Assert.Equal(5D, form.NumericIdleMinutes.Value)
