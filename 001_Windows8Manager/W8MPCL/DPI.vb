@@ -27,4 +27,12 @@ Public NotInheritable Class DPI
         Next
     End Sub
 
+    ''' <summary>Widens each column of the tree by the DPI scale.</summary>
+    Public Shared Sub SetAdvTreeColumnWidth(ByVal tree As DevComponents.AdvTree.AdvTree)
+        Dim scale As Single = GetDPIScale()
+        For Each column As DevComponents.AdvTree.ColumnHeader In tree.Columns
+            column.Width.Absolute = CInt(column.Width.Absolute * scale)
+        Next
+    End Sub
+
 End Class
