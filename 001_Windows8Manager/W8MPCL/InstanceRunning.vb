@@ -10,19 +10,17 @@ Public NotInheritable Class InstanceRunning
     ''' True when another instance of the calling program holds its named mutex. The name is the
     ''' program's own assembly name, so other programs (other Mono processes among them) never count.
     ''' </summary>
-    Public Shared ReadOnly Property InstanceRunning As Boolean
-        Get
-            If _mutex IsNot Nothing Then Return False
-            Dim entry As Reflection.Assembly = If(Reflection.Assembly.GetEntryAssembly(), Reflection.Assembly.GetCallingAssembly())
-            Dim createdNew As Boolean
-            Dim m As New Threading.Mutex(True, "Local\" & entry.GetName().Name & ".SingleInstance", createdNew)
-            If Not createdNew Then
-                m.Dispose()
-                Return True
-            End If
-            _mutex = m
-            Return False
-        End Get
-    End Property
+    Public Shared Function InstanceRunning() As Boolean
+        If _mutex IsNot Nothing Then Return False
+        Dim entry As Reflection.Assembly = If(Reflection.Assembly.GetEntryAssembly(), Reflection.Assembly.GetCallingAssembly())
+        Dim createdNew As Boolean
+        Dim m As New Threading.Mutex(True, "Local\" & entry.GetName().Name & ".SingleInstance", createdNew)
+        If Not createdNew Then
+            m.Dispose()
+            Return True
+        End If
+        _mutex = m
+        Return False
+    End Function
 
 End Class

@@ -5,6 +5,7 @@ using System.Diagnostics;
 using System.Threading;
 using System.Windows.Forms;
 using W8MPCL;
+using Shortcut = W8MPCL.Shortcut;
 
 namespace WindowsUtilities
 {

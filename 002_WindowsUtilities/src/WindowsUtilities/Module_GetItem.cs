@@ -14,9 +14,9 @@ namespace WindowsUtilities
     {
         public static string SystemDirectory = Environment.SystemDirectory;
         /// <summary>
-        /// The parent of the System folder, e.g. C:\Windows\System32 gives C:\Windows.
+        /// The Windows folder, e.g. C:\Windows (the parent of the System folder).
         /// </summary>
-        public static string WindowsDirectory = Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString();
+        public static string WindowsDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Windows);
         public static string ProgramFile = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString();
         public static void GetSystemItemByClassID(string ClassID, ListView ListViewName, ImageList ImageListName)
         {

@@ -1,6 +1,6 @@
-Imports DpiScaling
-Imports DpiScaling.GetResourceStringFromFile
-Imports DpiScaling.DPI
+Imports W8MPCL
+Imports W8MPCL.GetResourceStringFromFile
+Imports W8MPCL.DPI
 Imports App.Resources
 Namespace WindowsUtilities
 Public Class frmClassicCPI

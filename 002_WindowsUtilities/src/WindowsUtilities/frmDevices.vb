@@ -36,7 +36,7 @@ Public Class frmDevices
     ''' </summary>
     Private Sub updateIconSize()
         Dim scale As Single
-        scale = DpiScaling.DPI.GetDPIScale()
+        scale = W8MPCL.DPI.GetDPIScale()
 
         ' For example, 32x32 at a scale of 1.5 gives 48x48. ImageList accepts 1 to 256 per side,
         ' so a scale above 8 would throw.

@@ -1,6 +1,6 @@
 #Region "Imports"
 
-Imports DpiScaling
+Imports W8MPCL
 Imports App.Resources
 
 #End Region

@@ -1,5 +1,5 @@
 Imports App.Resources
-Imports DpiScaling
+Imports W8MPCL
 Imports Microsoft.Win32
 
 Namespace WindowsUtilities

@@ -43,7 +43,7 @@ goNextApp:
     End Sub
 
     Private Sub setModernImageListSize()
-        Dim intScaleFactor As Single = DpiScaling.DPI.GetDPIScale()
+        Dim intScaleFactor As Single = W8MPCL.DPI.GetDPIScale()
         ' Scales the 32x32 designer size, so a scale of 1.5 gives 48x48.
         IconList.ImageSize = New Size(IconList.ImageSize.Width * intScaleFactor, IconList.ImageSize.Height * intScaleFactor)
 

@@ -4,23 +4,22 @@ Namespace App.Resources
 Module ShellHelper
     Public SystemFolder As String = Environment.SystemDirectory
     ''' <summary>
-    ''' The Windows folder is the parent of the system folder, for example C:\Windows\System32 gives
-    ''' C:\Windows.
+    ''' The Windows folder, for example C:\Windows (the parent of the system folder).
     ''' </summary>
-    Public WindowsFolder As String = IO.Directory.GetParent(Environment.GetFolderPath(Environment.SpecialFolder.System)).ToString
+    Public WindowsFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows)
     Public ProgramFilesFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString
     Public CurrentCultureName As String = Globalization.CultureInfo.CurrentCulture.Name
     Public Sub AddClassToList(ByVal classId As String, ByVal listView As ListView _
                                                   , ByVal imageList As ImageList)
 
         AddFileItem(WindowsFolder & "\shell32.dll" _
-                 , DpiScaling.GetClassInfoFromClassID.GetClassName(classId) _
+                 , W8MPCL.GetClassInfoFromClassID.GetClassName(classId) _
                  , listView _
                  , imageList _
                  , "rundll32.exe" & " shell32.dll,Control_RunDLL " & classId _
-                 , DpiScaling.GetClassInfoFromClassID.GetClassInfoTip(classId) _
-                 , False, DpiScaling.GetClassInfoFromClassID.GetClassIconPath(classId) _
-                 , DpiScaling.GetClassInfoFromClassID.GetClassIconIndex(classId))
+                 , W8MPCL.GetClassInfoFromClassID.GetClassInfoTip(classId) _
+                 , False, W8MPCL.GetClassInfoFromClassID.GetClassIconPath(classId) _
+                 , W8MPCL.GetClassInfoFromClassID.GetClassIconIndex(classId))
 
     End Sub
 
@@ -38,9 +37,9 @@ Module ShellHelper
             ' If icon loading fails, the item is still added, just without an image.
             Try
                 If iconPath = "" Then
-                    itemIcon = DpiScaling.MyClsIcon.GetDefaultIcon(filePath, DpiScaling.MyClsIcon.IconSize.Large, "")
+                    itemIcon = W8MPCL.MyClsIcon.GetDefaultIcon(filePath, W8MPCL.MyClsIcon.IconSize.Large, "")
                 Else
-                    itemIcon = DpiScaling.MyClsIcon.ExtractIcons(iconPath, CInt(iconIndex), True)
+                    itemIcon = W8MPCL.MyClsIcon.ExtractIcons(iconPath, CInt(iconIndex), True)
                 End If
             Catch ex As Exception
 
@@ -95,7 +94,7 @@ Module ShellHelper
 
     Public Sub ShowContextMenu(ByVal listView As ListView)
         Dim menuItems As ButtonItem() = {My.Forms.MainForm.ContextMenuButton1, My.Forms.MainForm.ContextMenuButton2}
-        Dim contextMenu As New DpiScaling.CreateDevContextMenu(listView, My.Forms.MainForm.ItemContextMenu, menuItems, Nothing)
+        Dim contextMenu As New W8MPCL.CreateDevContextMenu(listView, My.Forms.MainForm.ItemContextMenu, menuItems, Nothing)
         contextMenu.ContextMenuForListViewItem()
     End Sub
 

@@ -1,0 +1,42 @@
+Imports Microsoft.Win32
+
+''' <summary>The start check of the programs: licence (registration or trial) and the user's password.</summary>
+Public NotInheritable Class RegisterPWDOK
+
+    Private Const KeyPath As String = "Software\Windows8Manager"
+    Private Const FirstRunValueName As String = "FirstRun"
+    Private Const PasswordValueName As String = "Password"
+
+    Private Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' True when the program may run. Registration is confirmed only by MyClsDetermineRegister; an
+    ''' unregistered copy runs while its trial lasts, counted from the first-run record that the
+    ''' main program keeps. After the trial, or when the stored password is not given, the answer
+    ''' is False. With no stored password the password check passes.
+    ''' </summary>
+    Public Shared Function RegisteredAndPasswordOK(ByVal owner As Form) As Boolean
+        If MyClsDetermineRegister.DetermineRegistered() = "Unregistered" AndAlso TrialDaysUsed() > TrialDays.GetTrialDays() Then
+            MessageBox.Show(owner, "The " & TrialDays.GetTrialDays() & "-day trial has ended. Please register to go on using this program.", owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            Return False
+        End If
+        Dim password As String = MyClsREG_SZ.GetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, "")
+        If password = "" Then Return True
+        Return Interaction.InputBox("Please enter the password.", owner.Text) = password
+    End Function
+
+    ''' <summary>Days since the first-run record (yyyy-MM-dd); a missing record is written as today.</summary>
+    Private Shared Function TrialDaysUsed() As Integer
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyPath)
+            Dim firstRun As Date
+            Dim stored As Object = key.GetValue(FirstRunValueName)
+            If stored Is Nothing OrElse Not Date.TryParseExact(stored.ToString, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, firstRun) Then
+                firstRun = Date.Today
+                key.SetValue(FirstRunValueName, firstRun.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
+            End If
+            Return CInt((Date.Today - firstRun).TotalDays)
+        End Using
+    End Function
+
+End Class
