@@ -79,7 +79,8 @@ Public Class UtilitiesTests
     End Function
 
     Private Shared Sub Choose(main As frmMain, category As DevComponents.DotNetBar.ButtonItem)
-        category.RaiseClick()
+        Dim panel = main.ItemPanel1.Controls.OfType(Of ToolStrip)().Single()
+        panel.Items.Cast(Of ToolStripItem)().Single(Function(view) view.Tag Is category).PerformClick()
         Application.DoEvents()
     End Sub
 
@@ -125,7 +126,7 @@ Public Class UtilitiesTests
     <Fact>
     Public Sub ExitClosesTheMainWindow()
         Dim main = OpenMain()
-        main.btiExit.RaiseClick()
+        main.btiExit.PerformClick()
         Assert.True(main.IsDisposed)
     End Sub
 
@@ -170,7 +171,7 @@ Public Class UtilitiesTests
         Dim resolution = Item(PageList(main), "Screen Resolution")
         Assert.Equal("Set screen resolution.", resolution.ToolTipText)
         resolution.Selected = True
-        main.btiLaunch.RaiseClick()
+        main.btiLaunch.PerformClick()
         Assert.True(PumpUntil(Function() IO.File.Exists(tool & ".ran")))
         Assert.Equal("shell32.dll,Control_RunDLL desk.cpl", IO.File.ReadAllText(tool & ".ran").TrimEnd())
     End Sub
@@ -183,7 +184,7 @@ Public Class UtilitiesTests
         main.CBIRunAsAdministrator.Checked = True
         Dim link = IO.Path.Combine(_desktop, "Kill All Running Programs.lnk")
         Try
-            main.btiCreateToDesktop.RaiseClick()
+            main.btiCreateToDesktop.PerformClick()
             Dim data = IO.File.ReadAllBytes(link)
             Assert.Equal(&H4C, BitConverter.ToInt32(data, 0))
             Assert.Equal(New Guid("00021401-0000-0000-C000-000000000046"), New Guid(data.Skip(4).Take(16).ToArray()))
@@ -207,7 +208,7 @@ Public Class UtilitiesTests
         Item(PageList(main), "Task Manager").Selected = True
         Dim pinned = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Microsoft", "Internet Explorer", "Quick Launch", "User Pinned", "TaskBar", "Task Manager.lnk")
         Try
-            main.btiPinToTaskbar.RaiseClick()
+            main.btiPinToTaskbar.PerformClick()
             Assert.True(IO.File.Exists(pinned))
             Assert.False(IO.File.Exists(IO.Path.Combine(_desktop, "Task Manager.lnk")))
         Finally
@@ -223,7 +224,7 @@ Public Class UtilitiesTests
         Assert.DoesNotContain(list.Items.Cast(Of ListViewItem)(), Function(i) i.Text = "Resource Monitor")
         Item(list, "Task Manager").Selected = True
         IO.File.Delete(tool)
-        main.btiLaunch.RaiseClick()
+        main.btiLaunch.PerformClick()
         Assert.Single(_messages)
     End Sub
 
@@ -237,7 +238,7 @@ Public Class UtilitiesTests
         Dim odd = Item(list, "Odd Tool")
         Assert.Equal(-1, odd.ImageIndex)
         odd.Selected = True
-        main.btiCreateToDesktop.RaiseClick()
+        main.btiCreateToDesktop.PerformClick()
         Assert.False(IO.File.Exists(IO.Path.Combine(_desktop, "Odd Tool.lnk")))
         Assert.Single(_messages)
     End Sub
