@@ -1,10 +1,10 @@
-''' <summary>The screen's scale against the 96 dots per inch that the forms are laid out for.</summary>
+''' <summary>The screen's DPI scale, for sizing icons and columns.</summary>
 Public NotInheritable Class DPI
 
     Private Sub New()
     End Sub
 
-    ''' <summary>1 at 96 dpi, 1.25 at 120 dpi, 1.5 at 144 dpi.</summary>
+    ''' <summary>The screen's horizontal DPI over 96: 1 at 100 %, 1.5 at 150 %.</summary>
     Public Shared Function GetDPIScale() As Single
         Using g As Graphics = Graphics.FromHwnd(IntPtr.Zero)
             Return g.DpiX / 96.0F
