@@ -106,6 +106,7 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
     Private Sub PopulateDrives()
         AssignDriveLabelsAndIcons()
+        _driveSecurityState.MarkRestrictedDrives(FileListView)
         LoadDeviceList()
     End Sub
     Private Sub AssignDriveLabelsAndIcons()

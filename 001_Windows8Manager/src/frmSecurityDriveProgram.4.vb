@@ -55,7 +55,7 @@ Partial Public Class frmSecurityDriveProgram
     ''' The list view must be copied into the state before AppSettings.Save. Otherwise the saved
     ''' file keeps the old choices.
     ''' </summary>
-    Private Sub SaveSecuritySettings(sender As System.Object, e As System.EventArgs) Handles SaveButton.Click
+    Private Sub SaveSecuritySettings(sender As System.Object, e As System.EventArgs) Handles BackButton.Click
         _driveSecurityState.SaveDriveSelections(FileListView)
         AppSettings.Save()
     End Sub
@@ -130,6 +130,7 @@ Partial Public Class frmSecurityDriveProgram
             ' Calls run late bound through CallByName, so member names resolve only at run time. A
             ' failing query ends the whole listing in the outer catch. RefreshDeviceButtons still
             ' runs afterward.
+            _remoteObject = GetObject("winmgmts:")
             For Each WmiService In CallByName(_remoteObject, StringTable.Get(62226), CallType.Get, StringTable.Get(89327))
                 ' A failure on one device drops only that row. The remaining devices are still
                 ' listed.

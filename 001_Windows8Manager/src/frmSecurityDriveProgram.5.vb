@@ -32,17 +32,17 @@ Partial Public Class frmSecurityDriveProgram
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "disablescripthost"
                 ' Each item's check state follows the value read from HKLM under keypath.
-                cb.CheckBoxItems(tx).Checked = .GetDwordValue(Microsoft.Win32.Registry.LocalMachine, keypath, "disablescripthost")
+                cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "disablescripthost")
 
                 tx = LangSecurityDriveProgram.cb12
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "powershellexecutionpolicy"
-                cb.CheckBoxItems(tx).Checked = .GetDwordValue(Microsoft.Win32.Registry.LocalMachine, keypath, "powershellexecutionpolicy")
+                cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "powershellexecutionpolicy")
 
                 tx = LangSecurityDriveProgram.cb13
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "changemountedrivepermission"
-                cb.CheckBoxItems(tx).Checked = .GetDwordValue(Microsoft.Win32.Registry.LocalMachine, keypath, "changemountedrivepermission")
+                cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "changemountedrivepermission")
 
             End With
         Catch ex As Exception
@@ -51,7 +51,38 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
 
-    Private Sub SaveSettings(sender As Object, e As EventArgs) Handles cbRestoreSecurityMisc.Click
+    ''' <summary>
+    ''' Writes each tagged item's checked state to HKLM under the key held in comboBox.Tag. The
+    ''' item's Tag is the value name. When alternateKey is non-empty, the same value is also written
+    ''' there.
+    ''' </summary>
+    Private Sub SaveRegistryItems(comboBox As PresentationControls.CheckBoxComboBox, Optional alternateKey As String = "")
+        Try
+            For Each chbx As PresentationControls.CheckBoxComboBoxItem In comboBox.CheckBoxItems
+                ' A failed write for one item does not stop the rest.
+                Try
+                    ' Items without a Tag have no value name and are not saved.
+                    If chbx.Tag IsNot Nothing Then
+                        With _driveSecurityState
+                            .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, comboBox.Tag, chbx.Tag.ToString) = chbx.Checked
+
+                            If alternateKey <> "" Then
+                                .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, alternateKey, chbx.Tag.ToString) = chbx.Checked
+                            End If
+                        End With
+                    End If
+
+                Catch ex As Exception
+
+                End Try
+
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub SaveSettings(sender As Object, e As EventArgs) Handles ActionButtonTwo.Click
         With _driveSecurityState
 
             .RestrictRemovableDrives = AutoMountCheckBox.Checked
@@ -66,9 +97,9 @@ Partial Public Class frmSecurityDriveProgram
                         If ctrl.Enabled = True Then
                             SaveRegistryItems(DirectCast(ctrl, CheckBoxComboBox), "")
 
-                            ' Only the combo named "cb1" is saved a second time, under the key
+                            ' Only the combo named "CheckBoxComboBox1" is saved a second time, under the key
                             ' path "cb1keypath".
-                            If ctrl.Name = "cb1" Then
+                            If ctrl.Name = "CheckBoxComboBox1" Then
                                 SaveRegistryItems(DirectCast(ctrl, CheckBoxComboBox), "cb1keypath")
                             End If
 
@@ -89,7 +120,7 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
 
-    Private Sub ConfirmAndResetSettings(sender As Object, e As EventArgs) Handles btnRestoreDefaults1.Click
+    Private Sub ConfirmAndResetSettings(sender As Object, e As EventArgs) Handles ActionButtonThree.Click
         Dim dr As DialogResult = MessageBox.Show(LangSecurityDriveProgram.delw1msg, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If dr = Windows.Forms.DialogResult.No Then
@@ -134,20 +165,20 @@ Partial Public Class frmSecurityDriveProgram
 
 
 
-    Private Sub UpdateDependentControls(sender As Object, e As EventArgs) Handles cb81.CheckedChanged, cb82.CheckedChanged, cb83.CheckedChanged
+    Private Sub UpdateDependentControls(sender As Object, e As EventArgs) Handles EncryptCheckBox.CheckedChanged, HidePartitionCheckBox.CheckedChanged, ReadOnlyCheckBox.CheckedChanged
 
 
         ' The sender's name decides which combo is enabled along with it.
         Dim cbname As String = DirectCast(sender, CheckBox).Name.ToString
 
         Select Case cbname
-            Case "cb81"
+            Case "cbAskB4Quarantine"
                 AccessModeComboBox.Enabled = DirectCast(sender, CheckBox).Checked
 
-            Case "cb82"
+            Case "chkBackupSystemReg"
                 FileSystemComboBox.Enabled = DirectCast(sender, CheckBox).Checked
 
-            Case "cb83"
+            Case "chk_enaTaskmgr"
                 CategoryComboBox.Enabled = DirectCast(sender, CheckBox).Checked
 
         End Select
@@ -161,7 +192,7 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
 
-    Private Sub BrowseAndAddFile(sender As Object, e As EventArgs) Handles btnAddPath.Click
+    Private Sub BrowseAndAddFile(sender As Object, e As EventArgs) Handles ActionButtonFour.Click
         _driveSecurityState.AddProgramFromDialog(PartitionListView, ImageOpenDialog)
     End Sub
 
@@ -172,7 +203,7 @@ Partial Public Class frmSecurityDriveProgram
         UpdateDriveButtonState(Nothing, Nothing)
     End Sub
 
-    Private Sub ProcessDriveListAndNotify(sender As Object, e As EventArgs) Handles btnSavePath.Click
+    Private Sub ProcessDriveListAndNotify(sender As Object, e As EventArgs) Handles ActionButtonSix.Click
 
         ' An empty list turns the feature off instead of saving an empty list.
         If Me.PartitionListView.Items.Count <> 0 Then
@@ -201,7 +232,7 @@ Partial Public Class frmSecurityDriveProgram
         _driveSecurityState.LoadRegistryEntries(DriveListView)
     End Sub
 
-    Private Sub BrowseForFile(sender As Object, e As EventArgs) Handles btnAddDriveProtector.Click
+    Private Sub BrowseForFile(sender As Object, e As EventArgs) Handles ActionButtonNine.Click
         ' The dialog is shared with AddProgramFromDialog, so its folder and filter are set again
         ' on every use.
         Me.ImageOpenDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
@@ -219,7 +250,7 @@ Partial Public Class frmSecurityDriveProgram
 
     End Sub
 
-    Private Sub ApplyFileList(sender As Object, e As EventArgs) Handles btnSaveDriveProtector.Click
+    Private Sub ApplyFileList(sender As Object, e As EventArgs) Handles ActionButtonSeven.Click
         ' An empty list removes the entry instead of applying nothing.
         If DriveListView.Items.Count <> 0 Then
 
@@ -351,7 +382,7 @@ Partial Public Class frmSecurityDriveProgram
         End If
     End Function
 
-    Private Sub ProcessCheckedDrives(sender As Object, e As EventArgs) Handles btnRefreshHideDrives.Click
+    Private Sub ProcessCheckedDrives(sender As Object, e As EventArgs) Handles ActionButtonTen.Click
         Me.Cursor = Cursors.WaitCursor
 
         For Each it As ListViewItem In CheckedItemsListView.CheckedItems

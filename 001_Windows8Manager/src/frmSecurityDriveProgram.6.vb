@@ -53,14 +53,14 @@ Partial Public Class frmSecurityDriveProgram
         Next
     End Sub
 
-    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
         Dim proc As New Process
         proc.StartInfo.FileName = SM.GetString(91646)
         proc.StartInfo.Arguments = SM.GetString(91669)
         proc.Start()
     End Sub
 
-    Private Sub FocusComboBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonX3.Click, ButtonX2.Click, ButtonX1.Click
+    Private Sub FocusComboBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryComboBox.Click, FileSystemComboBox.Click, AccessModeComboBox.Click
         Try
             CType(sender, PresentationControls.CheckBoxComboBox).Focus()
         Catch ex As Exception
@@ -69,7 +69,7 @@ Partial Public Class frmSecurityDriveProgram
 
     End Sub
 
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecurityPagesButtonX22.Click
+    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         Me.Close()
     End Sub
 End Class

@@ -132,7 +132,11 @@ Partial Public Class frmSecurityDriveProgram
     ''' above. The two fields stay independent, so changing one format does not affect the other.
     ''' </summary>
     Private _secondaryLogFilePath As String = System.Environment.ExpandEnvironmentVariables(initialize(Of clsLanguage).language.language_Security_SubLinkAllUsersAppDataPath)
-    Private _remoteObject As Object = GetObject("", Nothing)
+    ''' <summary>
+    ''' The WMI service object. LoadDeviceList gets it inside its Try, so a host without WMI only
+    ''' leaves the disk list empty instead of stopping the form from opening.
+    ''' </summary>
+    Private _remoteObject As Object
 
     ''' <summary>
     ''' No control exists until InitializeComponent returns. Any code added to this constructor that

@@ -197,7 +197,7 @@ Public Class frmSecurityFile
         Dim itl As System.Windows.Forms.ListViewItem
 
         Dim IFEOkey As Microsoft.Win32.RegistryKey
-        IFEOkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Image File Execution Options")
+        IFEOkey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Image File Execution Options")
 
         For Each subkeyName In IFEOkey.GetSubKeyNames
             TrueExePath = IFEOkey.OpenSubKey(subkeyName).GetValue("Debugger", "").ToString()
