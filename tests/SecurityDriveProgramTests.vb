@@ -31,9 +31,12 @@ Friend NotInheritable Class ModalDialogAnswerer
             ElseIf f.GetType().Name = "DialogForm" Then
                 ' Mono's file dialog: type the name and press Open.
                 AllControls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = FileToChoose
-                AllControls(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                Dim open = AllControls(f).OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Open")
+                f.BeginInvoke(New MethodInvoker(AddressOf open.PerformClick))
             ElseIf OnForm IsNot Nothing Then
-                OnForm(f)
+                ' Run after this tick, so that the timer can answer the dialogs the form opens next.
+                Dim dialog = f
+                f.BeginInvoke(New MethodInvoker(Sub() OnForm(dialog)))
             End If
         Next
     End Sub

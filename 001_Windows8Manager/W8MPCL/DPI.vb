@@ -11,4 +11,12 @@ Public NotInheritable Class DPI
         End Using
     End Function
 
+    ''' <summary>Widens every column of the list by the screen's DPI scale.</summary>
+    Public Shared Sub SetListViewColumnWidth(ByVal lvw As ListView)
+        Dim scale As Single = GetDPIScale()
+        For Each column As ColumnHeader In lvw.Columns
+            column.Width = CInt(column.Width * scale)
+        Next
+    End Sub
+
 End Class

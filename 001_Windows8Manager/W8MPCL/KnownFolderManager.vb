@@ -89,6 +89,18 @@ Public NotInheritable Class KnownFolderManager
             End Get
         End Property
 
+        ''' <summary>
+        ''' Points the folder at newPath: the User Shell Folders value that Path reads where the
+        ''' shell does not answer. The shell takes it up when Explorer starts again.
+        ''' </summary>
+        Public Sub Redirect(ByVal newPath As String)
+            Dim name As String = ShellFolderIds.FirstOrDefault(Function(p) p.Value = _id).Key
+            If name Is Nothing Then name = _id.ToString("B").ToUpperInvariant
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(UserShellFoldersPath)
+                key.SetValue(name, newPath, RegistryValueKind.ExpandString)
+            End Using
+        End Sub
+
         Public Function GetDefinition() As KnownFolderDefinition
             ' A name the shell keeps as a resource reference ("@file,-id") is left empty.
             Dim name As String = MyClsREG_SZ.GetRegValue(Registry.LocalMachine, FolderDescriptionsPath & "\" & _id.ToString("B"), "LocalizedName", "")

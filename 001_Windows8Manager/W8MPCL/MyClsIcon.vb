@@ -17,6 +17,16 @@ Public NotInheritable Class MyClsIcon
         Return New Icon(ico, size, size)
     End Function
 
+    ''' <summary>A copy of the image drawn at width x height.</summary>
+    Public Shared Function ResizeImage(ByVal image As Image, ByVal width As Integer, ByVal height As Integer) As Image
+        Dim resized As New Bitmap(width, height)
+        Using g As Graphics = Graphics.FromImage(resized)
+            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+            g.DrawImage(image, 0, 0, width, height)
+        End Using
+        Return resized
+    End Function
+
     Private Shared Function AssociatedIcon(ByVal path As String) As Icon
         If String.IsNullOrEmpty(path) OrElse Not IO.File.Exists(path) Then Return Nothing
         Try
