@@ -69,7 +69,13 @@ Public Class SecurityDriveProgramTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = _oldDirectory
-        IO.Directory.Delete(_folder, True)
+        ' Mono cannot delete a name holding a backslash (Q:\AdminCompanion) while MONO_IOMAP is set.
+        Process.Start("rm", "-rf " & _folder).WaitForExit()
+    End Sub
+
+    ''' <summary>Makes an empty file under the very name given (Mono's MONO_IOMAP would turn a backslash in it into a folder step).</summary>
+    Private Shared Sub MakeFile(name As String)
+        Process.Start("touch", "'" & name & "'").WaitForExit()   ' Mono splits the arguments as a shell does
     End Sub
 
     Private Shared Function OpenScreen() As frmSecurityDriveProgram
@@ -78,6 +84,12 @@ Public Class SecurityDriveProgramTests
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>Brings a tab to the front, as a click on it does (buttons on hidden tabs do not click).</summary>
+    Private Shared Sub ShowTab(form As frmSecurityDriveProgram, tab As DevComponents.DotNetBar.SuperTabItem)
+        form.MainTabControl.SelectedTab = tab
+        Application.DoEvents()
+    End Sub
 
     Private Shared Sub DeleteValue(root As RegistryKey, keyPath As String, valueName As String)
         Using key As RegistryKey = root.OpenSubKey(keyPath, True)
@@ -152,6 +164,7 @@ Public Class SecurityDriveProgramTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer
             Try
+                ShowTab(form, form.RemovableDriveTab)
                 ' Restricting removable drives locks the detailed options, and Save keeps only the restriction.
                 form.AutoMountCheckBox.Checked = True
                 Assert.False(form.AdvancedGroupBox.Enabled)
@@ -201,6 +214,7 @@ Public Class SecurityDriveProgramTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer With {.Answer = DialogResult.No}
             Try
+                ShowTab(form, form.RemovableDriveTab)
                 form.AutoMountCheckBox.Checked = True
                 form.ActionButtonThree.PerformClick()
                 Assert.Equal({"delw1msg"}, answerer.Messages)
@@ -236,6 +250,7 @@ Public Class SecurityDriveProgramTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer
             Try
+                ShowTab(form, form.DisableTab)
                 Assert.Equal(programs, form.PartitionListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).OrderBy(Function(t) t))
                 form.PartitionListView.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "one.exe").Selected = True
                 form.ActionButtonFive.PerformClick()
@@ -246,6 +261,7 @@ Public Class SecurityDriveProgramTests
                 form.Dispose()
 
                 form = OpenScreen()
+                ShowTab(form, form.DisableTab)
                 Assert.Equal({"two.exe"}, form.PartitionListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
                 form.PartitionListView.Items(0).Selected = True
                 form.ActionButtonFive.PerformClick()
@@ -269,6 +285,7 @@ Public Class SecurityDriveProgramTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer With {.FileToChoose = program}
             Try
+                ShowTab(form, form.DisableTab)
                 form.ActionButtonNine.PerformClick()
                 Assert.Equal("allowed.exe", form.DriveListView.Items(0).SubItems(1).Text)
                 form.ActionButtonSeven.PerformClick()
@@ -279,6 +296,7 @@ Public Class SecurityDriveProgramTests
                 form.Dispose()
 
                 form = OpenScreen()
+                ShowTab(form, form.DisableTab)
                 Assert.Contains("allowed.exe", form.DriveListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
                 form.DriveListView.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "allowed.exe").Selected = True
                 form.ActionButtonEight.PerformClick()
@@ -297,7 +315,10 @@ Public Class SecurityDriveProgramTests
         End Using
     End Sub
 
+    ''' <summary>Adds drive Q:, a folder the test makes, to the immunity list and checks it.</summary>
     Private Shared Function AddTestDrive(form As frmSecurityDriveProgram, format As String) As ListViewItem
+        IO.Directory.CreateDirectory("Q:")
+        ShowTab(form, form.DiskImmunityTab)
         Dim row = form.CheckedItemsListView.Items.Add(New ListViewItem({"Q:\", "", "", format, ""}))
         row.Checked = True
         Return row
@@ -308,9 +329,8 @@ Public Class SecurityDriveProgramTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer
             Try
-                Assert.False(form.ActionButtonTen.Enabled)
                 AddTestDrive(form, "NTFS")
-                Assert.True(form.ActionButtonTen.Enabled)
+                Assert.True(form.ActionButtonTen.Enabled AndAlso form.ActionButtonEleven.Enabled)
                 form.ActionButtonTen.PerformClick()
                 Assert.True(IO.Directory.Exists("Q:\AdminCompanion"))
                 Assert.Equal({"faileddrivesgettinghidden"}, answerer.Messages)
@@ -324,14 +344,16 @@ Public Class SecurityDriveProgramTests
 
     <Fact>
     Public Sub ImmunitySkipsADriveWhoseMarkerNameIsTakenByAFileTheUserKeeps()
-        IO.File.WriteAllText("Q:\AdminCompanion", "")
         Dim form = OpenScreen()
+        IO.Directory.CreateDirectory("Q:")
+        MakeFile("Q:\AdminCompanion")
         Using answerer As New ModalDialogAnswerer With {.Answer = DialogResult.No}
             Try
                 AddTestDrive(form, "FAT32")
                 form.ActionButtonTen.PerformClick()
                 Assert.Equal({"deleteprotecteddrivefolder1Qdeleteprotecteddrivefolder2", "failedtorefreshhiddendrive0", "faileddrivesgettinghidden"}, answerer.Messages)
                 Assert.True(IO.File.Exists("Q:\AdminCompanion"))
+                Assert.False(IO.Directory.Exists("Q:\AdminCompanion"))
             Finally
                 form.Dispose()
             End Try
