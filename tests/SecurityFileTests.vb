@@ -55,8 +55,15 @@ Public Class SecurityFileTests
         Return form
     End Function
 
+    ''' <summary>Brings a tab to the front, as a click on it does (buttons on hidden tabs do not click).</summary>
+    Private Shared Sub ShowTab(form As frmSecurityFile, tab As DevComponents.DotNetBar.SuperTabItem)
+        form.MainTabControl.SelectedTab = tab
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Selects the row whose path is given, as a click in the list does.</summary>
     Private Shared Function SelectFolder(form As frmSecurityFile, path As String) As ListViewItem
+        ShowTab(form, form.MoveFoldersTab)
         Dim row = form.KnownFolderList.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = path)
         row.Selected = True
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.KnownFolderList, {EventArgs.Empty})
@@ -85,6 +92,7 @@ Public Class SecurityFileTests
         Dim form = OpenScreen()
         Using answerer As New ModalDialogAnswerer With {.Answer = DialogResult.Yes}
             Try
+                ShowTab(form, form.ImageHijackTab)
                 answerer.OnForm = Sub(f)
                                       Dim add = DirectCast(f, frmAddImageFile)
                                       add.ImageFileTextBox.Text = "w8mtest.exe"
@@ -229,6 +237,7 @@ Public Class SecurityFileTests
                 Assert.Single(answerer.Messages)                   ' loading writes nothing and asks nothing
 
                 ' The shredder utility is not beside the program: the warning, then the start's own error.
+                ShowTab(form, form.FileSecurityTab)
                 form.FileSecurityButton.PerformClick()
                 Assert.Equal(3, answerer.Messages.Count)
                 Assert.Equal("Sorry, the shredder utility is missing, so the operation cannot be completed.", answerer.Messages(1))

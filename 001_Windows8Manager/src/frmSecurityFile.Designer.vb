@@ -182,7 +182,6 @@ Partial Class frmSecurityFile
         '
         Me.KnownFolderImages.ImageStream = CType(resources.GetObject("ilKnownFolder.ImageStream"), System.Windows.Forms.ImageListStreamer)
         Me.KnownFolderImages.TransparentColor = System.Drawing.Color.Transparent
-        Me.KnownFolderImages.Images.SetKeyName(0, "Default.ico")
         '
         'KnownFolderLabel
         '

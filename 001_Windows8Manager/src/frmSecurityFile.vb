@@ -6,7 +6,8 @@ Public Class frmSecurityFile
 
     Private RegistryHandler As New App.RegistrySettings.DrivePolicy
     ''' <summary>
-    ''' Suppresses registry writes from DisablePersonalDirCheckBox until loading has finished.
+    ''' Suppresses registry writes from DisablePersonalDirCheckBox and ScreenshotIndexUpDown until
+    ''' loading has finished.
     ''' </summary>
     Private CheckedEnabled As Boolean
 
@@ -143,8 +144,11 @@ Public Class frmSecurityFile
     End Sub
 
     Private Sub ScreenshotIndexUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScreenshotIndexUpDown.ValueChanged
-        ' With the default of zero decimal places, the value is always a whole number.
-        RegistryHandler.ScreenIndex = CInt(Me.ScreenshotIndexUpDown.Value)
+        ' With the default of zero decimal places, the value is always a whole number. The
+        ' designer's first value raises this event too, so nothing is written before loading ends.
+        If CheckedEnabled = True Then
+            RegistryHandler.ScreenIndex = CInt(Me.ScreenshotIndexUpDown.Value)
+        End If
     End Sub
 
     Private Sub SetTimerEnabled()
