@@ -1,20 +1,18 @@
-Imports System.Linq
-
-''' <summary>Removes list rows and keeps a row selected for the next removal.</summary>
+''' <summary>Removes list rows and keeps a row selected.</summary>
 Public NotInheritable Class ListViewMoveToNext
 
     Private Sub New()
     End Sub
 
-    ''' <summary>Removes the selected rows and selects the row that took the first one's place (the last row when it was the last).</summary>
-    Public Shared Sub DeleteMoveToNext(ByVal lvw As ListView)
-        If lvw.SelectedItems.Count = 0 Then Return
-        Dim index As Integer = lvw.SelectedItems(0).Index
-        For Each item As ListViewItem In lvw.SelectedItems.Cast(Of ListViewItem).ToList()
-            item.Remove()
-        Next
-        If lvw.Items.Count = 0 Then Return
-        lvw.Items(Math.Min(index, lvw.Items.Count - 1)).Selected = True
+    ''' <summary>Removes the selected row and selects the row that takes its place (the new last row when it was the last).</summary>
+    Public Shared Sub DeleteMoveToNext(ByVal listView As ListView)
+        If listView.SelectedItems.Count = 0 Then Return
+        Dim index As Integer = listView.SelectedItems(0).Index
+        listView.SelectedItems(0).Remove()
+        If listView.Items.Count = 0 Then Return
+        If index >= listView.Items.Count Then index = listView.Items.Count - 1
+        listView.Items(index).Selected = True
+        listView.Items(index).EnsureVisible()
     End Sub
 
 End Class

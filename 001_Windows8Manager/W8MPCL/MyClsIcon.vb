@@ -17,14 +17,9 @@ Public NotInheritable Class MyClsIcon
         Return New Icon(ico, size, size)
     End Function
 
-    ''' <summary>A copy of the image drawn at width x height.</summary>
+    ''' <summary>A copy of the image drawn at the given size.</summary>
     Public Shared Function ResizeImage(ByVal image As Image, ByVal width As Integer, ByVal height As Integer) As Image
-        Dim resized As New Bitmap(width, height)
-        Using g As Graphics = Graphics.FromImage(resized)
-            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
-            g.DrawImage(image, 0, 0, width, height)
-        End Using
-        Return resized
+        Return New Bitmap(image, width, height)
     End Function
 
     Private Shared Function AssociatedIcon(ByVal path As String) As Icon

@@ -1,16 +1,16 @@
-''' <summary>Sets many check boxes at once.</summary>
+''' <summary>Sets every check box of a container at once.</summary>
 Public NotInheritable Class SetCheckbox
 
     Private Sub New()
     End Sub
 
-    ''' <summary>Gives every check box inside container, also inside its nested panels and groups, the state isChecked.</summary>
-    Public Shared Sub UncheckAllCheckbox(ByVal container As Control, ByVal isChecked As Boolean)
-        For Each ctrl As Control In container.Controls
-            If TypeOf ctrl Is CheckBox Then
-                DirectCast(ctrl, CheckBox).Checked = isChecked
-            ElseIf ctrl.HasChildren Then
-                UncheckAllCheckbox(ctrl, isChecked)
+    ''' <summary>Sets Checked on every check box inside the container, at any depth.</summary>
+    Public Shared Sub UncheckAllCheckbox(ByVal container As Control, ByVal value As Boolean)
+        For Each child As Control In container.Controls
+            If TypeOf child Is CheckBox Then
+                CType(child, CheckBox).Checked = value
+            Else
+                UncheckAllCheckbox(child, value)
             End If
         Next
     End Sub
