@@ -19,4 +19,12 @@ Public NotInheritable Class DPI
         Next
     End Sub
 
+    ''' <summary>Enlarges the fixed image size of every button item on the panel by the screen's DPI scale.</summary>
+    Public Shared Sub SetItemPanelImageFixedSize(ByVal panel As DevComponents.DotNetBar.ItemPanel)
+        Dim scale As Single = GetDPIScale()
+        For Each item As DevComponents.DotNetBar.ButtonItem In panel.Items.OfType(Of DevComponents.DotNetBar.ButtonItem)()
+            item.ImageFixedSize = New Size(CInt(item.ImageFixedSize.Width * scale), CInt(item.ImageFixedSize.Height * scale))
+        Next
+    End Sub
+
 End Class
