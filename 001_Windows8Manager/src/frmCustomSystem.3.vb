@@ -12,11 +12,11 @@ Partial Public Class frmCustomSystem
         ' the third text.
         Select Case TimeoutUpDown.Value
             Case 0
-                TimeoutModeComboBox.Text = StringTable.GetTranslate(9952)
+                TimeoutModeComboBox.Text = StringTable.GetString(9952)
             Case -1
-                TimeoutModeComboBox.Text = StringTable.GetTranslate(38931)
+                TimeoutModeComboBox.Text = StringTable.GetString(38931)
             Case Else
-                TimeoutModeComboBox.Text = StringTable.GetTranslate(38948)
+                TimeoutModeComboBox.Text = StringTable.GetString(38948)
         End Select
     End Sub
 
@@ -41,8 +41,8 @@ Partial Public Class frmCustomSystem
             Dim myhiddenDevice As New Process
             ' Environment.SystemDirectory has no trailing separator, so the translated file part
             ' must start with one.
-            myhiddenDevice.StartInfo.FileName = Environment.SystemDirectory + StringTable.GetTranslate(38973)
-            myhiddenDevice.StartInfo.Arguments = StringTable.GetTranslate(39000)
+            myhiddenDevice.StartInfo.FileName = Environment.SystemDirectory + StringTable.GetString(38973)
+            myhiddenDevice.StartInfo.Arguments = StringTable.GetString(39000)
             myhiddenDevice.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -75,12 +75,12 @@ Partial Public Class frmCustomSystem
         Try
             CheckableComboBox.CheckBoxProperties.AutoEllipsis = True
 
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39077), StringTable.GetTranslate(39110), customize.CurrentUserDwordFlag)
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39155), StringTable.GetTranslate(39188), customize(StringTable.GetTranslate(39233)))
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39310), StringTable.GetTranslate(39339), customize.ShellFlag)
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39382), StringTable.GetTranslate(39411), customize(StringTable.GetTranslate(39452)))
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39529), StringTable.GetTranslate(39560), customize(StringTable.GetTranslate(39603)))
-            AddCheckedItem(CheckableComboBox, StringTable.GetTranslate(39680), StringTable.GetTranslate(39713), customize(StringTable.GetTranslate(39758)))
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39077), StringTable.GetString(39110), customize.CurrentUserDwordFlag)
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39155), StringTable.GetString(39188), customize(StringTable.GetString(39233)))
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39310), StringTable.GetString(39339), customize.ShellFlag)
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39382), StringTable.GetString(39411), customize(StringTable.GetString(39452)))
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39529), StringTable.GetString(39560), customize(StringTable.GetString(39603)))
+            AddCheckedItem(CheckableComboBox, StringTable.GetString(39680), StringTable.GetString(39713), customize(StringTable.GetString(39758)))
         Catch ex As Exception
 
         End Try
@@ -95,12 +95,12 @@ Partial Public Class frmCustomSystem
 
         Try
             Dim themeItems As New ArrayList
-            themeItems.Add(StringTable.GetTranslate(38442))
-            themeItems.Add(customize.GetMachineValue(StringTable.GetTranslate(39835)) & StringTable.GetTranslate(39912))
-            themeItems.Add(customize.GetMachineValue(StringTable.GetTranslate(39943)) & StringTable.GetTranslate(40020))
-            themeItems.Add(customize.GetMachineValue(StringTable.GetTranslate(40045)) & StringTable.GetTranslate(40122))
-            themeItems.Add(customize.GetMachineValue(StringTable.GetTranslate(40145)) & StringTable.GetTranslate(40222))
-            themeItems.Add(customize.GetMachineValue(StringTable.GetTranslate(40239)) & StringTable.GetTranslate(40316))
+            themeItems.Add(StringTable.GetString(38442))
+            themeItems.Add(customize.GetMachineValue(StringTable.GetString(39835)) & StringTable.GetString(39912))
+            themeItems.Add(customize.GetMachineValue(StringTable.GetString(39943)) & StringTable.GetString(40020))
+            themeItems.Add(customize.GetMachineValue(StringTable.GetString(40045)) & StringTable.GetString(40122))
+            themeItems.Add(customize.GetMachineValue(StringTable.GetString(40145)) & StringTable.GetString(40222))
+            themeItems.Add(customize.GetMachineValue(StringTable.GetString(40239)) & StringTable.GetString(40316))
             ComboBoxSetting.AddDataToComboBox(ThemeComboBox, themeItems)
             Dim selected As String = customize.UserStringValue2
             ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ThemeComboBox, True, False, selected, "")
@@ -110,18 +110,18 @@ Partial Public Class frmCustomSystem
 
         Try
             Dim backupItems As New ArrayList
-            backupItems.Add(StringTable.GetTranslate(40335))
-            backupItems.Add(StringTable.GetTranslate(40354))
+            backupItems.Add(StringTable.GetString(40335))
+            backupItems.Add(StringTable.GetString(40354))
             ComboBoxSetting.AddDataToComboBox(BackupComboBox, backupItems)
             Dim selected As String
             ' The stored tweak is a Boolean, but the list is matched by text, so map it to one of
             ' two strings first.
             If customize.SystemTweakEnabled Then
-                selected = StringTable.GetTranslate(338)
+                selected = StringTable.GetString(338)
             Else
-                selected = StringTable.GetTranslate(40369)
+                selected = StringTable.GetString(40369)
             End If
-            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(BackupComboBox, True, False, selected, StringTable.GetTranslate(40369))
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(BackupComboBox, True, False, selected, StringTable.GetString(40369))
         Catch ex As Exception
 
         End Try
@@ -135,26 +135,26 @@ Partial Public Class frmCustomSystem
         Try
             Dim trayItems As New ArrayList
             trayItems = New ArrayList
-            trayItems.Add(StringTable.GetTranslate(40374))
-            trayItems.Add(StringTable.GetTranslate(40401))
-            trayItems.Add(StringTable.GetTranslate(40432))
-            trayItems.Add(StringTable.GetTranslate(40469))
+            trayItems.Add(StringTable.GetString(40374))
+            trayItems.Add(StringTable.GetString(40401))
+            trayItems.Add(StringTable.GetString(40432))
+            trayItems.Add(StringTable.GetString(40469))
             ComboBoxSetting.AddDataToComboBox(TrayComboBox, trayItems)
             ' The stored number is matched as text against the list entries, so it must equal an
             ' entry's value or display text.
             Dim selected As String = customize.ClassesRootValue.ToString
-            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(TrayComboBox, True, False, selected, StringTable.GetTranslate(38439))
+            ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(TrayComboBox, True, False, selected, StringTable.GetString(38439))
         Catch ex As Exception
 
         End Try
 
         Try
             Dim startupItems As New ArrayList
-            startupItems.Add(StringTable.GetTranslate(40508))
-            startupItems.Add(StringTable.GetTranslate(40531))
-            startupItems.Add(StringTable.GetTranslate(40572))
-            startupItems.Add(StringTable.GetTranslate(40609))
-            startupItems.Add(StringTable.GetTranslate(40658))
+            startupItems.Add(StringTable.GetString(40508))
+            startupItems.Add(StringTable.GetString(40531))
+            startupItems.Add(StringTable.GetString(40572))
+            startupItems.Add(StringTable.GetString(40609))
+            startupItems.Add(StringTable.GetString(40658))
             ComboBoxSetting.AddDataToComboBox(StartupComboBox, startupItems)
             Dim selected As String = customize.UserIntSetting.ToString
             ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(StartupComboBox, True, False, selected, "")
@@ -180,18 +180,18 @@ Partial Public Class frmCustomSystem
                 Try
                     If cbo.Tag IsNot Nothing Then
                         Select Case cbo.Tag.ToString
-                            Case StringTable.GetTranslate(39110)
+                            Case StringTable.GetString(39110)
                                 customize.CurrentUserDwordFlag = cbo.Checked
-                            Case StringTable.GetTranslate(39188)
-                                customize(StringTable.GetTranslate(39233)) = cbo.Checked
-                            Case StringTable.GetTranslate(39339)
+                            Case StringTable.GetString(39188)
+                                customize(StringTable.GetString(39233)) = cbo.Checked
+                            Case StringTable.GetString(39339)
                                 customize.ShellFlag = cbo.Checked
-                            Case StringTable.GetTranslate(39411)
-                                customize(StringTable.GetTranslate(39452)) = cbo.Checked
-                            Case StringTable.GetTranslate(39560)
-                                customize(StringTable.GetTranslate(39603)) = cbo.Checked
-                            Case StringTable.GetTranslate(39713)
-                                customize(StringTable.GetTranslate(39758)) = cbo.Checked
+                            Case StringTable.GetString(39411)
+                                customize(StringTable.GetString(39452)) = cbo.Checked
+                            Case StringTable.GetString(39560)
+                                customize(StringTable.GetString(39603)) = cbo.Checked
+                            Case StringTable.GetString(39713)
+                                customize(StringTable.GetString(39758)) = cbo.Checked
                         End Select
                     End If
                 Catch ex As Exception
@@ -216,7 +216,7 @@ Partial Public Class frmCustomSystem
         ' The list is matched by text at load, so the Boolean is on only for the entry that load
         ' selects when it is on.
         If BackupComboBox.Enabled Then
-            customize.SystemTweakEnabled = (Convert.ToString(BackupComboBox.SelectedValue) = StringTable.GetTranslate(338))
+            customize.SystemTweakEnabled = (Convert.ToString(BackupComboBox.SelectedValue) = StringTable.GetString(338))
         End If
 
         customize.UserDwordFlag11 = ShadowCheckBox.Checked
@@ -240,7 +240,7 @@ Partial Public Class frmCustomSystem
     End Sub
 
     Private Sub ConfirmAndResetSettings(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
-        If MessageBox.Show(StringTable.GetTranslate(40715), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+        If MessageBox.Show(StringTable.GetString(40715), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Clear the stored keys before restarting, so the restarted program reads the cleared
             ' state. Nothing happens unless the user answers Yes.
             _customSystemStore.ClearUserKeys()
@@ -261,7 +261,7 @@ Partial Public Class frmCustomSystem
         ' Reset the checkable list so only the item tagged like the last entry at load stays
         ' checked.
         For Each cbo As CheckBoxComboBoxItem In CheckableComboBox.CheckBoxItems
-            If cbo.Tag.ToString = StringTable.GetTranslate(39713) Then
+            If cbo.Tag.ToString = StringTable.GetString(39713) Then
                 cbo.Checked = True
             Else
                 cbo.Checked = False
@@ -273,12 +273,12 @@ Partial Public Class frmCustomSystem
         ThemeComboBox.SelectedValue = ""
         ThemeCheckBox.Checked = True
         ' Use the same selection that loading falls back to when the backup tweak is off.
-        BackupComboBox.SelectedValue = StringTable.GetTranslate(40369)
+        BackupComboBox.SelectedValue = StringTable.GetString(40369)
         UpdateCheckBox.Enabled = True
-        TrayComboBox.SelectedValue = StringTable.GetTranslate(38439)
+        TrayComboBox.SelectedValue = StringTable.GetString(38439)
         ShadowCheckBox.Checked = False
         CheckBoxRunOnBoot.Checked = True
-        StartupComboBox.SelectedValue = StringTable.GetTranslate(40849)
+        StartupComboBox.SelectedValue = StringTable.GetString(40849)
 
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class frmCustomSystem
         ' was.
         For Each cbo As CheckBoxComboBoxItem In CheckableComboBox.CheckBoxItems
             Try
-                If cbo.Tag IsNot Nothing AndAlso cbo.Tag.ToString = StringTable.GetTranslate(39713) Then
+                If cbo.Tag IsNot Nothing AndAlso cbo.Tag.ToString = StringTable.GetString(39713) Then
                     If cbo.Checked Then
                         CheckBoxHideDesktop.Enabled = False
                     Else
@@ -360,10 +360,10 @@ Partial Public Class frmCustomSystem
 
         Try
             Dim serviceItems As New ArrayList
-            serviceItems.Add(StringTable.GetTranslate(40852))
-            serviceItems.Add(StringTable.GetTranslate(40941))
-            serviceItems.Add(StringTable.GetTranslate(41012))
-            serviceItems.Add(StringTable.GetTranslate(41099))
+            serviceItems.Add(StringTable.GetString(40852))
+            serviceItems.Add(StringTable.GetString(40941))
+            serviceItems.Add(StringTable.GetString(41012))
+            serviceItems.Add(StringTable.GetString(41099))
             ComboBoxSetting.AddDataToComboBox(ServiceComboBox, serviceItems)
             Dim selected As String = customize.MachineIntSetting.ToString
             ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ServiceComboBox, True, False, selected, "")
@@ -382,11 +382,11 @@ Partial Public Class frmCustomSystem
 
             ' Each item uses the same string for its text and its tag, so code that matches by tag
             ' can compare against the text.
-            AddCheckedItem(ComboBoxProfiles, StringTable.GetTranslate(25953), StringTable.GetTranslate(25953), customize.UserPrimaryFlag)
-            AddCheckedItem(ComboBoxProfiles, StringTable.GetTranslate(41140), StringTable.GetTranslate(41140), customize.ClassKeyAbsent)
-            AddCheckedItem(ComboBoxProfiles, StringTable.GetTranslate(41155), StringTable.GetTranslate(41155), customize.UserSecondaryFlag)
-            AddCheckedItem(ComboBoxProfiles, StringTable.GetTranslate(41174), StringTable.GetTranslate(41174), customize.UserTertiaryFlag)
-            AddCheckedItem(ComboBoxProfiles, StringTable.GetTranslate(5270), StringTable.GetTranslate(5270), customize.MachineFlag)
+            AddCheckedItem(ComboBoxProfiles, StringTable.GetString(25953), StringTable.GetString(25953), customize.UserPrimaryFlag)
+            AddCheckedItem(ComboBoxProfiles, StringTable.GetString(41140), StringTable.GetString(41140), customize.ClassKeyAbsent)
+            AddCheckedItem(ComboBoxProfiles, StringTable.GetString(41155), StringTable.GetString(41155), customize.UserSecondaryFlag)
+            AddCheckedItem(ComboBoxProfiles, StringTable.GetString(41174), StringTable.GetString(41174), customize.UserTertiaryFlag)
+            AddCheckedItem(ComboBoxProfiles, StringTable.GetString(5270), StringTable.GetString(5270), customize.MachineFlag)
         Catch ex As Exception
 
         End Try

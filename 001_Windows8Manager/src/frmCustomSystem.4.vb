@@ -58,20 +58,20 @@ Partial Public Class frmCustomSystem
                         If Not checkBoxItem.Tag Is Nothing Then
                             Select Case checkBoxItem.Tag.ToString()
 
-                                Case StringTable.GetTranslate(25953)
+                                Case StringTable.GetString(25953)
                                     .UserPrimaryFlag = checkBoxItem.Checked
 
-                                Case StringTable.GetTranslate(41140)
+                                Case StringTable.GetString(41140)
                                     .ClassKeyAbsent = checkBoxItem.Checked
 
-                                Case StringTable.GetTranslate(41155)
+                                Case StringTable.GetString(41155)
                                     .UserSecondaryFlag = checkBoxItem.Checked
 
-                                Case StringTable.GetTranslate(41174)
+                                Case StringTable.GetString(41174)
                                     .UserTertiaryFlag = checkBoxItem.Checked
 
 
-                                Case StringTable.GetTranslate(5270)
+                                Case StringTable.GetString(5270)
                                     .MachineFlag = checkBoxItem.Checked
 
                             End Select

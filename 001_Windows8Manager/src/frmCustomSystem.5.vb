@@ -54,10 +54,10 @@ Partial Public Class frmCustomSystem
                 CheckBoxComboList.CheckBoxProperties.AutoEllipsis = True
                 ' Each pair is display text and store key. If one item throws, the items that
                 ' follow it are skipped.
-                AddTaggedItem(CheckBoxComboList, StringTable.Translate(41813), StringTable.Translate(41850))
-                AddTaggedItem(CheckBoxComboList, StringTable.Translate(41877), StringTable.Translate(41902))
-                AddTaggedItem(CheckBoxComboList, StringTable.Translate(41931), StringTable.Translate(41972))
-                AddTaggedItem(CheckBoxComboList, StringTable.Translate(42001), StringTable.Translate(42024))
+                AddTaggedItem(CheckBoxComboList, StringTable.GetString(41813), StringTable.GetString(41850))
+                AddTaggedItem(CheckBoxComboList, StringTable.GetString(41877), StringTable.GetString(41902))
+                AddTaggedItem(CheckBoxComboList, StringTable.GetString(41931), StringTable.GetString(41972))
+                AddTaggedItem(CheckBoxComboList, StringTable.GetString(42001), StringTable.GetString(42024))
             Catch ex As Exception
 
             End Try
@@ -164,87 +164,87 @@ Partial Public Class frmCustomSystem
         ' menu is reused.
         If InsertMenu.Items.Count = 0 Then ''do not create the menu if the content already exists
 
-            Dim TM1 As New ToolStripMenuItem(StringTable.Translate(42051))
+            Dim TM1 As New ToolStripMenuItem(StringTable.GetString(42051))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42092)
+            TM1.Tag = StringTable.GetString(42092)
             ' Every entry shares one handler, which appends the entry's Tag, not its visible text.
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42097))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42097))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42130)
+            TM1.Tag = StringTable.GetString(42130)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
             Dim TSS1 As New ToolStripSeparator
             InsertMenu.Items.Add(TSS1)
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42139))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42139))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42158)
+            TM1.Tag = StringTable.GetString(42158)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42161))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42161))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42182)
+            TM1.Tag = StringTable.GetString(42182)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42187))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42187))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42242)
+            TM1.Tag = StringTable.GetString(42242)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42249))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42249))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42298)
+            TM1.Tag = StringTable.GetString(42298)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
             Dim TSS As New ToolStripSeparator
             InsertMenu.Items.Add(TSS)
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42307))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42307))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42322)
+            TM1.Tag = StringTable.GetString(42322)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42325))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42325))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42342)
+            TM1.Tag = StringTable.GetString(42342)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
             Dim TSS2 As New ToolStripSeparator
             InsertMenu.Items.Add(TSS2)
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42347))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42347))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42400)
+            TM1.Tag = StringTable.GetString(42400)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42407))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42407))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42456)
+            TM1.Tag = StringTable.GetString(42456)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
             Dim TSS3 As New ToolStripSeparator
             InsertMenu.Items.Add(TSS3)
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42465))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42465))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42492)
+            TM1.Tag = StringTable.GetString(42492)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42495))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42495))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(42522)
+            TM1.Tag = StringTable.GetString(42522)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42525))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42525))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(2587)
+            TM1.Tag = StringTable.GetString(2587)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
-            TM1 = New ToolStripMenuItem(StringTable.Translate(42552))
+            TM1 = New ToolStripMenuItem(StringTable.GetString(42552))
             InsertMenu.Items.Add(TM1)
-            TM1.Tag = StringTable.Translate(1898)
+            TM1.Tag = StringTable.GetString(1898)
             AddHandler TM1.Click, AddressOf OnInsertMenuItemClick
 
         End If
@@ -292,7 +292,7 @@ Partial Public Class frmCustomSystem
 
     Private Sub OnResetButtonClick(sender As System.Object, e As System.EventArgs) Handles ResetButton.Click
         ' Only an explicit Yes continues. The dialog offers no Cancel.
-        If MessageBox.Show(StringTable.Translate(42587), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+        If MessageBox.Show(StringTable.GetString(42587), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
             Exit Sub
         End If
         ' Every section is reset first and then saved through the same path as the Save button, so

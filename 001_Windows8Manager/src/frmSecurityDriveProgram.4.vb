@@ -11,12 +11,12 @@ Partial Public Class frmSecurityDriveProgram
     ''' the row and re-syncs the menu items, so only the opposite action stays enabled.
     ''' </summary>
     Private Sub SetColumn5Value(sender As System.Object, e As System.EventArgs) Handles ProtectMenuItem.Click
-        FileListView.SelectedItems(0).SubItems(5).Text = StringTable.Get(338)
+        FileListView.SelectedItems(0).SubItems(5).Text = StringTable.GetString(338)
         RefreshRowColor()
         RefreshSecurityButtons(Nothing, Nothing)
     End Sub
     Private Sub SetColumn3Value(sender As System.Object, e As System.EventArgs) Handles LockSetItem.Click
-        FileListView.SelectedItems(0).SubItems(3).Text = StringTable.Get(338)
+        FileListView.SelectedItems(0).SubItems(3).Text = StringTable.GetString(338)
         RefreshRowColor()
         RefreshSecurityButtons(Nothing, Nothing)
     End Sub
@@ -31,12 +31,12 @@ Partial Public Class frmSecurityDriveProgram
         RefreshSecurityButtons(Nothing, Nothing)
     End Sub
     Private Sub SetColumn4Value(sender As System.Object, e As System.EventArgs) Handles ActionItemOne.Click
-        FileListView.SelectedItems(0).SubItems(4).Text = StringTable.Get(338)
+        FileListView.SelectedItems(0).SubItems(4).Text = StringTable.GetString(338)
         RefreshRowColor()
         RefreshSecurityButtons(Nothing, Nothing)
     End Sub
     Private Sub SetColumn2Value(sender As System.Object, e As System.EventArgs) Handles ActionItemTwo.Click
-        FileListView.SelectedItems(0).SubItems(2).Text = StringTable.Get(338)
+        FileListView.SelectedItems(0).SubItems(2).Text = StringTable.GetString(338)
         RefreshRowColor()
         RefreshSecurityButtons(Nothing, Nothing)
     End Sub
@@ -73,28 +73,28 @@ Partial Public Class frmSecurityDriveProgram
             CopyButton.Enabled = True
             CancelButton.Enabled = True
             Dim LI As ListViewItem = FileListView.SelectedItems(0)
-            If LI.SubItems(2).Text = StringTable.Get(338) Then
+            If LI.SubItems(2).Text = StringTable.GetString(338) Then
                 ActionItemTwo.Enabled = False
                 ActionItemFour.Enabled = True
             Else
                 ActionItemTwo.Enabled = True
                 ActionItemFour.Enabled = False
             End If
-            If LI.SubItems(4).Text = StringTable.Get(338) Then
+            If LI.SubItems(4).Text = StringTable.GetString(338) Then
                 ActionItemOne.Enabled = False
                 ActionItemThree.Enabled = True
             Else
                 ActionItemOne.Enabled = True
                 ActionItemThree.Enabled = False
             End If
-            If LI.SubItems(3).Text = StringTable.Get(338) Then
+            If LI.SubItems(3).Text = StringTable.GetString(338) Then
                 LockSetItem.Enabled = False
                 ExitMenuItem.Enabled = True
             Else
                 LockSetItem.Enabled = True
                 ExitMenuItem.Enabled = False
             End If
-            If LI.SubItems(5).Text = StringTable.Get(338) Then
+            If LI.SubItems(5).Text = StringTable.GetString(338) Then
                 ProtectMenuItem.Enabled = False
                 RefreshMenuItem.Enabled = True
             Else
@@ -131,36 +131,36 @@ Partial Public Class frmSecurityDriveProgram
             ' failing query ends the whole listing in the outer catch. RefreshDeviceButtons still
             ' runs afterward.
             _remoteObject = GetObject("winmgmts:")
-            For Each WmiService In CallByName(_remoteObject, StringTable.Get(62226), CallType.Get, StringTable.Get(89327))
+            For Each WmiService In CallByName(_remoteObject, StringTable.GetString(62226), CallType.Get, StringTable.GetString(89327))
                 ' A failure on one device drops only that row. The remaining devices are still
                 ' listed.
                 Try
                     ' The four slots fill the list view columns in order. Column 2 is the one
                     ' UnlockDrive and LockDrive test after running the command.
                     Dim DriverLetters As String() = New String(3) {}
-                    DriverLetters(0) = CallByName(WmiService, StringTable.Get(89386), CallType.Get).ToString()
+                    DriverLetters(0) = CallByName(WmiService, StringTable.GetString(89386), CallType.Get).ToString()
 
-                    Dim Driver As ArrayList = QueryDriveLetters(CallByName(WmiService, StringTable.Get(89397), CallType.Get).ToString())
+                    Dim Driver As ArrayList = QueryDriveLetters(CallByName(WmiService, StringTable.GetString(89397), CallType.Get).ToString())
                     ' Skips any disk holding the drive prefix of an expanded environment path. The
                     ' prefix is uppercased to match the uppercased letters that QueryDriveLetters
                     ' returns.
-                    Dim AppliedDriverLetter As String = Environment.ExpandEnvironmentVariables(StringTable.Get(89414)).ToUpper().Substring(0, 2)
+                    Dim AppliedDriverLetter As String = Environment.ExpandEnvironmentVariables(StringTable.GetString(89414)).ToUpper().Substring(0, 2)
                     If Driver.Contains(AppliedDriverLetter) Then Continue For
                     Dim DriverPool As String = ""
                     For Each str As String In Driver
                         ' Joins every letter on the disk with a separator. A disk with no letters
                         ' gives an empty column.
-                        If DriverPool = "" Then DriverPool = str Else DriverPool = DriverPool & StringTable.Get(89431) & str
+                        If DriverPool = "" Then DriverPool = str Else DriverPool = DriverPool & StringTable.GetString(89431) & str
                     Next
                     DriverLetters(1) = DriverPool
-                    DriverLetters(2) = CallByName(WmiService, StringTable.Get(89434), CallType.Get).ToString()
+                    DriverLetters(2) = CallByName(WmiService, StringTable.GetString(89434), CallType.Get).ToString()
                     ' Joins the first two parts of the FormatBytes result. The size property is
                     ' read twice, once for each part.
-                    DriverLetters(3) = FormatUnit.FormatBytes(CLng(CallByName(WmiService, StringTable.Get(86570), CallType.Get)))(0) & FormatUnit.FormatBytes(CLng(CallByName(WmiService, StringTable.Get(86570), CallType.Get)))(1)
+                    DriverLetters(3) = FormatUnit.FormatBytes(CLng(CallByName(WmiService, StringTable.GetString(86570), CallType.Get)))(0) & FormatUnit.FormatBytes(CLng(CallByName(WmiService, StringTable.GetString(86570), CallType.Get)))(1)
                     Dim lstItem = New ListViewItem(DriverLetters)
                     ' Tag holds the value passed to RunDriveCommand as State. The lock path needs
                     ' it to parse as an integer.
-                    lstItem.Tag = CallByName(WmiService, StringTable.Get(89453), CallType.Get).ToString()
+                    lstItem.Tag = CallByName(WmiService, StringTable.GetString(89453), CallType.Get).ToString()
                     DriveListView2.Items.Add(lstItem)
                 Catch ex As Exception
                 End Try
@@ -173,12 +173,12 @@ Partial Public Class frmSecurityDriveProgram
     Private Function QueryDriveLetters(ByVal DriveLetters As String) As ArrayList
         Dim StringReturned As New ArrayList
         ' The device id has characters replaced before it is placed inside the query text.
-        Dim Drive As String = DriveLetters.Replace(StringTable.Get(1058), StringTable.Get(89464))
+        Dim Drive As String = DriveLetters.Replace(StringTable.GetString(1058), StringTable.GetString(89464))
         ' Gives an empty list when nothing matches. The caller then lists the disk with a blank
         ' letter column.
-        For Each WmiService In CallByName(_remoteObject, StringTable.Get(62226), CallType.Get, StringTable.Get(89469) & Drive & StringTable.Get(89554))
-            For Each LogicalDisk In CallByName(_remoteObject, StringTable.Get(62226), CallType.Get, StringTable.Get(89659) & CallByName(WmiService, StringTable.Get(89397), CallType.Get) & StringTable.Get(475) & StringTable.Get(89752))
-                StringReturned.Add(CallByName(LogicalDisk, StringTable.Get(89397), CallType.Get).ToString().ToUpper())
+        For Each WmiService In CallByName(_remoteObject, StringTable.GetString(62226), CallType.Get, StringTable.GetString(89469) & Drive & StringTable.GetString(89554))
+            For Each LogicalDisk In CallByName(_remoteObject, StringTable.GetString(62226), CallType.Get, StringTable.GetString(89659) & CallByName(WmiService, StringTable.GetString(89397), CallType.Get) & StringTable.GetString(475) & StringTable.GetString(89752))
+                StringReturned.Add(CallByName(LogicalDisk, StringTable.GetString(89397), CallType.Get).ToString().ToUpper())
             Next
         Next
         Return StringReturned
@@ -192,16 +192,16 @@ Partial Public Class frmSecurityDriveProgram
             FW.StartInfo.UseShellExecute = False
             FW.StartInfo.CreateNoWindow = True
             FW.StartInfo.RedirectStandardOutput = True
-            FW.StartInfo.FileName = Environment.SystemDirectory & StringTable.Get(89851)
+            FW.StartInfo.FileName = Environment.SystemDirectory & StringTable.GetString(89851)
             If SecuredBoot Then
                 ' If the script file cannot be written, the tool is never started. The cursor is
                 ' still reset below.
                 If Not WriteKeyFile(State) Then Exit Try
-                FW.StartInfo.Arguments = StringTable.Get(89878) & _logFilePath & StringTable.Get(475)
+                FW.StartInfo.Arguments = StringTable.GetString(89878) & _logFilePath & StringTable.GetString(475)
             Else
                 ' CInt throws on a non-numeric Tag. The catch then ends the call with no message.
                 If Not WriteCodeFile(CInt(State)) Then Exit Try
-                FW.StartInfo.Arguments = StringTable.Get(89878) & _secondaryLogFilePath & StringTable.Get(475)
+                FW.StartInfo.Arguments = StringTable.GetString(89878) & _secondaryLogFilePath & StringTable.GetString(475)
             End If
             FW.Start()
             FW.WaitForExit()
@@ -225,8 +225,8 @@ Partial Public Class frmSecurityDriveProgram
             ' Overwrites any existing file. Returns False on any failure so the tool is not run
             ' with a stale script.
             Dim chkwrite As New StreamWriter(_logFilePath)
-            chkwrite.WriteLine(StringTable.Get(89887) & Disk)
-            chkwrite.WriteLine(StringTable.Get(89912))
+            chkwrite.WriteLine(StringTable.GetString(89887) & Disk)
+            chkwrite.WriteLine(StringTable.GetString(89912))
             chkwrite.Close()
         Catch ex As Exception
             Return False
@@ -236,8 +236,8 @@ Partial Public Class frmSecurityDriveProgram
     Private Function WriteCodeFile(ByVal Disk As Integer) As Boolean
         Try
             Dim chkwrite As New StreamWriter(_secondaryLogFilePath)
-            chkwrite.WriteLine(StringTable.Get(89887) & CStr(Disk))
-            chkwrite.WriteLine(StringTable.Get(89969))
+            chkwrite.WriteLine(StringTable.GetString(89887) & CStr(Disk))
+            chkwrite.WriteLine(StringTable.GetString(89969))
             chkwrite.Close()
         Catch ex As Exception
             Return False
@@ -250,15 +250,15 @@ Partial Public Class frmSecurityDriveProgram
         ' Needs a selected row. Both device buttons are enabled only while DriveListView2 has a
         ' selection.
         RunDriveCommand(True, DriveListView2.SelectedItems(0).Tag.ToString())
-        If DriveListView2.SelectedItems(0).SubItems(2).Text.Contains(StringTable.Get(90030)) Then
-            MessageBox.Show(StringTable.Get(90049), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK)
+        If DriveListView2.SelectedItems(0).SubItems(2).Text.Contains(StringTable.GetString(90030)) Then
+            MessageBox.Show(StringTable.GetString(90049), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK)
         End If
     End Sub
     <MethodImpl(MethodImplOptions.NoInlining Or MethodImplOptions.NoOptimization)>
     Private Sub LockDrive(sender As System.Object, e As System.EventArgs) Handles ActionButtonThirteen.Click
         RunDriveCommand(False, DriveListView2.SelectedItems(0).Tag.ToString())
-        If DriveListView2.SelectedItems(0).SubItems(2).Text.Contains(StringTable.Get(90030)) Then
-            MessageBox.Show(StringTable.Get(90049), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK)
+        If DriveListView2.SelectedItems(0).SubItems(2).Text.Contains(StringTable.GetString(90030)) Then
+            MessageBox.Show(StringTable.GetString(90049), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK)
         End If
     End Sub
     Private Sub RefreshDeviceButtons(sender As System.Object, e As System.EventArgs) Handles DriveListView2.SelectedIndexChanged
@@ -277,9 +277,9 @@ Partial Public Class frmSecurityDriveProgram
         With _driveSecurityState
             AutoMountCheckBox.Checked = .RestrictRemovableDrives
 
-            PopulateRegistryItems(AccessModeComboBox, StringTable.Get(90183))
+            PopulateRegistryItems(AccessModeComboBox, StringTable.GetString(90183))
             PopulateRegistryItems(FileSystemComboBox, "")
-            PopulateRegistryItems(CategoryComboBox, StringTable.Get(90260))
+            PopulateRegistryItems(CategoryComboBox, StringTable.GetString(90260))
 
             HideDriveCheckBox.Checked = .AutoplayDisabled
             DisableUsbCheckBox.Checked = .HideNetworkDrives

@@ -28,18 +28,18 @@ Partial Public Class frmSecurityDriveProgram
             With _driveSecurityState
                 Dim tx As String
 
-                tx = LangSecurityDriveProgram.cb11
+                tx = StringTable.GetString("cb11")
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "disablescripthost"
                 ' Each item's check state follows the value read from HKLM under keypath.
                 cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "disablescripthost")
 
-                tx = LangSecurityDriveProgram.cb12
+                tx = StringTable.GetString("cb12")
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "powershellexecutionpolicy"
                 cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "powershellexecutionpolicy")
 
-                tx = LangSecurityDriveProgram.cb13
+                tx = StringTable.GetString("cb13")
                 cb.Items.Add(tx)
                 cb.CheckBoxItems(tx).Tag = "changemountedrivepermission"
                 cb.CheckBoxItems(tx).Checked = .PolicyFlag(Microsoft.Win32.Registry.LocalMachine, keypath, "changemountedrivepermission")
@@ -116,12 +116,12 @@ Partial Public Class frmSecurityDriveProgram
 
         End With
 
-        MessageBox.Show(LangSecurityDriveProgram.cb4, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(StringTable.GetString("cb4"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 
     Private Sub ConfirmAndResetSettings(sender As Object, e As EventArgs) Handles ActionButtonThree.Click
-        Dim dr As DialogResult = MessageBox.Show(LangSecurityDriveProgram.delw1msg, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim dr As DialogResult = MessageBox.Show(StringTable.GetString("delw1msg"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If dr = Windows.Forms.DialogResult.No Then
             Exit Sub
@@ -216,7 +216,7 @@ Partial Public Class frmSecurityDriveProgram
 
 
 
-        MessageBox.Show(LangSecurityDriveProgram.saveactpathmsg, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(StringTable.GetString("saveactpathmsg"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -374,11 +374,11 @@ Partial Public Class frmSecurityDriveProgram
     Private Function TranslateDriveType(ByVal v As String) As String
         ' Input is a DriveType name. Anything other than Removable or CDRom maps to drive3.
         If v.ToLower = "removable" Then
-            Return LangSecurityDriveProgram.drive1
+            Return StringTable.GetString("drive1")
         ElseIf v.ToLower = "cdrom" Then
-            Return LangSecurityDriveProgram.drive2
+            Return StringTable.GetString("drive2")
         Else
-            Return LangSecurityDriveProgram.drive3
+            Return StringTable.GetString("drive3")
         End If
     End Function
 
@@ -403,7 +403,7 @@ Partial Public Class frmSecurityDriveProgram
 
         RefreshDriveStatuses()
         Me.Cursor = Cursors.Default
-        MessageBox.Show(LangSecurityDriveProgram.faileddrivesgettinghidden, ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(StringTable.GetString("faileddrivesgettinghidden"), ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 
@@ -413,11 +413,11 @@ Partial Public Class frmSecurityDriveProgram
         ' declines to delete it, this drive is skipped and the others still run.
         If FileExists(d) = True Then
 
-            If MessageBox.Show(LangSecurityDriveProgram.deleteprotecteddrivefolder1 & _
-                d & LangSecurityDriveProgram.deleteprotecteddrivefolder2, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            If MessageBox.Show(StringTable.GetString("deleteprotecteddrivefolder1") & _
+                d & StringTable.GetString("deleteprotecteddrivefolder2"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 System.IO.File.Delete(d & ":\AdminCompanion")
             Else
-                MessageBox.Show(LangSecurityDriveProgram.failedtorefreshhiddendrive0, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(StringTable.GetString("failedtorefreshhiddendrive0"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
         End If
@@ -425,7 +425,7 @@ Partial Public Class frmSecurityDriveProgram
             ' Only drives not reported as NTFS are offered the Everyone-deny change on the whole
             ' drive.
             If Not isNtfsFormated Then
-                If MessageBox.Show(LangSecurityDriveProgram.changereadwrriteperm1 & d & LangSecurityDriveProgram.changereadwrriteperm2, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                If MessageBox.Show(StringTable.GetString("changereadwrriteperm1") & d & StringTable.GetString("changereadwrriteperm2"), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     LaunchProgramWithPath(d)
                 End If
             End If

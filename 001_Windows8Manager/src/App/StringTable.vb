@@ -11,16 +11,6 @@ Namespace Global.App
             Return id.ToString(Globalization.CultureInfo.InvariantCulture)
         End Function
 
-        ''' <summary>The same lookup under another name the forms use.</summary>
-        Public Shared Function GetTranslate(ByVal id As Integer) As String
-            Return GetString(id)
-        End Function
-
-        ''' <summary>The same lookup under another name the forms use.</summary>
-        Public Shared Function Translate(ByVal id As Integer) As String
-            Return GetString(id)
-        End Function
-
         ''' <summary>The same lookup by name (the older Language.GetText callers): the name comes back as it is.</summary>
         Public Shared Function GetString(ByVal name As String) As String
             Return name
