@@ -4,7 +4,6 @@ Imports Microsoft.Win32
 Public NotInheritable Class RegisterPWDOK
 
     Private Const KeyPath As String = "Software\Windows8Manager"
-    Private Const FirstRunValueName As String = "FirstRun"
     Private Const PasswordValueName As String = "Password"
 
     Private Sub New()
@@ -17,26 +16,13 @@ Public NotInheritable Class RegisterPWDOK
     ''' is False. With no stored password the password check passes.
     ''' </summary>
     Public Shared Function RegisteredAndPasswordOK(ByVal owner As Form) As Boolean
-        If MyClsDetermineRegister.DetermineRegistered() = "Unregistered" AndAlso TrialDaysUsed() > TrialDays.GetTrialDays() Then
+        If MyClsDetermineRegister.DetermineRegistered() = "Unregistered" AndAlso TrialDays.GetDaysUsed() > TrialDays.GetTrialDays() Then
             MessageBox.Show(owner, "The " & TrialDays.GetTrialDays() & "-day trial has ended. Please register to go on using this program.", owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Return False
         End If
         Dim password As String = MyClsREG_SZ.GetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, "")
         If password = "" Then Return True
         Return Interaction.InputBox("Please enter the password.", owner.Text) = password
-    End Function
-
-    ''' <summary>Days since the first-run record (yyyy-MM-dd); a missing record is written as today.</summary>
-    Private Shared Function TrialDaysUsed() As Integer
-        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyPath)
-            Dim firstRun As Date
-            Dim stored As Object = key.GetValue(FirstRunValueName)
-            If stored Is Nothing OrElse Not Date.TryParseExact(stored.ToString, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, firstRun) Then
-                firstRun = Date.Today
-                key.SetValue(FirstRunValueName, firstRun.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
-            End If
-            Return CInt((Date.Today - firstRun).TotalDays)
-        End Using
     End Function
 
 End Class

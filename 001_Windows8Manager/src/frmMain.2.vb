@@ -55,19 +55,19 @@ Partial Public Class frmMain
     ''' field, so renaming a button in the designer needs this clause renamed too, or the build
     ''' fails.
     ''' </summary>
-    Private Sub ShowHelpText63196(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help1.Click
+    Private Sub ShowHelpText63196(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63196))
     End Sub
 
-    Private Sub ShowHelpText63233(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help2.Click
+    Private Sub ShowHelpText63233(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63233))
     End Sub
 
-    Private Sub ShowHelpText63270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help3.Click
+    Private Sub ShowHelpText63270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63270))
     End Sub
 
-    Private Sub ShowHelpText63303(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help4.Click
+    Private Sub ShowHelpText63303(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63303))
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class frmMain
 
     'System speed
 
-    Private Sub OpenSystemSpeed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS8.Click
+    Private Sub OpenSystemSpeed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
         ' ShowDialog is modal and returns only when the dialog closes. The wait cursor therefore
         ' stays on the main window while the dialog is open and is reset afterwards.
         Me.Cursor = Cursors.WaitCursor
@@ -92,7 +92,7 @@ Partial Public Class frmMain
 
     'Activate bcdedit
 
-    Private Sub OpenBcd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS9.Click
+    Private Sub OpenBcd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton2.Click
 
         ' Same modal pattern as system speed: the cursor is reset only after the dialog closes.
         Me.Cursor = Cursors.WaitCursor
@@ -104,21 +104,21 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ShowHelpText63348(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help5.Click
+    Private Sub ShowHelpText63348(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraActionButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63348))
     End Sub
 
-    Private Sub ShowHelpText63385(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help6.Click
+    Private Sub ShowHelpText63385(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63385))
     End Sub
 
-    Private Sub ShowHelpText63422(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help7.Click
+    Private Sub ShowHelpText63422(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63422))
     End Sub
 
     'COMPONENT STORE CLEANER
 
-    Private Sub OpenComponentStoreCleaner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS14.Click
+    Private Sub OpenComponentStoreCleaner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopButton.Click
 
         ' Same modal pattern: the wait cursor covers form construction and stays until the dialog
         ' closes.
@@ -131,27 +131,27 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ShowHelpText63504(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help8.Click
+    Private Sub ShowHelpText63504(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63504))
     End Sub
 
-    Private Sub ShowHelpText63545(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help9.Click
+    Private Sub ShowHelpText63545(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63545))
     End Sub
 
-    Private Sub ShowHelpText63582(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help10.Click
+    Private Sub ShowHelpText63582(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63582))
     End Sub
 
-    Private Sub ShowHelpText63621(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help11.Click
+    Private Sub ShowHelpText63621(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63621))
     End Sub
 
-    Private Sub ShowHelpText63670(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help12.Click
+    Private Sub ShowHelpText63670(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63670))
     End Sub
 
-    Private Sub ShowHelpText63709(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help13.Click
+    Private Sub ShowHelpText63709(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63709))
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class frmMain
 
 #Region "WINDOWS FORMS"
 
-    Private Sub OpenCustomSystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS46.Click
+    Private Sub OpenCustomSystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
 
         ' The cursor is set before the constructor runs, so any slow work there shows as busy.
         Me.Cursor = Cursors.WaitCursor
@@ -179,35 +179,35 @@ Partial Public Class frmMain
     ''' The ids in this region rise with the button number, but the gaps between them vary. Each id
     ''' must be read from its own handler, not worked out from its neighbours.
     ''' </summary>
-    Private Sub ShowHelpText63746(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help14.Click
+    Private Sub ShowHelpText63746(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63746))
     End Sub
 
-    Private Sub ShowHelpText63785(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help15.Click
+    Private Sub ShowHelpText63785(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63785))
     End Sub
 
-    Private Sub ShowHelpText63820(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help16.Click
+    Private Sub ShowHelpText63820(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetryButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63820))
     End Sub
 
-    Private Sub ShowHelpText63871(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help17.Click
+    Private Sub ShowHelpText63871(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63871))
     End Sub
 
-    Private Sub ShowHelpText63916(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help18.Click
+    Private Sub ShowHelpText63916(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63916))
     End Sub
 
-    Private Sub ShowHelpText63953(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help19.Click
+    Private Sub ShowHelpText63953(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63953))
     End Sub
 
-    Private Sub ShowHelpText63994(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help20.Click
+    Private Sub ShowHelpText63994(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63994))
     End Sub
 
-    Private Sub ShowHelpText64039(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help21.Click
+    Private Sub ShowHelpText64039(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64039))
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public Class frmMain
 
     'SYSTEM SECURITY
 
-    Private Sub OpenSecuritySystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS15.Click
+    Private Sub OpenSecuritySystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearLogButton.Click
         ' Each security button opens its own modal dialog, so only one tool dialog can be open at
         ' a time from this window.
         Me.Cursor = Cursors.WaitCursor
@@ -232,7 +232,7 @@ Partial Public Class frmMain
 
     'SECURITY APPLICATION
 
-    Private Sub OpenSecurityOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS16.Click
+    Private Sub OpenSecurityOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -245,7 +245,7 @@ Partial Public Class frmMain
 
     'SECURITY DRIVE
 
-    Private Sub OpenSecurityDriveProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS17.Click
+    Private Sub OpenSecurityDriveProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
 
         ' Same modal pattern: the cursor is reset once the drive dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -258,7 +258,7 @@ Partial Public Class frmMain
     End Sub
 
     'SYSTEM SECURITY FILE
-    Private Sub OpenSecurityFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS18.Click
+    Private Sub OpenSecurityFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteButton.Click
 
         ' Same modal pattern: the cursor is reset once the file dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -272,15 +272,15 @@ Partial Public Class frmMain
 
 #End Region
 
-    Private Sub ShowHelpText64080(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help22.Click
+    Private Sub ShowHelpText64080(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64080))
     End Sub
 
-    Private Sub ShowHelpText64121(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help23.Click
+    Private Sub ShowHelpText64121(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64121))
     End Sub
 
-    Private Sub ShowHelpText64154(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help24.Click
+    Private Sub ShowHelpText64154(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64154))
     End Sub
 
@@ -288,7 +288,7 @@ Partial Public Class frmMain
 
 #Region "Network"
 
-    Private Sub OpenNetwork(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SYS23.Click
+    Private Sub OpenNetwork(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
 
         ' Same modal pattern: the cursor is reset once the network dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -304,35 +304,35 @@ Partial Public Class frmMain
     ''' These network help buttons follow the same one-button, one-id rule. Adding a button needs a
     ''' new handler with its own Handles clause.
     ''' </summary>
-    Private Sub ShowHelpText64183(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help25.Click
+    Private Sub ShowHelpText64183(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64183))
     End Sub
 
-    Private Sub ShowHelpText64210(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help26.Click
+    Private Sub ShowHelpText64210(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64210))
     End Sub
 
-    Private Sub ShowHelpText64239(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help27.Click
+    Private Sub ShowHelpText64239(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64239))
     End Sub
 
-    Private Sub ShowHelpText64270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help28.Click
+    Private Sub ShowHelpText64270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64270))
     End Sub
 
-    Private Sub ShowHelpText64322(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help29.Click
+    Private Sub ShowHelpText64322(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64322))
     End Sub
 
-    Private Sub ShowHelpText64355(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help30.Click
+    Private Sub ShowHelpText64355(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64355))
     End Sub
 
-    Private Sub ShowHelpText64388(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help31.Click
+    Private Sub ShowHelpText64388(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64388))
     End Sub
 
-    Private Sub ShowHelpText64415(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Help32.Click
+    Private Sub ShowHelpText64415(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64415))
     End Sub
 

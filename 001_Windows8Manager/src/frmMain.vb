@@ -129,6 +129,13 @@ Partial Public Class frmMain
         Application.Exit()
     End Sub
 
+    ''' <summary>
+    ''' Gives the caption a deep tone of the header's colour, after the colour scheme has changed.
+    ''' </summary>
+    Public Sub DeepTitleColor()
+        CaptionLabel.ForeColor = ControlPaint.Dark(HeaderPanel.BackColor)
+    End Sub
+
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

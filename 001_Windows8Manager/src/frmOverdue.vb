@@ -13,13 +13,13 @@ Public Class frmOverdue
         ' Maximum must be set before Value, because a Value above Maximum throws.
         ProgressBar1.Maximum = days
         ' "-1" marks an expired extension. Timer3 is never started, so BtnTryIt stays disabled.
-        If Globals.ActivatedCounter = "-1" Then
+        If App.AppSettings.Register = "-1" Then
             lblRemainDay.Text = "Сунгалтын хугацаа дууссан!!!" & Environment.NewLine & "Сунгалтыг Идэвхжүүлэх бутнийг дарж түлхүүр сольно уу."
             ProgressBar1.Value = 0
             Timer2.Enabled = True
         Else
             ' CByte throws on a counter that is not numeric or not in 0 to 255.
-            ProgressBar1.Value = CByte(Globals.ActivatedCounter)
+            ProgressBar1.Value = CByte(App.AppSettings.Register)
             lblRemainDay.Text = ProgressBar1.Value & " хоногийн сунгалт ашиглагдсан байна."
             If ProgressBar1.Value < 4 Then
                 Timer1.Enabled = True

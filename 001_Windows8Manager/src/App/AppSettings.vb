@@ -8,7 +8,6 @@ Namespace Global.App
     Partial Public Module AppSettings
 
         Friend Const SettingsKeyPath As String = "Software\Windows8Manager"
-        Private Const FirstRunValueName As String = "FirstRun"
 
         Private _styleManager As DevComponents.DotNetBar.StyleManager
 
@@ -38,21 +37,9 @@ Namespace Global.App
         Public ReadOnly Property Register As String
             Get
                 If IsRegistered Then Return "R"
-                Return DaysSinceFirstRun().ToString(Globalization.CultureInfo.InvariantCulture)
+                Return W8MPCL.TrialDays.GetDaysUsed().ToString(Globalization.CultureInfo.InvariantCulture)
             End Get
         End Property
-
-        Private Function DaysSinceFirstRun() As Integer
-            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(SettingsKeyPath)
-                Dim firstRun As Date
-                Dim stored As Object = key.GetValue(FirstRunValueName)
-                If stored Is Nothing OrElse Not Date.TryParseExact(stored.ToString, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, firstRun) Then
-                    firstRun = Date.Today
-                    key.SetValue(FirstRunValueName, firstRun.ToString("yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture))
-                End If
-                Return CInt((Date.Today - firstRun).TotalDays)
-            End Using
-        End Function
 
     End Module
 End Namespace
