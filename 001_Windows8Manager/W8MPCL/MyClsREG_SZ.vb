@@ -14,4 +14,15 @@ Public NotInheritable Class MyClsREG_SZ
         End Using
     End Function
 
+    ''' <summary>Writes the text; the default removes the value, so that it reads back as the default.</summary>
+    Public Shared Sub SetRegValue(ByVal root As RegistryKey, ByVal keyPath As String, ByVal valueName As String, ByVal value As String, ByVal defaultValue As String)
+        Using key As RegistryKey = root.CreateSubKey(keyPath)
+            If value = defaultValue Then
+                key.DeleteValue(valueName, False)
+            Else
+                key.SetValue(valueName, value, RegistryValueKind.String)
+            End If
+        End Using
+    End Sub
+
 End Class

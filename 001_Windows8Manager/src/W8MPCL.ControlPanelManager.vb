@@ -4,10 +4,11 @@ Imports W8MPCL
 Partial Public Class frmSecurityOther
     Inherits System.Windows.Forms.Form
 
-    Private _firstBackupPath As String
-    Private _secondBackupPath As String
+    ' The two activation folders: the store the Software Protection service holds, and its tokens.
+    Private _firstBackupPath As String = Environment.ExpandEnvironmentVariables("%SystemRoot%\System32\spp\store")
+    Private _secondBackupPath As String = Environment.ExpandEnvironmentVariables("%SystemRoot%\System32\spp\tokens")
 
-    Private Sub RunSelectedFile(sender As Object, e As EventArgs) Handles btnRunFile.Click
+    Private Sub RunSelectedFile(sender As Object, e As EventArgs) Handles RefreshButton.Click
         Dim initialFolder As String = AppSettings.PathSettings.LastOpenFolder
         FileDialog.InitialDirectory = initialFolder
 
@@ -32,7 +33,7 @@ Partial Public Class frmSecurityOther
         End If
     End Sub
 
-    Private Sub BackupFolders(sender As Object, e As EventArgs) Handles btnBackup.Click
+    Private Sub BackupFolders(sender As Object, e As EventArgs) Handles CancelButton2.Click
         Dim strPath As String = AppSettings.PathSettings.BackupFolder
         FolderBrowser.SelectedPath = strPath
         FolderBrowser.ShowNewFolderButton = True
@@ -60,7 +61,7 @@ Partial Public Class frmSecurityOther
         End If
     End Sub
 
-    Private Sub RestoreFolders(sender As Object, e As EventArgs) Handles btnRestore.Click
+    Private Sub RestoreFolders(sender As Object, e As EventArgs) Handles ConfirmButton.Click
         Dim strPath As String = AppSettings.PathSettings.BackupFolder
         FolderBrowser.SelectedPath = strPath
         FolderBrowser.Description = StringTable.GetString(105593)
@@ -87,7 +88,7 @@ Partial Public Class frmSecurityOther
         End If
     End Sub
 
-    Private Sub OpenLinkedLocation(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkLocation.LinkClicked
+    Private Sub OpenLinkedLocation(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InfoLinkLabel.LinkClicked
         Try
             Process.Start(Environment.ExpandEnvironmentVariables(StringTable.GetString(106761)))
         Catch ex As Exception
@@ -95,7 +96,7 @@ Partial Public Class frmSecurityOther
         End Try
     End Sub
 
-    Private Sub CloseButtonClick(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub CloseButtonClick(sender As Object, e As EventArgs) Handles ApplyButton2.Click
         Close()
     End Sub
 

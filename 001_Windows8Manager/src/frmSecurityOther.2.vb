@@ -23,12 +23,25 @@ Partial Public Class frmSecurityOther
     ''' Filled together with ModeComboBox and _restorePointDates, one entry per shadow storage, so
     ''' the same index refers to the same storage in all three.
     ''' </summary>
-    Dim _restorePointTypes As ArrayList
-    Dim _restorePointDates As ArrayList
+    Dim _restorePointTypes As New ArrayList
+    Dim _restorePointDates As New ArrayList
     ''' <summary>
     ''' Untyped, so ExecQuery and the members of its results are resolved late, at run time.
     ''' </summary>
     Dim _restoreService
+
+    ''' <summary>
+    ''' System Restore's own call: removes the restore point with this sequence number and gives 0
+    ''' on success.
+    ''' </summary>
+    Private Declare Function SRRemoveRestorePoint Lib "srclient.dll" (ByVal dwRPNum As Integer) As Integer
+
+    Private Sub UsageSliderValueChanged(sender As Object, e As EventArgs) Handles UsageSlider.ValueChanged
+        ' The slider's percent of the drive becomes the new maximum size, which the resize applies.
+        _pendingBytes = CLng(DriveMax / 100 * UsageSlider.Value)
+        UpdateSizeLabel()
+        OkButton.Enabled = True
+    End Sub
 
     Private Sub UpdateSizeLabel()
         ' A zero slider, or a size at or below 300 MB (314,572,800 bytes), raises _pendingBytes to
@@ -77,7 +90,7 @@ Partial Public Class frmSecurityOther
         Cursor = Cursors.Default
     End Sub
 
-    Private Sub ConfirmDeleteRestorePoint(sender As Object, e As EventArgs) Handles btRemoveStorage.Click
+    Private Sub ConfirmDeleteRestorePoint(sender As Object, e As EventArgs) Handles CancelButton.Click
         If _pendingRestoreCount > 0 Then
             ' Remove(1, 1) drops the second character. For example, "C:\" is shown as "C\".
             If MessageBox.Show("This will erease ALL existing restore points and backups on disk " & ModeComboBox.Text.Remove(1, 1).ToString(), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -89,7 +102,7 @@ Partial Public Class frmSecurityOther
         End If
     End Sub
 
-    Private Sub OpenSystemRestore(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkMore.LinkClicked
+    Private Sub OpenSystemRestore(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
         Try
             System.Diagnostics.Process.Start(System.Environment.SystemDirectory & "\rstrui.exe")
         Catch ex As Exception
@@ -113,6 +126,8 @@ Partial Public Class frmSecurityOther
         Try
             Dim objResources
             Dim resource
+            ' The WMI service that every query below goes through.
+            _restoreService = GetObject("winmgmts:\\.\root\cimv2")
             ' Errors are swallowed, so a failed query leaves the lists empty or partly filled.
             objResources = _restoreService.ExecQuery("Select * from Win32_ShadowStorage")
 
@@ -250,7 +265,7 @@ Partial Public Class frmSecurityOther
 
     End Function
 
-    Private Sub DeleteCheckedRestorePoints(sender As System.Object, e As System.EventArgs) Handles btnClearRestPnt.Click
+    Private Sub DeleteCheckedRestorePoints(sender As System.Object, e As System.EventArgs) Handles CloseButton.Click
         If MessageBox.Show("This will erease ALL existing restore points and backups on disk" & ", Continue?", ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim i As Integer
             Cursor = Cursors.WaitCursor

@@ -7,12 +7,13 @@ Partial Public Class frmSecurityOther
     Inherits System.Windows.Forms.Form
 
     Dim _notifyOnChange As Boolean
-    Dim uCP As ControlPanelManager
-    Dim _backupPath As String
+    Dim uCP As New ControlPanelManager
+    ' The activation store that the Software Protection service holds.
+    Dim _backupPath As String = Environment.ExpandEnvironmentVariables("%SystemRoot%\System32\spp\store")
 
 
 #Region "Control Panel"
-    Private Sub LoadWmiItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadItemsButton.Click
+    Private Sub LoadWmiItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         Me.Cursor = Cursors.WaitCursor
         InstalledItemList.Items.Clear()
         ' Any exception ends the loop. Rows added before it stay in the list, and the export
@@ -149,6 +150,13 @@ Partial Public Class frmSecurityOther
         End If
     End Sub
 
+    Private Sub HideSelectedApplet(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
+        ' A red row is hidden, so the click unhides it; any other row is hidden. Applets are hidden
+        ' by their column 4 name, the only rows for which Remove is enabled.
+        uCP(AppletList.SelectedItems(0).SubItems(4).Text) = Not AppletList.SelectedItems(0).BackColor = Color.Red
+        RefreshAppletList(Nothing, Nothing)
+    End Sub
+
     Private Sub DeleteSelectedApplet(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         ' This reads SelectedItems(0) without checking. Delete is enabled only while an item is
         ' selected, and it is disabled again after each rebuild.
@@ -160,32 +168,32 @@ Partial Public Class frmSecurityOther
     End Sub
 
     'CPL
-    Private Sub AddFirstAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFirstGroupButton.Click
+    Private Sub AddFirstAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSettingsItem.Click
         uCP.AddCPApplets(StringTable.GetString(103761), StringTable.GetString(98827), StringTable.GetString(103838), StringTable.GetString(103937), StringTable.GetString(104006), StringTable.GetString(99291))
         RefreshAppletList(Nothing, Nothing)
     End Sub
 
-    Private Sub AddSecondAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSecondGroupButton.Click
+    Private Sub AddSecondAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExportItem.Click
         uCP.AddCPApplets(StringTable.GetString(104051), StringTable.GetString(98921), StringTable.GetString(104128), StringTable.GetString(104203), StringTable.GetString(104268), StringTable.GetString(104393))
         RefreshAppletList(Nothing, Nothing)
     End Sub
 
-    Private Sub AddThirdAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddThirdGroupButton.Click
+    Private Sub AddThirdAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuImportItem.Click
         uCP.AddCPApplets(StringTable.GetString(104398), StringTable.GetString(98995), StringTable.GetString(104475), StringTable.GetString(104530), StringTable.GetString(104579), StringTable.GetString(104393))
         RefreshAppletList(Nothing, Nothing)
     End Sub
 
-    Private Sub AddFourthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFourthGroupButton.Click
+    Private Sub AddFourthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAboutItem.Click
         uCP.AddCPApplets(StringTable.GetString(104628), StringTable.GetString(99069), StringTable.GetString(104705), StringTable.GetString(104822), StringTable.GetString(104857), StringTable.GetString(99279))
         RefreshAppletList(Nothing, Nothing)
     End Sub
 
-    Private Sub AddFifthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFifthGroupButton.Click
+    Private Sub AddFifthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButtonItem.Click
         uCP.AddCPApplets(StringTable.GetString(104882), StringTable.GetString(99131), StringTable.GetString(104959), StringTable.GetString(105052), StringTable.GetString(105131), StringTable.GetString(99279))
         RefreshAppletList(Nothing, Nothing)
     End Sub
 
-    Private Sub AddSixthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSixthGroupButton.Click
+    Private Sub AddSixthAppletGroup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryMenuItem.Click
         uCP.AddCPApplets(StringTable.GetString(105261), StringTable.GetString(99169), StringTable.GetString(105338), StringTable.GetString(105397), StringTable.GetString(105474), StringTable.GetString(99279))
         RefreshAppletList(Nothing, Nothing)
     End Sub
@@ -196,7 +204,7 @@ Partial Public Class frmSecurityOther
 #End Region
 
     Private Sub BackupToFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupButton.Click
-        Dim Path As String = My.Settings.DefaultPath
+        Dim Path As String = AppSettings.PathSettings.BackupFolder
         FolderBrowser.SelectedPath = Path
         FolderBrowser.ShowNewFolderButton = True
         FolderBrowser.Description = StringTable.GetString(105593)
@@ -212,7 +220,7 @@ Partial Public Class frmSecurityOther
                 MessageBox.Show(ex.Message)
             End Try
             ' The folder is saved even when the copy failed, so the next dialog opens there.
-            My.Settings.DefaultPath = Path
+            AppSettings.PathSettings.BackupFolder = Path
         End If
     End Sub
 
@@ -233,7 +241,7 @@ Partial Public Class frmSecurityOther
             Catch ex As Exception
             End Try
         End If
-        Path = My.Settings.DefaultPath
+        Path = AppSettings.PathSettings.BackupFolder
         FolderBrowser.SelectedPath = Path
         FolderBrowser.Description = StringTable.GetString(105593)
         If FolderBrowser.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -259,8 +267,8 @@ Partial Public Class frmSecurityOther
         End Try
     End Sub
 
-    Private Sub CompressSelectedFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompressButton.Click
-        Dim Path As String = My.Settings.CompressPath
+    Private Sub CompressSelectedFolder(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScanButton.Click
+        Dim Path As String = AppSettings.PathSettings.LastOpenFolder
         FolderBrowser.SelectedPath = Path
         FolderBrowser.ShowNewFolderButton = True
         FolderBrowser.Description = StringTable.GetString(105593)
@@ -286,7 +294,7 @@ Partial Public Class frmSecurityOther
                 MessageBox.Show(ex.Message)
             End Try
             ' The folder is saved even when starting the tool failed.
-            My.Settings.CompressPath = Path
+            AppSettings.PathSettings.LastOpenFolder = Path
         End If
     End Sub
 

@@ -38,7 +38,11 @@ Partial Public Class frmSecurityOther
     Friend WithEvents InfoLinkLabel As System.Windows.Forms.LinkLabel
 
     Private HasScaled As Boolean
-    Private Sub HandleFormLoad(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Total size in bytes of the drive chosen in ModeComboBox; the slider's percent is a share of it.
+    ''' </summary>
+    Dim DriveMax As Long
+    Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         ApplyDpiScaling()
         AddHandler NotifyBalloon.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
         ConfigureServiceStartup()

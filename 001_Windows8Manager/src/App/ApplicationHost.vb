@@ -11,5 +11,10 @@ Namespace Global.App
             End Get
         End Property
 
+        ''' <summary>The security dialog that frmMain's opener shows: the frmSecurityOther built last (its Sub New sets it).</summary>
+        Public NotInheritable Class SecurityDialogHost
+            Public Shared Property Instance As Global.Windows8Manager.frmSecurityOther
+        End Class
+
     End Module
 End Namespace

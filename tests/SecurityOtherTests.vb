@@ -1,0 +1,235 @@
+Imports System.IO
+Imports System.Reflection
+Imports Microsoft.Win32
+Imports Windows8Manager
+
+''' <summary>
+''' The Other Security screen (frmSecurityOther) as frmMain opens it: Control Panel applets, shadow
+''' storage and restore points, and the activation backup.
+''' </summary>
+Public Class SecurityOtherTests
+    Implements IDisposable
+
+    Private Const NameSpaceKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace"
+    Private Const PolicyKey As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
+    Private Const AppletId As String = "{0A1B2C3D-1111-2222-3333-444455556666}"
+
+    ''' <summary>A Control Panel applet as Windows lists one: its NameSpace entry and its CLSID details.</summary>
+    Public Sub New()
+        Registry.LocalMachine.CreateSubKey(NameSpaceKey & "\" & AppletId).SetValue("", "Test Applet")
+        Registry.ClassesRoot.CreateSubKey("CLSID\" & AppletId).SetValue("System.ApplicationName", "Test.Applet")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Registry.LocalMachine.DeleteSubKeyTree(NameSpaceKey & "\" & AppletId, False)
+        Registry.ClassesRoot.DeleteSubKeyTree("CLSID\" & AppletId, False)
+        Registry.CurrentUser.DeleteSubKeyTree(PolicyKey & "\DisallowCpl", False)
+        DeleteUserValue(PolicyKey, "DisallowCpl")
+        DeleteUserValue(PolicyKey, "NoControlPanel")
+    End Sub
+
+    ''' <summary>As frmMain's opener: build the form, then show SecurityDialogHost.Instance (modeless here).</summary>
+    Private Shared Function OpenForm() As frmSecurityOther
+        Dim built As New frmSecurityOther
+        App.ApplicationHost.SecurityDialogHost.Instance.Show()
+        Application.DoEvents()
+        Return built
+    End Function
+
+    Private Shared Function AppletRow(form As frmSecurityOther) As ListViewItem
+        Return form.AppletList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(row) row.SubItems(1).Text = AppletId)
+    End Function
+
+    ''' <summary>
+    ''' Answers the modal dialogs that a click opens, from a timer that runs inside their message loop:
+    ''' message boxes get the given answer (their text is kept), folder pickers are confirmed.
+    ''' </summary>
+    Private NotInheritable Class DialogAnswerer
+        Implements IDisposable
+        Public ReadOnly Messages As New List(Of String)
+        Private ReadOnly _timer As New Timer With {.Interval = 100}
+
+        Public Sub New(answer As DialogResult)
+            AddHandler _timer.Tick,
+                Sub()
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToArray()
+                        If dialog.GetType().Name = "MessageBoxForm" Then
+                            Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                            dialog.DialogResult = answer
+                        ElseIf dialog.AcceptButton IsNot Nothing Then
+                            dialog.AcceptButton.PerformClick()
+                        End If
+                    Next
+                End Sub
+            _timer.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _timer.Dispose()
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub OpensThroughTheHostWithTheAppletList()
+        Dim form = OpenForm()
+        Try
+            Assert.Same(form, App.ApplicationHost.SecurityDialogHost.Instance)
+            Assert.True(form.Visible)
+            Dim row = AppletRow(form)
+            Assert.Equal("Test Applet", row.Text)
+            Assert.Equal("Test.Applet", row.SubItems(4).Text)
+            Assert.NotEqual(Color.Red, row.BackColor)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HideAndUnhideAnApplet()
+        Dim form = OpenForm()
+        Try
+            form.SettingsTabControl.SelectedTab = form.ControlPanelTab
+            AppletRow(form).Selected = True
+            form.RemoveButton.PerformClick()
+            Assert.Equal(1, Registry.CurrentUser.OpenSubKey(PolicyKey).GetValue("DisallowCpl"))
+            Assert.Equal("Test.Applet", Registry.CurrentUser.OpenSubKey(PolicyKey & "\DisallowCpl").GetValue("1"))
+            Assert.Equal(Color.Red, AppletRow(form).BackColor)
+
+            AppletRow(form).Selected = True
+            form.RemoveButton.PerformClick()
+            Assert.Empty(Registry.CurrentUser.OpenSubKey(PolicyKey & "\DisallowCpl").GetValueNames())
+            Assert.NotEqual(Color.Red, AppletRow(form).BackColor)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnAppletAfterConfirming()
+        Dim form = OpenForm()
+        Try
+            form.SettingsTabControl.SelectedTab = form.ControlPanelTab
+            AppletRow(form).Selected = True
+            Using answerer As New DialogAnswerer(DialogResult.Yes)
+                form.DeleteButton.PerformClick()
+                Assert.Single(answerer.Messages)
+            End Using
+            Assert.Null(AppletRow(form))
+            Assert.Null(Registry.LocalMachine.OpenSubKey(NameSpaceKey & "\" & AppletId))
+            ' Only the NameSpace entry goes; the CLSID details stay.
+            Assert.NotNull(Registry.ClassesRoot.OpenSubKey("CLSID\" & AppletId))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddTheSixBuiltInAppletGroups()
+        ' Class id and title of each group are hidden strings, so they are written under their placeholders.
+        Dim groups = {(103761, "98827"), (104051, "98921"), (104398, "98995"), (104628, "99069"), (104882, "99131"), (105261, "99169")}
+        Dim form = OpenForm()
+        Try
+            form.SettingsTabControl.SelectedTab = form.ControlPanelTab
+            For Each item In {form.MenuSettingsItem, form.MenuExportItem, form.MenuImportItem, form.MenuAboutItem, form.HelpButtonItem, form.SecondaryMenuItem}
+                item.RaiseClick()
+            Next
+            For Each group In groups
+                Assert.Equal(group.Item2, Registry.ClassesRoot.OpenSubKey("CLSID\" & group.Item1).GetValue(""))
+                Assert.Equal(group.Item2, Registry.LocalMachine.OpenSubKey(NameSpaceKey & "\" & group.Item1).GetValue(""))
+            Next
+        Finally
+            form.Dispose()
+            For Each group In groups
+                Registry.ClassesRoot.DeleteSubKeyTree("CLSID\" & group.Item1, False)
+                Registry.LocalMachine.DeleteSubKeyTree(NameSpaceKey & "\" & group.Item1, False)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TurnTheControlPanelOffAndOn()
+        Dim form = OpenForm()
+        Try
+            Using answerer As New DialogAnswerer(DialogResult.OK)
+                form.ClearOnExitCheckBox.Checked = True
+                Assert.Equal(1, Registry.CurrentUser.OpenSubKey(PolicyKey).GetValue("NoControlPanel"))
+                Assert.False(form.AppletList.Enabled)
+                form.ClearOnExitCheckBox.Checked = False
+                Assert.Equal(0, Registry.CurrentUser.OpenSubKey(PolicyKey).GetValue("NoControlPanel"))
+                Assert.True(form.AppletList.Enabled)
+                Assert.Equal(2, answerer.Messages.Count)
+            End Using
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BackupAndRestoreTheTwoActivationFolders()
+        Dim root = Path.Combine(Path.GetTempPath(), "i10-" & Guid.NewGuid().ToString("N"))
+        Dim store = Path.Combine(root, "System32", "spp", "store")
+        Dim tokens = Path.Combine(root, "System32", "spp", "tokens")
+        Dim target = Path.Combine(root, "backup")
+        Directory.CreateDirectory(store)
+        Directory.CreateDirectory(tokens)
+        Directory.CreateDirectory(target)
+        File.WriteAllText(Path.Combine(store, "data"), "store")
+        File.WriteAllText(Path.Combine(tokens, "data"), "tokens")
+        Environment.SetEnvironmentVariable("SystemRoot", root)
+        App.AppSettings.PathSettings.BackupFolder = target
+        Dim form = OpenForm()
+        Try
+            form.SettingsTabControl.SelectedTab = form.BackupTab
+            Using answerer As New DialogAnswerer(DialogResult.No)
+                form.CancelButton2.PerformClick()
+                Assert.Single(answerer.Messages)
+            End Using
+            ' The two subfolder names are hidden strings: the backup sits under their placeholders.
+            Assert.Equal("store", File.ReadAllText(Path.Combine(target & "106472", "data")))
+            Assert.Equal("tokens", File.ReadAllText(Path.Combine(target & "106489", "data")))
+
+            File.WriteAllText(Path.Combine(store, "data"), "changed")
+            File.Delete(Path.Combine(tokens, "data"))
+            Using answerer As New DialogAnswerer(DialogResult.OK)
+                form.ConfirmButton.PerformClick()
+                Assert.Equal("106656", Assert.Single(answerer.Messages))
+            End Using
+            Assert.Equal("store", File.ReadAllText(Path.Combine(store, "data")))
+            Assert.Equal("tokens", File.ReadAllText(Path.Combine(tokens, "data")))
+            Assert.Equal(target, App.AppSettings.PathSettings.BackupFolder)
+        Finally
+            form.Dispose()
+            Environment.SetEnvironmentVariable("SystemRoot", Nothing)
+            App.AppSettings.PathSettings.BackupFolder = ""
+            Directory.Delete(root, True)
+            For Each copy In {target & "106472", target & "106489"}
+                If Directory.Exists(copy) Then Directory.Delete(copy, True)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShadowStorageAndRestorePointJobsShowTheirErrorPaths()
+        Dim form = OpenForm()
+        Try
+            ' No WMI here: the restore-point list and the drive list stay empty.
+            Assert.Empty(form.InstalledItemList.Items)
+            Assert.False(form.CloseButton.Enabled)
+            Assert.Empty(form.ModeComboBox.Items)
+            Using answerer As New DialogAnswerer(DialogResult.OK)
+                ' Delete storage: nothing is stored for the (empty) drive.
+                form.CancelButton.PerformClick()
+                Assert.Equal("No shadow stroage on this disk", Assert.Single(answerer.Messages))
+                ' Resize: the slider enables it; with no drive chosen it reports the error and comes back.
+                form.UsageSlider.Value = 10
+                Assert.True(form.OkButton.Enabled)
+                form.OkButton.PerformClick()
+                Assert.Equal(2, answerer.Messages.Count)
+                Assert.True(form.OkButton.Enabled)
+            End Using
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+End Class
