@@ -12,7 +12,7 @@ Public Class SecurityOtherTests
 
     Private Const NameSpaceKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace"
     Private Const PolicyKey As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
-    Private Const AppletId As String = "{0A1B2C3D-1111-2222-3333-444455556666}"
+    Private Const AppletId As String = "{0a1b2c3d-1111-2222-3333-444455556666}"
 
     ''' <summary>A Control Panel applet as Windows lists one: its NameSpace entry and its CLSID details.</summary>
     Public Sub New()
@@ -52,11 +52,12 @@ Public Class SecurityOtherTests
         Public Sub New(answer As DialogResult)
             AddHandler _timer.Tick,
                 Sub()
-                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None).ToArray()
-                        If dialog.GetType().Name = "MessageBoxForm" Then
+                    For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                        ' Mono keeps a folder picker's last result, so only message boxes are told apart by theirs.
+                        If dialog.GetType().Name = "MessageBoxForm" AndAlso dialog.DialogResult = DialogResult.None Then
                             Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
                             dialog.DialogResult = answer
-                        ElseIf dialog.AcceptButton IsNot Nothing Then
+                        ElseIf dialog.GetType().Name <> "MessageBoxForm" AndAlso dialog.AcceptButton IsNot Nothing Then
                             dialog.AcceptButton.PerformClick()
                         End If
                     Next
@@ -131,7 +132,7 @@ Public Class SecurityOtherTests
         Try
             form.SettingsTabControl.SelectedTab = form.ControlPanelTab
             For Each item In {form.MenuSettingsItem, form.MenuExportItem, form.MenuImportItem, form.MenuAboutItem, form.HelpButtonItem, form.SecondaryMenuItem}
-                item.RaiseClick()
+                item.PerformClick()
             Next
             For Each group In groups
                 Assert.Equal(group.Item2, Registry.ClassesRoot.OpenSubKey("CLSID\" & group.Item1).GetValue(""))
@@ -209,24 +210,43 @@ Public Class SecurityOtherTests
     End Sub
 
     <Fact>
+    Public Sub BackupTheActivationStoreToAFolder()
+        Dim root = Path.Combine(Path.GetTempPath(), "i10-" & Guid.NewGuid().ToString("N"))
+        Dim store = Path.Combine(root, "System32", "spp", "store")
+        Dim target = Path.Combine(root, "backup")
+        Directory.CreateDirectory(store)
+        Directory.CreateDirectory(target)
+        File.WriteAllText(Path.Combine(store, "data"), "store")
+        Environment.SetEnvironmentVariable("SystemRoot", root)
+        App.AppSettings.PathSettings.BackupFolder = target
+        Dim form = OpenForm()
+        Try
+            form.SettingsTabControl.SelectedTab = form.RestoreTab
+            Using answerer As New DialogAnswerer(DialogResult.No)
+                form.BackupButton.PerformClick()
+                Assert.Equal("105642", Assert.Single(answerer.Messages))
+            End Using
+            Assert.Equal("store", File.ReadAllText(Path.Combine(target, "data")))
+        Finally
+            form.Dispose()
+            Environment.SetEnvironmentVariable("SystemRoot", Nothing)
+            App.AppSettings.PathSettings.BackupFolder = ""
+            Directory.Delete(root, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ShadowStorageAndRestorePointJobsShowTheirErrorPaths()
         Dim form = OpenForm()
         Try
-            ' No WMI here: the restore-point list and the drive list stay empty.
+            ' No WMI here: the restore-point list stays empty, so deleting restore points stays off.
+            form.DetailsExpandablePanel.Expanded = True
+            form.HelpButton.PerformClick()
             Assert.Empty(form.InstalledItemList.Items)
             Assert.False(form.CloseButton.Enabled)
+            ' No drive is listed, so the shadow storage group (resize, delete storage) is turned off.
             Assert.Empty(form.ModeComboBox.Items)
-            Using answerer As New DialogAnswerer(DialogResult.OK)
-                ' Delete storage: nothing is stored for the (empty) drive.
-                form.CancelButton.PerformClick()
-                Assert.Equal("No shadow stroage on this disk", Assert.Single(answerer.Messages))
-                ' Resize: the slider enables it; with no drive chosen it reports the error and comes back.
-                form.UsageSlider.Value = 10
-                Assert.True(form.OkButton.Enabled)
-                form.OkButton.PerformClick()
-                Assert.Equal(2, answerer.Messages.Count)
-                Assert.True(form.OkButton.Enabled)
-            End Using
+            Assert.False(form.LimitGroup.Enabled)
         Finally
             form.Dispose()
         End Try

@@ -35,15 +35,15 @@ Public NotInheritable Class MyClsIcon
     ''' Nothing when the file has none there.
     ''' </summary>
     Public Shared Function ExtractIcons(ByVal file As String, ByVal index As Integer, ByVal large As Boolean) As Icon
-        Dim handles(0) As IntPtr
+        Dim found(0) As IntPtr
         If large Then
-            ExtractIconEx(file, index, handles, Nothing, 1)
+            ExtractIconEx(file, index, found, Nothing, 1)
         Else
-            ExtractIconEx(file, index, Nothing, handles, 1)
+            ExtractIconEx(file, index, Nothing, found, 1)
         End If
-        If handles(0) = IntPtr.Zero Then Return Nothing
-        Dim result As Icon = CType(Icon.FromHandle(handles(0)).Clone(), Icon)
-        DestroyIcon(handles(0))
+        If found(0) = IntPtr.Zero Then Return Nothing
+        Dim result As Icon = CType(Icon.FromHandle(found(0)).Clone(), Icon)
+        DestroyIcon(found(0))
         Return result
     End Function
 
