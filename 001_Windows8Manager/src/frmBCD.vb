@@ -18,7 +18,7 @@ Public Class frmBCD
         ' Runs again on every reload after Restore and Save, so frmBCDAdd always points at this
         ' instance.
         frmBCDAdd.BcdForm = Me
-        If Not IO.File.Exists(Environment.SystemDirectory & "\bcdedit.exe") Then
+        If Not IO.File.Exists(Services.BootStore.BcdEditPath) Then
             MessageBox.Show("bcdedit.exe not found in your system .", "Information", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -30,8 +30,9 @@ Public Class frmBCD
 
     Private Sub LoadBootEntries()
         Services.BootStore.GetBootEntryInfo(BootList)
-        ' NumericUpDown keeps its default range of 0 to 100 here. A timeout outside that range
-        ' throws on this assignment.
+        ' The range is widened past NumericUpDown's default of 100 so that any timeout the store
+        ' holds can be shown.
+        TimeoutInput.Maximum = Integer.MaxValue
         TimeoutInput.Value = Services.BootStore.BootTimeOut
         ButtonStatus(BootList)
     End Sub
