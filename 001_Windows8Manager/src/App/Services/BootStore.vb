@@ -162,7 +162,7 @@ Namespace Global.App.Services
         Public Shared Sub AddLegacy(ByVal caption As String, ByVal partition As String)
             RunBcdEdit("/create {ntldr} /d """ & caption & """")
             RunBcdEdit("/set {ntldr} device partition=" & partition)
-            RunBcdEdit("/set {ntldr} path \ntldr")
+            RunBcdEdit("/set {ntldr} path ""\ntldr""")
             RunBcdEdit("/displayorder {ntldr} /addlast")
         End Sub
 
