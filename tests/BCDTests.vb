@@ -10,8 +10,9 @@ Public Class BCDTests
     Implements IDisposable
 
     Private ReadOnly _path As String = Environment.GetEnvironmentVariable("PATH")
-    Private ReadOnly _store As String = Path.Combine(Path.GetTempPath(), "bcdtests-store.txt")
-    Private ReadOnly _backup As String = Path.Combine(Path.GetTempPath(), "bcdtests-backup.bk")
+    Private ReadOnly _folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "bcdtests")).FullName
+    Private ReadOnly _store As String = Path.Combine(_folder, "store.txt")
+    Private ReadOnly _backup As String = Path.Combine(_folder, "backup.bk")
     Private _form As frmBCD
 
     Public Sub New()
@@ -26,14 +27,16 @@ Public Class BCDTests
         If _form IsNot Nothing Then _form.Dispose()
         Environment.SetEnvironmentVariable("PATH", _path)
         Environment.SetEnvironmentVariable("BCDEDIT_STORE", Nothing)
-        File.Delete(_store)
-        File.Delete(_backup)
+        Directory.Delete(_folder, True)
     End Sub
 
     ''' <summary>Opens the boot manager as frmMain does (a new frmBCD, shown), closing the one before.</summary>
     Private Function OpenBCD() As frmBCD
         If _form IsNot Nothing Then _form.Dispose()
         _form = New frmBCD
+        ' The file dialogs open in the tests' own folder: Mono's dialog lists a crowded folder slowly.
+        _form.SaveDialog.InitialDirectory = _folder
+        _form.OpenDialog.InitialDirectory = _folder
         _form.Show()
         Application.DoEvents()
         Return _form
@@ -127,14 +130,15 @@ Public Class BCDTests
 
     ''' <summary>
     ''' The type list's entries are hidden strings, which the stand-in table leaves as placeholders that
-    ''' match neither type, and no drive here has the hidden marker folders; so the dialog's lists get
-    ''' the entries that the code compares against, then it is filled in and saved.
+    ''' match neither type, and no drive here has the hidden marker folders; so the dialog's lists are
+    ''' given the one entry (value and text) that the code compares against, then it is filled in and saved.
     ''' </summary>
     Private Shared Function FillAdd(type As Integer, caption As String) As Action(Of Form)
         Return Sub(dialog)
                    Dim add = DirectCast(dialog, frmBCDAdd)
-                   W8MPCL.ComboBoxSetting.AddDataToComboBox(add.TypeComboBox, New ArrayList From {App.StringTable.GetString(type)})
-                   W8MPCL.ComboBoxSetting.AddDataToComboBox(add.PartitionComboBox, New ArrayList From {"E:"})
+                   Dim bind = Sub(combo As ComboBox, value As String) combo.DataSource = New List(Of KeyValuePair(Of String, String)) From {New KeyValuePair(Of String, String)(value, value)}
+                   bind(add.TypeComboBox, App.StringTable.GetString(type))
+                   bind(add.PartitionComboBox, "E:")
                    add.CaptionTextBox.Text = caption
                    add.SaveButton.PerformClick()
                End Sub

@@ -1,14 +1,18 @@
-''' <summary>Removes list items while keeping a selection in the list.</summary>
+''' <summary>Removes list rows and keeps a row selected.</summary>
 Public NotInheritable Class ListViewMoveToNext
 
     Private Sub New()
     End Sub
 
-    ''' <summary>Removes the selected item and selects the item that takes its place (the last one when it was last).</summary>
+    ''' <summary>Removes the selected row and selects the row that takes its place (the new last row when it was the last).</summary>
     Public Shared Sub DeleteMoveToNext(ByVal listView As ListView)
+        If listView.SelectedItems.Count = 0 Then Return
         Dim index As Integer = listView.SelectedItems(0).Index
-        listView.Items.RemoveAt(index)
-        If listView.Items.Count > 0 Then listView.Items(Math.Min(index, listView.Items.Count - 1)).Selected = True
+        listView.SelectedItems(0).Remove()
+        If listView.Items.Count = 0 Then Return
+        If index >= listView.Items.Count Then index = listView.Items.Count - 1
+        listView.Items(index).Selected = True
+        listView.Items(index).EnsureVisible()
     End Sub
 
 End Class
