@@ -198,6 +198,7 @@ Partial Public Class frmNetwork
 
         ' Rows are appended and never cleared here, so callers must clear ListViewNetworks first
         ' or rows will be duplicated.
+        Try
         Dim objWMIService As New System.Management.ManagementObjectSearcher("select * from win32_networkadapter")
         For Each objItem As Object In objWMIService.Get()
             arr(0) = objItem("Name").ToString
@@ -224,11 +225,16 @@ Partial Public Class frmNetwork
             ListViewNetworks.Items.Add(LvItem)
         Next
 
+        Catch ex As Exception
+            ' Without WMI, or when a query fails, the list keeps the rows read so far and the
+            ' rest of the form still loads.
+        End Try
+
         ' Sets the button state after reload, since the list may now have no selection.
         UpdateItemButtons(Nothing, Nothing)
     End Sub
 
-    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles btnRefreshIpV4.Click
+    Private Sub OnRefreshClick(sender As Object, e As EventArgs) Handles ButtonItemApply.Click
         ListViewNetworks.Items.Clear()
         PopulateNetworkList()
     End Sub
@@ -326,7 +332,7 @@ Partial Public Class frmNetwork
     Private Sub LoadGeneralSettings()
         Dim v As Integer
         With _config
-            AutomaticCheckBox.Checked = .AutomaticEnabled
+            AutomaticCheckBox.Checked = .NetworkAutomatic
             Try
                 Dim elements As New ArrayList
                 elements.Add("Windows XP Cable")
@@ -335,11 +341,11 @@ Partial Public Class frmNetwork
                 ComboBoxSetting.AddDataToComboBox(ComboBoxDnsMode, elements)
 
                 ' The stored integer is matched as text against the combo entries.
-                v = .NetworkTaskOffload
+                v = .DnsMode
                 ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(ComboBoxDnsMode, True, False, v.ToString, "")
             Catch ex As Exception
             End Try
-            LevelSlider.Value = CInt(.TcpAckFrequency)
+            LevelSlider.Value = CInt(.Ipv6Level)
             ' Runs the slider handler once with Nothing arguments so dependent state follows the
             ' loaded slider value. That handler must accept a Nothing sender and e.
             SliderCheckChanged(Nothing, Nothing)
