@@ -24,7 +24,9 @@ Friend NotInheritable Class ModalDialogAnswerer
     Private Sub Tick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse _handled.Contains(f) Then Continue For
-            _handled.Add(f)
+            ' A file dialog is answered again on each tick until it closes: Mono's dialog may
+            ' ignore an Open pressed while it is still filling its list.
+            If f.GetType().Name <> "DialogForm" Then _handled.Add(f)
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
