@@ -15,6 +15,7 @@ Friend NotInheritable Class ModalDialogAnswerer
     Public OnForm As Action(Of Form)
     Private ReadOnly _handled As New HashSet(Of Form)
     Private ReadOnly _timer As New Timer With {.Interval = 100}
+    Private _ticks As Integer
 
     Public Sub New()
         AddHandler _timer.Tick, AddressOf Tick
@@ -22,11 +23,16 @@ Friend NotInheritable Class ModalDialogAnswerer
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        _ticks += 1
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse _handled.Contains(f) Then Continue For
-            ' A file dialog is answered again on each tick until it closes: Mono's dialog may
+            ' A file dialog is answered again every second until it closes: Mono's dialog may
             ' ignore an Open pressed while it is still filling its list.
-            If f.GetType().Name <> "DialogForm" Then _handled.Add(f)
+            If f.GetType().Name <> "DialogForm" Then
+                _handled.Add(f)
+            ElseIf _ticks Mod 10 <> 1 Then
+                Continue For
+            End If
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
