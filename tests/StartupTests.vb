@@ -27,6 +27,29 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub BuyNowDialogRefusesAKey()
+        Dim trial = OpenTrial()
+        Dim refused As New List(Of String)
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    Dim register = Application.OpenForms.OfType(Of frmRegister)().FirstOrDefault()
+                                    If register Is Nothing OrElse refused.Count > 0 Then Return
+                                    register.KeyTextBox.Text = "ABCD-EFGH-IJKL"
+                                    refused.AddRange(AnswerMessageBoxes(Sub() register.RegisterButton.PerformClick(), DialogResult.OK))
+                                    register.DialogResult = DialogResult.Cancel
+                                End Sub
+        answer.Start()
+        Try
+            trial.BuyNowButton.PerformClick()
+        Finally
+            answer.Dispose()
+            trial.Dispose()
+        End Try
+        Assert.Equal({"The registration key could not be confirmed."}, refused)
+        Assert.False(App.AppSettings.IsRegistered)
+    End Sub
+
+    <Fact>
     Public Sub FreshFirstRunRecordShowsTheWholeTrial()
         DeleteUserValue(ProductKey, "FirstRun")
         Dim trial = OpenTrial()
