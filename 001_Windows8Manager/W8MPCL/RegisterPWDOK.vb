@@ -1,10 +1,5 @@
-Imports Microsoft.Win32
-
 ''' <summary>The start check of the programs: licence (registration or trial) and the user's password.</summary>
 Public NotInheritable Class RegisterPWDOK
-
-    Private Const KeyPath As String = "Software\Windows8Manager"
-    Private Const PasswordValueName As String = "Password"
 
     Private Sub New()
     End Sub
@@ -20,9 +15,9 @@ Public NotInheritable Class RegisterPWDOK
             MessageBox.Show(owner, "The " & TrialDays.GetTrialDays() & "-day trial has ended. Please register to go on using this program.", owner.Text, MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Return False
         End If
-        Dim password As String = MyClsREG_SZ.GetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, "")
-        If password = "" Then Return True
-        Return Interaction.InputBox("Please enter the password.", owner.Text) = password
+        ' With no stored password, the empty text is the right one and nothing is asked.
+        If DeterminePassword.PwdIsRight("") Then Return True
+        Return DeterminePassword.PwdIsRight(Interaction.InputBox("Please enter the password.", owner.Text))
     End Function
 
 End Class
