@@ -241,9 +241,8 @@ Public Class BCDTests
             Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not _handled.Contains(f))
             If dialog Is Nothing Then Return
             _handled.Add(dialog)
-            ' Mono's message box draws its text itself; the text is kept in this field.
-            Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(dialog)))
+            Dim text = MessageBoxText(dialog)
+            If text IsNot Nothing Then Messages.Add(text)
             If _answers.Count > 0 Then _answers.Dequeue()(dialog) Else dialog.DialogResult = DialogResult.Cancel
         End Sub
 

@@ -14,7 +14,7 @@ Module MessageBoxSupport
             Sub()
                 For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If box.GetType().Name <> "MessageBoxForm" OrElse Not answered.Add(box) OrElse texts.Count >= answers.Length Then Continue For
-                    texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)))
+                    texts.Add(MessageBoxText(box))
                     box.DialogResult = answers(texts.Count - 1)
                 Next
             End Sub
@@ -25,6 +25,12 @@ Module MessageBoxSupport
             timer.Dispose()
         End Try
         Return texts
+    End Function
+
+    ''' <summary>A Mono message box's text (it draws the text itself and keeps it in msgbox_text); Nothing for other forms.</summary>
+    Function MessageBoxText(box As Form) As String
+        Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return If(field Is Nothing, Nothing, CStr(field.GetValue(box)))
     End Function
 
 End Module

@@ -34,7 +34,7 @@ Friend NotInheritable Class ModalDialogAnswerer
                 Continue For
             End If
             If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                Messages.Add(MessageBoxText(f))
                 f.DialogResult = Answer
             ElseIf f.GetType().Name = "DialogForm" Then
                 ' Mono's file dialog: type the name and press Open.

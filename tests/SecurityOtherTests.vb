@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Microsoft.Win32
 Imports Windows8Manager
 
@@ -55,7 +54,7 @@ Public Class SecurityOtherTests
                     For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
                         ' Mono keeps a folder picker's last result, so only message boxes are told apart by theirs.
                         If dialog.GetType().Name = "MessageBoxForm" AndAlso dialog.DialogResult = DialogResult.None Then
-                            Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                            Messages.Add(MessageBoxText(dialog))
                             dialog.DialogResult = answer
                         ElseIf dialog.GetType().Name <> "MessageBoxForm" AndAlso dialog.AcceptButton IsNot Nothing Then
                             dialog.AcceptButton.PerformClick()

@@ -60,9 +60,7 @@ Public Class SecuritySystemTests
 
         Private Sub AnswerOpenDialogs(sender As Object, e As EventArgs)
             For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-                ' Mono's message box draws its text itself and keeps it in msgbox_text.
-                Dim textField = dialog.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                Seen.Add(dialog.GetType.Name & ": " & If(textField Is Nothing, dialog.Text, CStr(textField.GetValue(dialog))))
+                Seen.Add(dialog.GetType.Name & ": " & If(MessageBoxText(dialog), dialog.Text))
                 dialog.DialogResult = _answer
             Next
         End Sub
