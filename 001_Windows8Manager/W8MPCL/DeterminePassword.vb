@@ -6,7 +6,6 @@ Imports Microsoft.Win32
 ''' </summary>
 Public NotInheritable Class DeterminePassword
 
-    Private Const KeyPath As String = "Software\Windows8Manager"
     Private Const PasswordValueName As String = "Password"
 
     Private Sub New()
@@ -14,15 +13,15 @@ Public NotInheritable Class DeterminePassword
 
     ''' <summary>True when the text is the stored password; with none stored, only an empty text is.</summary>
     Public Shared Function PwdIsRight(ByVal password As String) As Boolean
-        Return MyClsREG_SZ.GetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, "") = password
+        Return MyClsREG_SZ.GetRegValue(Registry.CurrentUser, SoftwareInfo.RegistryKeyPath, PasswordValueName, "") = password
     End Function
 
     Public Shared Sub WriteRegPwd(ByVal password As String)
-        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, password)
+        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, SoftwareInfo.RegistryKeyPath, PasswordValueName, password)
     End Sub
 
     Public Shared Sub RemoveRegPwd()
-        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, KeyPath, PasswordValueName, "", "")
+        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, SoftwareInfo.RegistryKeyPath, PasswordValueName, "", "")
     End Sub
 
 End Class

@@ -7,7 +7,6 @@ Imports Microsoft.Win32
 ''' </summary>
 Public NotInheritable Class DotNetBarColorSchemeType
 
-    Private Const KeyPath As String = "Software\Windows8Manager"
     Private Const ValueName As String = "ColorSchemeType"
 
     Private Sub New()
@@ -21,7 +20,7 @@ Public NotInheritable Class DotNetBarColorSchemeType
 
     Public Shared Property ColorSchemeType As eStyle
         Get
-            Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(KeyPath)
+            Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(SoftwareInfo.RegistryKeyPath)
                 Dim stored As Object = If(key Is Nothing, Nothing, key.GetValue(ValueName))
                 Dim style As eStyle
                 If stored IsNot Nothing AndAlso [Enum].TryParse(stored.ToString, style) Then Return style
@@ -29,7 +28,7 @@ Public NotInheritable Class DotNetBarColorSchemeType
             Return DefaultColorSchemeType
         End Get
         Set(value As eStyle)
-            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyPath)
+            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(SoftwareInfo.RegistryKeyPath)
                 key.SetValue(ValueName, value.ToString)
             End Using
         End Set

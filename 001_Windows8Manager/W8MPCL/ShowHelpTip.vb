@@ -24,7 +24,7 @@ Public NotInheritable Class ShowHelpTip
         tip.AutoCloseTimeOut = timeOut
     End Sub
 
-    Private Const ColorKeyPath As String = "Software\Windows8Manager\BalloonTip"
+    Private Const ColorKeyPath As String = SoftwareInfo.RegistryKeyPath & "\BalloonTip"
 
     ''' <summary>The balloons' colours, kept as ARGB values; a missing value gives the system colour.</summary>
     Public Shared Property BalloonTipBackColor1 As Color

@@ -1,6 +1,9 @@
 ''' <summary>Product facts shown in the about and trial screens.</summary>
 Public NotInheritable Class SoftwareInfo
 
+    ''' <summary>The program's own key under HKEY_CURRENT_USER, where the library keeps its values.</summary>
+    Friend Const RegistryKeyPath As String = "Software\Windows8Manager"
+
     Private Sub New()
     End Sub
 

@@ -4,7 +4,6 @@ Imports Microsoft.Win32
 Public NotInheritable Class TrialDays
 
     Private Const TrialLength As Byte = 15
-    Private Const KeyPath As String = "Software\Windows8Manager"
     Private Const FirstRunValueName As String = "FirstRun"
 
     Private Sub New()
@@ -19,7 +18,7 @@ Public NotInheritable Class TrialDays
     ''' (yyyy-MM-dd); a missing record is written as today.
     ''' </summary>
     Public Shared Function GetDaysUsed() As Integer
-        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(KeyPath)
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(SoftwareInfo.RegistryKeyPath)
             Dim firstRun As Date
             Dim stored As Object = key.GetValue(FirstRunValueName)
             If stored Is Nothing OrElse Not Date.TryParseExact(stored.ToString, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, firstRun) Then
