@@ -3,7 +3,7 @@ Imports Windows8Manager
 ''' <summary>The main window's tool buttons: each opens its screen or shows its help text.</summary>
 Public Class MainWindowTests
 
-    Private Shared Sub Click(button As Control)
+    Friend Shared Sub Click(button As Control)
         ' The buttons sit on tabs that are not showing; raise their Click as a mouse click would.
         button.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
     End Sub

@@ -78,6 +78,20 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub PastTheTrialTheBarIsFullAndTryItStaysDisabled()
+        SetFirstRun(20)
+        Dim trial = OpenTrial()
+        Try
+            Assert.Equal(15, trial.TrialProgressBar.Value)
+            Assert.StartsWith("15 days", trial.RemainDayLabel.Text)
+            ' The countdown would have enabled Try It after one tick.
+            Assert.False(PumpUntil(Function() trial.TryItButton.Enabled, 2500))
+        Finally
+            trial.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CountdownEnablesTryItAndTryItOpensTheMainWindow()
         SetFirstRun(14)
         Dim trial = OpenTrial()
@@ -97,7 +111,8 @@ Public Class StartupTests
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
                                     closer.Stop()
-                                    main.Close()
+                                    ' The borderless window's close picture (btnClose), as a user clicks it.
+                                    MainWindowTests.Click(main.IconPictureBox)
                                 End Sub
         Dim guard As New Timer With {.Interval = 10000}
         AddHandler guard.Tick, Sub()

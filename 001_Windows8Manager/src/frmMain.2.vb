@@ -46,6 +46,16 @@ Partial Public Class frmMain
 
     End Sub
 
+    ''' <summary>The borderless window's own close picture (btnClose); FormClosed then ends the program.</summary>
+    Private Sub CloseMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconPictureBox.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>The borderless window's own minimise picture (btnMin).</summary>
+    Private Sub MinimizeMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoPictureBox.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
 #End Region
 
 #Region "HELP BUTTONS"

@@ -21,9 +21,10 @@ Public Class frmTry
             TrialProgressBar.Value = 0
             BuyHintTimer.Enabled = True
         Else
-            ' CByte needs numeric text from 0 to 255. The value must also not exceed tDay, or the
-            ' assignment throws.
-            TrialProgressBar.Value = CByte(App.AppSettings.Register)
+            ' Days used past the trial show as a full bar, and the countdown is not started, so
+            ' Try It stays disabled.
+            Dim daysUsed As Integer = CInt(App.AppSettings.Register)
+            TrialProgressBar.Value = Math.Min(daysUsed, tDay)
             RemainDayLabel.Text = TrialProgressBar.Value & " days has been consumed !!!"
 
             ' The balloon about days used appears only while fewer than 4 days have been used.
@@ -31,7 +32,7 @@ Public Class frmTry
             ' The countdown starts at the days left. For example, 15 trial days with 5 used gives
             ' 10.
             TryItButton.Text = (tDay - TrialProgressBar.Value).ToString
-            TrialCountdownTimer.Enabled = True
+            TrialCountdownTimer.Enabled = daysUsed <= tDay
         End If
     End Sub
     Private Sub TryItButton_Click(sender As Object, e As EventArgs) Handles TryItButton.Click
