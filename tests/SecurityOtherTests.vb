@@ -85,6 +85,18 @@ Public Class SecurityOtherTests
     End Sub
 
     <Fact>
+    Public Sub OpensWithAnEmptyAppletListWhereWindowsListsNone()
+        Registry.LocalMachine.DeleteSubKeyTree(NameSpaceKey, False)
+        Dim form = OpenForm()
+        Try
+            Assert.True(form.Visible)
+            Assert.Empty(form.AppletList.Items)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub HideAndUnhideAnApplet()
         Dim form = OpenForm()
         Try
@@ -209,7 +221,7 @@ Public Class SecurityOtherTests
     End Sub
 
     <Fact>
-    Public Sub BackupTheActivationStoreToAFolder()
+    Public Sub BackupTheActivationStoreToAFolderAndRestoreIt()
         Dim root = Path.Combine(Path.GetTempPath(), "i10-" & Guid.NewGuid().ToString("N"))
         Dim store = Path.Combine(root, "System32", "spp", "store")
         Dim target = Path.Combine(root, "backup")
@@ -226,6 +238,18 @@ Public Class SecurityOtherTests
                 Assert.Equal("105642", Assert.Single(answerer.Messages))
             End Using
             Assert.Equal("store", File.ReadAllText(Path.Combine(target, "data")))
+
+            ' Restore takes a folder only where the three files that mark a backup (hidden names,
+            ' appended to the folder as they are) exist; the service check fails here and is passed.
+            For Each marker In {"105816", "105835", "105858"}
+                File.WriteAllText(target & marker, "")
+            Next
+            File.WriteAllText(Path.Combine(store, "data"), "changed")
+            Using answerer As New DialogAnswerer(DialogResult.OK)
+                form.RestoreButton.PerformClick()
+                Assert.Equal("105950", Assert.Single(answerer.Messages))
+            End Using
+            Assert.Equal("store", File.ReadAllText(Path.Combine(store, "data")))
         Finally
             form.Dispose()
             Environment.SetEnvironmentVariable("SystemRoot", Nothing)

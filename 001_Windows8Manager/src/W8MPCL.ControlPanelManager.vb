@@ -105,9 +105,10 @@ Partial Public Class frmSecurityOther
             Dim strKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Explorer\ControlPanel\NameSpace"
             Dim Hidden As Boolean
 
-            ' Only the per-subkey Try covers errors; if the NameSpace key cannot be opened, the
-            ' exception leaves this method.
-            For Each strFolder As String In My.Computer.Registry.LocalMachine.OpenSubKey(strKey).GetSubKeyNames
+            ' Only the per-subkey Try covers errors; without a NameSpace key the list stays empty.
+            Dim nameSpaceKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey(strKey)
+            If nameSpaceKey Is Nothing Then Exit Sub
+            For Each strFolder As String In nameSpaceKey.GetSubKeyNames
                 Try
                     ' Nine slots, 0 to 8. The index is the ListView column order, so reordering
                     ' them shifts every column.

@@ -228,9 +228,9 @@ Partial Public Class frmSecurityOther
         Dim Path As String
         Dim service As New ServiceController(StringTable.GetString(105803))
         ' The service is stopped only if it is running, so files under _backupPath are not
-        ' replaced while it holds them.
-        If service.Status = ServiceControllerStatus.Running Then
-            Try
+        ' replaced while it holds them. A service that cannot be read is left as it is.
+        Try
+            If service.Status = ServiceControllerStatus.Running Then
                 service.Stop()
                 ' ServiceController caches Status, so Refresh is needed for the loop to see the
                 ' change. DoEvents keeps the form painting while it waits.
@@ -238,9 +238,9 @@ Partial Public Class frmSecurityOther
                     Application.DoEvents()
                     service.Refresh()
                 End While
-            Catch ex As Exception
-            End Try
-        End If
+            End If
+        Catch ex As Exception
+        End Try
         Path = AppSettings.PathSettings.BackupFolder
         FolderBrowser.SelectedPath = Path
         FolderBrowser.Description = StringTable.GetString(105593)
