@@ -157,11 +157,15 @@ Public Class CustomSystemTests
         form.ThresholdUpDown.Value = 777
         form.CheckBoxScheduleBackup.Checked = True
         form.NumericIdleMinutes.Value = 9
+        ' "Disable system keys": the entry's number is saved as the binary scancode map.
+        form.NotifyCheckBox.Checked = True
+        form.LanguageComboBox.SelectedIndex = 1
         form = SaveAndReopen(form)
         Try
             Assert.True(form.CheckBoxUseProxy.Checked)
             Assert.Equal(777D, form.ThresholdUpDown.Value)
             Assert.Equal(9D, form.NumericIdleMinutes.Value)
+            Assert.Equal(1, form.LanguageComboBox.SelectedIndex)
             Assert.Equal("777", UserValue("Control Panel\Mouse", "MouseHoverTime"))
         Finally
             form.Dispose()
@@ -344,7 +348,8 @@ Public Class CustomSystemTests
     Public Sub QuickAccessToolbarRestoreImportsTheChosenFile()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "i8-qat-" & Guid.NewGuid().ToString("N") & ".reg")
         IO.File.WriteAllText(file, "Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf &
-                             "[HKEY_CURRENT_USER\" & Ribbon & "]" & vbCrLf & """QatItems""=hex:0a,0b,\" & vbCrLf & "  0c" & vbCrLf, Text.Encoding.Unicode)
+                             "[HKEY_CURRENT_USER\" & Ribbon & "]" & vbCrLf & """QatVersion""=dword:00000002" & vbCrLf &
+                             """QatItems""=hex:0a,0b,\" & vbCrLf & "  0c" & vbCrLf, Text.Encoding.Unicode)
         Dim form = OpenForm()
         Dim seen As New List(Of String)
         Dim openTimer = AnswerDialogs("Open", seen)
@@ -353,6 +358,8 @@ Public Class CustomSystemTests
             form.OpenFileDialogPicker.FileName = file
             form.MainTabControl.SelectedTabIndex = 1
             form.ButtonApply.PerformClick()
+            ' Each value of the file comes back under its own name.
+            Assert.Equal(2, UserValue(Ribbon, "QatVersion"))
             Assert.Equal(New Byte() {10, 11, 12}, UserValue(Ribbon, "QatItems"))
             Assert.Equal(2, seen.Count)
         Finally

@@ -65,7 +65,7 @@ Public NotInheritable Class BackupRestoreRegistryKey
                 ElseIf key IsNot Nothing AndAlso line.StartsWith("@=") Then
                     SetValue(key, "", line.Substring(2))
                 ElseIf key IsNot Nothing AndAlso line.StartsWith("""") Then
-                    Dim nameEnd As Integer
+                    Dim nameEnd As Integer = 0
                     Dim name As String = ReadQuoted(line, nameEnd)
                     SetValue(key, name, line.Substring(line.IndexOf("="c, nameEnd) + 1).Trim())
                 End If

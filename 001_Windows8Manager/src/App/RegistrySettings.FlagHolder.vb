@@ -823,14 +823,15 @@ Partial Module RegistrySettings
         End Property
 
         ''' <summary>
-        ''' The keyboard scancode map, as hex text. An empty text removes the map.
+        ''' The keyboard scancode map, as hex text without leading zeros (the entry number 1 is
+        ''' saved as the byte 01 and read back as "1"). An empty text removes the map.
         ''' </summary>
         Public Property BinaryModeValue() As String
             Get
                 Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\Keyboard Layout")
                     Dim map As Byte() = If(key Is Nothing, Nothing, TryCast(key.GetValue("Scancode Map"), Byte()))
                     If map Is Nothing Then Return ""
-                    Return BitConverter.ToString(map).Replace("-", "")
+                    Return BitConverter.ToString(map).Replace("-", "").TrimStart("0"c).PadLeft(1, "0"c)
                 End Using
             End Get
             Set(value As String)
