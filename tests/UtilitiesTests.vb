@@ -52,11 +52,11 @@ Public Class UtilitiesTests
 
     ''' <summary>
     ''' A tool file, named as the pages name it (system folder and name joined), that records its
-    ''' arguments in a file beside it when it runs.
+    ''' arguments, a line each, in a file beside it when it runs.
     ''' </summary>
     Private Function MakeTool(name As String) As String
         Dim path As String = (_systemFolder & name).Replace("\"c, "/"c)
-        IO.File.WriteAllText(path, "#!/bin/sh" & vbLf & "echo ""$*"" > """ & path & ".ran""" & vbLf)
+        IO.File.WriteAllText(path, "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" > """ & path & ".ran""" & vbLf)
         Process.Start("chmod", "+x """ & path & """").WaitForExit()
         _tools.Add(path)
         Return path
@@ -166,14 +166,27 @@ Public Class UtilitiesTests
 
     <Fact>
     Public Sub AToolFileAppearsInItsPageAndLaunchStartsIt()
-        Dim tool = MakeTool("\rundll32.exe")
+        Dim tool = MakeTool("\taskkill.exe")
         Dim main = OpenMain()
-        Dim resolution = Item(PageList(main), "Screen Resolution")
-        Assert.Equal("Set screen resolution.", resolution.ToolTipText)
-        resolution.Selected = True
+        Dim killAll = Item(PageList(main), "Kill All Running Programs")
+        Assert.Equal("Kill all the running programs.", killAll.ToolTipText)
+        killAll.Selected = True
         main.btiLaunch.PerformClick()
         Assert.True(PumpUntil(Function() IO.File.Exists(tool & ".ran")))
-        Assert.Equal("shell32.dll,Control_RunDLL desk.cpl", IO.File.ReadAllText(tool & ".ran").TrimEnd())
+        Assert.Equal({"/F", "/FI", "USERNAME eq " & Environment.UserName, "/FI", "IMAGENAME ne explorer.exe", "/FI", "IMAGENAME ne dwm.exe"},
+                     IO.File.ReadAllText(tool & ".ran").TrimEnd().Split(ChrW(10)))
+    End Sub
+
+    <Fact>
+    Public Sub BackOnTheSystemPageTheToolbarFollowsItsOwnSelection()
+        MakeTool("\cmd.exe")
+        Dim main = OpenMain()
+        Choose(main, main.btiNetwork)
+        Item(PageList(main), "ping").Selected = True
+        Application.DoEvents()
+        Assert.True(main.btiLaunch.Enabled)
+        Choose(main, main.btiSystem)
+        Assert.False(main.btiLaunch.Enabled Or main.btiCreateToDesktop.Enabled Or main.btiPinToTaskbar.Enabled)
     End Sub
 
     <Fact>

@@ -85,6 +85,7 @@ namespace WindowsUtilities
 					{
 						objFrmSystem.Activate();
 					}
+					objFrmSystem.livSystem_SelectedIndexChanged(null, null);
 				}
 				else if (objBI == btiDevice)
 				{
@@ -100,7 +101,7 @@ namespace WindowsUtilities
 					}
 					// The child's SelectedIndexChanged handler is run again so the toolbar state
 					// matches that child's current selection when the child is reopened or
-					// reactivated. The System child has no such call.
+					// reactivated, as on every page.
 					objFrmDevice.livDevice_SelectedIndexChanged(null, null);
 				}
 				else if (objBI == btiSecurity)
