@@ -291,11 +291,8 @@ Public Class CustomSystemTests
     End Sub
 
     ''' <summary>
-    ''' Yes resets every tab and then saves. Under the stand-in string table the save stops at the
-    ''' keyboard-indicator list: its default value is a hidden string that no placeholder entry
-    ''' carries, so the list has no selection and SaveSettings reads SelectedValue.ToString of
-    ''' Nothing (when Mono clears the selection for a value it does not find). With the real table
-    ''' that value is one of the entries.
+    ''' Yes resets every tab and then saves. Under the stand-in string table the lists that the
+    ''' reset selects by hidden text end with no entry or their first, and the save runs to the end.
     ''' </summary>
     <Fact>
     Public Sub RestoreDefaultsAsksThenResetsEveryTab()
@@ -304,8 +301,7 @@ Public Class CustomSystemTests
         Dim timer = AnswerDialogs("Yes", seen)
         Try
             form.CheckBoxSleepOnIdle.Checked = True
-            Dim failure As Exception = Record.Exception(Sub() form.ResetButton.PerformClick())
-            Assert.True(failure Is Nothing OrElse TypeOf failure Is NullReferenceException)
+            form.ResetButton.PerformClick()
             Assert.Equal(1, seen.Count)
             Assert.False(form.CheckBoxSleepOnIdle.Checked)
             Assert.True(form.CheckBoxOption24.Checked)
