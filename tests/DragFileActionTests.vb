@@ -48,29 +48,11 @@ Public Class DragFileActionTests
         End Using
     End Function
 
-    ''' <summary>Clicks the named button of each modal box that comes up while the timer runs.</summary>
-    Private Shared Function Answer(buttonText As String, seen As List(Of String)) As Timer
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not box.Modal Then Continue For
-                    Dim button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttonText)
-                    If button IsNot Nothing Then
-                        seen.Add(box.Text)
-                        button.PerformClick()
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Return timer
-    End Function
-
     <Fact>
     Public Sub ListShowsTheFileTypeAndOkWritesTheChosenAction()
         Dim dialog = OpenDialog()
         Dim seen As New List(Of String)
-        Dim timer = Answer("OK", seen)
+        Dim timer = AnswerDialogs("OK", seen)
         Try
             Dim node = Row(dialog, ".i8t")
             Assert.NotNull(node)
@@ -93,7 +75,7 @@ Public Class DragFileActionTests
     Public Sub DeleteAsksThenRemovesEditFlagsAndTheRow()
         Dim dialog = OpenDialog()
         Dim seen As New List(Of String)
-        Dim timer = Answer("Yes", seen)
+        Dim timer = AnswerDialogs("Yes", seen)
         Try
             dialog.FileTree.SelectedNode = Row(dialog, ".i8t")
             Assert.True(dialog.DeleteButton.Enabled)

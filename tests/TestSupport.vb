@@ -24,4 +24,34 @@ Module TestSupport
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Clicks the button whose text (without "&amp;") is buttonText on each modal form (message
+    ''' box or common dialog) that comes up while the returned timer runs; records their types.
+    ''' </summary>
+    Function AnswerDialogs(buttonText As String, seen As List(Of String)) As Timer
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If Not dialog.Modal Then Continue For
+                    Dim button As Button = FindButton(dialog, buttonText)
+                    If button IsNot Nothing Then
+                        seen.Add(dialog.GetType().Name)
+                        button.PerformClick()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Private Function FindButton(parent As Control, text As String) As Button
+        For Each child As Control In parent.Controls
+            If TypeOf child Is Button AndAlso child.Text.Replace("&", "") = text Then Return DirectCast(child, Button)
+            Dim inner As Button = FindButton(child, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
 End Module
