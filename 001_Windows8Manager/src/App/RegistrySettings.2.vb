@@ -121,11 +121,21 @@ Partial Module RegistrySettings
                 currentKey = Registry.CurrentUser.OpenSubKey(StringTable.GetString(107447))
                 ' -1 is the default for an absent value, and FormatDriveMask turns -1 into an
                 ' empty string, so a missing value marks nothing.
-                Dim userNoDrives As Long = currentKey.GetValue(StringTable.GetString(174412), -1)
-                Dim userNoView As Long = currentKey.GetValue(StringTable.GetString(174429), -1)
+                Dim userNoDrives As Long = -1
+                Dim userNoView As Long = -1
+                If currentKey IsNot Nothing Then
+                    Using currentKey
+                        userNoDrives = currentKey.GetValue(StringTable.GetString(174412), -1)
+                        userNoView = currentKey.GetValue(StringTable.GetString(174429), -1)
+                    End Using
+                End If
                 currentKey = Registry.LocalMachine.OpenSubKey(StringTable.GetString(107447))
-                Dim machineNoDrives As Long = currentKey.GetValue(StringTable.GetString(174412), -1)
-                Dim machineNoView As Long = currentKey.GetValue(StringTable.GetString(174429), -1)
+                Dim machineNoDrives As Long
+                Dim machineNoView As Long
+                Using currentKey
+                    machineNoDrives = currentKey.GetValue(StringTable.GetString(174412), -1)
+                    machineNoView = currentKey.GetValue(StringTable.GetString(174429), -1)
+                End Using
 
 
                 Dim sUNo As String = FormatDriveMask(userNoDrives)
@@ -237,7 +247,9 @@ Partial Module RegistrySettings
                         If HKCU = 0 Then
                             ClearDriveValue(True, False)
                         Else
-                            Registry.CurrentUser.CreateSubKey(StringTable.GetString(107447)).SetValue(StringTable.GetString(174412), HKCU, RegistryValueKind.DWord)
+                            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(StringTable.GetString(107447))
+                                key.SetValue(StringTable.GetString(174412), HKCU, RegistryValueKind.DWord)
+                            End Using
                         End If
 
 
@@ -246,19 +258,25 @@ Partial Module RegistrySettings
                         If HKCUID = 0 Then
                             ClearDriveValue(False, False)
                         Else
-                            Registry.CurrentUser.CreateSubKey(StringTable.GetString(107447)).SetValue(StringTable.GetString(174429), HKCUID, RegistryValueKind.DWord)
+                            Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(StringTable.GetString(107447))
+                                key.SetValue(StringTable.GetString(174429), HKCUID, RegistryValueKind.DWord)
+                            End Using
                         End If
 
                         If HKLM = 0 Then
                             ClearDriveValue(True, True)
                         Else
-                            Registry.LocalMachine.CreateSubKey(StringTable.GetString(107447)).SetValue(StringTable.GetString(174412), HKLM, RegistryValueKind.DWord)
+                            Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(StringTable.GetString(107447))
+                                key.SetValue(StringTable.GetString(174412), HKLM, RegistryValueKind.DWord)
+                            End Using
                         End If
 
                         If HKLMID = 0 Then
                             ClearDriveValue(False, True)
                         Else
-                            Registry.LocalMachine.CreateSubKey(StringTable.GetString(107447)).SetValue(StringTable.GetString(174429), HKLMID, RegistryValueKind.DWord)
+                            Using key As RegistryKey = Registry.LocalMachine.CreateSubKey(StringTable.GetString(107447))
+                                key.SetValue(StringTable.GetString(174429), HKLMID, RegistryValueKind.DWord)
+                            End Using
                         End If
 
                     Catch ex As Exception
@@ -302,13 +320,15 @@ Partial Module RegistrySettings
                 Else
                     currentKey = Registry.LocalMachine.OpenSubKey(StringTable.GetString(107447), True)
                 End If
-                If clearNoDrives = True Then
-                    ' Passing False means an absent value is not an error, so clearing a mask that
-                    ' was never written does nothing.
-                    currentKey.DeleteValue(StringTable.GetString(174412), False)
-                Else
-                    currentKey.DeleteValue(StringTable.GetString(174429), False)
-                End If
+                Using currentKey
+                    If clearNoDrives = True Then
+                        ' Passing False means an absent value is not an error, so clearing a mask that
+                        ' was never written does nothing.
+                        currentKey.DeleteValue(StringTable.GetString(174412), False)
+                    Else
+                        currentKey.DeleteValue(StringTable.GetString(174429), False)
+                    End If
+                End Using
             Catch ex As Exception
             End Try
         End Sub
@@ -341,11 +361,13 @@ Partial Module RegistrySettings
                 ' Any failure, including a missing key, reads as False.
                 Try
                     currentKey = Registry.LocalMachine.OpenSubKey(StringTable.GetString(174684))
-                    If currentKey.GetValue(StringTable.GetString(148033), "") = 4 Then
-                        Return True
-                    Else
-                        Return False
-                    End If
+                    Using currentKey
+                        If currentKey.GetValue(StringTable.GetString(148033), "") = 4 Then
+                            Return True
+                        Else
+                            Return False
+                        End If
+                    End Using
                 Catch ex As Exception
                     Return False
                 End Try
@@ -355,11 +377,13 @@ Partial Module RegistrySettings
                     ' Unlike LegacyDriveFlag, this setter creates the key when it is missing. It
                     ' writes 4 for True and 3 for False.
                     currentKey = Registry.LocalMachine.CreateSubKey(StringTable.GetString(174684))
-                    If value = True Then
-                        currentKey.SetValue(StringTable.GetString(148033), 4)
-                    Else
-                        currentKey.SetValue(StringTable.GetString(148033), 3)
-                    End If
+                    Using currentKey
+                        If value = True Then
+                            currentKey.SetValue(StringTable.GetString(148033), 4)
+                        Else
+                            currentKey.SetValue(StringTable.GetString(148033), 3)
+                        End If
+                    End Using
 
 
                 Catch ex As Exception
