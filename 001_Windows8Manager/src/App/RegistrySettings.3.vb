@@ -67,6 +67,7 @@ Namespace Global.App
                         lvw.Items.Add(lsItem)
                         Application.DoEvents()
                     Next
+                    currentKey.Close()
                 Catch
                 End Try
             End Sub
@@ -106,6 +107,7 @@ Namespace Global.App
                         currentKey.SetValue(lvw.Items.Item(count).SubItems(1).Text, lvw.Items.Item(count).Text)
                         Application.DoEvents()
                     Next
+                    currentKey.Close()
                 Catch ex As Exception
                 End Try
             End Sub
@@ -188,11 +190,13 @@ Namespace Global.App
                         Next i
                     End If
 
+                    currentKey.Close()
                     ' Turns the setting on once the list is written. RemoveStartupEntry deletes
                     ' this same value to turn it off.
                     currentKey = Registry.CurrentUser.OpenSubKey(StringTable.GetString(107447), True)
                     ' An Integer passed to SetValue is stored as a DWORD.
                     currentKey.SetValue(StringTable.GetString(175433), 1)
+                    currentKey.Close()
                 Catch ex As Exception
                 End Try
             End Sub
@@ -208,6 +212,7 @@ Namespace Global.App
                         ' ExpandString lets environment variables in the path be expanded when it
                         ' is read.
                         settingsKey.SetValue(folderName, value, RegistryValueKind.ExpandString)
+                        settingsKey.Close()
                     Catch ex As Exception
                     End Try
                 End Set
