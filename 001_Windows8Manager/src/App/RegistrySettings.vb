@@ -50,6 +50,8 @@ Partial Module RegistrySettings
                     End If
                 Catch ex As Exception
 
+                Finally
+                    If currentKey IsNot Nothing Then currentKey.Close()
                 End Try
                 Return False
             End Get
@@ -58,7 +60,9 @@ Partial Module RegistrySettings
                 ' nothing and the caller cannot tell.
                 Try
                     If value Then
-                        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(StringTable.GetString(166521)).SetValue(StringTable.GetString(166612), 2, Microsoft.Win32.RegistryValueKind.DWord)
+                        Using machineKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(StringTable.GetString(166521))
+                            machineKey.SetValue(StringTable.GetString(166612), 2, Microsoft.Win32.RegistryValueKind.DWord)
+                        End Using
                     Else
                         ' Turning off deletes the whole subkey, not just the value, so any other
                         ' values stored under that key are lost too. If the key has child keys,
@@ -126,6 +130,8 @@ Partial Module RegistrySettings
                     Return True
                 Catch
                     Return False
+                Finally
+                    If currentKey IsNot Nothing Then currentKey.Close()
                 End Try
             End Get
             Set(value As Boolean)
@@ -161,6 +167,8 @@ Partial Module RegistrySettings
                     Return False
                 Catch ex As Exception
 
+                Finally
+                    If currentKey IsNot Nothing Then currentKey.Close()
                 End Try
                 Return False
             End Get
@@ -250,10 +258,11 @@ Partial Module RegistrySettings
                 Return W8MPCL.MyClsBlnREG_DWORD.RegIsSeted(Microsoft.Win32.Registry.LocalMachine, StringTable.GetString(167600), StringTable.GetString(167663))
             End Get
             Set(value As Boolean)
-                ' Unlike the other setters, this one has no Try block, so a failure such as
+                ' Unlike the other setters, this one catches nothing, so a failure such as
                 ' missing write access to LocalMachine reaches the caller. If one SetValue fails
                 ' partway, the values already written stay written.
                 currentKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(StringTable.GetString(167600))
+                Try
                 If value Then
                     currentKey.SetValue(StringTable.GetString(167700), 1, Microsoft.Win32.RegistryValueKind.DWord)
                     currentKey.SetValue(StringTable.GetString(167663), 1, Microsoft.Win32.RegistryValueKind.DWord)
@@ -271,6 +280,9 @@ Partial Module RegistrySettings
                     currentKey.DeleteValue(StringTable.GetString(167769), False)
                     currentKey.DeleteValue(StringTable.GetString(167788), False)
                 End If
+                Finally
+                    currentKey.Close()
+                End Try
             End Set
         End Property
 
