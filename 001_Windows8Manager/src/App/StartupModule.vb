@@ -35,15 +35,14 @@ Module StartupModule
         'Single Instance
         If W8MPCL.InstanceRunning.InstanceRunning Then End
         Try 'Delete UAC Exemption Job on startup
-            Dim RegKey As Microsoft.Win32.RegistryKey
             ' A missing key makes OpenSubKey return Nothing, and the empty Catch skips this step.
-            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(StringTable.GetString(147784), True)
-            RegKey.DeleteValue(StringTable.GetString(147893), False)
+            Using RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(StringTable.GetString(147784), True)
+                RegKey.DeleteValue(StringTable.GetString(147893), False)
+            End Using
         Catch
         End Try
         Try 'Refresh Shortcuts and at logon wait for Desktop
-            Dim RegKey As Microsoft.Win32.RegistryKey
-            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(StringTable.GetString(147950))
+            Using RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(StringTable.GetString(147950))
             If RegKey.GetValue(StringTable.GetString(148033)) = 4 Then
                 Shell(StringTable.GetString(148044), AppWinStyle.Hide)
                 Shell(StringTable.GetString(148125), AppWinStyle.Hide)
@@ -51,6 +50,7 @@ Module StartupModule
                 ' any window opens.
                 System.Threading.Thread.Sleep(3000)
             End If
+            End Using
         Catch
         End Try
     End Sub
