@@ -29,7 +29,9 @@ Public Class ControlPanelManager
 
                 End If
                 CPString(1) = KeyName
-                Description = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Control Panel\NameSpace\" & KeyName).GetValue("", "").ToString
+                Using nsKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Control Panel\NameSpace\" & KeyName)
+                    Description = nsKey.GetValue("", "").ToString
+                End Using
                 If KeyName.StartsWith("{") AndAlso KeyName.EndsWith("}") Then
                     hidden = False
                 ElseIf KeyName.StartsWith(".{") AndAlso KeyName.EndsWith("}") Then
@@ -89,23 +91,27 @@ skipdone:
     End Sub
 
     Private Sub GetCPSubKeyValues(ByVal CLSID As String)
-        Dim ComObjectClassKey As RegistryKey
-        ComObjectClassKey = Registry.ClassesRoot.OpenSubKey("CLSID\" & CLSID)
+        Using ComObjectClassKey As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\" & CLSID)
         CPString(2) = ComObjectClassKey.GetValue("InfoTip", "").ToString
         CPString(3) = ComObjectClassKey.GetValue("LocalizedString", "").ToString
         CPString(4) = ComObjectClassKey.GetValue("System.Software.TasksFileUrl", "").ToString
         CPString(5) = ComObjectClassKey.GetValue("System.Category", "").ToString
         CPString(6) = ComObjectClassKey.GetValue("System.ApplicationName", "").ToString
         Try
-            CPString(7) = ComObjectClassKey.OpenSubKey("DefaultIcon").GetValue("", "").ToString
+            Using iconKey As RegistryKey = ComObjectClassKey.OpenSubKey("DefaultIcon")
+                CPString(7) = iconKey.GetValue("", "").ToString
+            End Using
         Catch ex As Exception
 
         End Try
         Try
-            CPString(8) = ComObjectClassKey.OpenSubKey("Shell\Open\command").GetValue("", "").ToString
+            Using commandKey As RegistryKey = ComObjectClassKey.OpenSubKey("Shell\Open\command")
+                CPString(8) = commandKey.GetValue("", "").ToString
+            End Using
         Catch ex As Exception
 
         End Try
+        End Using
     End Sub
 
     ''' <summary>
@@ -124,7 +130,7 @@ skipdone:
             If Not sItemindex = "" Then
 
                 groupname = Math.Abs(CShort(sItemindex)).ToString
-                If groupname = "-2" Then
+                If CShort(sItemindex) = -2 Then
                     groupname = "27"
                 End If
                 Return groupname
@@ -222,22 +228,31 @@ skipdone:
 
     Public Sub AddCPApplets(ByVal ClassID As String, ByVal Title As String, ByVal InfoTip As String, ByVal Icon As String, ByVal CommandLine As String, Optional ByVal Category$ = "-1")
         Try
-            Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID).SetValue("", Title)
-            Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID).SetValue("InfoTip", InfoTip)
-            ' "(Az)" means no category value is written at all.
-            If Not Category = "(Az)" Then
-                Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID).SetValue("System.Category", Category)
-            End If
-            Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID & "\DefaultIcon").SetValue("", Icon)
+            Using clsidKey As RegistryKey = Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID)
+                clsidKey.SetValue("", Title)
+                clsidKey.SetValue("InfoTip", InfoTip)
+                ' "(Az)" means no category value is written at all.
+                If Not Category = "(Az)" Then
+                    clsidKey.SetValue("System.Category", Category)
+                End If
+            End Using
+            Using iconKey As RegistryKey = Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID & "\DefaultIcon")
+                iconKey.SetValue("", Icon)
+            End Using
 
 
             ' ExpandString lets environment variables such as %SystemRoot% in the command expand
             ' when it runs.
-            Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID & "\Shell\Open\command").SetValue("", CommandLine, RegistryValueKind.ExpandString)
+            Using commandKey As RegistryKey = Registry.ClassesRoot.CreateSubKey("CLSID\" & ClassID & "\Shell\Open\command")
+                commandKey.SetValue("", CommandLine, RegistryValueKind.ExpandString)
+            End Using
             ' The NameSpace entry is written last, so the applet is only listed once its CLSID
             ' data exists.
-            Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Control Panel\NameSpace\" & ClassID).SetValue("", Title)
+            Using nsKey As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Control Panel\NameSpace\" & ClassID)
+                nsKey.SetValue("", Title)
+            End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
