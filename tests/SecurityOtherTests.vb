@@ -111,6 +111,16 @@ Public Class SecurityOtherTests
             form.RemoveButton.PerformClick()
             Assert.Empty(Registry.CurrentUser.OpenSubKey(PolicyKey & "\DisallowCpl").GetValueNames())
             Assert.NotEqual(Color.Red, AppletRow(form).BackColor)
+
+            ' With a gap left by an earlier removal ("1" and "3"), hiding takes a free name.
+            Using list = Registry.CurrentUser.CreateSubKey(PolicyKey & "\DisallowCpl")
+                list.SetValue("1", "Other.One")
+                list.SetValue("3", "Other.Three")
+            End Using
+            AppletRow(form).Selected = True
+            form.RemoveButton.PerformClick()
+            Assert.Equal("Other.Three", Registry.CurrentUser.OpenSubKey(PolicyKey & "\DisallowCpl").GetValue("3"))
+            Assert.Equal("Test.Applet", Registry.CurrentUser.OpenSubKey(PolicyKey & "\DisallowCpl").GetValue("4"))
         Finally
             form.Dispose()
         End Try

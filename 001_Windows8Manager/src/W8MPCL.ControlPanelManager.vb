@@ -116,7 +116,10 @@ Partial Public Class frmSecurityOther
 
                     If MatchExtractGUID.MatchGUID(strFolder) Then
                         lstVwItm(1) = strFolder
-                        Dim tmpValue As String = My.Computer.Registry.LocalMachine.OpenSubKey(strKey & "\" & strFolder).GetValue("", "").ToString
+                        Hidden = False
+                        Dim NsKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey(strKey & "\" & strFolder)
+                        Dim tmpValue As String = NsKey.GetValue("", "").ToString
+                        NsKey.Close()
 
                         Dim InfoKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("CLSID\" & strFolder)
 
@@ -144,6 +147,7 @@ Partial Public Class frmSecurityOther
 
                             End Try
 
+                            InfoKey.Close()
                         End If
 
                         ' Only a value starting with "@" is resolved as an indirect resource
@@ -253,7 +257,7 @@ Partial Public Class frmSecurityOther
             Get
                 Try
                     If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").GetValue("DisallowCpl", 0).ToString = "1" Then
-                        Dim DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
+                        Using DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
                         For Each ValueName As String In DisallowCPL_Key.GetValueNames
                             Try
                                 If DisallowCPL_Key.GetValue(ValueName).ToString.ToLower = ApplicationName.ToLower Then
@@ -263,6 +267,7 @@ Partial Public Class frmSecurityOther
 
                             End Try
                         Next
+                        End Using
                     End If
                 Catch ex As Exception
 
@@ -271,16 +276,21 @@ Partial Public Class frmSecurityOther
             End Get
             Set(value As Boolean)
                 Try
-                    Dim DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
+                    Using DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
 
                     If value = True Then
                         ' Setting True also turns the DisallowCpl switch on; setting False never
                         ' turns it off.
                         Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").SetValue("DisallowCpl", 1)
-                        ' The next value name is the count plus one: with "1", "2" and "3" present
-                        ' it is "4". Adding the same name twice stores it twice, and removing
+                        ' The next value name is the count plus one, moved up past any name already
+                        ' in use: with "1", "2" and "3" present it is "4", and with "1" and "3"
+                        ' it is "4" too. Adding the same name twice stores it twice, and removing
                         ' deletes every match.
-                        Dim newCount As String = (DisallowCPL_Key.GetValueNames.Length + 1).ToString
+                        Dim nextIndex As Integer = DisallowCPL_Key.GetValueNames.Length + 1
+                        Do While DisallowCPL_Key.GetValue(nextIndex.ToString) IsNot Nothing
+                            nextIndex += 1
+                        Loop
+                        Dim newCount As String = nextIndex.ToString
                         DisallowCPL_Key.SetValue(newCount, ApplicationName)
                     Else
 
@@ -293,6 +303,7 @@ Partial Public Class frmSecurityOther
                             End Try
                         Next
                     End If
+                    End Using
                 Catch ex As Exception
                 End Try
 
@@ -343,7 +354,7 @@ Partial Public Class frmSecurityOther
                 Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(RegKeyPath).SetValue("", Title)
                 Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(RegKeyPath).SetValue("InfoTip", InfoTip)
 
-                If Not Category = "1" Then
+                If Not Category = "-1" Then
                     Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(RegKeyPath).SetValue("System.ControlPanel.Category", Category)
                 End If
 
