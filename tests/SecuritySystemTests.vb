@@ -343,6 +343,9 @@ Public Class SecuritySystemTests
             addCompatible.Invoke(manager, {manager._livCompatibleUAC, program, manager.ImageList1})
             Assert.Equal("~ RUNASADMIN", Registry.CurrentUser.OpenSubKey(LayersKey).GetValue(program))
             Assert.True(manager._btnXDelete.Enabled)
+            ' Adding the same program again keeps its one row.
+            addCompatible.Invoke(manager, {manager._livCompatibleUAC, program, manager.ImageList1})
+            Assert.Equal(2, manager._livCompatibleUAC.Items.Count)
 
             manager._btnXDelete.PerformClick()
             Assert.Null(Registry.CurrentUser.OpenSubKey(LayersKey).GetValue(program))

@@ -48,7 +48,7 @@ Public Class frmCompatibleManager
             ' If the Layers key is absent, OpenSubKey returns Nothing and the loop throws; the
             ' empty Catch then leaves the list empty, and a failure partway through stops the
             ' remaining values from being listed.
-            Dim myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
+            Using myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
             For Each item In myKey.GetValueNames
                 Dim items(1) As String
                 items(0) = item
@@ -70,15 +70,17 @@ Public Class frmCompatibleManager
 
                 listView.Items.Add(lv)
             Next
+            End Using
         Catch ex As Exception
         End Try
     End Sub
 
     Private Function DeleteCompatibleUACByName(ByVal compatibleEXE As String) As Boolean
         Try
-            Dim myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers", True)
-            myKey.DeleteValue(compatibleEXE)
-            Return True
+            Using myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers", True)
+                myKey.DeleteValue(compatibleEXE)
+                Return True
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
@@ -89,9 +91,19 @@ Public Class frmCompatibleManager
         Try
             ' CreateSubKey opens the key or creates it, so adding works even when Layers does not
             ' exist yet.
-            Dim myKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
-            ' Replaces any data already stored for this path; the status text below must match it.
-            myKey.SetValue(compatibleEXE, "~ RUNASADMIN")
+            Using myKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
+                ' Replaces any data already stored for this path; the status text below must match it.
+                myKey.SetValue(compatibleEXE, "~ RUNASADMIN")
+            End Using
+            For Each existing As ListViewItem In listView.Items
+                If String.Equals(existing.Text, compatibleEXE, StringComparison.OrdinalIgnoreCase) Then
+                    existing.SubItems(1).Text = "~ RUNASADMIN"
+                    existing.EnsureVisible()
+                    listView.Focus()
+                    existing.Selected = True
+                    Return
+                End If
+            Next
             Dim items(1) As String
             items(0) = compatibleEXE
             items(1) = "~ RUNASADMIN"
