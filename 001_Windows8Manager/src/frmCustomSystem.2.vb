@@ -268,9 +268,9 @@ Partial Public Class frmCustomSystem
     Private Sub OnRunSystemToolLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkHelp.LinkClicked
 
         If MessageBox.Show(App.StringTable.GetString(38555), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            ' If the tool cannot be started, the failure is swallowed and nothing is shown.
+            ' If the tool cannot be started, the error message is shown to the user.
             Try
-                Dim toolProcess = New Process()
+                Using toolProcess = New Process()
                 ' CreateNoWindow only takes effect when UseShellExecute is False.
                 toolProcess.StartInfo.UseShellExecute = False
                 toolProcess.StartInfo.CreateNoWindow = True
@@ -284,8 +284,9 @@ Partial Public Class frmCustomSystem
                     ' user cannot get past this loop until the tool has exited.
                     MessageBox.Show(App.StringTable.GetString(38761), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End While
+                End Using
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
