@@ -275,6 +275,7 @@ Public Class CustomSystemTests
             Assert.Equal(1, seen.Count)
             Assert.False(form.CheckBoxSleepOnIdle.Checked)
             Assert.True(form.CheckBoxOption24.Checked)
+            Assert.True(form.TrayComboBox.Enabled)
             Assert.Equal(10D, form.NumericInput8.Value)
             Assert.Equal(5D, form.NumericIdleMinutes.Value)
         Finally

@@ -274,7 +274,7 @@ Partial Public Class frmCustomSystem
         ThemeCheckBox.Checked = True
         ' Use the same selection that loading falls back to when the backup tweak is off.
         BackupComboBox.SelectedValue = StringTable.GetString(40369)
-        UpdateCheckBox.Enabled = True
+        UpdateCheckBox.Checked = True
         TrayComboBox.SelectedValue = StringTable.GetString(38439)
         ShadowCheckBox.Checked = False
         CheckBoxRunOnBoot.Checked = True
