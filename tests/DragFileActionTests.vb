@@ -119,8 +119,13 @@ Public Class DragFileActionTests
             Dim rows As Integer = dialog.FileTree.Nodes(0).Nodes.Count
             TypeNewExtension(dialog, ".i8-none")
             Assert.Equal(rows, dialog.FileTree.Nodes(0).Nodes.Count)
+            ' A key with no ProgID in its default value is dropped too, so OK never writes to the root.
+            Registry.ClassesRoot.CreateSubKey(".i8-empty").Close()
+            TypeNewExtension(dialog, ".i8-empty")
+            Assert.Equal(rows, dialog.FileTree.Nodes(0).Nodes.Count)
         Finally
             dialog.Dispose()
+            Registry.ClassesRoot.DeleteSubKeyTree(".i8-empty", False)
         End Try
     End Sub
 

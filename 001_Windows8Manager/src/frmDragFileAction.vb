@@ -12,6 +12,11 @@ Public Class frmDragFileAction
     ''' </summary>
     Dim FinishInit As Boolean
 
+    ''' <summary>
+    ''' Set when a registry write in SetRegValues does not succeed.
+    ''' </summary>
+    Dim ApplyFailed As Boolean
+
     Private Sub frmDragFileAction_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         FileTree.AllowDrop = False
@@ -57,11 +62,17 @@ Public Class frmDragFileAction
                 ' A per-key Try lets one unreadable key be skipped without stopping the loop.
                 Try
                     If subkey.StartsWith(".") Then
-                        Dim DefaultInstalled As String = Registry.ClassesRoot.OpenSubKey(subkey).GetValue("", "").ToString
+                        Dim DefaultInstalled As String
+                        Using extKey As RegistryKey = Registry.ClassesRoot.OpenSubKey(subkey)
+                            DefaultInstalled = extKey.GetValue("", "").ToString
+                        End Using
                         If DefaultInstalled <> "" Then
                             ' -1 marks a missing EditFlags. Only extensions whose ProgID already
                             ' has the value are listed.
-                            Dim TypeValue As Integer = CType(Registry.ClassesRoot.OpenSubKey(DefaultInstalled).GetValue("EditFlags", -1), Integer)
+                            Dim TypeValue As Integer
+                            Using progKey As RegistryKey = Registry.ClassesRoot.OpenSubKey(DefaultInstalled)
+                                TypeValue = CType(progKey.GetValue("EditFlags", -1), Integer)
+                            End Using
                             If TypeValue <> -1 Then
                                 Dim tmpNode As Node = New Node(subkey)
 
@@ -168,7 +179,9 @@ Public Class frmDragFileAction
                 tmp = MyClsIcon.ExtractIcons(System.Environment.SystemDirectory & "\imageres.dll", 2, True)
             End If
 
-            Return tmp.ToBitmap
+            Dim bmp As Bitmap = tmp.ToBitmap
+            tmp.Dispose()
+            Return bmp
         Catch ex As Exception
         End Try
         Return Nothing
@@ -189,10 +202,17 @@ Public Class frmDragFileAction
         'Apply registry changes
         Dim parentNode As Node = FileTree.Nodes.Item(0)
 
+        ApplyFailed = False
         SetRegValues(parentNode)
         For Each childNode As Node In parentNode.Nodes
             SetRegValues(childNode)
         Next
+
+        If ApplyFailed Then
+            MessageBox.Show("Some changes could not be written to the registry." & vbNewLine _
+                            & "Administrator rights may be required.", App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
 
         MessageBox.Show("Some files will only take effect after re-login." & vbNewLine _
                         & "You may try that, or Restart Explorer in Task Manager", App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -218,10 +238,12 @@ Public Class frmDragFileAction
 
                 ' Column 3 holds the ProgID key name, not the extension, so EditFlags is written
                 ' under the ProgID.
-                Dim regKey As RegistryKey = Registry.ClassesRoot.OpenSubKey(node1.Cells(3).Text, True)
-                regKey.SetValue("EditFlags", regKeyVal)
+                Using regKey As RegistryKey = Registry.ClassesRoot.OpenSubKey(node1.Cells(3).Text, True)
+                    regKey.SetValue("EditFlags", regKeyVal)
+                End Using
             End If
         Catch ex As Exception
+            ApplyFailed = True
         End Try
     End Sub
 
@@ -270,6 +292,10 @@ Public Class frmDragFileAction
             ' Resolves the extension typed by the user to its ProgID. If the key does not exist,
             ' the call throws and the new row is removed.
             Dim getProgid As String = Registry.ClassesRoot.OpenSubKey(pNode.Text).GetValue("", "").ToString
+            If getProgid = "" Then
+                pNode.Remove()
+                Return
+            End If
             pNode.Image = FileIconEx(getProgid)
             pNode.Cells(1).Text = GetFileTypeDescription(getProgid)
             CType(pNode.Cells(2).HostedControl, ComboBox).Tag = "UserChanged"
