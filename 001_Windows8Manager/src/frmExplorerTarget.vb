@@ -39,7 +39,7 @@ Public Class frmExplorerTarget
                 radExplorerTargetCustom.Checked = True
                 ' Takes the text after the first comma, so "/e,D:\Work" gives "D:\Work". Arguments
                 ' without a comma throw here and the empty catch leaves the box blank.
-                txtCustomFolder.Text = TargetShortcut.Arguments.Split(","c)(1).Trim
+                txtCustomFolder.Text = TargetShortcut.Arguments.Split(New Char() {","c}, 2)(1).Trim
             End If
         Catch ex As Exception
 
@@ -112,11 +112,11 @@ Public Class frmExplorerTarget
             '
             Select Case cboWindowStyle.SelectedValue.ToString
                 Case "2 - Maximized 最大化"
-                    _WindowStyle = ProcessWindowStyle.Normal
-                Case "3 - Minimized 最小化"
                     _WindowStyle = ProcessWindowStyle.Maximized
-                Case "1 - Normal 常规"
+                Case "3 - Minimized 最小化"
                     _WindowStyle = ProcessWindowStyle.Minimized
+                Case "1 - Normal 常规"
+                    _WindowStyle = ProcessWindowStyle.Normal
             End Select
             TargetShortcut.WindowStyle = _WindowStyle
             '
