@@ -213,7 +213,7 @@ Partial Class frmMain
         'HelpMenuItem
         '
         Me.HelpMenuItem.Name = "bPowerOff"
-        Me.HelpMenuItem.Text = "Menu"
+        Me.HelpMenuItem.Text = "Power Off"
         '
         'CloseButton
         '
@@ -660,7 +660,7 @@ Partial Class frmMain
         Me.PrintButton.Size = New System.Drawing.Size(275, 80)
         Me.PrintButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
         Me.PrintButton.TabIndex = 7
-        Me.PrintButton.Text = "Favorite" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.PrintButton.Text = "Context Menu" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
         Me.PrintButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
         Me.PrintButton.TextColor = System.Drawing.Color.Black
         '
