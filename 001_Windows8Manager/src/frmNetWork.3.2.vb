@@ -81,8 +81,8 @@ Partial Public Class frmNetWork
         Dim resultText As String
         Try
             For Each serviceEx In searcher.GetInstances()
-                ' Matches the instance path to column 2 without regard to case. Every instance
-                ' with that path is invoked, not just the first.
+                ' Matches the instance path to column 2 without regard to case. Instances with
+                ' that path are invoked in turn until one succeeds.
                 If serviceEx(c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(3694)).ToString().ToUpper = cf65d5e897dbd998e4735baf4fe6cb668.SelectedItems(0).SubItems(2).Text.ToUpper Then
                     ' serviceEx is typed Object, so the method is invoked through late binding by
                     ' name.
@@ -92,12 +92,14 @@ Partial Public Class frmNetWork
                     ' other text goes to a message box.
                     If resultText = c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(48397) Then
                         ListViewMoveToNext.DeleteMoveToNext(cf65d5e897dbd998e4735baf4fe6cb668)
+                        Exit For
                     Else
                         MessageBox.Show(resultText)
                     End If
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
