@@ -380,7 +380,7 @@ Partial Class frmNetwork
         Me.BalloonTipHint.SetBalloonCaption(Me.CheckBoxWakeOnLan, Nothing)
         Me.BalloonTipHint.SetBalloonText(Me.CheckBoxWakeOnLan, "<div style=""padding-left: 3px;""><div style=""font-size: 9.5pt;"">With IPv6 TCP/" & _
                     "SYN uses the following sequence of time-outs: Connection process is started, wa" & _
-                    "it 1 second, retry the connection")
+                    "it 1 second, retry the connection.</div></div>")
         Me.CheckBoxWakeOnLan.ForeColor = System.Drawing.SystemColors.ControlText
         Me.CheckBoxWakeOnLan.Location = New System.Drawing.Point(23, 80)
         Me.CheckBoxWakeOnLan.Name = "CheckBoxWakeOnLan"
