@@ -215,7 +215,7 @@ Partial Public Class frmNetwork
 
         Dim objWMIService1 As New System.Management.ManagementObjectSearcher("select * from Win32_NetworkAdapterConfiguration ")
         For Each objItem As Object In objWMIService1.Get()
-            arr(0) = objItem("Name").ToString
+            arr(0) = objItem("Caption").ToString
             arr(1) = "Running"
             arr(2) = objItem("Caption").ToString
             arr(3) = objItem("Description").ToString
@@ -261,9 +261,10 @@ Partial Public Class frmNetwork
         Try
             ' Every adapter whose caption matches the selected row is uninstalled, not just the
             ' first one. Any exception, including having no selection, ends the loop silently.
+            Dim selectedCaption As String = ListViewNetworks.SelectedItems(0).SubItems(2).Text.ToUpper
             For Each objItem As Object In objWMIService.GetInstances
                 ' Captions are compared without regard to case.
-                If objItem("Caption").ToString.ToUpper = ListViewNetworks.SelectedItems(0).SubItems(2).Text.ToUpper Then
+                If objItem("Caption").ToString.ToUpper = selectedCaption Then
                     Dim objOutParams As ManagementBaseObject = objItem.InvokeMethod("Uninstall", Nothing, Nothing)
                     Dim mennage As String = DescribeStatusCode(Convert.ToInt16(objOutParams.Properties("returnvalue").Value))
                     ' Only code 0 maps to "Set". Unlisted codes map to "", so they show an empty
