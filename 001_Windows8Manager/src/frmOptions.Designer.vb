@@ -335,7 +335,7 @@ Partial Class frmOptions
         '
         'frmOptions
         '
-        Me.AcceptButton = Me.CloseButton
+        Me.AcceptButton = Me.PwdOkButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.CancelButton = Me.CloseButton
