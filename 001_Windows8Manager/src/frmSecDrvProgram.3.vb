@@ -191,7 +191,7 @@ Partial Public Class frmSecDrvProgram
 
     Private Sub FillDriveList()
         c3b89720de37af93c1359b12808733d5f.BeginUpdate()
-        ' One array of five columns is reused for every drive: name, label, type, format and
+        ' An empty array of five columns is made for every drive: name, label, type, format and
         ' status.
         Dim arr(4) As String
         For Each drive As DriveInfo In DriveInfo.GetDrives()
@@ -200,6 +200,7 @@ Partial Public Class frmSecDrvProgram
                 ' Only fixed and removable drives are listed; drives that are not ready are
                 ' skipped.
                 If drive.DriveType = DriveType.Fixed OrElse drive.DriveType = DriveType.Removable Then
+                    ReDim arr(4)
                     ' Each property read has its own Try, so a drive that throws on one property
                     ' still gets a row.
                     Try
@@ -240,25 +241,33 @@ Partial Public Class frmSecDrvProgram
         End If
     End Function
 
-    Private Sub ProtectDrives_Click(sender As System.Object, e As System.EventArgs) Handles ce34cb362522061f102acd680b5955add.Click
-        Cursor = Cursors.WaitCursor
-        Dim hasProtectableFormat As Boolean
-        For Each li As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
-            ' Column 3 holds DriveFormat, trimmed and lowercased before the compare.
-            If Trim(li.SubItems(3).Text.ToLower) = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61255) Then
-                hasProtectableFormat = True
-            Else
-                hasProtectableFormat = False
-            End If
-            ProtectDrive(li.Text(0), hasProtectableFormat)
-        Next
+    Private isDriveOperationRunning As Boolean
 
-        ' The list is cleared and refilled so the status column shows the result of the loop
-        ' above.
-        c3b89720de37af93c1359b12808733d5f.Items.Clear()
-        RefreshDriveList()
-        Cursor = Cursors.Default
-        MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61264), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    Private Sub ProtectDrives_Click(sender As System.Object, e As System.EventArgs) Handles ce34cb362522061f102acd680b5955add.Click
+        If isDriveOperationRunning Then Exit Sub
+        isDriveOperationRunning = True
+        Try
+            Cursor = Cursors.WaitCursor
+            Dim hasProtectableFormat As Boolean
+            For Each li As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
+                ' Column 3 holds DriveFormat, trimmed and lowercased before the compare.
+                If Trim(li.SubItems(3).Text.ToLower) = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61255) Then
+                    hasProtectableFormat = True
+                Else
+                    hasProtectableFormat = False
+                End If
+                ProtectDrive(li.Text(0), hasProtectableFormat)
+            Next
+
+            ' The list is cleared and refilled so the status column shows the result of the loop
+            ' above.
+            c3b89720de37af93c1359b12808733d5f.Items.Clear()
+            RefreshDriveList()
+            Cursor = Cursors.Default
+            MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61264), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            isDriveOperationRunning = False
+        End Try
     End Sub
 
     ''' <summary>
@@ -370,25 +379,31 @@ Partial Public Class frmSecDrvProgram
     End Function
 
     Private Sub UnprotectDrives_Click(sender As System.Object, e As System.EventArgs) Handles cef4ce0e137ab4b9470376ce3c30576de.Click
-        Cursor = Cursors.WaitCursor
-        For Each elem As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
-            If Directory.Exists(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133)) Then
+        If isDriveOperationRunning Then Exit Sub
+        isDriveOperationRunning = True
+        Try
+            Cursor = Cursors.WaitCursor
+            For Each elem As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
+                If Directory.Exists(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133)) Then
 
-                ' Permissions are unlocked only for the same format that ProtectDrive locks. This
-                ' must happen before the delete, or the delete can be refused.
-                If Trim(elem.SubItems(3).Text.ToLower) = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61255) Then FilePermission.ChangeFilePermission(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133), False)
-                Try
-                    ' The delete is not recursive, so it throws if the folder has content. That
-                    ' error is swallowed and the drive stays protected.
-                    Directory.Delete(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133))
-                Catch ex As Exception : End Try
-            End If
-        Next
+                    ' Permissions are unlocked only for the same format that ProtectDrive locks. This
+                    ' must happen before the delete, or the delete can be refused.
+                    If Trim(elem.SubItems(3).Text.ToLower) = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61255) Then FilePermission.ChangeFilePermission(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133), False)
+                    Try
+                        ' The delete is not recursive, so it throws if the folder has content. That
+                        ' error is swallowed and the drive stays protected.
+                        Directory.Delete(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133))
+                    Catch ex As Exception : End Try
+                End If
+            Next
 
-        c3b89720de37af93c1359b12808733d5f.Items.Clear()
-        RefreshDriveList()
-        Cursor = Cursors.Default
-        MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61917), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            c3b89720de37af93c1359b12808733d5f.Items.Clear()
+            RefreshDriveList()
+            Cursor = Cursors.Default
+            MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61917), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            isDriveOperationRunning = False
+        End Try
     End Sub
 
     ''' <summary>
