@@ -397,12 +397,15 @@ Public Class SecurityDriveProgramTests
             form.DriveListView2.Items.Add(New ListViewItem({"disk", "Q:", "fixed", "1GB"}) With {.Tag = "2"}).Selected = True
             Assert.True(form.ActionButtonTwelve.Enabled AndAlso form.ActionButtonThirteen.Enabled)
 
-            form.ActionButtonTwelve.PerformClick()
-            Assert.Equal({"898872", "89912"}, IO.File.ReadAllLines("language_Security_SubLinkCurrentUserAppDataPath"))
-            form.ActionButtonThirteen.PerformClick()
-            Assert.Equal({"898872", "89969"}, IO.File.ReadAllLines("language_Security_SubLinkAllUsersAppDataPath"))
             ' The tool itself (the system folder's disk tool) is not to be had here: its start fails
-            ' inside the code's own Try and the cursor is back.
+            ' inside the code's own Try, the error is shown, and the cursor is back.
+            Using answerer As New ModalDialogAnswerer
+                form.ActionButtonTwelve.PerformClick()
+                Assert.Equal({"898872", "89912"}, IO.File.ReadAllLines("language_Security_SubLinkCurrentUserAppDataPath"))
+                form.ActionButtonThirteen.PerformClick()
+                Assert.Equal({"898872", "89969"}, IO.File.ReadAllLines("language_Security_SubLinkAllUsersAppDataPath"))
+                Assert.Equal(2, answerer.Messages.Count)
+            End Using
             Assert.Equal(Cursors.Default, form.Cursor)
         Finally
             form.Dispose()

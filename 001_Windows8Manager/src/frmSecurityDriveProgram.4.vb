@@ -185,10 +185,10 @@ Partial Public Class frmSecurityDriveProgram
     End Function
 
     Private Sub RunDriveCommand(ByVal SecuredBoot As Boolean, ByVal State As String)
+        Dim FW As New Process()
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim Output As String
-            Dim FW As New Process()
             FW.StartInfo.UseShellExecute = False
             FW.StartInfo.CreateNoWindow = True
             FW.StartInfo.RedirectStandardOutput = True
@@ -199,22 +199,24 @@ Partial Public Class frmSecurityDriveProgram
                 If Not WriteKeyFile(State) Then Exit Try
                 FW.StartInfo.Arguments = StringTable.GetString(89878) & _logFilePath & StringTable.GetString(475)
             Else
-                ' CInt throws on a non-numeric Tag. The catch then ends the call with no message.
+                ' CInt throws on a non-numeric Tag. The catch then shows the error message.
                 If Not WriteCodeFile(CInt(State)) Then Exit Try
                 FW.StartInfo.Arguments = StringTable.GetString(89878) & _secondaryLogFilePath & StringTable.GetString(475)
             End If
             FW.Start()
-            FW.WaitForExit()
             Dim sOutput As StreamReader = FW.StandardOutput
             Output = ""
             ' Only the last line of the tool's output is kept and shown.
             While Not sOutput.EndOfStream
                 Output = sOutput.ReadLine()
             End While
+            FW.WaitForExit()
             MessageBox.Show(Output)
             sOutput.Close()
             FW.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            FW.Close()
 
         End Try
         ' Sits outside the Try so the cursor is restored on every path.
