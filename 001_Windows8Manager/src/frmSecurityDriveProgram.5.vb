@@ -456,7 +456,7 @@ Partial Public Class frmSecurityDriveProgram
         Try
 
 
-            Dim prc As New Process()
+            Using prc As New Process()
             prc.StartInfo.FileName = "cacls.exe"
 
             ' /E edits the existing ACL instead of replacing it, and /P with *S-1-1-0:n sets the
@@ -472,7 +472,13 @@ Partial Public Class frmSecurityDriveProgram
                 Application.DoEvents()
             End While
 
+            If prc.ExitCode <> 0 Then
+                Throw New InvalidOperationException("cacls.exe exited with code " & prc.ExitCode.ToString() & " for drive " & d & ":\")
+            End If
+            End Using
+
         Catch ex As Exception
+            MessageBox.Show(ex.Message, ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
