@@ -6,6 +6,7 @@ Partial Public Class frmSecurityDriveProgram
 
     Private Sub DeleteCheckedFolders(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButtonEleven.Click
         Me.Cursor = Cursors.WaitCursor
+        Dim errorMessage As String = Nothing
         For Each item As ListViewItem In CheckedItemsListView.CheckedItems
             ' Only the first character of the item text is used, taken as the drive letter, and
             ' the folder name is appended to it.
@@ -16,12 +17,12 @@ Partial Public Class frmSecurityDriveProgram
                 End If
 
                 ' Directory.Delete without the recursive flag fails on a non-empty folder. The
-                ' error is swallowed, so that item is skipped, the loop goes on, and the
-                ' confirmation still shows.
+                ' error is recorded, the loop goes on, and it is reported in place of the
+                ' confirmation.
                 Try
                     Directory.Delete(CStr(item.Text(0)) & SM.GetString(90819))
                 Catch ex As Exception
-
+                    errorMessage = ex.Message
                 End Try
             End If
         Next
@@ -30,7 +31,11 @@ Partial Public Class frmSecurityDriveProgram
         CheckedItemsListView.Items.Clear()
         RefreshDriveStatuses()
         Me.Cursor = Cursors.Default
-        MessageBox.Show(SM.GetString(91603), App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If errorMessage Is Nothing Then
+            MessageBox.Show(SM.GetString(91603), App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show(errorMessage, App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     Private Sub UpdateButtonsState(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckedEventArgs) Handles CheckedItemsListView.ItemChecked
@@ -54,10 +59,11 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
     Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel.LinkClicked
-        Dim proc As New Process
-        proc.StartInfo.FileName = SM.GetString(91646)
-        proc.StartInfo.Arguments = SM.GetString(91669)
-        proc.Start()
+        Using proc As New Process
+            proc.StartInfo.FileName = SM.GetString(91646)
+            proc.StartInfo.Arguments = SM.GetString(91669)
+            proc.Start()
+        End Using
     End Sub
 
     Private Sub FocusComboBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles CategoryComboBox.Click, FileSystemComboBox.Click, AccessModeComboBox.Click
