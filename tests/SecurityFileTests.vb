@@ -236,10 +236,10 @@ Public Class SecurityFileTests
                 Assert.Equal(7D, form.ScreenshotIndexUpDown.Value)
                 Assert.Single(answerer.Messages)                   ' loading writes nothing and asks nothing
 
-                ' The shredder utility is not beside the program: the warning, then the start's own error.
+                ' The shredder utility is not beside the program: the warning alone, and no start.
                 ShowTab(form, form.FileSecurityTab)
                 form.FileSecurityButton.PerformClick()
-                Assert.Equal(3, answerer.Messages.Count)
+                Assert.Equal(2, answerer.Messages.Count)
                 Assert.Equal("Sorry, the shredder utility is missing, so the operation cannot be completed.", answerer.Messages(1))
 
                 form.CloseButton.PerformClick()

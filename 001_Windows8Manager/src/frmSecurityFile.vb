@@ -76,6 +76,7 @@ Public Class frmSecurityFile
 
         If App.AppSettings.CheckAppPath = False Then
             MessageBox.Show("Sorry, the shredder utility is missing, so the operation cannot be completed.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
         End If
 
         ' The helper is expected in a Tools folder beside the executable. If it fails to start,
@@ -204,7 +205,9 @@ Public Class frmSecurityFile
         IFEOkey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Image File Execution Options")
 
         For Each subkeyName In IFEOkey.GetSubKeyNames
-            TrueExePath = IFEOkey.OpenSubKey(subkeyName).GetValue("Debugger", "").ToString()
+            Dim subKey As Microsoft.Win32.RegistryKey = IFEOkey.OpenSubKey(subkeyName)
+            TrueExePath = subKey.GetValue("Debugger", "").ToString()
+            subKey.Close()
 
             ' Entries with no Debugger value, or whose value is systray.exe in any case, are not
             ' listed.
@@ -220,6 +223,7 @@ Public Class frmSecurityFile
                 TargetListview.Items.Add(itl)
             End If
         Next
+        IFEOkey.Close()
 
     End Sub
 
@@ -227,9 +231,11 @@ Public Class frmSecurityFile
         Dim item As System.Windows.Forms.ListViewItem
         For Each item In TargetListview.CheckedItems
             Try
-                ' A failed deletion is ignored, and the row is removed from the list either way.
+                ' If the deletion fails, the user is told and the row stays in the list.
                 Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows NT\CurrentVersion\Image File Execution Options\" + item.Text)
             Catch ex2 As Exception
+                MessageBox.Show(ex2.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Continue For
             End Try
 
             Try
