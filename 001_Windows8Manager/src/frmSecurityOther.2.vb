@@ -163,9 +163,9 @@ Partial Public Class frmSecurityOther
         objResources = _restoreService.ExecQuery("Select * from Win32_ShadowStorage")
 
         For Each resource In objResources
-            ' Here the full DeviceID is compared against the combo text, not just the part after
-            ' "{".
-            If FindRestorePointId(resource.Volume.ToString).ToLower = cVolumeLtr.ToLower Then
+            ' Here the volume is matched on the text after "{", as when the combo was filled,
+            ' and its name is compared against the combo text.
+            If GetRestorePointDescription(resource.Volume.ToString).ToLower = cVolumeLtr.ToLower Then
                 resource.Delete()
             End If
         Next
