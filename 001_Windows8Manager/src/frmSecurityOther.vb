@@ -103,6 +103,7 @@ Partial Public Class frmSecurityOther
                 End Try
             End If
         Catch ex As Exception
+            LimitGroup.Enabled = False
         End Try
 
         ' A value outside LimitNumeric's range throws, which leaves the designer default.
