@@ -212,8 +212,9 @@ Partial Public Class frmSecuritySystem
         Text = "You can install or uninstall programs, search  your computer with approval of UAC Administrator account or standard account ? Dana Whitfield succeeded recently in changing most of her computer’s settings in Windows Vista using ordinary user access."
         BalloonTipNotice.SetBalloonCaption(IconPicture02, "Built-in Administrator account")
         BalloonTipNotice.SetBalloonText(IconPicture02, Text)
-        ' This subscribes the same handler on the same component again after SetHelpBalloons. Each
-        ' subscription runs separately when the balloon is displayed.
+        ' The subscription made in SetHelpBalloons is removed first, so the handler stays
+        ' subscribed once and runs once when the balloon is displayed.
+        RemoveHandler BalloonTipNotice.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
         AddHandler BalloonTipNotice.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
 
         ' These two boxes are not saved through SaveUacSettings. Their CheckedChanged handlers
@@ -249,10 +250,10 @@ Partial Public Class frmSecuritySystem
 
     Private Sub OpenSystemTool(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLinkLabel01.LinkClicked
         Try
-            ' The arguments are passed to the program unchanged. If the start fails, for example
+            ' The program is started with no arguments. If the start fails, for example
             ' because the file is not found, the error is shown in a message box instead of being
             ' raised.
-            Process.Start(Environment.SystemDirectory + "\regedt32.exe", "/t REG_SZ /reg:64")
+            Process.Start(Environment.SystemDirectory + "\regedt32.exe")
         Catch exp As Exception
             MessageBox.Show(exp.Message)
         End Try
