@@ -35,7 +35,7 @@ Partial Public Class frmSecuritySystem
                 .MachineFlagWritable = CheckBoxSetting3.Checked
                 .MachineFlag = CheckBoxSetting5.Checked
                 .DisableUpdates = CheckBoxSetting4.Checked
-                If CheckBoxSetting6.Enabled Then .ProcessValue = Convert.ToInt32(NumericLimit.Value)
+                If CheckBoxSetting6.Checked Then .ProcessValue = Convert.ToInt32(NumericLimit.Value)
                 .RegisteredFlag = CheckBoxSetting1.Checked
             End If
 
@@ -63,9 +63,8 @@ Partial Public Class frmSecuritySystem
             .SecondaryFlag = CheckBoxSetting13.Checked
             .InvertedFlag = CheckBoxSetting11.Checked
 
-            ' The flag is stored before the text check below, so it is already saved when that
+            ' The flag is stored after the text check below, so it is not saved when that
             ' check returns early.
-            .LocalMachineStringFlagA = CustomTextEnabledCheckBox.Checked
             If CustomTextEnabledCheckBox.Checked Then
                 If CustomTextThreeTextBox.Text = "" Then
                     MessageBox.Show(StringTable.GetString(139734), ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -87,6 +86,7 @@ Partial Public Class frmSecuritySystem
                 .LocalMachineStringFlagC = False
                 .LocalMachineIntValue = 0
             End If
+            .LocalMachineStringFlagA = CustomTextEnabledCheckBox.Checked
 
             ' ModeCombo.Enabled follows ModeEnableCheck, so the mode is written only while that
             ' box is ticked.
@@ -156,7 +156,7 @@ Partial Public Class frmSecuritySystem
     Private Sub OnExclusiveModeChanged(sender As Object, e As EventArgs) Handles CheckBoxSetting12.CheckedChanged
         CheckBoxSetting7.Checked = False
         CheckBoxSetting7.Enabled = Not CheckBoxSetting12.Checked
-        ComboBoxSetting2.Enabled = Not CheckBoxSetting12.Checked
+        ComboBoxSetting2.Enabled = CheckBoxSetting7.Checked
     End Sub
 
     Private Sub ToggleLimitCombo(sender As Object, e As EventArgs) Handles CheckBoxSetting9.CheckedChanged
