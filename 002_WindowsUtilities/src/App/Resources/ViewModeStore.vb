@@ -14,7 +14,9 @@ Module ViewModeStore
             Try
                 ' A missing key makes OpenSubKey return Nothing; the error is swallowed and the
                 ' empty name falls through to LargeIcon.
-                viewName = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryPath).GetValue("DefaultExplorerView", "")
+                Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(RegistryPath)
+                    viewName = key.GetValue("DefaultExplorerView", "")
+                End Using
             Catch ex As Exception
             End Try
             ' Only "List" restores List view; any other stored value opens as LargeIcon.
@@ -27,7 +29,9 @@ Module ViewModeStore
         Set(value As View)
             Try
                 ' Stores the enum name, such as "List", which the getter matches.
-                Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath).SetValue("DefaultExplorerView", value.ToString)
+                Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(RegistryPath)
+                    key.SetValue("DefaultExplorerView", value.ToString)
+                End Using
             Catch ex As Exception
             End Try
         End Set
