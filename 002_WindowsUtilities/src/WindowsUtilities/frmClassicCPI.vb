@@ -15,7 +15,7 @@ Public Class frmClassicCPI
         CpiListView.BeginUpdate()
 
         'Get all .cpl 
-        Dim ctlFolder As String = Environment.ExpandEnvironmentVariables("%windir%" & ShellHelper.CurrentCultureName)
+        Dim ctlFolder As String = IO.Path.Combine(Environment.ExpandEnvironmentVariables("%windir%"), ShellHelper.CurrentCultureName)
 
         Dim strFiles As String
         Dim foundfiles2 As String()
@@ -29,7 +29,7 @@ Public Class frmClassicCPI
 
         For Each strFiles In number10Plus
             ' The pattern is a fixed file name, so this yields zero or one path.
-            foundfiles2 = IO.Directory.GetFiles(ctlFolder, strFiles)
+            foundfiles2 = If(IO.Directory.Exists(ctlFolder), IO.Directory.GetFiles(ctlFolder, strFiles), New String() {})
 
             For Each file2 In foundfiles2
                 Try
@@ -38,10 +38,10 @@ Public Class frmClassicCPI
                     cplResource = GetResourceStringFromFile.GetResourceFromIndirectString(GetCPLDescription(file2))
                     cplRPath = GetCPLRPath(file2)
                     If Not cplRPath = "" Then
-                        ' RPath is read as "name,tip". Without a comma, index 1 throws, and the
-                        ' empty Catch skips that file.
+                        ' RPath is read as "name,tip". Without a comma, the tip stays empty and
+                        ' the generic fallback below is used.
                         displayname = (cplRPath.Split(","c))(0)
-                        cplIconTip = (cplRPath.Split(","c))(1)
+                        If cplRPath.Contains(",") Then cplIconTip = (cplRPath.Split(","c))(1)
                     End If
 
                     ' A file is listed only when a description was resolved.
