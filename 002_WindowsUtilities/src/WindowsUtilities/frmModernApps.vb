@@ -101,15 +101,15 @@ Public Class frmModernApps
     Private Function GetInstalledModernAppsFromRegistry(cszProtocol As String) As Dictionary(Of String, String)
         Dim ritem = New Dictionary(Of String, String)()
         Try
-            Dim hklmProtocol As RegistryKey = Registry.ClassesRoot.OpenSubKey("Extensions\Protocol")
+            Using hklmProtocol As RegistryKey = Registry.ClassesRoot.OpenSubKey("Extensions\Protocol")
             For Each subkey As String In hklmProtocol.GetSubKeyNames()
                 ' Any failure inside one protocol subkey, such as a missing ProtocolList or
                 ' display key, abandons the rest of that subkey and moves on to the next.
                 Try
-                    Dim hklmFP As RegistryKey = hklmProtocol.OpenSubKey(subkey & "\ProtocolList")
+                    Using hklmFP As RegistryKey = hklmProtocol.OpenSubKey(subkey & "\ProtocolList")
                     For Each hkItem As String In hklmFP.GetSubKeyNames()
-                        Dim hklmItem As RegistryKey = hklmFP.OpenSubKey(hkItem)
-                        Dim hklmValue As RegistryKey = hklmItem.OpenSubKey("shell\open\display")
+                        Using hklmItem As RegistryKey = hklmFP.OpenSubKey(hkItem)
+                        Using hklmValue As RegistryKey = hklmItem.OpenSubKey("shell\open\display")
                         Dim szValue As String = CStr(hklmValue.GetValue("", ""))
                         ' The empty check skips entries whose display key has no default value,
                         ' since GetValue falls back to "".
@@ -132,11 +132,15 @@ Public Class frmModernApps
                             ' cannot throw on a duplicate.
                             Return ritem
                         End If
+                        End Using
+                        End Using
                     Next
+                    End Using
                 Catch ex As Exception
 
                 End Try
             Next
+            End Using
         Catch ex As Exception
 
         End Try
