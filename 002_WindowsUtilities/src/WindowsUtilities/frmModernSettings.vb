@@ -20,7 +20,7 @@ Public Class frmModernSettings
         Dim strFile As String
         Dim strFileName As String
 
-        For Each strIcon In IO.Directory.GetFiles(strModernPath, ResourceStrings.ReadString(16092))
+        For Each strIcon In If(IO.Directory.Exists(strModernPath), IO.Directory.GetFiles(strModernPath, ResourceStrings.ReadString(16092)), New String() {})
 
             strFile = IO.Path.GetFileName(strIcon)
 
