@@ -260,7 +260,7 @@ Partial Public Class frmNetwork
         Dim objWMIService As New ManagementClass("win32_networkadapter")
         Try
             ' Every adapter whose caption matches the selected row is uninstalled, not just the
-            ' first one. Any exception, including having no selection, ends the loop silently.
+            ' first one. Any exception, including having no selection, ends the loop and is shown.
             Dim selectedCaption As String = ListViewNetworks.SelectedItems(0).SubItems(2).Text.ToUpper
             For Each objItem As Object In objWMIService.GetInstances
                 ' Captions are compared without regard to case.
@@ -277,6 +277,7 @@ Partial Public Class frmNetwork
                 End If
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
