@@ -322,7 +322,9 @@ Partial Public Class frmSecurityDriveProgram
             ' drives are offered.
             If drvAll.IsReady = True Then
                 If drvAll.DriveType = IO.DriveType.Fixed OrElse drvAll.DriveType = IO.DriveType.Removable Then
-
+                    ' A fresh array for each drive, so a property that throws leaves its column
+                    ' empty instead of showing the previous drive's value.
+                    ReDim infoItems(4)
                     Try
                         infoItems(0) = drvAll.Name
                     Catch
@@ -382,29 +384,40 @@ Partial Public Class frmSecurityDriveProgram
         End If
     End Function
 
+    ''' <summary>
+    ''' Set while Protect or Remove runs. Both pump messages while they work, so a second click
+    ''' would otherwise run a nested pass that clears the list the first pass still reads.
+    ''' </summary>
+    Private isDriveOperationRunning As Boolean
+
     Private Sub ProcessCheckedDrives(sender As Object, e As EventArgs) Handles ActionButtonTen.Click
-        Me.Cursor = Cursors.WaitCursor
+        If isDriveOperationRunning Then Exit Sub
+        isDriveOperationRunning = True
+        Try
+            Me.Cursor = Cursors.WaitCursor
 
-        For Each it As ListViewItem In CheckedItemsListView.CheckedItems
-            Dim isNtfsFormated As Boolean
+            For Each it As ListViewItem In CheckedItemsListView.CheckedItems
+                Dim isNtfsFormated As Boolean
 
-            ' Column 3 holds DriveFormat. The match ignores case and surrounding spaces.
-            If Trim(it.SubItems(3).Text.ToLower) = "ntfs" Then
-                isNtfsFormated = True
-            Else
-                isNtfsFormated = False
-            End If
+                ' Column 3 holds DriveFormat. The match ignores case and surrounding spaces.
+                If Trim(it.SubItems(3).Text.ToLower) = "ntfs" Then
+                    isNtfsFormated = True
+                Else
+                    isNtfsFormated = False
+                End If
 
-            ApplyDriveProtection(it.Text(0), isNtfsFormated)
-        Next
-        ' LoadDrives appends without clearing, so the list is emptied first to avoid listing each
-        ' drive twice.
-        CheckedItemsListView.Items.Clear()
+                ApplyDriveProtection(it.Text(0), isNtfsFormated)
+            Next
+            ' LoadDrives appends without clearing, so the list is emptied first to avoid listing each
+            ' drive twice.
+            CheckedItemsListView.Items.Clear()
 
-        RefreshDriveStatuses()
-        Me.Cursor = Cursors.Default
-        MessageBox.Show(StringTable.GetString("faileddrivesgettinghidden"), ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
-
+            RefreshDriveStatuses()
+            Me.Cursor = Cursors.Default
+            MessageBox.Show(StringTable.GetString("faileddrivesgettinghidden"), ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Finally
+            isDriveOperationRunning = False
+        End Try
     End Sub
 
     Private Sub ApplyDriveProtection(ByVal d As String, ByVal isNtfsFormated As Boolean)

@@ -5,37 +5,43 @@ Partial Public Class frmSecurityDriveProgram
     Inherits System.Windows.Forms.Form
 
     Private Sub DeleteCheckedFolders(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButtonEleven.Click
-        Me.Cursor = Cursors.WaitCursor
-        Dim errorMessage As String = Nothing
-        For Each item As ListViewItem In CheckedItemsListView.CheckedItems
-            ' Only the first character of the item text is used, taken as the drive letter, and
-            ' the folder name is appended to it.
-            If Directory.Exists(CStr(item.Text(0)) & SM.GetString(90819)) = True Then
+        If isDriveOperationRunning Then Exit Sub
+        isDriveOperationRunning = True
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            Dim errorMessage As String = Nothing
+            For Each item As ListViewItem In CheckedItemsListView.CheckedItems
+                ' Only the first character of the item text is used, taken as the drive letter, and
+                ' the folder name is appended to it.
+                If Directory.Exists(CStr(item.Text(0)) & SM.GetString(90819)) = True Then
 
-                If Trim(item.SubItems(3).Text.ToLower) = SM.GetString(90941) Then
-                    FilePermission.ChangeFilePermission(CStr(item.Text(0)) & SM.GetString(90819), False)
+                    If Trim(item.SubItems(3).Text.ToLower) = SM.GetString(90941) Then
+                        FilePermission.ChangeFilePermission(CStr(item.Text(0)) & SM.GetString(90819), False)
+                    End If
+
+                    ' Directory.Delete without the recursive flag fails on a non-empty folder. The
+                    ' error is recorded, the loop goes on, and it is reported in place of the
+                    ' confirmation.
+                    Try
+                        Directory.Delete(CStr(item.Text(0)) & SM.GetString(90819))
+                    Catch ex As Exception
+                        errorMessage = ex.Message
+                    End Try
                 End If
-
-                ' Directory.Delete without the recursive flag fails on a non-empty folder. The
-                ' error is recorded, the loop goes on, and it is reported in place of the
-                ' confirmation.
-                Try
-                    Directory.Delete(CStr(item.Text(0)) & SM.GetString(90819))
-                Catch ex As Exception
-                    errorMessage = ex.Message
-                End Try
+            Next
+            ' The list is cleared only after the loop, because CheckedItems must not change while it
+            ' is being enumerated.
+            CheckedItemsListView.Items.Clear()
+            RefreshDriveStatuses()
+            Me.Cursor = Cursors.Default
+            If errorMessage Is Nothing Then
+                MessageBox.Show(SM.GetString(91603), App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                MessageBox.Show(errorMessage, App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Next
-        ' The list is cleared only after the loop, because CheckedItems must not change while it
-        ' is being enumerated.
-        CheckedItemsListView.Items.Clear()
-        RefreshDriveStatuses()
-        Me.Cursor = Cursors.Default
-        If errorMessage Is Nothing Then
-            MessageBox.Show(SM.GetString(91603), App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Else
-            MessageBox.Show(errorMessage, App.ApplicationHost.ApplicationInfo.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+        Finally
+            isDriveOperationRunning = False
+        End Try
     End Sub
 
     Private Sub UpdateButtonsState(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckedEventArgs) Handles CheckedItemsListView.ItemChecked
