@@ -289,7 +289,7 @@ Public Class CustomSystemTests
         Using key = Registry.CurrentUser.CreateSubKey(Ribbon)
             key.SetValue("QatItems", New Byte() {1, 2, 3}, RegistryValueKind.Binary)
         End Using
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "i8-qat-" & Guid.NewGuid().ToString("N"))
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "qat-test-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(folder)
         Dim form = OpenForm()
         Dim seen As New List(Of String)
@@ -313,7 +313,7 @@ Public Class CustomSystemTests
 
     <Fact>
     Public Sub QuickAccessToolbarRestoreImportsTheChosenFile()
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "i8-qat-" & Guid.NewGuid().ToString("N") & ".reg")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "qat-test-" & Guid.NewGuid().ToString("N") & ".reg")
         IO.File.WriteAllText(file, "Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf &
                              "[HKEY_CURRENT_USER\" & Ribbon & "]" & vbCrLf & """QatVersion""=dword:00000002" & vbCrLf &
                              """QatItems""=hex:0a,0b,\" & vbCrLf & "  0c" & vbCrLf, Text.Encoding.Unicode)

@@ -4,7 +4,7 @@ Imports Windows8Manager
 
 ''' <summary>
 ''' The drag-file dialog, opened as frmCustomSystem's link opens it (New, then Show), on a file type
-''' made for the test: HKCR\.i8t whose ProgID i8tfile has EditFlags 2.
+''' made for the test: HKCR\.testext whose ProgID testextfile has EditFlags 2.
 ''' </summary>
 Public Class DragFileActionTests
     Implements IDisposable
@@ -16,18 +16,18 @@ Public Class DragFileActionTests
             _madeXmlFile = xml Is Nothing
         End Using
         Registry.ClassesRoot.CreateSubKey("xmlfile").Close()
-        Using ext = Registry.ClassesRoot.CreateSubKey(".i8t")
-            ext.SetValue("", "i8tfile")
+        Using ext = Registry.ClassesRoot.CreateSubKey(".testext")
+            ext.SetValue("", "testextfile")
         End Using
-        Using progId = Registry.ClassesRoot.CreateSubKey("i8tfile")
-            progId.SetValue("", "I8 test file")
+        Using progId = Registry.ClassesRoot.CreateSubKey("testextfile")
+            progId.SetValue("", "Test file type")
             progId.SetValue("EditFlags", 2, RegistryValueKind.DWord)
         End Using
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Registry.ClassesRoot.DeleteSubKeyTree(".i8t", False)
-        Registry.ClassesRoot.DeleteSubKeyTree("i8tfile", False)
+        Registry.ClassesRoot.DeleteSubKeyTree(".testext", False)
+        Registry.ClassesRoot.DeleteSubKeyTree("testextfile", False)
         If _madeXmlFile Then Registry.ClassesRoot.DeleteSubKeyTree("xmlfile", False)
     End Sub
 
@@ -43,7 +43,7 @@ Public Class DragFileActionTests
     End Function
 
     Private Shared Function EditFlags() As Object
-        Using progId = Registry.ClassesRoot.OpenSubKey("i8tfile")
+        Using progId = Registry.ClassesRoot.OpenSubKey("testextfile")
             Return progId.GetValue("EditFlags")
         End Using
     End Function
@@ -54,9 +54,9 @@ Public Class DragFileActionTests
         Dim seen As New List(Of String)
         Dim timer = AnswerDialogs("OK", seen)
         Try
-            Dim node = Row(dialog, ".i8t")
+            Dim node = Row(dialog, ".testext")
             Assert.NotNull(node)
-            Assert.Equal("I8 test file", node.Cells(1).Text)
+            Assert.Equal("Test file type", node.Cells(1).Text)
             Dim action = DirectCast(node.Cells(2).HostedControl, ComboBox)
             Assert.Equal(1, action.SelectedIndex)
             Assert.False(dialog.OkButton.Enabled)
@@ -77,11 +77,11 @@ Public Class DragFileActionTests
         Dim seen As New List(Of String)
         Dim timer = AnswerDialogs("Yes", seen)
         Try
-            dialog.FileTree.SelectedNode = Row(dialog, ".i8t")
+            dialog.FileTree.SelectedNode = Row(dialog, ".testext")
             Assert.True(dialog.DeleteButton.Enabled)
             dialog.DeleteButton.PerformClick()
             Assert.Null(EditFlags())
-            Assert.Null(Row(dialog, ".i8t"))
+            Assert.Null(Row(dialog, ".testext"))
             Assert.Equal(1, seen.Count)
         Finally
             timer.Dispose()
@@ -101,10 +101,10 @@ Public Class DragFileActionTests
     Public Sub AddedExtensionIsResolvedToItsProgId()
         Dim dialog = OpenDialog()
         Try
-            dialog.FileTree.Nodes(0).Nodes.Remove(Row(dialog, ".i8t"))
-            TypeNewExtension(dialog, ".i8t")
-            Dim node = Row(dialog, ".i8t")
-            Assert.Equal("i8tfile", node.Cells(3).Text)
+            dialog.FileTree.Nodes(0).Nodes.Remove(Row(dialog, ".testext"))
+            TypeNewExtension(dialog, ".testext")
+            Dim node = Row(dialog, ".testext")
+            Assert.Equal("testextfile", node.Cells(3).Text)
             Assert.Equal("UserChanged", DirectCast(node.Cells(2).HostedControl, ComboBox).Tag)
             Assert.True(dialog.OkButton.Enabled)
         Finally
@@ -117,15 +117,15 @@ Public Class DragFileActionTests
         Dim dialog = OpenDialog()
         Try
             Dim rows As Integer = dialog.FileTree.Nodes(0).Nodes.Count
-            TypeNewExtension(dialog, ".i8-none")
+            TypeNewExtension(dialog, ".testext-none")
             Assert.Equal(rows, dialog.FileTree.Nodes(0).Nodes.Count)
             ' A key with no ProgID in its default value is dropped too, so OK never writes to the root.
-            Registry.ClassesRoot.CreateSubKey(".i8-empty").Close()
-            TypeNewExtension(dialog, ".i8-empty")
+            Registry.ClassesRoot.CreateSubKey(".testext-empty").Close()
+            TypeNewExtension(dialog, ".testext-empty")
             Assert.Equal(rows, dialog.FileTree.Nodes(0).Nodes.Count)
         Finally
             dialog.Dispose()
-            Registry.ClassesRoot.DeleteSubKeyTree(".i8-empty", False)
+            Registry.ClassesRoot.DeleteSubKeyTree(".testext-empty", False)
         End Try
     End Sub
 

@@ -188,7 +188,7 @@ Public Class SecurityOtherTests
 
     <Fact>
     Public Sub BackupAndRestoreTheTwoActivationFolders()
-        Dim root = Path.Combine(Path.GetTempPath(), "i10-" & Guid.NewGuid().ToString("N"))
+        Dim root = Path.Combine(Path.GetTempPath(), "activation-test-" & Guid.NewGuid().ToString("N"))
         Dim store = Path.Combine(root, "System32", "spp", "store")
         Dim tokens = Path.Combine(root, "System32", "spp", "tokens")
         Dim target = Path.Combine(root, "backup")
@@ -232,7 +232,7 @@ Public Class SecurityOtherTests
 
     <Fact>
     Public Sub BackupTheActivationStoreToAFolderAndRestoreIt()
-        Dim root = Path.Combine(Path.GetTempPath(), "i10-" & Guid.NewGuid().ToString("N"))
+        Dim root = Path.Combine(Path.GetTempPath(), "activation-test-" & Guid.NewGuid().ToString("N"))
         Dim store = Path.Combine(root, "System32", "spp", "store")
         Dim target = Path.Combine(root, "backup")
         Directory.CreateDirectory(store)
