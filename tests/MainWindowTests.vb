@@ -9,15 +9,15 @@ Public Class MainWindowTests
     End Sub
 
     <Theory>
-    <InlineData("PreviousButton", "frmSystemSpeed")>
-    <InlineData("NextButton2", "frmBCD")>
-    <InlineData("StopButton", "frmComponentStoreCleaner")>
-    <InlineData("AboutButton", "frmCustomSystem")>
-    <InlineData("ClearLogButton", "frmSecuritySystem")>
-    <InlineData("CopyButton", "frmSecurityOther")>
-    <InlineData("BrowseButton", "frmSecurityDriveProgram")>
-    <InlineData("PasteButton", "frmSecurityFile")>
-    <InlineData("RemoveButton", "frmNetwork")>
+    <InlineData("btnTaskManager", "frmSystemSpeed")>
+    <InlineData("btnHTPC", "frmBCD")>
+    <InlineData("btnJunkRemover", "frmComponentStoreCleaner")>
+    <InlineData("btnExplorerTweaker", "frmCustomSystem")>
+    <InlineData("btnUserAccountControl", "frmSecuritySystem")>
+    <InlineData("btnActionCenter", "frmSecurityOther")>
+    <InlineData("btniBlock", "frmSecurityDriveProgram")>
+    <InlineData("btnSmartScreenFilter", "frmSecurityFile")>
+    <InlineData("btnNetworkPortScanner", "frmNetwork")>
     Public Sub ToolButtonOpensItsScreen(buttonName As String, screen As String)
         Dim main As New frmMain
         main.Show()
@@ -45,7 +45,7 @@ Public Class MainWindowTests
         Dim main As New frmMain
         main.Show()
         Try
-            Dim texts = AnswerMessageBoxes(Sub() Click(main.OkButton), DialogResult.OK)
+            Dim texts = AnswerMessageBoxes(Sub() Click(main.btnTaskScheduler), DialogResult.OK)
             Assert.Equal({"63303"}, texts)
         Finally
             main.Dispose()

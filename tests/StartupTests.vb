@@ -112,7 +112,7 @@ Public Class StartupTests
         AddHandler closer.Tick, Sub()
                                     closer.Stop()
                                     ' The borderless window's close picture (btnClose), as a user clicks it.
-                                    MainWindowTests.Click(main.IconPictureBox)
+                                    MainWindowTests.Click(main.btnClose)
                                 End Sub
         Dim guard As New Timer With {.Interval = 10000}
         AddHandler guard.Tick, Sub()

@@ -16,12 +16,12 @@ Partial Public Class frmMain
 #Region "MAIN"
 
     ''' <summary>
-    ''' Runs on form load, before any click, so the pause button first shows without focus cues. The
-    ''' print button is not changed here and keeps its designer setting.
+    ''' Runs on form load, before any click, so the Game Mode button first shows without focus cues. The
+    ''' Context Menu Manager button is not changed here and keeps its designer setting.
     ''' </summary>
     Private Sub DisableFocusCues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        PauseButton.FocusCuesEnabled = False
+        btnGameMode.FocusCuesEnabled = False
 
     End Sub
 
@@ -29,30 +29,30 @@ Partial Public Class frmMain
     ''' Clicking turns the focus cues back on for good. Nothing in this form turns them off again,
     ''' so later clicks only show the help text.
     ''' </summary>
-    Private Sub EnableFocusCuesShowHelpText64301(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseButton.Click
+    Private Sub EnableFocusCuesShowHelpText64301(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGameMode.Click
 
-        PauseButton.FocusCuesEnabled = True
+        btnGameMode.FocusCuesEnabled = True
         ' Help text is looked up by numeric id in the string table. The number in the handler name
         ' is the id passed, so keep the two equal when changing either.
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64301))
 
     End Sub
 
-    Private Sub EnableFocusCuesShowHelpText63471(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton.Click
+    Private Sub EnableFocusCuesShowHelpText63471(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContextMenuManager.Click
 
-        ' Same pattern as the pause button: the cue turns on at the first click and stays on.
-        PrintButton.FocusCuesEnabled = True
+        ' Same pattern as the Game Mode button: the cue turns on at the first click and stays on.
+        btnContextMenuManager.FocusCuesEnabled = True
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63471))
 
     End Sub
 
     ''' <summary>The borderless window's own close picture (btnClose); FormClosed then ends the program.</summary>
-    Private Sub CloseMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IconPictureBox.Click
+    Private Sub CloseMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
     ''' <summary>The borderless window's own minimise picture (btnMin).</summary>
-    Private Sub MinimizeMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoPictureBox.Click
+    Private Sub MinimizeMainWindow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMin.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
@@ -65,19 +65,19 @@ Partial Public Class frmMain
     ''' field, so renaming a button in the designer needs this clause renamed too, or the build
     ''' fails.
     ''' </summary>
-    Private Sub ShowHelpText63196(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackButton.Click
+    Private Sub ShowHelpText63196(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDWS.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63196))
     End Sub
 
-    Private Sub ShowHelpText63233(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton2.Click
+    Private Sub ShowHelpText63233(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcessCleaner.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63233))
     End Sub
 
-    Private Sub ShowHelpText63270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub ShowHelpText63270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartupManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63270))
     End Sub
 
-    Private Sub ShowHelpText63303(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+    Private Sub ShowHelpText63303(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaskScheduler.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63303))
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class frmMain
 
     'System speed
 
-    Private Sub OpenSystemSpeed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviousButton.Click
+    Private Sub OpenSystemSpeed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaskManager.Click
         ' ShowDialog is modal and returns only when the dialog closes. The wait cursor therefore
         ' stays on the main window while the dialog is open and is reset afterwards.
         Me.Cursor = Cursors.WaitCursor
@@ -102,7 +102,7 @@ Partial Public Class frmMain
 
     'Activate bcdedit
 
-    Private Sub OpenBcd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton2.Click
+    Private Sub OpenBcd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHTPC.Click
 
         ' Same modal pattern as system speed: the cursor is reset only after the dialog closes.
         Me.Cursor = Cursors.WaitCursor
@@ -114,21 +114,21 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ShowHelpText63348(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtraActionButton.Click
+    Private Sub ShowHelpText63348(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPasswordChanger.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63348))
     End Sub
 
-    Private Sub ShowHelpText63385(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoButton.Click
+    Private Sub ShowHelpText63385(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUserManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63385))
     End Sub
 
-    Private Sub ShowHelpText63422(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoButton.Click
+    Private Sub ShowHelpText63422(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHungAppManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63422))
     End Sub
 
     'COMPONENT STORE CLEANER
 
-    Private Sub OpenComponentStoreCleaner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopButton.Click
+    Private Sub OpenComponentStoreCleaner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnJunkRemover.Click
 
         ' Same modal pattern: the wait cursor covers form construction and stays until the dialog
         ' closes.
@@ -141,27 +141,27 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub ShowHelpText63504(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewButton.Click
+    Private Sub ShowHelpText63504(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFavoritesManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63504))
     End Sub
 
-    Private Sub ShowHelpText63545(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
+    Private Sub ShowHelpText63545(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartScreenTweaks2.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63545))
     End Sub
 
-    Private Sub ShowHelpText63582(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectButton.Click
+    Private Sub ShowHelpText63582(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnServiceManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63582))
     End Sub
 
-    Private Sub ShowHelpText63621(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
+    Private Sub ShowHelpText63621(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOtherTweaks.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63621))
     End Sub
 
-    Private Sub ShowHelpText63670(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
+    Private Sub ShowHelpText63670(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWallpaperChanger.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63670))
     End Sub
 
-    Private Sub ShowHelpText63709(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton2.Click
+    Private Sub ShowHelpText63709(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInternetExplorerTweaker.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63709))
     End Sub
 
@@ -171,7 +171,7 @@ Partial Public Class frmMain
 
 #Region "WINDOWS FORMS"
 
-    Private Sub OpenCustomSystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
+    Private Sub OpenCustomSystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExplorerTweaker.Click
 
         ' The cursor is set before the constructor runs, so any slow work there shows as busy.
         Me.Cursor = Cursors.WaitCursor
@@ -189,7 +189,7 @@ Partial Public Class frmMain
     ''' The ids in this region rise with the button number, but the gaps between them vary. Each id
     ''' must be read from its own handler, not worked out from its neighbours.
     ''' </summary>
-    Private Sub ShowHelpText63746(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton2.Click
+    Private Sub ShowHelpText63746(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSystemInfo.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63746))
     End Sub
 
@@ -209,15 +209,15 @@ Partial Public Class frmMain
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63916))
     End Sub
 
-    Private Sub ShowHelpText63953(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton2.Click
+    Private Sub ShowHelpText63953(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThumbnailEditor.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63953))
     End Sub
 
-    Private Sub ShowHelpText63994(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton2.Click
+    Private Sub ShowHelpText63994(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDriversUpdater.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(63994))
     End Sub
 
-    Private Sub ShowHelpText64039(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportButton.Click
+    Private Sub ShowHelpText64039(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProgramUninstallerManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64039))
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public Class frmMain
 
     'SYSTEM SECURITY
 
-    Private Sub OpenSecuritySystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearLogButton.Click
+    Private Sub OpenSecuritySystem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUserAccountControl.Click
         ' Each security button opens its own modal dialog, so only one tool dialog can be open at
         ' a time from this window.
         Me.Cursor = Cursors.WaitCursor
@@ -242,7 +242,7 @@ Partial Public Class frmMain
 
     'SECURITY APPLICATION
 
-    Private Sub OpenSecurityOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
+    Private Sub OpenSecurityOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActionCenter.Click
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -255,7 +255,7 @@ Partial Public Class frmMain
 
     'SECURITY DRIVE
 
-    Private Sub OpenSecurityDriveProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
+    Private Sub OpenSecurityDriveProgram(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btniBlock.Click
 
         ' Same modal pattern: the cursor is reset once the drive dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -268,7 +268,7 @@ Partial Public Class frmMain
     End Sub
 
     'SYSTEM SECURITY FILE
-    Private Sub OpenSecurityFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteButton.Click
+    Private Sub OpenSecurityFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSmartScreenFilter.Click
 
         ' Same modal pattern: the cursor is reset once the file dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -282,15 +282,15 @@ Partial Public Class frmMain
 
 #End Region
 
-    Private Sub ShowHelpText64080(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportButton.Click
+    Private Sub ShowHelpText64080(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWindowsFeaturesManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64080))
     End Sub
 
-    Private Sub ShowHelpText64121(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton2.Click
+    Private Sub ShowHelpText64121(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHostsEditor.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64121))
     End Sub
 
-    Private Sub ShowHelpText64154(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton2.Click
+    Private Sub ShowHelpText64154(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContextMenuEditor.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64154))
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class frmMain
 
 #Region "Network"
 
-    Private Sub OpenNetwork(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveButton.Click
+    Private Sub OpenNetwork(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNetworkPortScanner.Click
 
         ' Same modal pattern: the cursor is reset once the network dialog returns.
         Me.Cursor = Cursors.WaitCursor
@@ -314,35 +314,35 @@ Partial Public Class frmMain
     ''' These network help buttons follow the same one-button, one-id rule. Adding a button needs a
     ''' new handler with its own Handles clause.
     ''' </summary>
-    Private Sub ShowHelpText64183(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
+    Private Sub ShowHelpText64183(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPowerManagement.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64183))
     End Sub
 
-    Private Sub ShowHelpText64210(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
+    Private Sub ShowHelpText64210(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUninstallerManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64210))
     End Sub
 
-    Private Sub ShowHelpText64239(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton2.Click
+    Private Sub ShowHelpText64239(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLibraryManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64239))
     End Sub
 
-    Private Sub ShowHelpText64270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
+    Private Sub ShowHelpText64270(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhWidgetsManager.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64270))
     End Sub
 
-    Private Sub ShowHelpText64322(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton.Click
+    Private Sub ShowHelpText64322(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsoleScripting.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64322))
     End Sub
 
-    Private Sub ShowHelpText64355(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
+    Private Sub ShowHelpText64355(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBingWallpaper.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64355))
     End Sub
 
-    Private Sub ShowHelpText64388(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
+    Private Sub ShowHelpText64388(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAppDependencies.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64388))
     End Sub
 
-    Private Sub ShowHelpText64415(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
+    Private Sub ShowHelpText64415(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMassDesktopLauncher.Click
         App.AppSettings.ShowHelpText(Me, App.StringTable.GetString(64415))
     End Sub
 

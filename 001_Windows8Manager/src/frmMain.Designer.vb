@@ -7,745 +7,745 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Me.HeaderPanel = New DevComponents.DotNetBar.PanelEx()
-        Me.ContentPanel = New DevComponents.DotNetBar.PanelEx()
-        Me.StatusLabel2 = New System.Windows.Forms.Label()
-        Me.StatusLabel = New System.Windows.Forms.Label()
-        Me.RefreshButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.FileMenuItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.EditMenuItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.ViewMenuItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.HelpMenuItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.CloseButton = New DevComponents.DotNetBar.ButtonX()
-        Me.LogoPictureBox = New System.Windows.Forms.PictureBox()
-        Me.IconPictureBox = New System.Windows.Forms.PictureBox()
-        Me.BannerPictureBox = New System.Windows.Forms.PictureBox()
-        Me.CaptionLabel = New System.Windows.Forms.Label()
-        Me.SidebarPanel = New DevComponents.DotNetBar.PanelEx()
-        Me.StatusPanel = New DevComponents.DotNetBar.PanelEx()
-        Me.ToolbarPanel = New DevComponents.DotNetBar.PanelEx()
+        Me.pHeader = New DevComponents.DotNetBar.PanelEx()
+        Me.pHeader_c = New DevComponents.DotNetBar.PanelEx()
+        Me.lblCaption1 = New System.Windows.Forms.Label()
+        Me.lblCaption2 = New System.Windows.Forms.Label()
+        Me.btnReboot = New DevComponents.DotNetBar.ButtonX()
+        Me.butPower = New DevComponents.DotNetBar.ButtonItem()
+        Me.bLock = New DevComponents.DotNetBar.ButtonItem()
+        Me.bReboot = New DevComponents.DotNetBar.ButtonItem()
+        Me.bPowerOff = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnHelp = New DevComponents.DotNetBar.ButtonX()
+        Me.btnMin = New System.Windows.Forms.PictureBox()
+        Me.btnClose = New System.Windows.Forms.PictureBox()
+        Me.ImgLogo = New System.Windows.Forms.PictureBox()
+        Me.lblCaption = New System.Windows.Forms.Label()
+        Me.pSidebar = New DevComponents.DotNetBar.PanelEx()
+        Me.bckGrd = New DevComponents.DotNetBar.PanelEx()
+        Me.BG_Panel = New DevComponents.DotNetBar.PanelEx()
         Me.LoadWorker = New System.ComponentModel.BackgroundWorker()
         Me.SaveWorker = New System.ComponentModel.BackgroundWorker()
-        Me.MainTabControl = New DevComponents.DotNetBar.SuperTabControl()
-        Me.MainTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.BackButton = New DevComponents.DotNetBar.ButtonX()
-        Me.MenuButtonItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.RunSystemToolItem = New DevComponents.DotNetBar.ButtonItem()
-        Me.NextButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.PreviousButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ApplyButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.CancelButton = New DevComponents.DotNetBar.ButtonX()
-        Me.OkButton = New DevComponents.DotNetBar.ButtonX()
-        Me.GeneralTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.LogTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.ExtraActionButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ClearLogButton = New DevComponents.DotNetBar.ButtonX()
-        Me.CopyButton = New DevComponents.DotNetBar.ButtonX()
-        Me.PasteButton = New DevComponents.DotNetBar.ButtonX()
-        Me.UndoButton = New DevComponents.DotNetBar.ButtonX()
-        Me.RedoButton = New DevComponents.DotNetBar.ButtonX()
-        Me.PreviewButton = New DevComponents.DotNetBar.ButtonX()
-        Me.PrintButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ToolsTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.SettingsTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.NextButton = New DevComponents.DotNetBar.ButtonX()
-        Me.BrowseButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ConnectButton = New DevComponents.DotNetBar.ButtonX()
+        Me.tc = New DevComponents.DotNetBar.SuperTabControl()
+        Me.tcMTweaks = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnDWS = New DevComponents.DotNetBar.ButtonX()
+        Me.bOptimize = New DevComponents.DotNetBar.ButtonItem()
+        Me.bShortcuts = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnHTPC = New DevComponents.DotNetBar.ButtonX()
+        Me.btnTaskManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnProcessCleaner = New DevComponents.DotNetBar.ButtonX()
+        Me.btnStartupManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnTaskScheduler = New DevComponents.DotNetBar.ButtonX()
+        Me.tiMiscTweaks = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcSecurity = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnPasswordChanger = New DevComponents.DotNetBar.ButtonX()
+        Me.btnUserAccountControl = New DevComponents.DotNetBar.ButtonX()
+        Me.btnActionCenter = New DevComponents.DotNetBar.ButtonX()
+        Me.btnSmartScreenFilter = New DevComponents.DotNetBar.ButtonX()
+        Me.btnUserManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnHungAppManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnFavoritesManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnContextMenuManager = New DevComponents.DotNetBar.ButtonX()
+        Me.tiSecurity = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcAppTweaks = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnStartScreenTweaks2 = New DevComponents.DotNetBar.ButtonX()
+        Me.btniBlock = New DevComponents.DotNetBar.ButtonX()
+        Me.btnServiceManager = New DevComponents.DotNetBar.ButtonX()
         Me.DisconnectButton = New DevComponents.DotNetBar.ButtonX()
-        Me.HelpButton = New DevComponents.DotNetBar.ButtonX()
-        Me.AboutButton = New DevComponents.DotNetBar.ButtonX()
-        Me.UpdateButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ImportButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.ExportButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.LogTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.HistoryTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnOtherTweaks = New DevComponents.DotNetBar.ButtonX()
+        Me.btnExplorerTweaker = New DevComponents.DotNetBar.ButtonX()
+        Me.btnWallpaperChanger = New DevComponents.DotNetBar.ButtonX()
+        Me.btnInternetExplorerTweaker = New DevComponents.DotNetBar.ButtonX()
+        Me.btnSystemInfo = New DevComponents.DotNetBar.ButtonX()
+        Me.tiAppTweaks = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcGameMode = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.ClearButton = New DevComponents.DotNetBar.ButtonX()
         Me.RetryButton = New DevComponents.DotNetBar.ButtonX()
         Me.StopButton2 = New DevComponents.DotNetBar.ButtonX()
         Me.StartButton = New DevComponents.DotNetBar.ButtonX()
-        Me.PauseButton = New DevComponents.DotNetBar.ButtonX()
-        Me.SettingsTab2 = New DevComponents.DotNetBar.SuperTabItem()
-        Me.GeneralTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.BrowseButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.AddButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.RemoveButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ExportButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ImportButton = New DevComponents.DotNetBar.ButtonX()
-        Me.HistoryTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.SettingsTabPanel2 = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.ResetButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.StartButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.StopButton = New DevComponents.DotNetBar.ButtonX()
+        Me.btnGameMode = New DevComponents.DotNetBar.ButtonX()
+        Me.tiGameMode = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcThumbnails = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnThumbnailEditor = New DevComponents.DotNetBar.ButtonX()
+        Me.btnDriversUpdater = New DevComponents.DotNetBar.ButtonX()
+        Me.btnNetworkPortScanner = New DevComponents.DotNetBar.ButtonX()
+        Me.btnProgramUninstallerManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnWindowsFeaturesManager = New DevComponents.DotNetBar.ButtonX()
+        Me.tiThumbnails = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcHome = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnHostsEditor = New DevComponents.DotNetBar.ButtonX()
+        Me.btnContextMenuEditor = New DevComponents.DotNetBar.ButtonX()
+        Me.btnJunkRemover = New DevComponents.DotNetBar.ButtonX()
         Me.RefreshButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ExitButton = New DevComponents.DotNetBar.ButtonX()
-        Me.MainTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.MainTabPanel2 = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.SaveButton = New DevComponents.DotNetBar.ButtonX()
-        Me.CancelButton2 = New DevComponents.DotNetBar.ButtonX()
-        Me.ApplyButton = New DevComponents.DotNetBar.ButtonX()
-        Me.ResetButton = New DevComponents.DotNetBar.ButtonX()
-        Me.DeleteButton = New DevComponents.DotNetBar.ButtonX()
-        Me.EditButton = New DevComponents.DotNetBar.ButtonX()
-        Me.AddButton = New DevComponents.DotNetBar.ButtonX()
-        Me.SettingsTab = New DevComponents.DotNetBar.SuperTabItem()
-        Me.ToolsTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
-        Me.HomeTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnPowerManagement = New DevComponents.DotNetBar.ButtonX()
+        Me.tiHome = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcFirstTab = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.btnUninstallerManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnLibraryManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnhWidgetsManager = New DevComponents.DotNetBar.ButtonX()
+        Me.btnConsoleScripting = New DevComponents.DotNetBar.ButtonX()
+        Me.btnBingWallpaper = New DevComponents.DotNetBar.ButtonX()
+        Me.btnAppDependencies = New DevComponents.DotNetBar.ButtonX()
+        Me.btnMassDesktopLauncher = New DevComponents.DotNetBar.ButtonX()
+        Me.tiFirstTab = New DevComponents.DotNetBar.SuperTabItem()
+        Me.tcShutdown = New DevComponents.DotNetBar.SuperTabControlPanel()
+        Me.tcSettings = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.ReportTabPanel = New DevComponents.DotNetBar.SuperTabControlPanel()
         Me.StatusLabelItem = New DevComponents.DotNetBar.LabelItem()
-        Me.HeaderPanel.SuspendLayout()
-        Me.ContentPanel.SuspendLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.IconPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BannerPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MainTabControl, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.MainTabControl.SuspendLayout()
-        Me.MainTabPanel.SuspendLayout()
-        Me.LogTabPanel.SuspendLayout()
-        Me.SettingsTabPanel.SuspendLayout()
-        Me.HistoryTabPanel.SuspendLayout()
-        Me.GeneralTabPanel.SuspendLayout()
-        Me.SettingsTabPanel2.SuspendLayout()
-        Me.MainTabPanel2.SuspendLayout()
+        Me.pHeader.SuspendLayout()
+        Me.pHeader_c.SuspendLayout()
+        CType(Me.btnMin, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.btnClose, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ImgLogo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.tc, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.tc.SuspendLayout()
+        Me.tcMTweaks.SuspendLayout()
+        Me.tcSecurity.SuspendLayout()
+        Me.tcAppTweaks.SuspendLayout()
+        Me.tcGameMode.SuspendLayout()
+        Me.tcThumbnails.SuspendLayout()
+        Me.tcHome.SuspendLayout()
+        Me.tcFirstTab.SuspendLayout()
         Me.SuspendLayout()
         '
-        'HeaderPanel
+        'pHeader
         '
-        Me.HeaderPanel.CanvasColor = System.Drawing.SystemColors.Control
-        Me.HeaderPanel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.HeaderPanel.Controls.Add(Me.ContentPanel)
-        Me.HeaderPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.HeaderPanel.Location = New System.Drawing.Point(0, 0)
-        Me.HeaderPanel.Name = "pHeader"
-        Me.HeaderPanel.Size = New System.Drawing.Size(826, 65)
-        Me.HeaderPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.HeaderPanel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.HeaderPanel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
-        Me.HeaderPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.HeaderPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.HeaderPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.HeaderPanel.Style.GradientAngle = 90
-        Me.HeaderPanel.TabIndex = 0
+        Me.pHeader.CanvasColor = System.Drawing.SystemColors.Control
+        Me.pHeader.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.pHeader.Controls.Add(Me.pHeader_c)
+        Me.pHeader.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pHeader.Location = New System.Drawing.Point(0, 0)
+        Me.pHeader.Name = "pHeader"
+        Me.pHeader.Size = New System.Drawing.Size(826, 65)
+        Me.pHeader.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.pHeader.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.pHeader.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.pHeader.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.pHeader.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.pHeader.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.pHeader.Style.GradientAngle = 90
+        Me.pHeader.TabIndex = 0
         '
-        'ContentPanel
+        'pHeader_c
         '
-        Me.ContentPanel.CanvasColor = System.Drawing.SystemColors.Control
-        Me.ContentPanel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ContentPanel.Controls.Add(Me.StatusLabel2)
-        Me.ContentPanel.Controls.Add(Me.StatusLabel)
-        Me.ContentPanel.Controls.Add(Me.RefreshButton2)
-        Me.ContentPanel.Controls.Add(Me.CloseButton)
-        Me.ContentPanel.Controls.Add(Me.LogoPictureBox)
-        Me.ContentPanel.Controls.Add(Me.IconPictureBox)
-        Me.ContentPanel.Controls.Add(Me.BannerPictureBox)
-        Me.ContentPanel.Controls.Add(Me.CaptionLabel)
-        Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Top
-        Me.ContentPanel.Location = New System.Drawing.Point(0, 0)
-        Me.ContentPanel.Name = "pHeader_c"
-        Me.ContentPanel.Size = New System.Drawing.Size(826, 65)
-        Me.ContentPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.ContentPanel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.ContentPanel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
-        Me.ContentPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.ContentPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.ContentPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.ContentPanel.Style.GradientAngle = 90
-        Me.ContentPanel.TabIndex = 2
+        Me.pHeader_c.CanvasColor = System.Drawing.SystemColors.Control
+        Me.pHeader_c.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.pHeader_c.Controls.Add(Me.lblCaption1)
+        Me.pHeader_c.Controls.Add(Me.lblCaption2)
+        Me.pHeader_c.Controls.Add(Me.btnReboot)
+        Me.pHeader_c.Controls.Add(Me.btnHelp)
+        Me.pHeader_c.Controls.Add(Me.btnMin)
+        Me.pHeader_c.Controls.Add(Me.btnClose)
+        Me.pHeader_c.Controls.Add(Me.ImgLogo)
+        Me.pHeader_c.Controls.Add(Me.lblCaption)
+        Me.pHeader_c.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pHeader_c.Location = New System.Drawing.Point(0, 0)
+        Me.pHeader_c.Name = "pHeader_c"
+        Me.pHeader_c.Size = New System.Drawing.Size(826, 65)
+        Me.pHeader_c.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.pHeader_c.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.pHeader_c.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.pHeader_c.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.pHeader_c.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.pHeader_c.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.pHeader_c.Style.GradientAngle = 90
+        Me.pHeader_c.TabIndex = 2
         '
-        'StatusLabel2
+        'lblCaption1
         '
-        Me.StatusLabel2.AutoSize = True
-        Me.StatusLabel2.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.StatusLabel2.ForeColor = System.Drawing.Color.DarkOrange
-        Me.StatusLabel2.Location = New System.Drawing.Point(409, 37)
-        Me.StatusLabel2.Name = "lblCaption1"
-        Me.StatusLabel2.Size = New System.Drawing.Size(100, 20)
-        Me.StatusLabel2.TabIndex = 30
-        Me.StatusLabel2.Text = "Manager"
+        Me.lblCaption1.AutoSize = True
+        Me.lblCaption1.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.lblCaption1.ForeColor = System.Drawing.Color.DarkOrange
+        Me.lblCaption1.Location = New System.Drawing.Point(409, 37)
+        Me.lblCaption1.Name = "lblCaption1"
+        Me.lblCaption1.Size = New System.Drawing.Size(100, 20)
+        Me.lblCaption1.TabIndex = 30
+        Me.lblCaption1.Text = "Manager"
         '
-        'StatusLabel
+        'lblCaption2
         '
-        Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.BackColor = System.Drawing.Color.Transparent
-        Me.StatusLabel.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusLabel.ForeColor = System.Drawing.Color.White
-        Me.StatusLabel.Location = New System.Drawing.Point(540, 38)
-        Me.StatusLabel.Name = "lblCaption2"
-        Me.StatusLabel.Size = New System.Drawing.Size(61, 20)
-        Me.StatusLabel.TabIndex = 1
-        Me.StatusLabel.Text = "v1.5.5"
+        Me.lblCaption2.AutoSize = True
+        Me.lblCaption2.BackColor = System.Drawing.Color.Transparent
+        Me.lblCaption2.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCaption2.ForeColor = System.Drawing.Color.White
+        Me.lblCaption2.Location = New System.Drawing.Point(540, 38)
+        Me.lblCaption2.Name = "lblCaption2"
+        Me.lblCaption2.Size = New System.Drawing.Size(61, 20)
+        Me.lblCaption2.TabIndex = 1
+        Me.lblCaption2.Text = "v1.5.5"
         '
-        'RefreshButton2
+        'btnReboot
         '
-        Me.RefreshButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.RefreshButton2.AutoExpandOnClick = True
-        Me.RefreshButton2.BackColor = System.Drawing.Color.Transparent
-        Me.RefreshButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Flat
-        Me.RefreshButton2.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RefreshButton2.Image = CType(resources.GetObject("btnReboot.Image"), System.Drawing.Image)
-        Me.RefreshButton2.ImageFixedSize = New System.Drawing.Size(18, 18)
-        Me.RefreshButton2.Location = New System.Drawing.Point(732, 39)
-        Me.RefreshButton2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.RefreshButton2.Name = "btnReboot"
-        Me.RefreshButton2.PopupSide = DevComponents.DotNetBar.ePopupSide.Bottom
-        Me.RefreshButton2.Size = New System.Drawing.Size(84, 21)
-        Me.RefreshButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.RefreshButton2.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.FileMenuItem, Me.EditMenuItem, Me.ViewMenuItem, Me.HelpMenuItem})
-        Me.RefreshButton2.TabIndex = 3
-        Me.RefreshButton2.Text = "Menu"
-        Me.RefreshButton2.TextColor = System.Drawing.Color.White
+        Me.btnReboot.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnReboot.AutoExpandOnClick = True
+        Me.btnReboot.BackColor = System.Drawing.Color.Transparent
+        Me.btnReboot.ColorTable = DevComponents.DotNetBar.eButtonColor.Flat
+        Me.btnReboot.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnReboot.Image = CType(resources.GetObject("btnReboot.Image"), System.Drawing.Image)
+        Me.btnReboot.ImageFixedSize = New System.Drawing.Size(18, 18)
+        Me.btnReboot.Location = New System.Drawing.Point(732, 39)
+        Me.btnReboot.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnReboot.Name = "btnReboot"
+        Me.btnReboot.PopupSide = DevComponents.DotNetBar.ePopupSide.Bottom
+        Me.btnReboot.Size = New System.Drawing.Size(84, 21)
+        Me.btnReboot.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnReboot.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.butPower, Me.bLock, Me.bReboot, Me.bPowerOff})
+        Me.btnReboot.TabIndex = 3
+        Me.btnReboot.Text = "Menu"
+        Me.btnReboot.TextColor = System.Drawing.Color.White
         '
-        'FileMenuItem
+        'butPower
         '
-        Me.FileMenuItem.Name = "butPower"
-        Me.FileMenuItem.PopupSide = DevComponents.DotNetBar.ePopupSide.Bottom
-        Me.FileMenuItem.Text = "Menu"
+        Me.butPower.Name = "butPower"
+        Me.butPower.PopupSide = DevComponents.DotNetBar.ePopupSide.Bottom
+        Me.butPower.Text = "Menu"
         '
-        'EditMenuItem
+        'bLock
         '
-        Me.EditMenuItem.Name = "bLock"
-        Me.EditMenuItem.Text = "Lock"
+        Me.bLock.Name = "bLock"
+        Me.bLock.Text = "Lock"
         '
-        'ViewMenuItem
+        'bReboot
         '
-        Me.ViewMenuItem.Name = "bReboot"
-        Me.ViewMenuItem.Text = "Reboot"
+        Me.bReboot.Name = "bReboot"
+        Me.bReboot.Text = "Reboot"
         '
-        'HelpMenuItem
+        'bPowerOff
         '
-        Me.HelpMenuItem.Name = "bPowerOff"
-        Me.HelpMenuItem.Text = "Power Off"
+        Me.bPowerOff.Name = "bPowerOff"
+        Me.bPowerOff.Text = "Power Off"
         '
-        'CloseButton
+        'btnHelp
         '
-        Me.CloseButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.CloseButton.BackColor = System.Drawing.Color.Transparent
-        Me.CloseButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Flat
-        Me.CloseButton.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
-        Me.CloseButton.ImageFixedSize = New System.Drawing.Size(18, 18)
-        Me.CloseButton.Location = New System.Drawing.Point(627, 39)
-        Me.CloseButton.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.CloseButton.Name = "btnHelp"
-        Me.CloseButton.Size = New System.Drawing.Size(88, 21)
-        Me.CloseButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.CloseButton.TabIndex = 2
-        Me.CloseButton.Text = "Help"
-        Me.CloseButton.TextColor = System.Drawing.Color.White
+        Me.btnHelp.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnHelp.BackColor = System.Drawing.Color.Transparent
+        Me.btnHelp.ColorTable = DevComponents.DotNetBar.eButtonColor.Flat
+        Me.btnHelp.Font = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnHelp.Image = CType(resources.GetObject("btnHelp.Image"), System.Drawing.Image)
+        Me.btnHelp.ImageFixedSize = New System.Drawing.Size(18, 18)
+        Me.btnHelp.Location = New System.Drawing.Point(627, 39)
+        Me.btnHelp.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnHelp.Name = "btnHelp"
+        Me.btnHelp.Size = New System.Drawing.Size(88, 21)
+        Me.btnHelp.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnHelp.TabIndex = 2
+        Me.btnHelp.Text = "Help"
+        Me.btnHelp.TextColor = System.Drawing.Color.White
         '
-        'LogoPictureBox
+        'btnMin
         '
-        Me.LogoPictureBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.btnMin.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LogoPictureBox.BackColor = System.Drawing.Color.Transparent
-        Me.LogoPictureBox.Image = CType(resources.GetObject("btnMin.Image"), System.Drawing.Image)
-        Me.LogoPictureBox.Location = New System.Drawing.Point(750, 4)
-        Me.LogoPictureBox.Name = "btnMin"
-        Me.LogoPictureBox.Size = New System.Drawing.Size(28, 28)
-        Me.LogoPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.LogoPictureBox.TabIndex = 27
-        Me.LogoPictureBox.TabStop = False
+        Me.btnMin.BackColor = System.Drawing.Color.Transparent
+        Me.btnMin.Image = CType(resources.GetObject("btnMin.Image"), System.Drawing.Image)
+        Me.btnMin.Location = New System.Drawing.Point(750, 4)
+        Me.btnMin.Name = "btnMin"
+        Me.btnMin.Size = New System.Drawing.Size(28, 28)
+        Me.btnMin.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.btnMin.TabIndex = 27
+        Me.btnMin.TabStop = False
         '
-        'IconPictureBox
+        'btnClose
         '
-        Me.IconPictureBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+        Me.btnClose.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.IconPictureBox.BackColor = System.Drawing.Color.Transparent
-        Me.IconPictureBox.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
-        Me.IconPictureBox.Location = New System.Drawing.Point(788, 4)
-        Me.IconPictureBox.Name = "btnClose"
-        Me.IconPictureBox.Size = New System.Drawing.Size(28, 28)
-        Me.IconPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.IconPictureBox.TabIndex = 28
-        Me.IconPictureBox.TabStop = False
+        Me.btnClose.BackColor = System.Drawing.Color.Transparent
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
+        Me.btnClose.Location = New System.Drawing.Point(788, 4)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(28, 28)
+        Me.btnClose.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.btnClose.TabIndex = 28
+        Me.btnClose.TabStop = False
         '
-        'BannerPictureBox
+        'ImgLogo
         '
-        Me.BannerPictureBox.Image = CType(resources.GetObject("ImgLogo.Image"), System.Drawing.Image)
-        Me.BannerPictureBox.Location = New System.Drawing.Point(34, 11)
-        Me.BannerPictureBox.Name = "ImgLogo"
-        Me.BannerPictureBox.Size = New System.Drawing.Size(45, 45)
-        Me.BannerPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.BannerPictureBox.TabIndex = 26
-        Me.BannerPictureBox.TabStop = False
+        Me.ImgLogo.Image = CType(resources.GetObject("ImgLogo.Image"), System.Drawing.Image)
+        Me.ImgLogo.Location = New System.Drawing.Point(34, 11)
+        Me.ImgLogo.Name = "ImgLogo"
+        Me.ImgLogo.Size = New System.Drawing.Size(45, 45)
+        Me.ImgLogo.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.ImgLogo.TabIndex = 26
+        Me.ImgLogo.TabStop = False
         '
-        'CaptionLabel
+        'lblCaption
         '
-        Me.CaptionLabel.AutoSize = True
-        Me.CaptionLabel.BackColor = System.Drawing.Color.Transparent
-        Me.CaptionLabel.Font = New System.Drawing.Font("Calibri", 20.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.CaptionLabel.ForeColor = System.Drawing.Color.White
-        Me.CaptionLabel.Location = New System.Drawing.Point(99, 13)
-        Me.CaptionLabel.Name = "lblCaption"
-        Me.CaptionLabel.Size = New System.Drawing.Size(281, 37)
-        Me.CaptionLabel.TabIndex = 0
-        Me.CaptionLabel.Text = "Windows  8   Manager"
+        Me.lblCaption.AutoSize = True
+        Me.lblCaption.BackColor = System.Drawing.Color.Transparent
+        Me.lblCaption.Font = New System.Drawing.Font("Calibri", 20.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.lblCaption.ForeColor = System.Drawing.Color.White
+        Me.lblCaption.Location = New System.Drawing.Point(99, 13)
+        Me.lblCaption.Name = "lblCaption"
+        Me.lblCaption.Size = New System.Drawing.Size(281, 37)
+        Me.lblCaption.TabIndex = 0
+        Me.lblCaption.Text = "Windows  8   Manager"
         '
-        'SidebarPanel
+        'pSidebar
         '
-        Me.SidebarPanel.CanvasColor = System.Drawing.SystemColors.Control
-        Me.SidebarPanel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.SidebarPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.SidebarPanel.Location = New System.Drawing.Point(0, 65)
-        Me.SidebarPanel.Name = "pSidebar"
-        Me.SidebarPanel.Size = New System.Drawing.Size(1, 513)
-        Me.SidebarPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.SidebarPanel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.SidebarPanel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
-        Me.SidebarPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.SidebarPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.SidebarPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.SidebarPanel.Style.GradientAngle = 90
-        Me.SidebarPanel.TabIndex = 7
+        Me.pSidebar.CanvasColor = System.Drawing.SystemColors.Control
+        Me.pSidebar.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.pSidebar.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pSidebar.Location = New System.Drawing.Point(0, 65)
+        Me.pSidebar.Name = "pSidebar"
+        Me.pSidebar.Size = New System.Drawing.Size(1, 513)
+        Me.pSidebar.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.pSidebar.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.pSidebar.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.pSidebar.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.pSidebar.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.pSidebar.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.pSidebar.Style.GradientAngle = 90
+        Me.pSidebar.TabIndex = 7
         '
-        'StatusPanel
+        'bckGrd
         '
-        Me.StatusPanel.CanvasColor = System.Drawing.SystemColors.Control
-        Me.StatusPanel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.StatusPanel.Dock = System.Windows.Forms.DockStyle.Right
-        Me.StatusPanel.Location = New System.Drawing.Point(825, 65)
-        Me.StatusPanel.Name = "bckGrd"
-        Me.StatusPanel.Size = New System.Drawing.Size(1, 513)
-        Me.StatusPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.StatusPanel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.StatusPanel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
-        Me.StatusPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.StatusPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.StatusPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.StatusPanel.Style.GradientAngle = 90
-        Me.StatusPanel.TabIndex = 8
+        Me.bckGrd.CanvasColor = System.Drawing.SystemColors.Control
+        Me.bckGrd.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.bckGrd.Dock = System.Windows.Forms.DockStyle.Right
+        Me.bckGrd.Location = New System.Drawing.Point(825, 65)
+        Me.bckGrd.Name = "bckGrd"
+        Me.bckGrd.Size = New System.Drawing.Size(1, 513)
+        Me.bckGrd.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.bckGrd.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.bckGrd.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.bckGrd.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.bckGrd.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.bckGrd.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.bckGrd.Style.GradientAngle = 90
+        Me.bckGrd.TabIndex = 8
         '
-        'ToolbarPanel
+        'BG_Panel
         '
-        Me.ToolbarPanel.CanvasColor = System.Drawing.SystemColors.Control
-        Me.ToolbarPanel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ToolbarPanel.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.ToolbarPanel.Location = New System.Drawing.Point(1, 577)
-        Me.ToolbarPanel.Name = "BG_Panel"
-        Me.ToolbarPanel.Size = New System.Drawing.Size(824, 1)
-        Me.ToolbarPanel.Style.Alignment = System.Drawing.StringAlignment.Center
-        Me.ToolbarPanel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
-        Me.ToolbarPanel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
-        Me.ToolbarPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.ToolbarPanel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
-        Me.ToolbarPanel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
-        Me.ToolbarPanel.Style.GradientAngle = 90
-        Me.ToolbarPanel.TabIndex = 9
+        Me.BG_Panel.CanvasColor = System.Drawing.SystemColors.Control
+        Me.BG_Panel.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.BG_Panel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.BG_Panel.Location = New System.Drawing.Point(1, 577)
+        Me.BG_Panel.Name = "BG_Panel"
+        Me.BG_Panel.Size = New System.Drawing.Size(824, 1)
+        Me.BG_Panel.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.BG_Panel.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.BG_Panel.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.BG_Panel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.BG_Panel.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.BG_Panel.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.BG_Panel.Style.GradientAngle = 90
+        Me.BG_Panel.TabIndex = 9
         '
-        'MainTabControl
+        'tc
         '
-        Me.MainTabControl.ControlBox.CloseBox.Name = ""
-        Me.MainTabControl.ControlBox.MenuBox.Name = ""
-        Me.MainTabControl.ControlBox.Name = ""
-        Me.MainTabControl.ControlBox.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MainTabControl.ControlBox.MenuBox, Me.MainTabControl.ControlBox.CloseBox})
-        Me.MainTabControl.ControlBox.Visible = False
-        Me.MainTabControl.Controls.Add(Me.MainTabPanel)
-        Me.MainTabControl.Controls.Add(Me.LogTabPanel)
-        Me.MainTabControl.Controls.Add(Me.SettingsTabPanel)
-        Me.MainTabControl.Controls.Add(Me.HistoryTabPanel)
-        Me.MainTabControl.Controls.Add(Me.GeneralTabPanel)
-        Me.MainTabControl.Controls.Add(Me.SettingsTabPanel2)
-        Me.MainTabControl.Controls.Add(Me.MainTabPanel2)
-        Me.MainTabControl.Controls.Add(Me.ToolsTabPanel)
-        Me.MainTabControl.Controls.Add(Me.HomeTabPanel)
-        Me.MainTabControl.Controls.Add(Me.ReportTabPanel)
-        Me.MainTabControl.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainTabControl.FixedTabSize = New System.Drawing.Size(185, 58)
-        Me.MainTabControl.Font = New System.Drawing.Font("Calibri", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.MainTabControl.Location = New System.Drawing.Point(1, 65)
-        Me.MainTabControl.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.MainTabControl.Name = "tc"
-        Me.MainTabControl.ReorderTabsEnabled = True
-        Me.MainTabControl.SelectedTabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold)
-        Me.MainTabControl.SelectedTabIndex = 0
-        Me.MainTabControl.Size = New System.Drawing.Size(824, 512)
-        Me.MainTabControl.TabAlignment = DevComponents.DotNetBar.eTabStripAlignment.Left
-        Me.MainTabControl.TabFont = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.MainTabControl.TabIndex = 10
-        Me.MainTabControl.Tabs.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.GeneralTab, Me.HistoryTab, Me.ToolsTab, Me.LogTab, Me.SettingsTab, Me.MainTab, Me.SettingsTab2, Me.StatusLabelItem})
-        Me.MainTabControl.TabStyle = DevComponents.DotNetBar.eSuperTabStyle.Office2010BackstageBlue
-        Me.MainTabControl.Text = "tc"
+        Me.tc.ControlBox.CloseBox.Name = ""
+        Me.tc.ControlBox.MenuBox.Name = ""
+        Me.tc.ControlBox.Name = ""
+        Me.tc.ControlBox.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tc.ControlBox.MenuBox, Me.tc.ControlBox.CloseBox})
+        Me.tc.ControlBox.Visible = False
+        Me.tc.Controls.Add(Me.tcMTweaks)
+        Me.tc.Controls.Add(Me.tcSecurity)
+        Me.tc.Controls.Add(Me.tcAppTweaks)
+        Me.tc.Controls.Add(Me.tcGameMode)
+        Me.tc.Controls.Add(Me.tcThumbnails)
+        Me.tc.Controls.Add(Me.tcHome)
+        Me.tc.Controls.Add(Me.tcFirstTab)
+        Me.tc.Controls.Add(Me.tcShutdown)
+        Me.tc.Controls.Add(Me.tcSettings)
+        Me.tc.Controls.Add(Me.ReportTabPanel)
+        Me.tc.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tc.FixedTabSize = New System.Drawing.Size(185, 58)
+        Me.tc.Font = New System.Drawing.Font("Calibri", 9.5!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tc.Location = New System.Drawing.Point(1, 65)
+        Me.tc.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tc.Name = "tc"
+        Me.tc.ReorderTabsEnabled = True
+        Me.tc.SelectedTabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.tc.SelectedTabIndex = 0
+        Me.tc.Size = New System.Drawing.Size(824, 512)
+        Me.tc.TabAlignment = DevComponents.DotNetBar.eTabStripAlignment.Left
+        Me.tc.TabFont = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tc.TabIndex = 10
+        Me.tc.Tabs.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.tiMiscTweaks, Me.tiThumbnails, Me.tiSecurity, Me.tiAppTweaks, Me.tiFirstTab, Me.tiHome, Me.tiGameMode, Me.StatusLabelItem})
+        Me.tc.TabStyle = DevComponents.DotNetBar.eSuperTabStyle.Office2010BackstageBlue
+        Me.tc.Text = "tc"
         '
-        'MainTabPanel
+        'tcMTweaks
         '
-        Me.MainTabPanel.Controls.Add(Me.BackButton)
-        Me.MainTabPanel.Controls.Add(Me.NextButton2)
-        Me.MainTabPanel.Controls.Add(Me.PreviousButton)
-        Me.MainTabPanel.Controls.Add(Me.ApplyButton2)
-        Me.MainTabPanel.Controls.Add(Me.CancelButton)
-        Me.MainTabPanel.Controls.Add(Me.OkButton)
-        Me.MainTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.MainTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.MainTabPanel.Name = "tcMTweaks"
-        Me.MainTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.MainTabPanel.TabIndex = 0
-        Me.MainTabPanel.TabItem = Me.GeneralTab
+        Me.tcMTweaks.Controls.Add(Me.btnDWS)
+        Me.tcMTweaks.Controls.Add(Me.btnHTPC)
+        Me.tcMTweaks.Controls.Add(Me.btnTaskManager)
+        Me.tcMTweaks.Controls.Add(Me.btnProcessCleaner)
+        Me.tcMTweaks.Controls.Add(Me.btnStartupManager)
+        Me.tcMTweaks.Controls.Add(Me.btnTaskScheduler)
+        Me.tcMTweaks.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcMTweaks.Location = New System.Drawing.Point(187, 0)
+        Me.tcMTweaks.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcMTweaks.Name = "tcMTweaks"
+        Me.tcMTweaks.Size = New System.Drawing.Size(637, 512)
+        Me.tcMTweaks.TabIndex = 0
+        Me.tcMTweaks.TabItem = Me.tiMiscTweaks
         '
-        'BackButton
+        'btnDWS
         '
-        Me.BackButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.BackButton.AutoExpandOnClick = True
-        Me.BackButton.BackColor = System.Drawing.Color.Transparent
-        Me.BackButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.BackButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.BackButton.Image = CType(resources.GetObject("btnDWS.Image"), System.Drawing.Image)
-        Me.BackButton.ImageTextSpacing = 6
-        Me.BackButton.Location = New System.Drawing.Point(25, 9)
-        Me.BackButton.Name = "btnDWS"
-        Me.BackButton.Size = New System.Drawing.Size(275, 80)
-        Me.BackButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.BackButton.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MenuButtonItem, Me.RunSystemToolItem})
-        Me.BackButton.TabIndex = 20
-        Me.BackButton.Text = "Desktop Widgets" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.BackButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.BackButton.TextColor = System.Drawing.Color.Black
+        Me.btnDWS.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnDWS.AutoExpandOnClick = True
+        Me.btnDWS.BackColor = System.Drawing.Color.Transparent
+        Me.btnDWS.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnDWS.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnDWS.Image = CType(resources.GetObject("btnDWS.Image"), System.Drawing.Image)
+        Me.btnDWS.ImageTextSpacing = 6
+        Me.btnDWS.Location = New System.Drawing.Point(25, 9)
+        Me.btnDWS.Name = "btnDWS"
+        Me.btnDWS.Size = New System.Drawing.Size(275, 80)
+        Me.btnDWS.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnDWS.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.bOptimize, Me.bShortcuts})
+        Me.btnDWS.TabIndex = 20
+        Me.btnDWS.Text = "Desktop Widgets" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnDWS.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnDWS.TextColor = System.Drawing.Color.Black
         '
-        'MenuButtonItem
+        'bOptimize
         '
-        Me.MenuButtonItem.GlobalItem = False
-        Me.MenuButtonItem.Name = "bOptimize"
-        Me.MenuButtonItem.Text = "Default desktop icons cleanup"
+        Me.bOptimize.GlobalItem = False
+        Me.bOptimize.Name = "bOptimize"
+        Me.bOptimize.Text = "Default desktop icons cleanup"
         '
-        'RunSystemToolItem
+        'bShortcuts
         '
-        Me.RunSystemToolItem.GlobalItem = False
-        Me.RunSystemToolItem.Name = "bShortcuts"
-        Me.RunSystemToolItem.Text = "Restore other shortcuts"
+        Me.bShortcuts.GlobalItem = False
+        Me.bShortcuts.Name = "bShortcuts"
+        Me.bShortcuts.Text = "Restore other shortcuts"
         '
-        'NextButton2
+        'btnHTPC
         '
-        Me.NextButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.NextButton2.BackColor = System.Drawing.Color.Transparent
-        Me.NextButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.NextButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.NextButton2.Image = CType(resources.GetObject("btnHTPC.Image"), System.Drawing.Image)
-        Me.NextButton2.ImageTextSpacing = 6
-        Me.NextButton2.Location = New System.Drawing.Point(321, 203)
-        Me.NextButton2.Name = "btnHTPC"
-        Me.NextButton2.Size = New System.Drawing.Size(275, 80)
-        Me.NextButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.NextButton2.TabIndex = 11
-        Me.NextButton2.Text = "HTPC Boot" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.NextButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.NextButton2.TextColor = System.Drawing.Color.Black
+        Me.btnHTPC.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnHTPC.BackColor = System.Drawing.Color.Transparent
+        Me.btnHTPC.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnHTPC.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnHTPC.Image = CType(resources.GetObject("btnHTPC.Image"), System.Drawing.Image)
+        Me.btnHTPC.ImageTextSpacing = 6
+        Me.btnHTPC.Location = New System.Drawing.Point(321, 203)
+        Me.btnHTPC.Name = "btnHTPC"
+        Me.btnHTPC.Size = New System.Drawing.Size(275, 80)
+        Me.btnHTPC.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnHTPC.TabIndex = 11
+        Me.btnHTPC.Text = "HTPC Boot" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnHTPC.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnHTPC.TextColor = System.Drawing.Color.Black
         '
-        'PreviousButton
+        'btnTaskManager
         '
-        Me.PreviousButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
-        Me.PreviousButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.PreviousButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.PreviousButton.Image = CType(resources.GetObject("btnTaskManager.Image"), System.Drawing.Image)
-        Me.PreviousButton.ImageTextSpacing = 6
-        Me.PreviousButton.Location = New System.Drawing.Point(321, 106)
-        Me.PreviousButton.Name = "btnTaskManager"
-        Me.PreviousButton.Size = New System.Drawing.Size(275, 80)
-        Me.PreviousButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PreviousButton.TabIndex = 2
-        Me.PreviousButton.Text = "Advanced CPU" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "& Memory Control"
-        Me.PreviousButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.PreviousButton.TextColor = System.Drawing.Color.Black
+        Me.btnTaskManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnTaskManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnTaskManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnTaskManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnTaskManager.Image = CType(resources.GetObject("btnTaskManager.Image"), System.Drawing.Image)
+        Me.btnTaskManager.ImageTextSpacing = 6
+        Me.btnTaskManager.Location = New System.Drawing.Point(321, 106)
+        Me.btnTaskManager.Name = "btnTaskManager"
+        Me.btnTaskManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnTaskManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnTaskManager.TabIndex = 2
+        Me.btnTaskManager.Text = "Advanced CPU" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "& Memory Control"
+        Me.btnTaskManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnTaskManager.TextColor = System.Drawing.Color.Black
         '
-        'ApplyButton2
+        'btnProcessCleaner
         '
-        Me.ApplyButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ApplyButton2.BackColor = System.Drawing.Color.Transparent
-        Me.ApplyButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ApplyButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ApplyButton2.Image = CType(resources.GetObject("btnProcessCleaner.Image"), System.Drawing.Image)
-        Me.ApplyButton2.ImageTextSpacing = 6
-        Me.ApplyButton2.Location = New System.Drawing.Point(25, 203)
-        Me.ApplyButton2.Name = "btnProcessCleaner"
-        Me.ApplyButton2.Size = New System.Drawing.Size(275, 80)
-        Me.ApplyButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ApplyButton2.TabIndex = 1
-        Me.ApplyButton2.Text = "System Process" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cleaner"
-        Me.ApplyButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ApplyButton2.TextColor = System.Drawing.Color.Black
+        Me.btnProcessCleaner.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnProcessCleaner.BackColor = System.Drawing.Color.Transparent
+        Me.btnProcessCleaner.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnProcessCleaner.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnProcessCleaner.Image = CType(resources.GetObject("btnProcessCleaner.Image"), System.Drawing.Image)
+        Me.btnProcessCleaner.ImageTextSpacing = 6
+        Me.btnProcessCleaner.Location = New System.Drawing.Point(25, 203)
+        Me.btnProcessCleaner.Name = "btnProcessCleaner"
+        Me.btnProcessCleaner.Size = New System.Drawing.Size(275, 80)
+        Me.btnProcessCleaner.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnProcessCleaner.TabIndex = 1
+        Me.btnProcessCleaner.Text = "System Process" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Cleaner"
+        Me.btnProcessCleaner.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnProcessCleaner.TextColor = System.Drawing.Color.Black
         '
-        'CancelButton
+        'btnStartupManager
         '
-        Me.CancelButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.CancelButton.BackColor = System.Drawing.Color.Transparent
-        Me.CancelButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.CancelButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.CancelButton.Image = CType(resources.GetObject("btnStartupManager.Image"), System.Drawing.Image)
-        Me.CancelButton.ImageTextSpacing = 6
-        Me.CancelButton.Location = New System.Drawing.Point(25, 106)
-        Me.CancelButton.Name = "btnStartupManager"
-        Me.CancelButton.Size = New System.Drawing.Size(275, 80)
-        Me.CancelButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.CancelButton.TabIndex = 1
-        Me.CancelButton.Text = "Windows Startup" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.CancelButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.CancelButton.TextColor = System.Drawing.Color.Black
+        Me.btnStartupManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnStartupManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnStartupManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnStartupManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnStartupManager.Image = CType(resources.GetObject("btnStartupManager.Image"), System.Drawing.Image)
+        Me.btnStartupManager.ImageTextSpacing = 6
+        Me.btnStartupManager.Location = New System.Drawing.Point(25, 106)
+        Me.btnStartupManager.Name = "btnStartupManager"
+        Me.btnStartupManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnStartupManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnStartupManager.TabIndex = 1
+        Me.btnStartupManager.Text = "Windows Startup" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnStartupManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnStartupManager.TextColor = System.Drawing.Color.Black
         '
-        'OkButton
+        'btnTaskScheduler
         '
-        Me.OkButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.OkButton.BackColor = System.Drawing.Color.Transparent
-        Me.OkButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.OkButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.OkButton.Image = CType(resources.GetObject("btnTaskScheduler.Image"), System.Drawing.Image)
-        Me.OkButton.ImageTextSpacing = 6
-        Me.OkButton.Location = New System.Drawing.Point(321, 9)
-        Me.OkButton.Name = "btnTaskScheduler"
-        Me.OkButton.Size = New System.Drawing.Size(275, 80)
-        Me.OkButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.OkButton.TabIndex = 0
-        Me.OkButton.Text = "Windows Task" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Scheduler Manager"
-        Me.OkButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.OkButton.TextColor = System.Drawing.Color.Black
+        Me.btnTaskScheduler.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnTaskScheduler.BackColor = System.Drawing.Color.Transparent
+        Me.btnTaskScheduler.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnTaskScheduler.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnTaskScheduler.Image = CType(resources.GetObject("btnTaskScheduler.Image"), System.Drawing.Image)
+        Me.btnTaskScheduler.ImageTextSpacing = 6
+        Me.btnTaskScheduler.Location = New System.Drawing.Point(321, 9)
+        Me.btnTaskScheduler.Name = "btnTaskScheduler"
+        Me.btnTaskScheduler.Size = New System.Drawing.Size(275, 80)
+        Me.btnTaskScheduler.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnTaskScheduler.TabIndex = 0
+        Me.btnTaskScheduler.Text = "Windows Task" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Scheduler Manager"
+        Me.btnTaskScheduler.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnTaskScheduler.TextColor = System.Drawing.Color.Black
         '
-        'GeneralTab
+        'tiMiscTweaks
         '
-        Me.GeneralTab.AttachedControl = Me.MainTabPanel
-        Me.GeneralTab.CanCustomize = False
-        Me.GeneralTab.CloseButtonVisible = False
-        Me.GeneralTab.GlobalItem = False
-        Me.GeneralTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.GeneralTab.Name = "tiMiscTweaks"
-        Me.GeneralTab.Stretch = True
-        Me.GeneralTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.GeneralTab.Text = "Win8Manager Tasks"
-        Me.GeneralTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiMiscTweaks.AttachedControl = Me.tcMTweaks
+        Me.tiMiscTweaks.CanCustomize = False
+        Me.tiMiscTweaks.CloseButtonVisible = False
+        Me.tiMiscTweaks.GlobalItem = False
+        Me.tiMiscTweaks.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiMiscTweaks.Name = "tiMiscTweaks"
+        Me.tiMiscTweaks.Stretch = True
+        Me.tiMiscTweaks.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiMiscTweaks.Text = "Win8Manager Tasks"
+        Me.tiMiscTweaks.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'LogTabPanel
+        'tcSecurity
         '
-        Me.LogTabPanel.Controls.Add(Me.ExtraActionButton)
-        Me.LogTabPanel.Controls.Add(Me.ClearLogButton)
-        Me.LogTabPanel.Controls.Add(Me.CopyButton)
-        Me.LogTabPanel.Controls.Add(Me.PasteButton)
-        Me.LogTabPanel.Controls.Add(Me.UndoButton)
-        Me.LogTabPanel.Controls.Add(Me.RedoButton)
-        Me.LogTabPanel.Controls.Add(Me.PreviewButton)
-        Me.LogTabPanel.Controls.Add(Me.PrintButton)
-        Me.LogTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LogTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.LogTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.LogTabPanel.Name = "tcSecurity"
-        Me.LogTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.LogTabPanel.TabIndex = 2
-        Me.LogTabPanel.TabItem = Me.ToolsTab
+        Me.tcSecurity.Controls.Add(Me.btnPasswordChanger)
+        Me.tcSecurity.Controls.Add(Me.btnUserAccountControl)
+        Me.tcSecurity.Controls.Add(Me.btnActionCenter)
+        Me.tcSecurity.Controls.Add(Me.btnSmartScreenFilter)
+        Me.tcSecurity.Controls.Add(Me.btnUserManager)
+        Me.tcSecurity.Controls.Add(Me.btnHungAppManager)
+        Me.tcSecurity.Controls.Add(Me.btnFavoritesManager)
+        Me.tcSecurity.Controls.Add(Me.btnContextMenuManager)
+        Me.tcSecurity.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcSecurity.Location = New System.Drawing.Point(187, 0)
+        Me.tcSecurity.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcSecurity.Name = "tcSecurity"
+        Me.tcSecurity.Size = New System.Drawing.Size(637, 512)
+        Me.tcSecurity.TabIndex = 2
+        Me.tcSecurity.TabItem = Me.tiSecurity
         '
-        'ExtraActionButton
+        'btnPasswordChanger
         '
-        Me.ExtraActionButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ExtraActionButton.BackColor = System.Drawing.Color.Transparent
-        Me.ExtraActionButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ExtraActionButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ExtraActionButton.Image = CType(resources.GetObject("btnPasswordChanger.Image"), System.Drawing.Image)
-        Me.ExtraActionButton.ImageTextSpacing = 6
-        Me.ExtraActionButton.Location = New System.Drawing.Point(321, 8)
-        Me.ExtraActionButton.Name = "btnPasswordChanger"
-        Me.ExtraActionButton.Size = New System.Drawing.Size(275, 80)
-        Me.ExtraActionButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ExtraActionButton.TabIndex = 14
-        Me.ExtraActionButton.Text = "User Password" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ExtraActionButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ExtraActionButton.TextColor = System.Drawing.Color.Black
+        Me.btnPasswordChanger.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnPasswordChanger.BackColor = System.Drawing.Color.Transparent
+        Me.btnPasswordChanger.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnPasswordChanger.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnPasswordChanger.Image = CType(resources.GetObject("btnPasswordChanger.Image"), System.Drawing.Image)
+        Me.btnPasswordChanger.ImageTextSpacing = 6
+        Me.btnPasswordChanger.Location = New System.Drawing.Point(321, 8)
+        Me.btnPasswordChanger.Name = "btnPasswordChanger"
+        Me.btnPasswordChanger.Size = New System.Drawing.Size(275, 80)
+        Me.btnPasswordChanger.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnPasswordChanger.TabIndex = 14
+        Me.btnPasswordChanger.Text = "User Password" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnPasswordChanger.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnPasswordChanger.TextColor = System.Drawing.Color.Black
         '
-        'ClearLogButton
+        'btnUserAccountControl
         '
-        Me.ClearLogButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ClearLogButton.BackColor = System.Drawing.Color.Transparent
-        Me.ClearLogButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ClearLogButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ClearLogButton.Image = CType(resources.GetObject("btnUserAccountControl.Image"), System.Drawing.Image)
-        Me.ClearLogButton.ImageTextSpacing = 6
-        Me.ClearLogButton.Location = New System.Drawing.Point(321, 284)
-        Me.ClearLogButton.Name = "btnUserAccountControl"
-        Me.ClearLogButton.Size = New System.Drawing.Size(275, 80)
-        Me.ClearLogButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ClearLogButton.TabIndex = 13
-        Me.ClearLogButton.Text = "User Account" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Control"
-        Me.ClearLogButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ClearLogButton.TextColor = System.Drawing.Color.Black
+        Me.btnUserAccountControl.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnUserAccountControl.BackColor = System.Drawing.Color.Transparent
+        Me.btnUserAccountControl.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnUserAccountControl.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnUserAccountControl.Image = CType(resources.GetObject("btnUserAccountControl.Image"), System.Drawing.Image)
+        Me.btnUserAccountControl.ImageTextSpacing = 6
+        Me.btnUserAccountControl.Location = New System.Drawing.Point(321, 284)
+        Me.btnUserAccountControl.Name = "btnUserAccountControl"
+        Me.btnUserAccountControl.Size = New System.Drawing.Size(275, 80)
+        Me.btnUserAccountControl.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnUserAccountControl.TabIndex = 13
+        Me.btnUserAccountControl.Text = "User Account" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Control"
+        Me.btnUserAccountControl.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnUserAccountControl.TextColor = System.Drawing.Color.Black
         '
-        'CopyButton
+        'btnActionCenter
         '
-        Me.CopyButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.CopyButton.BackColor = System.Drawing.Color.Transparent
-        Me.CopyButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.CopyButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.CopyButton.Image = CType(resources.GetObject("btnActionCenter.Image"), System.Drawing.Image)
-        Me.CopyButton.ImageTextSpacing = 6
-        Me.CopyButton.Location = New System.Drawing.Point(25, 284)
-        Me.CopyButton.Name = "btnActionCenter"
-        Me.CopyButton.Size = New System.Drawing.Size(275, 80)
-        Me.CopyButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.CopyButton.TabIndex = 12
-        Me.CopyButton.Text = "Action" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Center"
-        Me.CopyButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.CopyButton.TextColor = System.Drawing.Color.Black
+        Me.btnActionCenter.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnActionCenter.BackColor = System.Drawing.Color.Transparent
+        Me.btnActionCenter.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnActionCenter.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnActionCenter.Image = CType(resources.GetObject("btnActionCenter.Image"), System.Drawing.Image)
+        Me.btnActionCenter.ImageTextSpacing = 6
+        Me.btnActionCenter.Location = New System.Drawing.Point(25, 284)
+        Me.btnActionCenter.Name = "btnActionCenter"
+        Me.btnActionCenter.Size = New System.Drawing.Size(275, 80)
+        Me.btnActionCenter.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnActionCenter.TabIndex = 12
+        Me.btnActionCenter.Text = "Action" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Center"
+        Me.btnActionCenter.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnActionCenter.TextColor = System.Drawing.Color.Black
         '
-        'PasteButton
+        'btnSmartScreenFilter
         '
-        Me.PasteButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PasteButton.BackColor = System.Drawing.Color.Transparent
-        Me.PasteButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.PasteButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.PasteButton.Image = CType(resources.GetObject("btnSmartScreenFilter.Image"), System.Drawing.Image)
-        Me.PasteButton.ImageTextSpacing = 6
-        Me.PasteButton.Location = New System.Drawing.Point(321, 192)
-        Me.PasteButton.Name = "btnSmartScreenFilter"
-        Me.PasteButton.Size = New System.Drawing.Size(275, 80)
-        Me.PasteButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PasteButton.TabIndex = 11
-        Me.PasteButton.Text = "Smart Screen" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Filter"
-        Me.PasteButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.PasteButton.TextColor = System.Drawing.Color.Black
+        Me.btnSmartScreenFilter.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnSmartScreenFilter.BackColor = System.Drawing.Color.Transparent
+        Me.btnSmartScreenFilter.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnSmartScreenFilter.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnSmartScreenFilter.Image = CType(resources.GetObject("btnSmartScreenFilter.Image"), System.Drawing.Image)
+        Me.btnSmartScreenFilter.ImageTextSpacing = 6
+        Me.btnSmartScreenFilter.Location = New System.Drawing.Point(321, 192)
+        Me.btnSmartScreenFilter.Name = "btnSmartScreenFilter"
+        Me.btnSmartScreenFilter.Size = New System.Drawing.Size(275, 80)
+        Me.btnSmartScreenFilter.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnSmartScreenFilter.TabIndex = 11
+        Me.btnSmartScreenFilter.Text = "Smart Screen" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Filter"
+        Me.btnSmartScreenFilter.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnSmartScreenFilter.TextColor = System.Drawing.Color.Black
         '
-        'UndoButton
+        'btnUserManager
         '
-        Me.UndoButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.UndoButton.BackColor = System.Drawing.Color.Transparent
-        Me.UndoButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.UndoButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.UndoButton.Image = CType(resources.GetObject("btnUserManager.Image"), System.Drawing.Image)
-        Me.UndoButton.ImageTextSpacing = 6
-        Me.UndoButton.Location = New System.Drawing.Point(25, 192)
-        Me.UndoButton.Name = "btnUserManager"
-        Me.UndoButton.Size = New System.Drawing.Size(275, 80)
-        Me.UndoButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.UndoButton.TabIndex = 10
-        Me.UndoButton.Text = "User Account" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.UndoButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.UndoButton.TextColor = System.Drawing.Color.Black
+        Me.btnUserManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnUserManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnUserManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnUserManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnUserManager.Image = CType(resources.GetObject("btnUserManager.Image"), System.Drawing.Image)
+        Me.btnUserManager.ImageTextSpacing = 6
+        Me.btnUserManager.Location = New System.Drawing.Point(25, 192)
+        Me.btnUserManager.Name = "btnUserManager"
+        Me.btnUserManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnUserManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnUserManager.TabIndex = 10
+        Me.btnUserManager.Text = "User Account" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnUserManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnUserManager.TextColor = System.Drawing.Color.Black
         '
-        'RedoButton
+        'btnHungAppManager
         '
-        Me.RedoButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.RedoButton.BackColor = System.Drawing.Color.Transparent
-        Me.RedoButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.RedoButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.RedoButton.Image = CType(resources.GetObject("btnHungAppManager.Image"), System.Drawing.Image)
-        Me.RedoButton.ImageTextSpacing = 6
-        Me.RedoButton.Location = New System.Drawing.Point(321, 100)
-        Me.RedoButton.Name = "btnHungAppManager"
-        Me.RedoButton.Size = New System.Drawing.Size(275, 80)
-        Me.RedoButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.RedoButton.TabIndex = 9
-        Me.RedoButton.Text = "Hung Application" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.RedoButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.RedoButton.TextColor = System.Drawing.Color.Black
+        Me.btnHungAppManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnHungAppManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnHungAppManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnHungAppManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnHungAppManager.Image = CType(resources.GetObject("btnHungAppManager.Image"), System.Drawing.Image)
+        Me.btnHungAppManager.ImageTextSpacing = 6
+        Me.btnHungAppManager.Location = New System.Drawing.Point(321, 100)
+        Me.btnHungAppManager.Name = "btnHungAppManager"
+        Me.btnHungAppManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnHungAppManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnHungAppManager.TabIndex = 9
+        Me.btnHungAppManager.Text = "Hung Application" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnHungAppManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnHungAppManager.TextColor = System.Drawing.Color.Black
         '
-        'PreviewButton
+        'btnFavoritesManager
         '
-        Me.PreviewButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PreviewButton.BackColor = System.Drawing.Color.Transparent
-        Me.PreviewButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.PreviewButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.PreviewButton.Image = CType(resources.GetObject("btnFavoritesManager.Image"), System.Drawing.Image)
-        Me.PreviewButton.ImageTextSpacing = 6
-        Me.PreviewButton.Location = New System.Drawing.Point(25, 100)
-        Me.PreviewButton.Name = "btnFavoritesManager"
-        Me.PreviewButton.Size = New System.Drawing.Size(275, 80)
-        Me.PreviewButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PreviewButton.TabIndex = 8
-        Me.PreviewButton.Text = "Favorite" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.PreviewButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.PreviewButton.TextColor = System.Drawing.Color.Black
+        Me.btnFavoritesManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnFavoritesManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnFavoritesManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnFavoritesManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnFavoritesManager.Image = CType(resources.GetObject("btnFavoritesManager.Image"), System.Drawing.Image)
+        Me.btnFavoritesManager.ImageTextSpacing = 6
+        Me.btnFavoritesManager.Location = New System.Drawing.Point(25, 100)
+        Me.btnFavoritesManager.Name = "btnFavoritesManager"
+        Me.btnFavoritesManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnFavoritesManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnFavoritesManager.TabIndex = 8
+        Me.btnFavoritesManager.Text = "Favorite" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnFavoritesManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnFavoritesManager.TextColor = System.Drawing.Color.Black
         '
-        'PrintButton
+        'btnContextMenuManager
         '
-        Me.PrintButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PrintButton.BackColor = System.Drawing.Color.Transparent
-        Me.PrintButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.PrintButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.PrintButton.Image = CType(resources.GetObject("btnContextMenuManager.Image"), System.Drawing.Image)
-        Me.PrintButton.ImageTextSpacing = 6
-        Me.PrintButton.Location = New System.Drawing.Point(25, 8)
-        Me.PrintButton.Name = "btnContextMenuManager"
-        Me.PrintButton.Size = New System.Drawing.Size(275, 80)
-        Me.PrintButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PrintButton.TabIndex = 7
-        Me.PrintButton.Text = "Context Menu" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.PrintButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.PrintButton.TextColor = System.Drawing.Color.Black
+        Me.btnContextMenuManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnContextMenuManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnContextMenuManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnContextMenuManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnContextMenuManager.Image = CType(resources.GetObject("btnContextMenuManager.Image"), System.Drawing.Image)
+        Me.btnContextMenuManager.ImageTextSpacing = 6
+        Me.btnContextMenuManager.Location = New System.Drawing.Point(25, 8)
+        Me.btnContextMenuManager.Name = "btnContextMenuManager"
+        Me.btnContextMenuManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnContextMenuManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnContextMenuManager.TabIndex = 7
+        Me.btnContextMenuManager.Text = "Context Menu" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnContextMenuManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnContextMenuManager.TextColor = System.Drawing.Color.Black
         '
-        'ToolsTab
+        'tiSecurity
         '
-        Me.ToolsTab.AttachedControl = Me.LogTabPanel
-        Me.ToolsTab.CanCustomize = False
-        Me.ToolsTab.CloseButtonVisible = False
-        Me.ToolsTab.GlobalItem = False
-        Me.ToolsTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.ToolsTab.Name = "tiSecurity"
-        Me.ToolsTab.Stretch = True
-        Me.ToolsTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ToolsTab.Text = "Security Tasks"
-        Me.ToolsTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiSecurity.AttachedControl = Me.tcSecurity
+        Me.tiSecurity.CanCustomize = False
+        Me.tiSecurity.CloseButtonVisible = False
+        Me.tiSecurity.GlobalItem = False
+        Me.tiSecurity.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiSecurity.Name = "tiSecurity"
+        Me.tiSecurity.Stretch = True
+        Me.tiSecurity.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiSecurity.Text = "Security Tasks"
+        Me.tiSecurity.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'SettingsTabPanel
+        'tcAppTweaks
         '
-        Me.SettingsTabPanel.Controls.Add(Me.NextButton)
-        Me.SettingsTabPanel.Controls.Add(Me.BrowseButton)
-        Me.SettingsTabPanel.Controls.Add(Me.ConnectButton)
-        Me.SettingsTabPanel.Controls.Add(Me.DisconnectButton)
-        Me.SettingsTabPanel.Controls.Add(Me.HelpButton)
-        Me.SettingsTabPanel.Controls.Add(Me.AboutButton)
-        Me.SettingsTabPanel.Controls.Add(Me.UpdateButton)
-        Me.SettingsTabPanel.Controls.Add(Me.ImportButton2)
-        Me.SettingsTabPanel.Controls.Add(Me.ExportButton2)
-        Me.SettingsTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.SettingsTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.SettingsTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.SettingsTabPanel.Name = "tcAppTweaks"
-        Me.SettingsTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.SettingsTabPanel.TabIndex = 3
-        Me.SettingsTabPanel.TabItem = Me.LogTab
+        Me.tcAppTweaks.Controls.Add(Me.btnStartScreenTweaks2)
+        Me.tcAppTweaks.Controls.Add(Me.btniBlock)
+        Me.tcAppTweaks.Controls.Add(Me.btnServiceManager)
+        Me.tcAppTweaks.Controls.Add(Me.DisconnectButton)
+        Me.tcAppTweaks.Controls.Add(Me.btnOtherTweaks)
+        Me.tcAppTweaks.Controls.Add(Me.btnExplorerTweaker)
+        Me.tcAppTweaks.Controls.Add(Me.btnWallpaperChanger)
+        Me.tcAppTweaks.Controls.Add(Me.btnInternetExplorerTweaker)
+        Me.tcAppTweaks.Controls.Add(Me.btnSystemInfo)
+        Me.tcAppTweaks.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcAppTweaks.Location = New System.Drawing.Point(187, 0)
+        Me.tcAppTweaks.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcAppTweaks.Name = "tcAppTweaks"
+        Me.tcAppTweaks.Size = New System.Drawing.Size(637, 512)
+        Me.tcAppTweaks.TabIndex = 3
+        Me.tcAppTweaks.TabItem = Me.tiAppTweaks
         '
-        'NextButton
+        'btnStartScreenTweaks2
         '
-        Me.NextButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.NextButton.BackColor = System.Drawing.Color.Transparent
-        Me.NextButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.NextButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.NextButton.Image = CType(resources.GetObject("btnStartScreenTweaks2.Image"), System.Drawing.Image)
-        Me.NextButton.ImageTextSpacing = 6
-        Me.NextButton.Location = New System.Drawing.Point(321, 9)
-        Me.NextButton.Name = "btnStartScreenTweaks2"
-        Me.NextButton.Size = New System.Drawing.Size(275, 80)
-        Me.NextButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.NextButton.TabIndex = 16
-        Me.NextButton.Text = "Metro UI Style" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaks"
-        Me.NextButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.NextButton.TextColor = System.Drawing.Color.Black
+        Me.btnStartScreenTweaks2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnStartScreenTweaks2.BackColor = System.Drawing.Color.Transparent
+        Me.btnStartScreenTweaks2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnStartScreenTweaks2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnStartScreenTweaks2.Image = CType(resources.GetObject("btnStartScreenTweaks2.Image"), System.Drawing.Image)
+        Me.btnStartScreenTweaks2.ImageTextSpacing = 6
+        Me.btnStartScreenTweaks2.Location = New System.Drawing.Point(321, 9)
+        Me.btnStartScreenTweaks2.Name = "btnStartScreenTweaks2"
+        Me.btnStartScreenTweaks2.Size = New System.Drawing.Size(275, 80)
+        Me.btnStartScreenTweaks2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnStartScreenTweaks2.TabIndex = 16
+        Me.btnStartScreenTweaks2.Text = "Metro UI Style" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaks"
+        Me.btnStartScreenTweaks2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnStartScreenTweaks2.TextColor = System.Drawing.Color.Black
         '
-        'BrowseButton
+        'btniBlock
         '
-        Me.BrowseButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.BrowseButton.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.BrowseButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.BrowseButton.Image = CType(resources.GetObject("btniBlock.Image"), System.Drawing.Image)
-        Me.BrowseButton.ImageTextSpacing = 6
-        Me.BrowseButton.Location = New System.Drawing.Point(25, 377)
-        Me.BrowseButton.Name = "btniBlock"
-        Me.BrowseButton.Size = New System.Drawing.Size(275, 80)
-        Me.BrowseButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.BrowseButton.TabIndex = 15
-        Me.BrowseButton.Text = "Privacy & Security" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Insurance (iBlock)"
-        Me.BrowseButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.BrowseButton.TextColor = System.Drawing.Color.Black
+        Me.btniBlock.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btniBlock.BackColor = System.Drawing.Color.Transparent
+        Me.btniBlock.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btniBlock.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btniBlock.Image = CType(resources.GetObject("btniBlock.Image"), System.Drawing.Image)
+        Me.btniBlock.ImageTextSpacing = 6
+        Me.btniBlock.Location = New System.Drawing.Point(25, 377)
+        Me.btniBlock.Name = "btniBlock"
+        Me.btniBlock.Size = New System.Drawing.Size(275, 80)
+        Me.btniBlock.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btniBlock.TabIndex = 15
+        Me.btniBlock.Text = "Privacy & Security" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Insurance (iBlock)"
+        Me.btniBlock.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btniBlock.TextColor = System.Drawing.Color.Black
         '
-        'ConnectButton
+        'btnServiceManager
         '
-        Me.ConnectButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ConnectButton.BackColor = System.Drawing.Color.Transparent
-        Me.ConnectButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ConnectButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ConnectButton.Image = CType(resources.GetObject("btnServiceManager.Image"), System.Drawing.Image)
-        Me.ConnectButton.ImageTextSpacing = 6
-        Me.ConnectButton.Location = New System.Drawing.Point(321, 285)
-        Me.ConnectButton.Name = "btnServiceManager"
-        Me.ConnectButton.Size = New System.Drawing.Size(275, 80)
-        Me.ConnectButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ConnectButton.TabIndex = 14
-        Me.ConnectButton.Text = "Services" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ConnectButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ConnectButton.TextColor = System.Drawing.Color.Black
+        Me.btnServiceManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnServiceManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnServiceManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnServiceManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnServiceManager.Image = CType(resources.GetObject("btnServiceManager.Image"), System.Drawing.Image)
+        Me.btnServiceManager.ImageTextSpacing = 6
+        Me.btnServiceManager.Location = New System.Drawing.Point(321, 285)
+        Me.btnServiceManager.Name = "btnServiceManager"
+        Me.btnServiceManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnServiceManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnServiceManager.TabIndex = 14
+        Me.btnServiceManager.Text = "Services" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnServiceManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnServiceManager.TextColor = System.Drawing.Color.Black
         '
         'DisconnectButton
         '
@@ -764,118 +764,118 @@ Partial Class frmMain
         Me.DisconnectButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
         Me.DisconnectButton.TextColor = System.Drawing.Color.Black
         '
-        'HelpButton
+        'btnOtherTweaks
         '
-        Me.HelpButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.HelpButton.BackColor = System.Drawing.Color.Transparent
-        Me.HelpButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.HelpButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.HelpButton.Image = CType(resources.GetObject("btnOtherTweaks.Image"), System.Drawing.Image)
-        Me.HelpButton.ImageTextSpacing = 6
-        Me.HelpButton.Location = New System.Drawing.Point(321, 193)
-        Me.HelpButton.Name = "btnOtherTweaks"
-        Me.HelpButton.Size = New System.Drawing.Size(275, 80)
-        Me.HelpButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.HelpButton.TabIndex = 12
-        Me.HelpButton.Text = "Windows Features" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "& Lock Screen Tweaker"
-        Me.HelpButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.HelpButton.TextColor = System.Drawing.Color.Black
+        Me.btnOtherTweaks.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnOtherTweaks.BackColor = System.Drawing.Color.Transparent
+        Me.btnOtherTweaks.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnOtherTweaks.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnOtherTweaks.Image = CType(resources.GetObject("btnOtherTweaks.Image"), System.Drawing.Image)
+        Me.btnOtherTweaks.ImageTextSpacing = 6
+        Me.btnOtherTweaks.Location = New System.Drawing.Point(321, 193)
+        Me.btnOtherTweaks.Name = "btnOtherTweaks"
+        Me.btnOtherTweaks.Size = New System.Drawing.Size(275, 80)
+        Me.btnOtherTweaks.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnOtherTweaks.TabIndex = 12
+        Me.btnOtherTweaks.Text = "Windows Features" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "& Lock Screen Tweaker"
+        Me.btnOtherTweaks.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnOtherTweaks.TextColor = System.Drawing.Color.Black
         '
-        'AboutButton
+        'btnExplorerTweaker
         '
-        Me.AboutButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.AboutButton.BackColor = System.Drawing.Color.Transparent
-        Me.AboutButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.AboutButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.AboutButton.Image = CType(resources.GetObject("btnExplorerTweaker.Image"), System.Drawing.Image)
-        Me.AboutButton.ImageTextSpacing = 6
-        Me.AboutButton.Location = New System.Drawing.Point(25, 193)
-        Me.AboutButton.Name = "btnExplorerTweaker"
-        Me.AboutButton.Size = New System.Drawing.Size(275, 80)
-        Me.AboutButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.AboutButton.TabIndex = 11
-        Me.AboutButton.Text = "Windows Explorer" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaker"
-        Me.AboutButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.AboutButton.TextColor = System.Drawing.Color.Black
+        Me.btnExplorerTweaker.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnExplorerTweaker.BackColor = System.Drawing.Color.Transparent
+        Me.btnExplorerTweaker.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnExplorerTweaker.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnExplorerTweaker.Image = CType(resources.GetObject("btnExplorerTweaker.Image"), System.Drawing.Image)
+        Me.btnExplorerTweaker.ImageTextSpacing = 6
+        Me.btnExplorerTweaker.Location = New System.Drawing.Point(25, 193)
+        Me.btnExplorerTweaker.Name = "btnExplorerTweaker"
+        Me.btnExplorerTweaker.Size = New System.Drawing.Size(275, 80)
+        Me.btnExplorerTweaker.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnExplorerTweaker.TabIndex = 11
+        Me.btnExplorerTweaker.Text = "Windows Explorer" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaker"
+        Me.btnExplorerTweaker.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnExplorerTweaker.TextColor = System.Drawing.Color.Black
         '
-        'UpdateButton
+        'btnWallpaperChanger
         '
-        Me.UpdateButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.UpdateButton.BackColor = System.Drawing.Color.Transparent
-        Me.UpdateButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.UpdateButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.UpdateButton.Image = CType(resources.GetObject("btnWallpaperChanger.Image"), System.Drawing.Image)
-        Me.UpdateButton.ImageTextSpacing = 6
-        Me.UpdateButton.Location = New System.Drawing.Point(321, 101)
-        Me.UpdateButton.Name = "btnWallpaperChanger"
-        Me.UpdateButton.Size = New System.Drawing.Size(275, 80)
-        Me.UpdateButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.UpdateButton.TabIndex = 10
-        Me.UpdateButton.Text = "Wallpaper" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Changer"
-        Me.UpdateButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.UpdateButton.TextColor = System.Drawing.Color.Black
+        Me.btnWallpaperChanger.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnWallpaperChanger.BackColor = System.Drawing.Color.Transparent
+        Me.btnWallpaperChanger.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnWallpaperChanger.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnWallpaperChanger.Image = CType(resources.GetObject("btnWallpaperChanger.Image"), System.Drawing.Image)
+        Me.btnWallpaperChanger.ImageTextSpacing = 6
+        Me.btnWallpaperChanger.Location = New System.Drawing.Point(321, 101)
+        Me.btnWallpaperChanger.Name = "btnWallpaperChanger"
+        Me.btnWallpaperChanger.Size = New System.Drawing.Size(275, 80)
+        Me.btnWallpaperChanger.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnWallpaperChanger.TabIndex = 10
+        Me.btnWallpaperChanger.Text = "Wallpaper" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Changer"
+        Me.btnWallpaperChanger.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnWallpaperChanger.TextColor = System.Drawing.Color.Black
         '
-        'ImportButton2
+        'btnInternetExplorerTweaker
         '
-        Me.ImportButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ImportButton2.BackColor = System.Drawing.Color.Transparent
-        Me.ImportButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ImportButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ImportButton2.Image = CType(resources.GetObject("btnInternetExplorerTweaker.Image"), System.Drawing.Image)
-        Me.ImportButton2.ImageTextSpacing = 6
-        Me.ImportButton2.Location = New System.Drawing.Point(25, 101)
-        Me.ImportButton2.Name = "btnInternetExplorerTweaker"
-        Me.ImportButton2.Size = New System.Drawing.Size(275, 80)
-        Me.ImportButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ImportButton2.TabIndex = 9
-        Me.ImportButton2.Text = "Internet Explorer" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaker"
-        Me.ImportButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ImportButton2.TextColor = System.Drawing.Color.Black
+        Me.btnInternetExplorerTweaker.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnInternetExplorerTweaker.BackColor = System.Drawing.Color.Transparent
+        Me.btnInternetExplorerTweaker.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnInternetExplorerTweaker.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnInternetExplorerTweaker.Image = CType(resources.GetObject("btnInternetExplorerTweaker.Image"), System.Drawing.Image)
+        Me.btnInternetExplorerTweaker.ImageTextSpacing = 6
+        Me.btnInternetExplorerTweaker.Location = New System.Drawing.Point(25, 101)
+        Me.btnInternetExplorerTweaker.Name = "btnInternetExplorerTweaker"
+        Me.btnInternetExplorerTweaker.Size = New System.Drawing.Size(275, 80)
+        Me.btnInternetExplorerTweaker.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnInternetExplorerTweaker.TabIndex = 9
+        Me.btnInternetExplorerTweaker.Text = "Internet Explorer" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tweaker"
+        Me.btnInternetExplorerTweaker.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnInternetExplorerTweaker.TextColor = System.Drawing.Color.Black
         '
-        'ExportButton2
+        'btnSystemInfo
         '
-        Me.ExportButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ExportButton2.BackColor = System.Drawing.Color.Transparent
-        Me.ExportButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ExportButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ExportButton2.Image = CType(resources.GetObject("btnSystemInfo.Image"), System.Drawing.Image)
-        Me.ExportButton2.ImageTextSpacing = 6
-        Me.ExportButton2.Location = New System.Drawing.Point(25, 9)
-        Me.ExportButton2.Name = "btnSystemInfo"
-        Me.ExportButton2.Size = New System.Drawing.Size(275, 80)
-        Me.ExportButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ExportButton2.TabIndex = 8
-        Me.ExportButton2.Text = "System" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Information"
-        Me.ExportButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ExportButton2.TextColor = System.Drawing.Color.Black
+        Me.btnSystemInfo.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnSystemInfo.BackColor = System.Drawing.Color.Transparent
+        Me.btnSystemInfo.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnSystemInfo.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnSystemInfo.Image = CType(resources.GetObject("btnSystemInfo.Image"), System.Drawing.Image)
+        Me.btnSystemInfo.ImageTextSpacing = 6
+        Me.btnSystemInfo.Location = New System.Drawing.Point(25, 9)
+        Me.btnSystemInfo.Name = "btnSystemInfo"
+        Me.btnSystemInfo.Size = New System.Drawing.Size(275, 80)
+        Me.btnSystemInfo.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnSystemInfo.TabIndex = 8
+        Me.btnSystemInfo.Text = "System" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Information"
+        Me.btnSystemInfo.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnSystemInfo.TextColor = System.Drawing.Color.Black
         '
-        'LogTab
+        'tiAppTweaks
         '
-        Me.LogTab.AttachedControl = Me.SettingsTabPanel
-        Me.LogTab.CanCustomize = False
-        Me.LogTab.CloseButtonVisible = False
-        Me.LogTab.GlobalItem = False
-        Me.LogTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.LogTab.Name = "tiAppTweaks"
-        Me.LogTab.Stretch = True
-        Me.LogTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.LogTab.Text = "Windows 8 Tasks"
-        Me.LogTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiAppTweaks.AttachedControl = Me.tcAppTweaks
+        Me.tiAppTweaks.CanCustomize = False
+        Me.tiAppTweaks.CloseButtonVisible = False
+        Me.tiAppTweaks.GlobalItem = False
+        Me.tiAppTweaks.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiAppTweaks.Name = "tiAppTweaks"
+        Me.tiAppTweaks.Stretch = True
+        Me.tiAppTweaks.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiAppTweaks.Text = "Windows 8 Tasks"
+        Me.tiAppTweaks.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'HistoryTabPanel
+        'tcGameMode
         '
-        Me.HistoryTabPanel.Controls.Add(Me.ClearButton)
-        Me.HistoryTabPanel.Controls.Add(Me.RetryButton)
-        Me.HistoryTabPanel.Controls.Add(Me.StopButton2)
-        Me.HistoryTabPanel.Controls.Add(Me.StartButton)
-        Me.HistoryTabPanel.Controls.Add(Me.PauseButton)
-        Me.HistoryTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HistoryTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.HistoryTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.HistoryTabPanel.Name = "tcGameMode"
-        Me.HistoryTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.HistoryTabPanel.TabIndex = 6
-        Me.HistoryTabPanel.TabItem = Me.SettingsTab2
+        Me.tcGameMode.Controls.Add(Me.ClearButton)
+        Me.tcGameMode.Controls.Add(Me.RetryButton)
+        Me.tcGameMode.Controls.Add(Me.StopButton2)
+        Me.tcGameMode.Controls.Add(Me.StartButton)
+        Me.tcGameMode.Controls.Add(Me.btnGameMode)
+        Me.tcGameMode.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcGameMode.Location = New System.Drawing.Point(187, 0)
+        Me.tcGameMode.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcGameMode.Name = "tcGameMode"
+        Me.tcGameMode.Size = New System.Drawing.Size(637, 512)
+        Me.tcGameMode.TabIndex = 6
+        Me.tcGameMode.TabItem = Me.tiGameMode
         '
         'ClearButton
         '
@@ -945,208 +945,208 @@ Partial Class frmMain
         Me.StartButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
         Me.StartButton.TextColor = System.Drawing.Color.Black
         '
-        'PauseButton
+        'btnGameMode
         '
-        Me.PauseButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.PauseButton.BackColor = System.Drawing.Color.Transparent
-        Me.PauseButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.PauseButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.PauseButton.Image = CType(resources.GetObject("btnGameMode.Image"), System.Drawing.Image)
-        Me.PauseButton.ImageTextSpacing = 6
-        Me.PauseButton.Location = New System.Drawing.Point(25, 9)
-        Me.PauseButton.Name = "btnGameMode"
-        Me.PauseButton.Size = New System.Drawing.Size(275, 80)
-        Me.PauseButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.PauseButton.TabIndex = 0
-        Me.PauseButton.Text = "btnGameMode"
-        Me.PauseButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.PauseButton.TextColor = System.Drawing.Color.Black
+        Me.btnGameMode.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnGameMode.BackColor = System.Drawing.Color.Transparent
+        Me.btnGameMode.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnGameMode.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnGameMode.Image = CType(resources.GetObject("btnGameMode.Image"), System.Drawing.Image)
+        Me.btnGameMode.ImageTextSpacing = 6
+        Me.btnGameMode.Location = New System.Drawing.Point(25, 9)
+        Me.btnGameMode.Name = "btnGameMode"
+        Me.btnGameMode.Size = New System.Drawing.Size(275, 80)
+        Me.btnGameMode.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnGameMode.TabIndex = 0
+        Me.btnGameMode.Text = "btnGameMode"
+        Me.btnGameMode.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnGameMode.TextColor = System.Drawing.Color.Black
         '
-        'SettingsTab2
+        'tiGameMode
         '
-        Me.SettingsTab2.AttachedControl = Me.HistoryTabPanel
-        Me.SettingsTab2.CanCustomize = False
-        Me.SettingsTab2.CloseButtonVisible = False
-        Me.SettingsTab2.GlobalItem = False
-        Me.SettingsTab2.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.SettingsTab2.Name = "tiGameMode"
-        Me.SettingsTab2.Stretch = True
-        Me.SettingsTab2.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.SettingsTab2.Text = "tiGameMode"
-        Me.SettingsTab2.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiGameMode.AttachedControl = Me.tcGameMode
+        Me.tiGameMode.CanCustomize = False
+        Me.tiGameMode.CloseButtonVisible = False
+        Me.tiGameMode.GlobalItem = False
+        Me.tiGameMode.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiGameMode.Name = "tiGameMode"
+        Me.tiGameMode.Stretch = True
+        Me.tiGameMode.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiGameMode.Text = "tiGameMode"
+        Me.tiGameMode.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'GeneralTabPanel
+        'tcThumbnails
         '
-        Me.GeneralTabPanel.Controls.Add(Me.BrowseButton2)
-        Me.GeneralTabPanel.Controls.Add(Me.AddButton2)
-        Me.GeneralTabPanel.Controls.Add(Me.RemoveButton)
-        Me.GeneralTabPanel.Controls.Add(Me.ExportButton)
-        Me.GeneralTabPanel.Controls.Add(Me.ImportButton)
-        Me.GeneralTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GeneralTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.GeneralTabPanel.Name = "tcThumbnails"
-        Me.GeneralTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.GeneralTabPanel.TabIndex = 0
-        Me.GeneralTabPanel.TabItem = Me.HistoryTab
+        Me.tcThumbnails.Controls.Add(Me.btnThumbnailEditor)
+        Me.tcThumbnails.Controls.Add(Me.btnDriversUpdater)
+        Me.tcThumbnails.Controls.Add(Me.btnNetworkPortScanner)
+        Me.tcThumbnails.Controls.Add(Me.btnProgramUninstallerManager)
+        Me.tcThumbnails.Controls.Add(Me.btnWindowsFeaturesManager)
+        Me.tcThumbnails.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcThumbnails.Location = New System.Drawing.Point(187, 0)
+        Me.tcThumbnails.Name = "tcThumbnails"
+        Me.tcThumbnails.Size = New System.Drawing.Size(637, 512)
+        Me.tcThumbnails.TabIndex = 0
+        Me.tcThumbnails.TabItem = Me.tiThumbnails
         '
-        'BrowseButton2
+        'btnThumbnailEditor
         '
-        Me.BrowseButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.BrowseButton2.BackColor = System.Drawing.Color.Transparent
-        Me.BrowseButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.BrowseButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.BrowseButton2.Image = CType(resources.GetObject("btnThumbnailEditor.Image"), System.Drawing.Image)
-        Me.BrowseButton2.ImageTextSpacing = 6
-        Me.BrowseButton2.Location = New System.Drawing.Point(25, 193)
-        Me.BrowseButton2.Name = "btnThumbnailEditor"
-        Me.BrowseButton2.Size = New System.Drawing.Size(275, 80)
-        Me.BrowseButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.BrowseButton2.TabIndex = 9
-        Me.BrowseButton2.Text = "App Shortcut" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Thumbnails Editor"
-        Me.BrowseButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.BrowseButton2.TextColor = System.Drawing.Color.Black
+        Me.btnThumbnailEditor.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnThumbnailEditor.BackColor = System.Drawing.Color.Transparent
+        Me.btnThumbnailEditor.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnThumbnailEditor.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnThumbnailEditor.Image = CType(resources.GetObject("btnThumbnailEditor.Image"), System.Drawing.Image)
+        Me.btnThumbnailEditor.ImageTextSpacing = 6
+        Me.btnThumbnailEditor.Location = New System.Drawing.Point(25, 193)
+        Me.btnThumbnailEditor.Name = "btnThumbnailEditor"
+        Me.btnThumbnailEditor.Size = New System.Drawing.Size(275, 80)
+        Me.btnThumbnailEditor.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnThumbnailEditor.TabIndex = 9
+        Me.btnThumbnailEditor.Text = "App Shortcut" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Thumbnails Editor"
+        Me.btnThumbnailEditor.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnThumbnailEditor.TextColor = System.Drawing.Color.Black
         '
-        'AddButton2
+        'btnDriversUpdater
         '
-        Me.AddButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.AddButton2.BackColor = System.Drawing.Color.Transparent
-        Me.AddButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.AddButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.AddButton2.Image = CType(resources.GetObject("btnDriversUpdater.Image"), System.Drawing.Image)
-        Me.AddButton2.ImageTextSpacing = 6
-        Me.AddButton2.Location = New System.Drawing.Point(321, 101)
-        Me.AddButton2.Name = "btnDriversUpdater"
-        Me.AddButton2.Size = New System.Drawing.Size(275, 80)
-        Me.AddButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.AddButton2.TabIndex = 8
-        Me.AddButton2.Text = "Local & Online" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Drivers Updater"
-        Me.AddButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.AddButton2.TextColor = System.Drawing.Color.Black
+        Me.btnDriversUpdater.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnDriversUpdater.BackColor = System.Drawing.Color.Transparent
+        Me.btnDriversUpdater.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnDriversUpdater.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnDriversUpdater.Image = CType(resources.GetObject("btnDriversUpdater.Image"), System.Drawing.Image)
+        Me.btnDriversUpdater.ImageTextSpacing = 6
+        Me.btnDriversUpdater.Location = New System.Drawing.Point(321, 101)
+        Me.btnDriversUpdater.Name = "btnDriversUpdater"
+        Me.btnDriversUpdater.Size = New System.Drawing.Size(275, 80)
+        Me.btnDriversUpdater.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnDriversUpdater.TabIndex = 8
+        Me.btnDriversUpdater.Text = "Local & Online" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Drivers Updater"
+        Me.btnDriversUpdater.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnDriversUpdater.TextColor = System.Drawing.Color.Black
         '
-        'RemoveButton
+        'btnNetworkPortScanner
         '
-        Me.RemoveButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.RemoveButton.BackColor = System.Drawing.Color.Transparent
-        Me.RemoveButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.RemoveButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.RemoveButton.Image = CType(resources.GetObject("btnNetworkPortScanner.Image"), System.Drawing.Image)
-        Me.RemoveButton.ImageTextSpacing = 6
-        Me.RemoveButton.Location = New System.Drawing.Point(25, 101)
-        Me.RemoveButton.Name = "btnNetworkPortScanner"
-        Me.RemoveButton.Size = New System.Drawing.Size(275, 80)
-        Me.RemoveButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.RemoveButton.TabIndex = 7
-        Me.RemoveButton.Text = "Network Port" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Scanner"
-        Me.RemoveButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.RemoveButton.TextColor = System.Drawing.Color.Black
+        Me.btnNetworkPortScanner.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnNetworkPortScanner.BackColor = System.Drawing.Color.Transparent
+        Me.btnNetworkPortScanner.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnNetworkPortScanner.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnNetworkPortScanner.Image = CType(resources.GetObject("btnNetworkPortScanner.Image"), System.Drawing.Image)
+        Me.btnNetworkPortScanner.ImageTextSpacing = 6
+        Me.btnNetworkPortScanner.Location = New System.Drawing.Point(25, 101)
+        Me.btnNetworkPortScanner.Name = "btnNetworkPortScanner"
+        Me.btnNetworkPortScanner.Size = New System.Drawing.Size(275, 80)
+        Me.btnNetworkPortScanner.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnNetworkPortScanner.TabIndex = 7
+        Me.btnNetworkPortScanner.Text = "Network Port" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Scanner"
+        Me.btnNetworkPortScanner.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnNetworkPortScanner.TextColor = System.Drawing.Color.Black
         '
-        'ExportButton
+        'btnProgramUninstallerManager
         '
-        Me.ExportButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ExportButton.BackColor = System.Drawing.Color.Transparent
-        Me.ExportButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ExportButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ExportButton.Image = CType(resources.GetObject("btnProgramUninstallerManager.Image"), System.Drawing.Image)
-        Me.ExportButton.ImageTextSpacing = 6
-        Me.ExportButton.Location = New System.Drawing.Point(321, 9)
-        Me.ExportButton.Name = "btnProgramUninstallerManager"
-        Me.ExportButton.Size = New System.Drawing.Size(275, 80)
-        Me.ExportButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ExportButton.TabIndex = 6
-        Me.ExportButton.Text = "Software" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Uninstaller"
-        Me.ExportButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ExportButton.TextColor = System.Drawing.Color.Black
+        Me.btnProgramUninstallerManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnProgramUninstallerManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnProgramUninstallerManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnProgramUninstallerManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnProgramUninstallerManager.Image = CType(resources.GetObject("btnProgramUninstallerManager.Image"), System.Drawing.Image)
+        Me.btnProgramUninstallerManager.ImageTextSpacing = 6
+        Me.btnProgramUninstallerManager.Location = New System.Drawing.Point(321, 9)
+        Me.btnProgramUninstallerManager.Name = "btnProgramUninstallerManager"
+        Me.btnProgramUninstallerManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnProgramUninstallerManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnProgramUninstallerManager.TabIndex = 6
+        Me.btnProgramUninstallerManager.Text = "Software" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Uninstaller"
+        Me.btnProgramUninstallerManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnProgramUninstallerManager.TextColor = System.Drawing.Color.Black
         '
-        'ImportButton
+        'btnWindowsFeaturesManager
         '
-        Me.ImportButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ImportButton.BackColor = System.Drawing.Color.Transparent
-        Me.ImportButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ImportButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ImportButton.Image = CType(resources.GetObject("btnWindowsFeaturesManager.Image"), System.Drawing.Image)
-        Me.ImportButton.ImageTextSpacing = 6
-        Me.ImportButton.Location = New System.Drawing.Point(25, 9)
-        Me.ImportButton.Name = "btnWindowsFeaturesManager"
-        Me.ImportButton.Size = New System.Drawing.Size(275, 80)
-        Me.ImportButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ImportButton.TabIndex = 5
-        Me.ImportButton.Text = "Windows Features" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ImportButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ImportButton.TextColor = System.Drawing.Color.Black
+        Me.btnWindowsFeaturesManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnWindowsFeaturesManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnWindowsFeaturesManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnWindowsFeaturesManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnWindowsFeaturesManager.Image = CType(resources.GetObject("btnWindowsFeaturesManager.Image"), System.Drawing.Image)
+        Me.btnWindowsFeaturesManager.ImageTextSpacing = 6
+        Me.btnWindowsFeaturesManager.Location = New System.Drawing.Point(25, 9)
+        Me.btnWindowsFeaturesManager.Name = "btnWindowsFeaturesManager"
+        Me.btnWindowsFeaturesManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnWindowsFeaturesManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnWindowsFeaturesManager.TabIndex = 5
+        Me.btnWindowsFeaturesManager.Text = "Windows Features" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnWindowsFeaturesManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnWindowsFeaturesManager.TextColor = System.Drawing.Color.Black
         '
-        'HistoryTab
+        'tiThumbnails
         '
-        Me.HistoryTab.AttachedControl = Me.GeneralTabPanel
-        Me.HistoryTab.GlobalItem = False
-        Me.HistoryTab.Name = "tiThumbnails"
-        Me.HistoryTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold)
-        Me.HistoryTab.Text = "Utilities"
+        Me.tiThumbnails.AttachedControl = Me.tcThumbnails
+        Me.tiThumbnails.GlobalItem = False
+        Me.tiThumbnails.Name = "tiThumbnails"
+        Me.tiThumbnails.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.tiThumbnails.Text = "Utilities"
         '
-        'SettingsTabPanel2
+        'tcHome
         '
-        Me.SettingsTabPanel2.Controls.Add(Me.ResetButton2)
-        Me.SettingsTabPanel2.Controls.Add(Me.StartButton2)
-        Me.SettingsTabPanel2.Controls.Add(Me.StopButton)
-        Me.SettingsTabPanel2.Controls.Add(Me.RefreshButton)
-        Me.SettingsTabPanel2.Controls.Add(Me.ExitButton)
-        Me.SettingsTabPanel2.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.SettingsTabPanel2.Location = New System.Drawing.Point(187, 0)
-        Me.SettingsTabPanel2.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.SettingsTabPanel2.Name = "tcHome"
-        Me.SettingsTabPanel2.Size = New System.Drawing.Size(637, 512)
-        Me.SettingsTabPanel2.TabIndex = 5
-        Me.SettingsTabPanel2.TabItem = Me.MainTab
+        Me.tcHome.Controls.Add(Me.btnHostsEditor)
+        Me.tcHome.Controls.Add(Me.btnContextMenuEditor)
+        Me.tcHome.Controls.Add(Me.btnJunkRemover)
+        Me.tcHome.Controls.Add(Me.RefreshButton)
+        Me.tcHome.Controls.Add(Me.btnPowerManagement)
+        Me.tcHome.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcHome.Location = New System.Drawing.Point(187, 0)
+        Me.tcHome.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcHome.Name = "tcHome"
+        Me.tcHome.Size = New System.Drawing.Size(637, 512)
+        Me.tcHome.TabIndex = 5
+        Me.tcHome.TabItem = Me.tiHome
         '
-        'ResetButton2
+        'btnHostsEditor
         '
-        Me.ResetButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ResetButton2.BackColor = System.Drawing.Color.Transparent
-        Me.ResetButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ResetButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ResetButton2.Image = CType(resources.GetObject("btnHostsEditor.Image"), System.Drawing.Image)
-        Me.ResetButton2.ImageTextSpacing = 6
-        Me.ResetButton2.Location = New System.Drawing.Point(25, 193)
-        Me.ResetButton2.Name = "btnHostsEditor"
-        Me.ResetButton2.Size = New System.Drawing.Size(275, 80)
-        Me.ResetButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ResetButton2.TabIndex = 9
-        Me.ResetButton2.Text = "Windows Registry" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ResetButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ResetButton2.TextColor = System.Drawing.Color.Black
+        Me.btnHostsEditor.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnHostsEditor.BackColor = System.Drawing.Color.Transparent
+        Me.btnHostsEditor.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnHostsEditor.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnHostsEditor.Image = CType(resources.GetObject("btnHostsEditor.Image"), System.Drawing.Image)
+        Me.btnHostsEditor.ImageTextSpacing = 6
+        Me.btnHostsEditor.Location = New System.Drawing.Point(25, 193)
+        Me.btnHostsEditor.Name = "btnHostsEditor"
+        Me.btnHostsEditor.Size = New System.Drawing.Size(275, 80)
+        Me.btnHostsEditor.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnHostsEditor.TabIndex = 9
+        Me.btnHostsEditor.Text = "Windows Registry" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnHostsEditor.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnHostsEditor.TextColor = System.Drawing.Color.Black
         '
-        'StartButton2
+        'btnContextMenuEditor
         '
-        Me.StartButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.StartButton2.BackColor = System.Drawing.Color.Transparent
-        Me.StartButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.StartButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.StartButton2.Image = CType(resources.GetObject("btnContextMenuEditor.Image"), System.Drawing.Image)
-        Me.StartButton2.ImageTextSpacing = 6
-        Me.StartButton2.Location = New System.Drawing.Point(321, 101)
-        Me.StartButton2.Name = "btnContextMenuEditor"
-        Me.StartButton2.Size = New System.Drawing.Size(275, 80)
-        Me.StartButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.StartButton2.TabIndex = 8
-        Me.StartButton2.Text = "Shell" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Extensions "
-        Me.StartButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.StartButton2.TextColor = System.Drawing.Color.Black
+        Me.btnContextMenuEditor.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnContextMenuEditor.BackColor = System.Drawing.Color.Transparent
+        Me.btnContextMenuEditor.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnContextMenuEditor.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnContextMenuEditor.Image = CType(resources.GetObject("btnContextMenuEditor.Image"), System.Drawing.Image)
+        Me.btnContextMenuEditor.ImageTextSpacing = 6
+        Me.btnContextMenuEditor.Location = New System.Drawing.Point(321, 101)
+        Me.btnContextMenuEditor.Name = "btnContextMenuEditor"
+        Me.btnContextMenuEditor.Size = New System.Drawing.Size(275, 80)
+        Me.btnContextMenuEditor.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnContextMenuEditor.TabIndex = 8
+        Me.btnContextMenuEditor.Text = "Shell" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Extensions "
+        Me.btnContextMenuEditor.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnContextMenuEditor.TextColor = System.Drawing.Color.Black
         '
-        'StopButton
+        'btnJunkRemover
         '
-        Me.StopButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.StopButton.BackColor = System.Drawing.Color.Transparent
-        Me.StopButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.StopButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.StopButton.Image = CType(resources.GetObject("btnJunkRemover.Image"), System.Drawing.Image)
-        Me.StopButton.ImageTextSpacing = 6
-        Me.StopButton.Location = New System.Drawing.Point(25, 101)
-        Me.StopButton.Name = "btnJunkRemover"
-        Me.StopButton.Size = New System.Drawing.Size(275, 80)
-        Me.StopButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.StopButton.TabIndex = 7
-        Me.StopButton.Text = "Auto Junk" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Remover"
-        Me.StopButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.StopButton.TextColor = System.Drawing.Color.Black
+        Me.btnJunkRemover.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnJunkRemover.BackColor = System.Drawing.Color.Transparent
+        Me.btnJunkRemover.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnJunkRemover.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnJunkRemover.Image = CType(resources.GetObject("btnJunkRemover.Image"), System.Drawing.Image)
+        Me.btnJunkRemover.ImageTextSpacing = 6
+        Me.btnJunkRemover.Location = New System.Drawing.Point(25, 101)
+        Me.btnJunkRemover.Name = "btnJunkRemover"
+        Me.btnJunkRemover.Size = New System.Drawing.Size(275, 80)
+        Me.btnJunkRemover.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnJunkRemover.TabIndex = 7
+        Me.btnJunkRemover.Text = "Auto Junk" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Remover"
+        Me.btnJunkRemover.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnJunkRemover.TextColor = System.Drawing.Color.Black
         '
         'RefreshButton
         '
@@ -1165,202 +1165,202 @@ Partial Class frmMain
         Me.RefreshButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
         Me.RefreshButton.TextColor = System.Drawing.Color.Black
         '
-        'ExitButton
+        'btnPowerManagement
         '
-        Me.ExitButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ExitButton.BackColor = System.Drawing.Color.Transparent
-        Me.ExitButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ExitButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ExitButton.Image = CType(resources.GetObject("btnPowerManagement.Image"), System.Drawing.Image)
-        Me.ExitButton.ImageTextSpacing = 6
-        Me.ExitButton.Location = New System.Drawing.Point(25, 9)
-        Me.ExitButton.Name = "btnPowerManagement"
-        Me.ExitButton.Size = New System.Drawing.Size(275, 80)
-        Me.ExitButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ExitButton.TabIndex = 5
-        Me.ExitButton.Text = "System Power" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ExitButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ExitButton.TextColor = System.Drawing.Color.Black
+        Me.btnPowerManagement.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnPowerManagement.BackColor = System.Drawing.Color.Transparent
+        Me.btnPowerManagement.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnPowerManagement.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnPowerManagement.Image = CType(resources.GetObject("btnPowerManagement.Image"), System.Drawing.Image)
+        Me.btnPowerManagement.ImageTextSpacing = 6
+        Me.btnPowerManagement.Location = New System.Drawing.Point(25, 9)
+        Me.btnPowerManagement.Name = "btnPowerManagement"
+        Me.btnPowerManagement.Size = New System.Drawing.Size(275, 80)
+        Me.btnPowerManagement.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnPowerManagement.TabIndex = 5
+        Me.btnPowerManagement.Text = "System Power" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnPowerManagement.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnPowerManagement.TextColor = System.Drawing.Color.Black
         '
-        'MainTab
+        'tiHome
         '
-        Me.MainTab.AttachedControl = Me.SettingsTabPanel2
-        Me.MainTab.CanCustomize = False
-        Me.MainTab.CloseButtonVisible = False
-        Me.MainTab.GlobalItem = False
-        Me.MainTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.MainTab.Name = "tiHome"
-        Me.MainTab.Stretch = True
-        Me.MainTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.MainTab.Text = "System Configuration"
-        Me.MainTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiHome.AttachedControl = Me.tcHome
+        Me.tiHome.CanCustomize = False
+        Me.tiHome.CloseButtonVisible = False
+        Me.tiHome.GlobalItem = False
+        Me.tiHome.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiHome.Name = "tiHome"
+        Me.tiHome.Stretch = True
+        Me.tiHome.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiHome.Text = "System Configuration"
+        Me.tiHome.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'MainTabPanel2
+        'tcFirstTab
         '
-        Me.MainTabPanel2.Controls.Add(Me.SaveButton)
-        Me.MainTabPanel2.Controls.Add(Me.CancelButton2)
-        Me.MainTabPanel2.Controls.Add(Me.ApplyButton)
-        Me.MainTabPanel2.Controls.Add(Me.ResetButton)
-        Me.MainTabPanel2.Controls.Add(Me.DeleteButton)
-        Me.MainTabPanel2.Controls.Add(Me.EditButton)
-        Me.MainTabPanel2.Controls.Add(Me.AddButton)
-        Me.MainTabPanel2.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainTabPanel2.Location = New System.Drawing.Point(187, 0)
-        Me.MainTabPanel2.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.MainTabPanel2.Name = "tcFirstTab"
-        Me.MainTabPanel2.Size = New System.Drawing.Size(637, 512)
-        Me.MainTabPanel2.TabIndex = 4
-        Me.MainTabPanel2.TabItem = Me.SettingsTab
+        Me.tcFirstTab.Controls.Add(Me.btnUninstallerManager)
+        Me.tcFirstTab.Controls.Add(Me.btnLibraryManager)
+        Me.tcFirstTab.Controls.Add(Me.btnhWidgetsManager)
+        Me.tcFirstTab.Controls.Add(Me.btnConsoleScripting)
+        Me.tcFirstTab.Controls.Add(Me.btnBingWallpaper)
+        Me.tcFirstTab.Controls.Add(Me.btnAppDependencies)
+        Me.tcFirstTab.Controls.Add(Me.btnMassDesktopLauncher)
+        Me.tcFirstTab.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcFirstTab.Location = New System.Drawing.Point(187, 0)
+        Me.tcFirstTab.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcFirstTab.Name = "tcFirstTab"
+        Me.tcFirstTab.Size = New System.Drawing.Size(637, 512)
+        Me.tcFirstTab.TabIndex = 4
+        Me.tcFirstTab.TabItem = Me.tiFirstTab
         '
-        'SaveButton
+        'btnUninstallerManager
         '
-        Me.SaveButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.SaveButton.BackColor = System.Drawing.Color.Transparent
-        Me.SaveButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.SaveButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.SaveButton.Image = CType(resources.GetObject("btnUninstallerManager.Image"), System.Drawing.Image)
-        Me.SaveButton.ImageTextSpacing = 6
-        Me.SaveButton.Location = New System.Drawing.Point(322, 193)
-        Me.SaveButton.Name = "btnUninstallerManager"
-        Me.SaveButton.Size = New System.Drawing.Size(275, 80)
-        Me.SaveButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.SaveButton.TabIndex = 12
-        Me.SaveButton.Text = "Software Uninstaller" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.SaveButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.SaveButton.TextColor = System.Drawing.Color.Black
+        Me.btnUninstallerManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnUninstallerManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnUninstallerManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnUninstallerManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnUninstallerManager.Image = CType(resources.GetObject("btnUninstallerManager.Image"), System.Drawing.Image)
+        Me.btnUninstallerManager.ImageTextSpacing = 6
+        Me.btnUninstallerManager.Location = New System.Drawing.Point(322, 193)
+        Me.btnUninstallerManager.Name = "btnUninstallerManager"
+        Me.btnUninstallerManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnUninstallerManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnUninstallerManager.TabIndex = 12
+        Me.btnUninstallerManager.Text = "Software Uninstaller" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnUninstallerManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnUninstallerManager.TextColor = System.Drawing.Color.Black
         '
-        'CancelButton2
+        'btnLibraryManager
         '
-        Me.CancelButton2.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.CancelButton2.BackColor = System.Drawing.Color.Transparent
-        Me.CancelButton2.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.CancelButton2.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.CancelButton2.Image = CType(resources.GetObject("btnLibraryManager.Image"), System.Drawing.Image)
-        Me.CancelButton2.ImageTextSpacing = 6
-        Me.CancelButton2.Location = New System.Drawing.Point(322, 101)
-        Me.CancelButton2.Name = "btnLibraryManager"
-        Me.CancelButton2.Size = New System.Drawing.Size(275, 80)
-        Me.CancelButton2.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.CancelButton2.TabIndex = 10
-        Me.CancelButton2.Text = "Windows Library" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.CancelButton2.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.CancelButton2.TextColor = System.Drawing.Color.Black
+        Me.btnLibraryManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnLibraryManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnLibraryManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnLibraryManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnLibraryManager.Image = CType(resources.GetObject("btnLibraryManager.Image"), System.Drawing.Image)
+        Me.btnLibraryManager.ImageTextSpacing = 6
+        Me.btnLibraryManager.Location = New System.Drawing.Point(322, 101)
+        Me.btnLibraryManager.Name = "btnLibraryManager"
+        Me.btnLibraryManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnLibraryManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnLibraryManager.TabIndex = 10
+        Me.btnLibraryManager.Text = "Windows Library" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnLibraryManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnLibraryManager.TextColor = System.Drawing.Color.Black
         '
-        'ApplyButton
+        'btnhWidgetsManager
         '
-        Me.ApplyButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ApplyButton.BackColor = System.Drawing.Color.Transparent
-        Me.ApplyButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ApplyButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ApplyButton.Image = CType(resources.GetObject("btnhWidgetsManager.Image"), System.Drawing.Image)
-        Me.ApplyButton.ImageTextSpacing = 6
-        Me.ApplyButton.Location = New System.Drawing.Point(322, 9)
-        Me.ApplyButton.Name = "btnhWidgetsManager"
-        Me.ApplyButton.Size = New System.Drawing.Size(275, 80)
-        Me.ApplyButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ApplyButton.TabIndex = 8
-        Me.ApplyButton.Text = "Desktop Widegts" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.ApplyButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ApplyButton.TextColor = System.Drawing.Color.Black
+        Me.btnhWidgetsManager.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnhWidgetsManager.BackColor = System.Drawing.Color.Transparent
+        Me.btnhWidgetsManager.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnhWidgetsManager.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnhWidgetsManager.Image = CType(resources.GetObject("btnhWidgetsManager.Image"), System.Drawing.Image)
+        Me.btnhWidgetsManager.ImageTextSpacing = 6
+        Me.btnhWidgetsManager.Location = New System.Drawing.Point(322, 9)
+        Me.btnhWidgetsManager.Name = "btnhWidgetsManager"
+        Me.btnhWidgetsManager.Size = New System.Drawing.Size(275, 80)
+        Me.btnhWidgetsManager.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnhWidgetsManager.TabIndex = 8
+        Me.btnhWidgetsManager.Text = "Desktop Widegts" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnhWidgetsManager.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnhWidgetsManager.TextColor = System.Drawing.Color.Black
         '
-        'ResetButton
+        'btnConsoleScripting
         '
-        Me.ResetButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.ResetButton.BackColor = System.Drawing.Color.Transparent
-        Me.ResetButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.ResetButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.ResetButton.Image = CType(resources.GetObject("btnConsoleScripting.Image"), System.Drawing.Image)
-        Me.ResetButton.ImageTextSpacing = 6
-        Me.ResetButton.Location = New System.Drawing.Point(26, 285)
-        Me.ResetButton.Name = "btnConsoleScripting"
-        Me.ResetButton.Size = New System.Drawing.Size(275, 80)
-        Me.ResetButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.ResetButton.TabIndex = 13
-        Me.ResetButton.Text = "Console Command" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Custom Scripts"
-        Me.ResetButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.ResetButton.TextColor = System.Drawing.Color.Black
+        Me.btnConsoleScripting.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnConsoleScripting.BackColor = System.Drawing.Color.Transparent
+        Me.btnConsoleScripting.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnConsoleScripting.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnConsoleScripting.Image = CType(resources.GetObject("btnConsoleScripting.Image"), System.Drawing.Image)
+        Me.btnConsoleScripting.ImageTextSpacing = 6
+        Me.btnConsoleScripting.Location = New System.Drawing.Point(26, 285)
+        Me.btnConsoleScripting.Name = "btnConsoleScripting"
+        Me.btnConsoleScripting.Size = New System.Drawing.Size(275, 80)
+        Me.btnConsoleScripting.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnConsoleScripting.TabIndex = 13
+        Me.btnConsoleScripting.Text = "Console Command" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Custom Scripts"
+        Me.btnConsoleScripting.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnConsoleScripting.TextColor = System.Drawing.Color.Black
         '
-        'DeleteButton
+        'btnBingWallpaper
         '
-        Me.DeleteButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.DeleteButton.BackColor = System.Drawing.Color.Transparent
-        Me.DeleteButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.DeleteButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.DeleteButton.Image = CType(resources.GetObject("btnBingWallpaper.Image"), System.Drawing.Image)
-        Me.DeleteButton.ImageTextSpacing = 6
-        Me.DeleteButton.Location = New System.Drawing.Point(26, 193)
-        Me.DeleteButton.Name = "btnBingWallpaper"
-        Me.DeleteButton.Size = New System.Drawing.Size(275, 80)
-        Me.DeleteButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.DeleteButton.TabIndex = 11
-        Me.DeleteButton.Text = "Bing Wallpaper" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
-        Me.DeleteButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.DeleteButton.TextColor = System.Drawing.Color.Black
+        Me.btnBingWallpaper.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnBingWallpaper.BackColor = System.Drawing.Color.Transparent
+        Me.btnBingWallpaper.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnBingWallpaper.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnBingWallpaper.Image = CType(resources.GetObject("btnBingWallpaper.Image"), System.Drawing.Image)
+        Me.btnBingWallpaper.ImageTextSpacing = 6
+        Me.btnBingWallpaper.Location = New System.Drawing.Point(26, 193)
+        Me.btnBingWallpaper.Name = "btnBingWallpaper"
+        Me.btnBingWallpaper.Size = New System.Drawing.Size(275, 80)
+        Me.btnBingWallpaper.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnBingWallpaper.TabIndex = 11
+        Me.btnBingWallpaper.Text = "Bing Wallpaper" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Manager"
+        Me.btnBingWallpaper.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnBingWallpaper.TextColor = System.Drawing.Color.Black
         '
-        'EditButton
+        'btnAppDependencies
         '
-        Me.EditButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.EditButton.BackColor = System.Drawing.Color.Transparent
-        Me.EditButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.EditButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.EditButton.Image = CType(resources.GetObject("btnAppDependencies.Image"), System.Drawing.Image)
-        Me.EditButton.ImageTextSpacing = 6
-        Me.EditButton.Location = New System.Drawing.Point(26, 101)
-        Me.EditButton.Name = "btnAppDependencies"
-        Me.EditButton.Size = New System.Drawing.Size(275, 80)
-        Me.EditButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.EditButton.TabIndex = 9
-        Me.EditButton.Text = "Software" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Dependencies"
-        Me.EditButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.EditButton.TextColor = System.Drawing.Color.Black
+        Me.btnAppDependencies.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnAppDependencies.BackColor = System.Drawing.Color.Transparent
+        Me.btnAppDependencies.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnAppDependencies.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnAppDependencies.Image = CType(resources.GetObject("btnAppDependencies.Image"), System.Drawing.Image)
+        Me.btnAppDependencies.ImageTextSpacing = 6
+        Me.btnAppDependencies.Location = New System.Drawing.Point(26, 101)
+        Me.btnAppDependencies.Name = "btnAppDependencies"
+        Me.btnAppDependencies.Size = New System.Drawing.Size(275, 80)
+        Me.btnAppDependencies.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnAppDependencies.TabIndex = 9
+        Me.btnAppDependencies.Text = "Software" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Dependencies"
+        Me.btnAppDependencies.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnAppDependencies.TextColor = System.Drawing.Color.Black
         '
-        'AddButton
+        'btnMassDesktopLauncher
         '
-        Me.AddButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
-        Me.AddButton.BackColor = System.Drawing.Color.Transparent
-        Me.AddButton.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
-        Me.AddButton.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.AddButton.Image = CType(resources.GetObject("btnMassDesktopLauncher.Image"), System.Drawing.Image)
-        Me.AddButton.ImageTextSpacing = 6
-        Me.AddButton.Location = New System.Drawing.Point(26, 9)
-        Me.AddButton.Name = "btnMassDesktopLauncher"
-        Me.AddButton.Size = New System.Drawing.Size(275, 80)
-        Me.AddButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.AddButton.TabIndex = 7
-        Me.AddButton.Text = "Mass Taskbar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Launcher"
-        Me.AddButton.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
-        Me.AddButton.TextColor = System.Drawing.Color.Black
+        Me.btnMassDesktopLauncher.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.btnMassDesktopLauncher.BackColor = System.Drawing.Color.Transparent
+        Me.btnMassDesktopLauncher.ColorTable = DevComponents.DotNetBar.eButtonColor.Blue
+        Me.btnMassDesktopLauncher.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnMassDesktopLauncher.Image = CType(resources.GetObject("btnMassDesktopLauncher.Image"), System.Drawing.Image)
+        Me.btnMassDesktopLauncher.ImageTextSpacing = 6
+        Me.btnMassDesktopLauncher.Location = New System.Drawing.Point(26, 9)
+        Me.btnMassDesktopLauncher.Name = "btnMassDesktopLauncher"
+        Me.btnMassDesktopLauncher.Size = New System.Drawing.Size(275, 80)
+        Me.btnMassDesktopLauncher.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
+        Me.btnMassDesktopLauncher.TabIndex = 7
+        Me.btnMassDesktopLauncher.Text = "Mass Taskbar" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Launcher"
+        Me.btnMassDesktopLauncher.TextAlignment = DevComponents.DotNetBar.eButtonTextAlignment.Left
+        Me.btnMassDesktopLauncher.TextColor = System.Drawing.Color.Black
         '
-        'SettingsTab
+        'tiFirstTab
         '
-        Me.SettingsTab.AttachedControl = Me.MainTabPanel2
-        Me.SettingsTab.CanCustomize = False
-        Me.SettingsTab.CloseButtonVisible = False
-        Me.SettingsTab.GlobalItem = False
-        Me.SettingsTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
-        Me.SettingsTab.Name = "tiFirstTab"
-        Me.SettingsTab.Stretch = True
-        Me.SettingsTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.SettingsTab.Text = "Tweaking Tools"
-        Me.SettingsTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
+        Me.tiFirstTab.AttachedControl = Me.tcFirstTab
+        Me.tiFirstTab.CanCustomize = False
+        Me.tiFirstTab.CloseButtonVisible = False
+        Me.tiFirstTab.GlobalItem = False
+        Me.tiFirstTab.ImageAlignment = DevComponents.DotNetBar.ImageAlignment.MiddleLeft
+        Me.tiFirstTab.Name = "tiFirstTab"
+        Me.tiFirstTab.Stretch = True
+        Me.tiFirstTab.TabFont = New System.Drawing.Font("Calibri", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.tiFirstTab.Text = "Tweaking Tools"
+        Me.tiFirstTab.TextAlignment = DevComponents.DotNetBar.eItemAlignment.Near
         '
-        'ToolsTabPanel
+        'tcShutdown
         '
-        Me.ToolsTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToolsTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.ToolsTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.ToolsTabPanel.Name = "tcShutdown"
-        Me.ToolsTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.ToolsTabPanel.TabIndex = 0
+        Me.tcShutdown.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcShutdown.Location = New System.Drawing.Point(187, 0)
+        Me.tcShutdown.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcShutdown.Name = "tcShutdown"
+        Me.tcShutdown.Size = New System.Drawing.Size(637, 512)
+        Me.tcShutdown.TabIndex = 0
         '
-        'HomeTabPanel
+        'tcSettings
         '
-        Me.HomeTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HomeTabPanel.Location = New System.Drawing.Point(187, 0)
-        Me.HomeTabPanel.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
-        Me.HomeTabPanel.Name = "tcSettings"
-        Me.HomeTabPanel.Size = New System.Drawing.Size(637, 512)
-        Me.HomeTabPanel.TabIndex = 0
+        Me.tcSettings.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tcSettings.Location = New System.Drawing.Point(187, 0)
+        Me.tcSettings.Margin = New System.Windows.Forms.Padding(3, 5, 3, 5)
+        Me.tcSettings.Name = "tcSettings"
+        Me.tcSettings.Size = New System.Drawing.Size(637, 512)
+        Me.tcSettings.TabIndex = 0
         '
         'ReportTabPanel
         '
@@ -1384,11 +1384,11 @@ Partial Class frmMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(826, 578)
-        Me.Controls.Add(Me.MainTabControl)
-        Me.Controls.Add(Me.ToolbarPanel)
-        Me.Controls.Add(Me.StatusPanel)
-        Me.Controls.Add(Me.SidebarPanel)
-        Me.Controls.Add(Me.HeaderPanel)
+        Me.Controls.Add(Me.tc)
+        Me.Controls.Add(Me.BG_Panel)
+        Me.Controls.Add(Me.bckGrd)
+        Me.Controls.Add(Me.pSidebar)
+        Me.Controls.Add(Me.pHeader)
         Me.Font = New System.Drawing.Font("Calibri", 9.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -1396,21 +1396,21 @@ Partial Class frmMain
         Me.MinimizeBox = False
         Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.HeaderPanel.ResumeLayout(False)
-        Me.ContentPanel.ResumeLayout(False)
-        Me.ContentPanel.PerformLayout()
-        CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.IconPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BannerPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MainTabControl, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.MainTabControl.ResumeLayout(False)
-        Me.MainTabPanel.ResumeLayout(False)
-        Me.LogTabPanel.ResumeLayout(False)
-        Me.SettingsTabPanel.ResumeLayout(False)
-        Me.HistoryTabPanel.ResumeLayout(False)
-        Me.GeneralTabPanel.ResumeLayout(False)
-        Me.SettingsTabPanel2.ResumeLayout(False)
-        Me.MainTabPanel2.ResumeLayout(False)
+        Me.pHeader.ResumeLayout(False)
+        Me.pHeader_c.ResumeLayout(False)
+        Me.pHeader_c.PerformLayout()
+        CType(Me.btnMin, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnClose, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ImgLogo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tc, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.tc.ResumeLayout(False)
+        Me.tcMTweaks.ResumeLayout(False)
+        Me.tcSecurity.ResumeLayout(False)
+        Me.tcAppTweaks.ResumeLayout(False)
+        Me.tcGameMode.ResumeLayout(False)
+        Me.tcThumbnails.ResumeLayout(False)
+        Me.tcHome.ResumeLayout(False)
+        Me.tcFirstTab.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

@@ -133,7 +133,7 @@ Partial Public Class frmMain
     ''' Gives the caption a deep tone of the header's colour, after the colour scheme has changed.
     ''' </summary>
     Public Sub DeepTitleColor()
-        CaptionLabel.ForeColor = ControlPaint.Dark(HeaderPanel.BackColor)
+        lblCaption.ForeColor = ControlPaint.Dark(pHeader.BackColor)
     End Sub
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
