@@ -17,7 +17,7 @@ Partial Public Class frmSecDrvProgram
                 Try
                     ' Items without a Tag have no value name and are not saved.
                     If chbx.Tag IsNot Nothing Then
-                        With caa227333d8f67ab2663686ce23006e0d
+                        With _driveSecurityState
                             .Item(Registry.LocalMachine, comboBox.Tag, chbx.Tag.ToString) = chbx.Checked
 
                             If alternateKey <> "" Then
@@ -36,28 +36,28 @@ Partial Public Class frmSecDrvProgram
         End Try
     End Sub
 
-    Private Sub RestoreDefaults_Click(sender As System.Object, e As System.EventArgs) Handles c1c3f4105cdd184c6e29e4fafb94871b9.Click
+    Private Sub RestoreDefaults_Click(sender As System.Object, e As System.EventArgs) Handles btnRestoreRemovableStorage.Click
         Dim answer As DialogResult = MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(48913), My.Application.Info.Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If answer = System.Windows.Forms.DialogResult.No Then Exit Sub
 
         ' All boxes are cleared first, then CheckAllOptions re-checks them. This makes every
         ' CheckedChanged handler fire with the final state.
-        SetCheckbox.UncheckAllCheckbox(c9257036077884727dc771c6ed25fa9f9, False)
+        SetCheckbox.UncheckAllCheckbox(panRemovable, False)
 
         CheckAllOptions()
-        c173f1708a8eef4d70175bccf6348d4d1(Nothing, Nothing)
+        SaveRemovableStorage_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub OptionToggle_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbbcaf38515949ea7074d5a0eb88f8a24.CheckedChanged
+    Private Sub OptionToggle_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbDeny_All.CheckedChanged
         ' The dependent control is usable only while this option is unchecked.
-        c182c9cdccb51f6cad8b595b4c31746a0.Enabled = Not cbbcaf38515949ea7074d5a0eb88f8a24.Checked
+        grbDeny_All.Enabled = Not chbDeny_All.Checked
     End Sub
 
     ''' <summary>
     ''' Combo boxes are re-enabled and their selection emptied; plain checkboxes are all checked.
     ''' </summary>
     Private Sub CheckAllOptions()
-        For Each cnl As Control In c10529723dd24ba8b3a0c4d07db494959.Controls
+        For Each cnl As Control In grpRestrictAccessRemovable.Controls
             If TypeOf cnl Is PresentationControls.CheckBoxComboBox Then
                 cnl.Enabled = True
                 DirectCast(cnl, PresentationControls.CheckBoxComboBox).ClearSelection()
@@ -68,91 +68,91 @@ Partial Public Class frmSecDrvProgram
     End Sub
 
 
-    Private Sub OptionCheckBox_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cd65319835c0e4582ef22802b6daa333e.CheckedChanged, cb1565f29fc10f689f8cee5a3b19bf5e3.CheckedChanged, c434270a8a9b030b69b83331b5ca59a19.CheckedChanged
+    Private Sub OptionCheckBox_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkCDDVD.CheckedChanged, chkRemovable.CheckedChanged, chkWPD.CheckedChanged
         ' The sender's name selects which dependent control follows this checkbox's state.
         Dim myCb As CheckBox = sender
         Select Case myCb.Name.ToString
             Case A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(54105)
-                ca3da9b7ba73f8e79076fe55fa9186039.Enabled = myCb.Checked
+                cbcbCDDVD.Enabled = myCb.Checked
             Case A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(54280)
-                cf048888c202800bc6917d78f9a4a5957.Enabled = myCb.Checked
+                cbcbRemovable.Enabled = myCb.Checked
             Case A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(54496)
-                c9ee3bfa8e3cc285390fb0bd0324f8989.Enabled = myCb.Checked
+                cbcbWPD.Enabled = myCb.Checked
 
         End Select
     End Sub
 
     Private Sub LoadPrimaryProgramList()
-        caa227333d8f67ab2663686ce23006e0d.c6e0b994225ef001831da1c4b0ecd4987(c2334adf412af3c09372c4d3d8447de23)
+        _driveSecurityState.LoadRestrictExeList(livRestrictExe)
     End Sub
 
-    Private Sub AddPrimaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles c186421bec656ba29fb07aa11d2fd8f82.Click
-        caa227333d8f67ab2663686ce23006e0d.c1f9af04af109bec20bbaddaa85d52d3c(c2334adf412af3c09372c4d3d8447de23, c6b362455359aed32c9c5cfda67c919e1)
+    Private Sub AddPrimaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles btnAddRestrictEXE.Click
+        _driveSecurityState.AddRestrictExe(livRestrictExe, OFDExe)
     End Sub
 
-    Private Sub RemovePrimaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles c79a4af8e5892c6b9a65ba52498bad17b.Click
-        ListViewMoveToNext.DeleteMoveToNext(c2334adf412af3c09372c4d3d8447de23)
+    Private Sub RemovePrimaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles btnRemoveRestrictExe.Click
+        ListViewMoveToNext.DeleteMoveToNext(livRestrictExe)
         ' Deleting can move or clear the selection, so the Remove button state is recomputed.
         PrimaryPrograms_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub SavePrimaryPrograms_Click(sender As System.Object, e As System.EventArgs) Handles ce1843b751417425835ae6160e832e4db.Click
+    Private Sub SavePrimaryPrograms_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveRestrictExe.Click
         ' An empty list is not saved as an empty set; the separate call handles that case.
-        If c2334adf412af3c09372c4d3d8447de23.Items.Count <> 0 Then
-            caa227333d8f67ab2663686ce23006e0d.cb66686af51fa590ee6a088e21f9faa62 = True
-            caa227333d8f67ab2663686ce23006e0d.c12551fd8b189ff40b446d0108dbb2f97(c2334adf412af3c09372c4d3d8447de23)
+        If livRestrictExe.Items.Count <> 0 Then
+            _driveSecurityState.RestrictExeEnabled = True
+            _driveSecurityState.SaveRestrictExeList(livRestrictExe)
         Else
-            caa227333d8f67ab2663686ce23006e0d.c0ebd751f2e49b77ac378787f9dc8f4a8()
+            _driveSecurityState.ClearRestrictExeList()
         End If
 
         MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(60983), My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 
-    Private Sub PrimaryPrograms_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles c2334adf412af3c09372c4d3d8447de23.SelectedIndexChanged
-        If c2334adf412af3c09372c4d3d8447de23.SelectedItems.Count <> 0 Then
-            c79a4af8e5892c6b9a65ba52498bad17b.Enabled = True
+    Private Sub PrimaryPrograms_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles livRestrictExe.SelectedIndexChanged
+        If livRestrictExe.SelectedItems.Count <> 0 Then
+            btnRemoveRestrictExe.Enabled = True
         Else
-            c79a4af8e5892c6b9a65ba52498bad17b.Enabled = False
+            btnRemoveRestrictExe.Enabled = False
         End If
     End Sub
 
     Private Sub LoadSecondaryProgramList()
-        caa227333d8f67ab2663686ce23006e0d.c4fda62504bbaa2955aaacbcd8eb3e1cb(caa90e003f6c6ff9eec04218065e65499)
+        _driveSecurityState.LoadRunExeList(livRunExe)
     End Sub
 
-    Private Sub AddSecondaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles c46e7f1301f5a9bacdb385cc989d16230.Click
+    Private Sub AddSecondaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles btnAddRunExe.Click
         ' The file dialog opens in Program Files each time.
-        c6b362455359aed32c9c5cfda67c919e1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        OFDExe.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
 
-        c6b362455359aed32c9c5cfda67c919e1.Filter = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61042)
+        OFDExe.Filter = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61042)
 
-        If c6b362455359aed32c9c5cfda67c919e1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            caa227333d8f67ab2663686ce23006e0d.c4529993c4e90024fa1b50899f7b16045(caa90e003f6c6ff9eec04218065e65499, c6b362455359aed32c9c5cfda67c919e1.FileName)
+        If OFDExe.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            _driveSecurityState.AddRunExe(livRunExe, OFDExe.FileName)
         End If
     End Sub
 
-    Private Sub SaveSecondaryPrograms_Click(sender As System.Object, e As System.EventArgs) Handles cc478af11fe8a07add7c2c7087bc732d0.Click
-        If caa90e003f6c6ff9eec04218065e65499.Items.Count <> 0 Then
-            caa227333d8f67ab2663686ce23006e0d.c12362568e47a4eb6949a29fda8d92a63(caa90e003f6c6ff9eec04218065e65499)
+    Private Sub SaveSecondaryPrograms_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveRunExe.Click
+        If livRunExe.Items.Count <> 0 Then
+            _driveSecurityState.SaveRunExeList(livRunExe)
         Else
-            caa227333d8f67ab2663686ce23006e0d.c9a9d0be7c3d4a4895244546b53ee65fb()
+            _driveSecurityState.ClearRunExeList()
         End If
 
-        A.c1e7ecd404ae8462f00e409948e18fbad.cf3e14bc3444b9f6a165327dd6392cbc1()
+        A.AppSettings.NotifyApplied()
     End Sub
 
-    Private Sub RemoveSecondaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles c6babb3a307ecc008a9c41d74b98a8a26.Click
-        ListViewMoveToNext.DeleteMoveToNext(caa90e003f6c6ff9eec04218065e65499)
+    Private Sub RemoveSecondaryProgram_Click(sender As System.Object, e As System.EventArgs) Handles btnRemoveRunExe.Click
+        ListViewMoveToNext.DeleteMoveToNext(livRunExe)
         ' Deleting can move or clear the selection, so the Remove button state is recomputed.
         SecondaryPrograms_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub SecondaryPrograms_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles caa90e003f6c6ff9eec04218065e65499.SelectedIndexChanged
-        If caa90e003f6c6ff9eec04218065e65499.SelectedItems.Count <> 0 Then
-            c6babb3a307ecc008a9c41d74b98a8a26.Enabled = True
+    Private Sub SecondaryPrograms_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles livRunExe.SelectedIndexChanged
+        If livRunExe.SelectedItems.Count <> 0 Then
+            btnRemoveRunExe.Enabled = True
         Else
-            c6babb3a307ecc008a9c41d74b98a8a26.Enabled = False
+            btnRemoveRunExe.Enabled = False
         End If
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class frmSecDrvProgram
         ' avoid duplicate drives.
         FillDriveList()
 
-        For Each li As ListViewItem In c3b89720de37af93c1359b12808733d5f.Items
+        For Each li As ListViewItem In livImmunityDrive.Items
 
             ' Text(0) is the first character of the drive name, e.g. "C" from "C:\".
             ' IsDriveProtected appends the folder path to it.
@@ -190,7 +190,7 @@ Partial Public Class frmSecDrvProgram
     End Function
 
     Private Sub FillDriveList()
-        c3b89720de37af93c1359b12808733d5f.BeginUpdate()
+        livImmunityDrive.BeginUpdate()
         ' An empty array of five columns is made for every drive: name, label, type, format and
         ' status.
         Dim arr(4) As String
@@ -218,14 +218,14 @@ Partial Public Class frmSecDrvProgram
 
                     arr(4) = ""
                     Dim objItem As New ListViewItem(arr)
-                    c3b89720de37af93c1359b12808733d5f.Items.Add(objItem)
+                    livImmunityDrive.Items.Add(objItem)
                     ' DoEvents keeps the form repainting while the drives are enumerated.
                     Application.DoEvents()
                 End If
             End If
             Application.DoEvents()
         Next
-        c3b89720de37af93c1359b12808733d5f.EndUpdate()
+        livImmunityDrive.EndUpdate()
     End Sub
 
     ''' <summary>
@@ -243,13 +243,13 @@ Partial Public Class frmSecDrvProgram
 
     Private isDriveOperationRunning As Boolean
 
-    Private Sub ProtectDrives_Click(sender As System.Object, e As System.EventArgs) Handles ce34cb362522061f102acd680b5955add.Click
+    Private Sub ProtectDrives_Click(sender As System.Object, e As System.EventArgs) Handles btnStartImmunize.Click
         If isDriveOperationRunning Then Exit Sub
         isDriveOperationRunning = True
         Try
             Cursor = Cursors.WaitCursor
             Dim hasProtectableFormat As Boolean
-            For Each li As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
+            For Each li As ListViewItem In livImmunityDrive.CheckedItems
                 ' Column 3 holds DriveFormat, trimmed and lowercased before the compare.
                 If Trim(li.SubItems(3).Text.ToLower) = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61255) Then
                     hasProtectableFormat = True
@@ -261,7 +261,7 @@ Partial Public Class frmSecDrvProgram
 
             ' The list is cleared and refilled so the status column shows the result of the loop
             ' above.
-            c3b89720de37af93c1359b12808733d5f.Items.Clear()
+            livImmunityDrive.Items.Clear()
             RefreshDriveList()
             Cursor = Cursors.Default
             MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61264), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -378,12 +378,12 @@ Partial Public Class frmSecDrvProgram
         Return False
     End Function
 
-    Private Sub UnprotectDrives_Click(sender As System.Object, e As System.EventArgs) Handles cef4ce0e137ab4b9470376ce3c30576de.Click
+    Private Sub UnprotectDrives_Click(sender As System.Object, e As System.EventArgs) Handles btnDeleteImmunition.Click
         If isDriveOperationRunning Then Exit Sub
         isDriveOperationRunning = True
         Try
             Cursor = Cursors.WaitCursor
-            For Each elem As ListViewItem In c3b89720de37af93c1359b12808733d5f.CheckedItems
+            For Each elem As ListViewItem In livImmunityDrive.CheckedItems
                 If Directory.Exists(elem.Text(0) & A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61133)) Then
 
                     ' Permissions are unlocked only for the same format that ProtectDrive locks. This
@@ -397,7 +397,7 @@ Partial Public Class frmSecDrvProgram
                 End If
             Next
 
-            c3b89720de37af93c1359b12808733d5f.Items.Clear()
+            livImmunityDrive.Items.Clear()
             RefreshDriveList()
             Cursor = Cursors.Default
             MessageBox.Show(A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61917), My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -409,24 +409,24 @@ Partial Public Class frmSecDrvProgram
     ''' <summary>
     ''' Protect and Unprotect are enabled only while at least one drive is checked.
     ''' </summary>
-    Private Sub DriveList_ItemChecked(sender As System.Object, e As System.Windows.Forms.ItemCheckedEventArgs) Handles c3b89720de37af93c1359b12808733d5f.ItemChecked
-        If c3b89720de37af93c1359b12808733d5f.CheckedItems.Count = 0 Then
-            ce34cb362522061f102acd680b5955add.Enabled = False
-            cef4ce0e137ab4b9470376ce3c30576de.Enabled = False
+    Private Sub DriveList_ItemChecked(sender As System.Object, e As System.Windows.Forms.ItemCheckedEventArgs) Handles livImmunityDrive.ItemChecked
+        If livImmunityDrive.CheckedItems.Count = 0 Then
+            btnStartImmunize.Enabled = False
+            btnDeleteImmunition.Enabled = False
         Else
-            ce34cb362522061f102acd680b5955add.Enabled = True
-            cef4ce0e137ab4b9470376ce3c30576de.Enabled = True
+            btnStartImmunize.Enabled = True
+            btnDeleteImmunition.Enabled = True
         End If
     End Sub
 
-    Private Sub SelectAllDrives_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles c5968bd6864ebd821cdfc4c6417188ea0.CheckedChanged
-        For Each lvi As ListViewItem In c3b89720de37af93c1359b12808733d5f.Items
+    Private Sub SelectAllDrives_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chbImmunitySelectAll.CheckedChanged
+        For Each lvi As ListViewItem In livImmunityDrive.Items
             ' Each change raises ItemChecked, which updates the button states.
-            lvi.Checked = c5968bd6864ebd821cdfc4c6417188ea0.Checked
+            lvi.Checked = chbImmunitySelectAll.Checked
         Next
     End Sub
 
-    Private Sub HelpLink_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles c3b825587e1d7174f1d8cd202d8ba1e18.LinkClicked
+    Private Sub HelpLink_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llSystemAutoPlay.LinkClicked
         Dim linkProcess As New Process
         linkProcess.StartInfo.FileName = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61960)
         linkProcess.StartInfo.Arguments = A.c3ab3efaaf1d5d235f3831fe5d2113b07.cc1d5ae0f3e4d049d233d1709fb4d0189(61983)
