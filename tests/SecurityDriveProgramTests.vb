@@ -259,8 +259,8 @@ Public Class SecurityDriveProgramTests
         Using answerer As New ModalDialogAnswerer
             Try
                 ShowTab(form, form.DisableTab)
-                Assert.Equal(programs, form.PartitionListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).OrderBy(Function(t) t))
-                form.PartitionListView.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "one.exe").Selected = True
+                Assert.Equal(programs, form.RestrictExeListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).OrderBy(Function(t) t))
+                form.RestrictExeListView.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "one.exe").Selected = True
                 form.ActionButtonFive.PerformClick()
                 form.ActionButtonSix.PerformClick()
                 Assert.Equal({"saveactpathmsg"}, answerer.Messages)
@@ -270,8 +270,8 @@ Public Class SecurityDriveProgramTests
 
                 form = OpenScreen()
                 ShowTab(form, form.DisableTab)
-                Assert.Equal({"two.exe"}, form.PartitionListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
-                form.PartitionListView.Items(0).Selected = True
+                Assert.Equal({"two.exe"}, form.RestrictExeListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                form.RestrictExeListView.Items(0).Selected = True
                 form.ActionButtonFive.PerformClick()
                 Assert.False(form.ActionButtonFive.Enabled)
                 form.ActionButtonSix.PerformClick()           ' an empty list turns the restriction off
@@ -295,7 +295,7 @@ Public Class SecurityDriveProgramTests
             Try
                 ShowTab(form, form.DisableTab)
                 form.ActionButtonNine.PerformClick()
-                Assert.Equal("allowed.exe", form.DriveListView.Items(0).SubItems(1).Text)
+                Assert.Equal("allowed.exe", form.RunExeListView.Items(0).SubItems(1).Text)
                 form.ActionButtonSeven.PerformClick()
                 ' The program's own executable is kept allowed too, and the list is numbered from 2.
                 Assert.Equal(IO.Path.GetFileName(Application.ExecutablePath), ReadValue(Registry.CurrentUser, listKey, App.StringTable.GetString(43624)))
@@ -305,11 +305,11 @@ Public Class SecurityDriveProgramTests
 
                 form = OpenScreen()
                 ShowTab(form, form.DisableTab)
-                Assert.Contains("allowed.exe", form.DriveListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
-                form.DriveListView.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "allowed.exe").Selected = True
+                Assert.Contains("allowed.exe", form.RunExeListView.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+                form.RunExeListView.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = "allowed.exe").Selected = True
                 form.ActionButtonEight.PerformClick()
-                While form.DriveListView.Items.Count > 0
-                    form.DriveListView.Items(0).Selected = True
+                While form.RunExeListView.Items.Count > 0
+                    form.RunExeListView.Items(0).Selected = True
                     form.ActionButtonEight.PerformClick()
                 End While
                 form.ActionButtonSeven.PerformClick()         ' an empty list turns the flag off
@@ -327,7 +327,7 @@ Public Class SecurityDriveProgramTests
     Private Shared Function AddTestDrive(form As frmSecurityDriveProgram, format As String) As ListViewItem
         IO.Directory.CreateDirectory("Q:")
         ShowTab(form, form.DiskImmunityTab)
-        Dim row = form.CheckedItemsListView.Items.Add(New ListViewItem({"Q:\", "", "", format, ""}))
+        Dim row = form.ImmunityDriveListView.Items.Add(New ListViewItem({"Q:\", "", "", format, ""}))
         row.Checked = True
         Return row
     End Function
@@ -343,7 +343,7 @@ Public Class SecurityDriveProgramTests
                 Assert.True(IO.Directory.Exists("Q:\AdminCompanion"))
                 Assert.Equal({"faileddrivesgettinghidden"}, answerer.Messages)
                 ' The list is read again from the system's drives.
-                Assert.DoesNotContain("Q:\", form.CheckedItemsListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.DoesNotContain("Q:\", form.ImmunityDriveListView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
             Finally
                 form.Dispose()
             End Try

@@ -9,12 +9,12 @@ Partial Public Class frmSecurityDriveProgram
     Friend WithEvents DriveNameHeader As ColumnHeader
     Friend WithEvents DriveSizeHeader As ColumnHeader
     Friend WithEvents DriveStatusHeader As ColumnHeader
-    Friend WithEvents DriveListView As ListView
+    Friend WithEvents RunExeListView As ListView
     Friend WithEvents FirstStepPictureBox As PictureBox
     Friend WithEvents SecondStepPictureBox As PictureBox
     Friend WithEvents ProtectionGroupBox As GroupBox
     Friend WithEvents ResultGroupBox As GroupBox
-    Friend WithEvents PartitionListView As ListView
+    Friend WithEvents RestrictExeListView As ListView
     Friend WithEvents PartitionNameHeader As ColumnHeader
     Friend WithEvents PartitionSizeHeader As ColumnHeader
     Friend WithEvents ThirdStepPictureBox As PictureBox
@@ -47,7 +47,7 @@ Partial Public Class frmSecurityDriveProgram
     Friend WithEvents RemovableCheckBox As CheckBox
     Friend WithEvents WarningPictureBox As PictureBox
     Friend WithEvents HelpLinkLabel As LinkLabel
-    Friend WithEvents CheckedItemsListView As ListView
+    Friend WithEvents ImmunityDriveListView As ListView
     Friend WithEvents ItemNameHeader As ColumnHeader
     Friend WithEvents ItemSizeHeader As ColumnHeader
     Friend WithEvents ItemPathHeader As ColumnHeader

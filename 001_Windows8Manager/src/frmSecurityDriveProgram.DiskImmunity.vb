@@ -10,7 +10,7 @@ Partial Public Class frmSecurityDriveProgram
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim errorMessage As String = Nothing
-            For Each item As ListViewItem In CheckedItemsListView.CheckedItems
+            For Each item As ListViewItem In ImmunityDriveListView.CheckedItems
                 ' Only the first character of the item text is used, taken as the drive letter, and
                 ' the folder name is appended to it.
                 If Directory.Exists(CStr(item.Text(0)) & SM.GetString(90819)) = True Then
@@ -31,7 +31,7 @@ Partial Public Class frmSecurityDriveProgram
             Next
             ' The list is cleared only after the loop, because CheckedItems must not change while it
             ' is being enumerated.
-            CheckedItemsListView.Items.Clear()
+            ImmunityDriveListView.Items.Clear()
             RefreshDriveStatuses()
             Me.Cursor = Cursors.Default
             If errorMessage Is Nothing Then
@@ -44,8 +44,8 @@ Partial Public Class frmSecurityDriveProgram
         End Try
     End Sub
 
-    Private Sub UpdateButtonsState(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckedEventArgs) Handles CheckedItemsListView.ItemChecked
-        If CheckedItemsListView.CheckedItems.Count = 0 Then
+    Private Sub UpdateButtonsState(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ItemCheckedEventArgs) Handles ImmunityDriveListView.ItemChecked
+        If ImmunityDriveListView.CheckedItems.Count = 0 Then
             ActionButtonTen.Enabled = False
             ActionButtonEleven.Enabled = False
         Else
@@ -59,7 +59,7 @@ Partial Public Class frmSecurityDriveProgram
     ''' item.
     ''' </summary>
     Private Sub ToggleAllItems(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemovableCheckBox.CheckedChanged
-        For Each item As ListViewItem In CheckedItemsListView.Items
+        For Each item As ListViewItem In ImmunityDriveListView.Items
             item.Checked = RemovableCheckBox.Checked
         Next
     End Sub

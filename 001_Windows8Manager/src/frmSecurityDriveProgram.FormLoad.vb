@@ -52,11 +52,11 @@ Partial Public Class frmSecurityDriveProgram
 
         Application.DoEvents()
 
-        AddSelectedToList()
+        ShowRestrictExeList()
 
         Application.DoEvents()
 
-        ReloadFileList()
+        ShowRunExeList()
         Application.DoEvents()
 
         RefreshDriveStatuses()
@@ -94,9 +94,9 @@ Partial Public Class frmSecurityDriveProgram
         DiskImmunityTab.Image = MyClsIcon.ResizeImage(App.IconResources.DiskImmunity32, iSize, iSize)
 
         DPI.SetListViewColumnWidth(FileListView)
-        DPI.SetListViewColumnWidth(PartitionListView)
-        DPI.SetListViewColumnWidth(DriveListView)
-        DPI.SetListViewColumnWidth(CheckedItemsListView)
+        DPI.SetListViewColumnWidth(RestrictExeListView)
+        DPI.SetListViewColumnWidth(RunExeListView)
+        DPI.SetListViewColumnWidth(ImmunityDriveListView)
 
         ' Both image lists scale from their current size. Calling this twice would scale them
         ' twice.

@@ -187,31 +187,31 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
 
-    Private Sub AddSelectedToList()
-        _driveSecurityState.LoadStartupEntries(PartitionListView)
+    Private Sub ShowRestrictExeList()
+        _driveSecurityState.LoadRestrictExeList(RestrictExeListView)
     End Sub
 
 
-    Private Sub BrowseAndAddFile(sender As Object, e As EventArgs) Handles ActionButtonFour.Click
-        _driveSecurityState.AddProgramFromDialog(PartitionListView, ImageOpenDialog)
+    Private Sub AddRestrictExe_Click(sender As Object, e As EventArgs) Handles ActionButtonFour.Click
+        _driveSecurityState.AddRestrictExe(RestrictExeListView, ImageOpenDialog)
     End Sub
 
-    Private Sub RemoveSelectedDrive(sender As Object, e As EventArgs) Handles ActionButtonFive.Click
+    Private Sub RemoveRestrictExe_Click(sender As Object, e As EventArgs) Handles ActionButtonFive.Click
 
-        W8MPCL.ListViewMoveToNext.DeleteMoveToNext(PartitionListView)
+        W8MPCL.ListViewMoveToNext.DeleteMoveToNext(RestrictExeListView)
         ' Deleting changes the selection, so the button state is refreshed by hand.
-        UpdateDriveButtonState(Nothing, Nothing)
+        RestrictExeListView_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub ProcessDriveListAndNotify(sender As Object, e As EventArgs) Handles ActionButtonSix.Click
+    Private Sub SaveRestrictExe_Click(sender As Object, e As EventArgs) Handles ActionButtonSix.Click
 
         ' An empty list turns the feature off instead of saving an empty list.
-        If Me.PartitionListView.Items.Count <> 0 Then
-            _driveSecurityState.HideUserDrives = True
+        If Me.RestrictExeListView.Items.Count <> 0 Then
+            _driveSecurityState.RestrictExeEnabled = True
 
-            _driveSecurityState.SaveStartupEntries(PartitionListView)
+            _driveSecurityState.SaveRestrictExeList(RestrictExeListView)
         Else
-            _driveSecurityState.DisableStartup()
+            _driveSecurityState.ClearRestrictExeList()
         End If
 
 
@@ -220,53 +220,53 @@ Partial Public Class frmSecurityDriveProgram
 
     End Sub
 
-    Private Sub UpdateDriveButtonState(sender As Object, e As EventArgs) Handles PartitionListView.SelectedIndexChanged
-        If PartitionListView.SelectedItems.Count <> 0 Then
+    Private Sub RestrictExeListView_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RestrictExeListView.SelectedIndexChanged
+        If RestrictExeListView.SelectedItems.Count <> 0 Then
             ActionButtonFive.Enabled = True
         Else
             ActionButtonFive.Enabled = False
         End If
     End Sub
 
-    Private Sub ReloadFileList()
-        _driveSecurityState.LoadRegistryEntries(DriveListView)
+    Private Sub ShowRunExeList()
+        _driveSecurityState.LoadRunExeList(RunExeListView)
     End Sub
 
-    Private Sub BrowseForFile(sender As Object, e As EventArgs) Handles ActionButtonNine.Click
-        ' The dialog is shared with AddProgramFromDialog, so its folder and filter are set again
+    Private Sub AddRunExe_Click(sender As Object, e As EventArgs) Handles ActionButtonNine.Click
+        ' The dialog is shared with AddRestrictExe, so its folder and filter are set again
         ' on every use.
         Me.ImageOpenDialog.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ImageOpenDialog.Filter = "Application(*.exe)|*.exe"
 
         If ImageOpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-            _driveSecurityState.AddFileItem(DriveListView, ImageOpenDialog.FileName)
+            _driveSecurityState.AddRunExe(RunExeListView, ImageOpenDialog.FileName)
         End If
     End Sub
 
-    Private Sub RemoveSelectedFile(sender As Object, e As EventArgs) Handles ActionButtonEight.Click
-        W8MPCL.ListViewMoveToNext.DeleteMoveToNext(DriveListView)
+    Private Sub RemoveRunExe_Click(sender As Object, e As EventArgs) Handles ActionButtonEight.Click
+        W8MPCL.ListViewMoveToNext.DeleteMoveToNext(RunExeListView)
         ' Deleting changes the selection, so the button state is refreshed by hand.
-        UpdateFileButtonState(Nothing, Nothing)
+        RunExeListView_SelectedIndexChanged(Nothing, Nothing)
 
     End Sub
 
-    Private Sub ApplyFileList(sender As Object, e As EventArgs) Handles ActionButtonSeven.Click
+    Private Sub SaveRunExe_Click(sender As Object, e As EventArgs) Handles ActionButtonSeven.Click
         ' An empty list removes the entry instead of applying nothing.
-        If DriveListView.Items.Count <> 0 Then
+        If RunExeListView.Items.Count <> 0 Then
 
-            _driveSecurityState.ApplyStartupEntries(DriveListView)
+            _driveSecurityState.SaveRunExeList(RunExeListView)
 
         Else
 
-            _driveSecurityState.RemoveStartupEntry()
+            _driveSecurityState.ClearRunExeList()
 
         End If
         AppSettings.UpdateArhive()
 
     End Sub
 
-    Private Sub UpdateFileButtonState(sender As Object, e As EventArgs) Handles DriveListView.SelectedIndexChanged
-        If DriveListView.SelectedItems.Count <> 0 Then
+    Private Sub RunExeListView_SelectedIndexChanged(sender As Object, e As EventArgs) Handles RunExeListView.SelectedIndexChanged
+        If RunExeListView.SelectedItems.Count <> 0 Then
             ActionButtonEight.Enabled = True
         Else
             ActionButtonEight.Enabled = False
@@ -279,7 +279,7 @@ Partial Public Class frmSecurityDriveProgram
     Private Sub RefreshDriveStatuses()
         LoadDrives()
 
-        For Each it As ListViewItem In CheckedItemsListView.Items
+        For Each it As ListViewItem In ImmunityDriveListView.Items
             ' Text(0) is the drive letter, e.g. "E" from "E:\". Green marks drives that already
             ' hold the protection folder.
             If DirectoryExists(it.Text(0)) Then
@@ -306,7 +306,7 @@ Partial Public Class frmSecurityDriveProgram
 
     Private Sub LoadDrives()
 
-        CheckedItemsListView.BeginUpdate()
+        ImmunityDriveListView.BeginUpdate()
 
 
         Dim lvmedia As ListViewItem
@@ -360,7 +360,7 @@ Partial Public Class frmSecurityDriveProgram
                         lvmedia.ImageIndex = StatusImageList.Images.Count - 1
                     End If
 
-                    CheckedItemsListView.Items.Add(lvmedia)
+                    ImmunityDriveListView.Items.Add(lvmedia)
                     ' Keeps the form responsive while slow drives are queried.
                     Application.DoEvents()
                 End If
@@ -368,7 +368,7 @@ Partial Public Class frmSecurityDriveProgram
             Application.DoEvents()
         Next
 
-        CheckedItemsListView.EndUpdate()
+        ImmunityDriveListView.EndUpdate()
 
 
     End Sub
@@ -396,7 +396,7 @@ Partial Public Class frmSecurityDriveProgram
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            For Each it As ListViewItem In CheckedItemsListView.CheckedItems
+            For Each it As ListViewItem In ImmunityDriveListView.CheckedItems
                 Dim isNtfsFormated As Boolean
 
                 ' Column 3 holds DriveFormat. The match ignores case and surrounding spaces.
@@ -410,7 +410,7 @@ Partial Public Class frmSecurityDriveProgram
             Next
             ' LoadDrives appends without clearing, so the list is emptied first to avoid listing each
             ' drive twice.
-            CheckedItemsListView.Items.Clear()
+            ImmunityDriveListView.Items.Clear()
 
             RefreshDriveStatuses()
             Me.Cursor = Cursors.Default

@@ -42,7 +42,7 @@ Dim CheckBoxProperties2 As PresentationControls.CheckBoxProperties = New Present
 Me.DriveNameHeader = New System.Windows.Forms.ColumnHeader()
 Me.DriveSizeHeader = New System.Windows.Forms.ColumnHeader()
 Me.DriveStatusHeader = New System.Windows.Forms.ColumnHeader()
-Me.DriveListView = New System.Windows.Forms.ListView()
+Me.RunExeListView = New System.Windows.Forms.ListView()
 Me.FirstStepPictureBox = New System.Windows.Forms.PictureBox()
 Me.SecondStepPictureBox = New System.Windows.Forms.PictureBox()
 Me.ProtectionGroupBox = New System.Windows.Forms.GroupBox()
@@ -53,7 +53,7 @@ Me.ResultGroupBox = New System.Windows.Forms.GroupBox()
 Me.ActionButtonSix = New DevComponents.DotNetBar.ButtonX()
 Me.ActionButtonFive = New DevComponents.DotNetBar.ButtonX()
 Me.ActionButtonFour = New DevComponents.DotNetBar.ButtonX()
-Me.PartitionListView = New System.Windows.Forms.ListView()
+Me.RestrictExeListView = New System.Windows.Forms.ListView()
 Me.PartitionNameHeader = New System.Windows.Forms.ColumnHeader()
 Me.PartitionSizeHeader = New System.Windows.Forms.ColumnHeader()
 Me.ThirdStepPictureBox = New System.Windows.Forms.PictureBox()
@@ -99,7 +99,7 @@ Me.ActionButtonTen = New DevComponents.DotNetBar.ButtonX()
 Me.ActionButtonEleven = New DevComponents.DotNetBar.ButtonX()
 Me.WarningPictureBox = New System.Windows.Forms.PictureBox()
 Me.HelpLinkLabel = New System.Windows.Forms.LinkLabel()
-Me.CheckedItemsListView = New System.Windows.Forms.ListView()
+Me.ImmunityDriveListView = New System.Windows.Forms.ListView()
 Me.ItemNameHeader = New System.Windows.Forms.ColumnHeader()
 Me.ItemSizeHeader = New System.Windows.Forms.ColumnHeader()
 Me.ItemPathHeader = New System.Windows.Forms.ColumnHeader()
@@ -163,18 +163,18 @@ Me.DriveSizeHeader.Width = 450
 Me.DriveStatusHeader.Tag = "Letzte Änderung"
 Me.DriveStatusHeader.Text = StringTable.GetString(3368)
 '
-'DriveListView
+'RunExeListView
 '
-Me.DriveListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.DriveStatusHeader, Me.DriveSizeHeader})
-Me.DriveListView.FullRowSelect = True
-Me.DriveListView.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
-Me.DriveListView.Location = New System.Drawing.Point(13, 25)
-Me.DriveListView.MultiSelect = False
-Me.DriveListView.Name = "ListView1"
-Me.DriveListView.Size = New System.Drawing.Size(559, 154)
-Me.DriveListView.TabIndex = 0
-Me.DriveListView.UseCompatibleStateImageBehavior = False
-Me.DriveListView.View = System.Windows.Forms.View.Details
+Me.RunExeListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.DriveStatusHeader, Me.DriveSizeHeader})
+Me.RunExeListView.FullRowSelect = True
+Me.RunExeListView.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+Me.RunExeListView.Location = New System.Drawing.Point(13, 25)
+Me.RunExeListView.MultiSelect = False
+Me.RunExeListView.Name = "ListView1"
+Me.RunExeListView.Size = New System.Drawing.Size(559, 154)
+Me.RunExeListView.TabIndex = 0
+Me.RunExeListView.UseCompatibleStateImageBehavior = False
+Me.RunExeListView.View = System.Windows.Forms.View.Details
 '
 'FirstStepPictureBox
 '
@@ -204,7 +204,7 @@ Me.ProtectionGroupBox.BackColor = System.Drawing.Color.Transparent
 Me.ProtectionGroupBox.Controls.Add(Me.ActionButtonSeven)
 Me.ProtectionGroupBox.Controls.Add(Me.ActionButtonEight)
 Me.ProtectionGroupBox.Controls.Add(Me.ActionButtonNine)
-Me.ProtectionGroupBox.Controls.Add(Me.DriveListView)
+Me.ProtectionGroupBox.Controls.Add(Me.RunExeListView)
 Me.ProtectionGroupBox.Location = New System.Drawing.Point(11, 215)
 Me.ProtectionGroupBox.Name = "GroupBox20"
 Me.ProtectionGroupBox.Size = New System.Drawing.Size(682, 190)
@@ -252,7 +252,7 @@ Me.ResultGroupBox.BackColor = System.Drawing.Color.Transparent
 Me.ResultGroupBox.Controls.Add(Me.ActionButtonSix)
 Me.ResultGroupBox.Controls.Add(Me.ActionButtonFive)
 Me.ResultGroupBox.Controls.Add(Me.ActionButtonFour)
-Me.ResultGroupBox.Controls.Add(Me.PartitionListView)
+Me.ResultGroupBox.Controls.Add(Me.RestrictExeListView)
 Me.ResultGroupBox.Location = New System.Drawing.Point(11, 10)
 Me.ResultGroupBox.Name = "GroupBox4"
 Me.ResultGroupBox.Size = New System.Drawing.Size(682, 190)
@@ -294,18 +294,18 @@ Me.ActionButtonFour.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManager
 Me.ActionButtonFour.TabIndex = 1
 Me.ActionButtonFour.Text = StringTable.GetString(3182)
 '
-'PartitionListView
+'RestrictExeListView
 '
-Me.PartitionListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.PartitionNameHeader, Me.PartitionSizeHeader})
-Me.PartitionListView.FullRowSelect = True
-Me.PartitionListView.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
-Me.PartitionListView.Location = New System.Drawing.Point(13, 25)
-Me.PartitionListView.MultiSelect = False
-Me.PartitionListView.Name = "ListView4"
-Me.PartitionListView.Size = New System.Drawing.Size(559, 155)
-Me.PartitionListView.TabIndex = 0
-Me.PartitionListView.UseCompatibleStateImageBehavior = False
-Me.PartitionListView.View = System.Windows.Forms.View.Details
+Me.RestrictExeListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.PartitionNameHeader, Me.PartitionSizeHeader})
+Me.RestrictExeListView.FullRowSelect = True
+Me.RestrictExeListView.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
+Me.RestrictExeListView.Location = New System.Drawing.Point(13, 25)
+Me.RestrictExeListView.MultiSelect = False
+Me.RestrictExeListView.Name = "ListView4"
+Me.RestrictExeListView.Size = New System.Drawing.Size(559, 155)
+Me.RestrictExeListView.TabIndex = 0
+Me.RestrictExeListView.UseCompatibleStateImageBehavior = False
+Me.RestrictExeListView.View = System.Windows.Forms.View.Details
 '
 'PartitionNameHeader
 '
@@ -794,20 +794,20 @@ Me.HelpLinkLabel.TabStop = True
 Me.HelpLinkLabel.Text = "Sprachen"
 Me.HelpLinkLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
 '
-'CheckedItemsListView
+'ImmunityDriveListView
 '
-Me.CheckedItemsListView.CheckBoxes = True
-Me.CheckedItemsListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ItemNameHeader, Me.ItemSizeHeader, Me.ItemPathHeader, Me.ItemStatusHeader, Me.ItemTimeHeader})
-Me.CheckedItemsListView.Dock = System.Windows.Forms.DockStyle.Top
-Me.CheckedItemsListView.FullRowSelect = True
-Me.CheckedItemsListView.Location = New System.Drawing.Point(0, 0)
-Me.CheckedItemsListView.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-Me.CheckedItemsListView.Name = "ListView7"
-Me.CheckedItemsListView.Size = New System.Drawing.Size(704, 379)
-Me.CheckedItemsListView.SmallImageList = Me.StatusImageList
-Me.CheckedItemsListView.TabIndex = 0
-Me.CheckedItemsListView.UseCompatibleStateImageBehavior = False
-Me.CheckedItemsListView.View = System.Windows.Forms.View.Details
+Me.ImmunityDriveListView.CheckBoxes = True
+Me.ImmunityDriveListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ItemNameHeader, Me.ItemSizeHeader, Me.ItemPathHeader, Me.ItemStatusHeader, Me.ItemTimeHeader})
+Me.ImmunityDriveListView.Dock = System.Windows.Forms.DockStyle.Top
+Me.ImmunityDriveListView.FullRowSelect = True
+Me.ImmunityDriveListView.Location = New System.Drawing.Point(0, 0)
+Me.ImmunityDriveListView.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+Me.ImmunityDriveListView.Name = "ListView7"
+Me.ImmunityDriveListView.Size = New System.Drawing.Size(704, 379)
+Me.ImmunityDriveListView.SmallImageList = Me.StatusImageList
+Me.ImmunityDriveListView.TabIndex = 0
+Me.ImmunityDriveListView.UseCompatibleStateImageBehavior = False
+Me.ImmunityDriveListView.View = System.Windows.Forms.View.Details
 '
 'ItemNameHeader
 '
@@ -993,7 +993,7 @@ Me.HideDriveTab.Text = StringTable.GetString(86606)
 'DiskImmunityPanel
 '
 Me.DiskImmunityPanel.Controls.Add(Me.ActionButtonTen)
-Me.DiskImmunityPanel.Controls.Add(Me.CheckedItemsListView)
+Me.DiskImmunityPanel.Controls.Add(Me.ImmunityDriveListView)
 Me.DiskImmunityPanel.Controls.Add(Me.ActionButtonEleven)
 Me.DiskImmunityPanel.Controls.Add(Me.HelpLinkLabel)
 Me.DiskImmunityPanel.Controls.Add(Me.FourthStepPictureBox)

@@ -408,7 +408,7 @@ Partial Module RegistrySettings
             End Set
         End Property
 
-        Public Property HideUserDrives() As Boolean
+        Public Property RestrictExeEnabled() As Boolean
             Get
                 Return MyClsBlnREG_DWORD.RegIsSeted(Registry.CurrentUser, StringTable.GetString(107447), StringTable.GetString(175084))
             End Get

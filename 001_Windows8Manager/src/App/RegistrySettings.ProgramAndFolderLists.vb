@@ -45,7 +45,7 @@ Namespace Global.App
                 Z = 1 << 25
             End Enum
 
-            Sub LoadStartupEntries(ByVal lvw As ListView)
+            Sub LoadRestrictExeList(ByVal lvw As ListView)
                 ' A 32-bit depth keeps the icons' alpha channel.
                 _iconImages.ColorDepth = ColorDepth.Depth32Bit
                 lvw.SmallImageList = _iconImages
@@ -72,7 +72,7 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub AddProgramFromDialog(ByVal lvw As ListView, ByVal OFD As OpenFileDialog)
+            Sub AddRestrictExe(ByVal lvw As ListView, ByVal OFD As OpenFileDialog)
                 Try
                     OFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
                     OFD.Filter = StringTable.GetString(175251)
@@ -94,7 +94,7 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub SaveStartupEntries(ByVal lvw As ListView)
+            Sub SaveRestrictExeList(ByVal lvw As ListView)
                 Try
                     ' The key is deleted and recreated so entries removed from the list do not
                     ' survive. Passing False means a missing key raises no error.
@@ -103,7 +103,7 @@ Namespace Global.App
                     currentKey = Registry.CurrentUser.CreateSubKey(StringTable.GetString(175107))
                     For count As Int16 = 0 To lvw.Items.Count - 1
                         ' The value name is column 1, the full path, and the data is column 0, the
-                        ' file name. This matches how LoadStartupEntries reads them back.
+                        ' file name. This matches how LoadRestrictExeList reads them back.
                         currentKey.SetValue(lvw.Items.Item(count).SubItems(1).Text, lvw.Items.Item(count).Text)
                         Application.DoEvents()
                     Next
@@ -112,15 +112,15 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub DisableStartup()
+            Sub ClearRestrictExeList()
                 Try
                     Registry.CurrentUser.DeleteSubKey(StringTable.GetString(175107), False)
-                    HideUserDrives = False
+                    RestrictExeEnabled = False
                 Catch ex As Exception
                 End Try
             End Sub
 
-            Sub RemoveStartupEntry()
+            Sub ClearRunExeList()
                 Try
                     currentKey = Registry.CurrentUser.OpenSubKey(StringTable.GetString(107447), True)
                     currentKey.DeleteValue(StringTable.GetString(175433), False)
@@ -130,7 +130,7 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub LoadRegistryEntries(ByVal lvw As ListView)
+            Sub LoadRunExeList(ByVal lvw As ListView)
                 Try
                     currentKey = Registry.CurrentUser.OpenSubKey(StringTable.GetString(175456))
                     Dim str1(2) As String
@@ -145,7 +145,7 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub AddFileItem(ByVal lvw As ListView, ByVal strOFD As String)
+            Sub AddRunExe(ByVal lvw As ListView, ByVal strOFD As String)
                 Try
                     Dim str1(2) As String
                     ' Gives a 1-based position. The first item gets "1".
@@ -157,7 +157,7 @@ Namespace Global.App
                 End Try
             End Sub
 
-            Sub ApplyStartupEntries(ByVal lvw As ListView)
+            Sub SaveRunExeList(ByVal lvw As ListView)
                 Try
                     Registry.CurrentUser.DeleteSubKey(StringTable.GetString(175456), False)
                     Application.DoEvents()
@@ -191,7 +191,7 @@ Namespace Global.App
                     End If
 
                     currentKey.Close()
-                    ' Turns the setting on once the list is written. RemoveStartupEntry deletes
+                    ' Turns the setting on once the list is written. ClearRunExeList deletes
                     ' this same value to turn it off.
                     currentKey = Registry.CurrentUser.OpenSubKey(StringTable.GetString(107447), True)
                     ' An Integer passed to SetValue is stored as a DWORD.
