@@ -92,25 +92,25 @@ skipdone:
 
     Private Sub GetCPSubKeyValues(ByVal CLSID As String)
         Using ComObjectClassKey As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\" & CLSID)
-        CPString(2) = ComObjectClassKey.GetValue("InfoTip", "").ToString
-        CPString(3) = ComObjectClassKey.GetValue("LocalizedString", "").ToString
-        CPString(4) = ComObjectClassKey.GetValue("System.Software.TasksFileUrl", "").ToString
-        CPString(5) = ComObjectClassKey.GetValue("System.Category", "").ToString
-        CPString(6) = ComObjectClassKey.GetValue("System.ApplicationName", "").ToString
-        Try
-            Using iconKey As RegistryKey = ComObjectClassKey.OpenSubKey("DefaultIcon")
-                CPString(7) = iconKey.GetValue("", "").ToString
-            End Using
-        Catch ex As Exception
+            CPString(2) = ComObjectClassKey.GetValue("InfoTip", "").ToString
+            CPString(3) = ComObjectClassKey.GetValue("LocalizedString", "").ToString
+            CPString(4) = ComObjectClassKey.GetValue("System.Software.TasksFileUrl", "").ToString
+            CPString(5) = ComObjectClassKey.GetValue("System.Category", "").ToString
+            CPString(6) = ComObjectClassKey.GetValue("System.ApplicationName", "").ToString
+            Try
+                Using iconKey As RegistryKey = ComObjectClassKey.OpenSubKey("DefaultIcon")
+                    CPString(7) = iconKey.GetValue("", "").ToString
+                End Using
+            Catch ex As Exception
 
-        End Try
-        Try
-            Using commandKey As RegistryKey = ComObjectClassKey.OpenSubKey("Shell\Open\command")
-                CPString(8) = commandKey.GetValue("", "").ToString
-            End Using
-        Catch ex As Exception
+            End Try
+            Try
+                Using commandKey As RegistryKey = ComObjectClassKey.OpenSubKey("Shell\Open\command")
+                    CPString(8) = commandKey.GetValue("", "").ToString
+                End Using
+            Catch ex As Exception
 
-        End Try
+            End Try
         End Using
     End Sub
 

@@ -258,15 +258,15 @@ Partial Public Class frmSecurityOther
                 Try
                     If Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").GetValue("DisallowCpl", 0).ToString = "1" Then
                         Using DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
-                        For Each ValueName As String In DisallowCPL_Key.GetValueNames
-                            Try
-                                If DisallowCPL_Key.GetValue(ValueName).ToString.ToLower = ApplicationName.ToLower Then
-                                    Return True
-                                End If
-                            Catch ex As Exception
+                            For Each ValueName As String In DisallowCPL_Key.GetValueNames
+                                Try
+                                    If DisallowCPL_Key.GetValue(ValueName).ToString.ToLower = ApplicationName.ToLower Then
+                                        Return True
+                                    End If
+                                Catch ex As Exception
 
-                            End Try
-                        Next
+                                End Try
+                            Next
                         End Using
                     End If
                 Catch ex As Exception
@@ -278,31 +278,31 @@ Partial Public Class frmSecurityOther
                 Try
                     Using DisallowCPL_Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer\DisallowCpl")
 
-                    If value = True Then
-                        ' Setting True also turns the DisallowCpl switch on; setting False never
-                        ' turns it off.
-                        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").SetValue("DisallowCpl", 1)
-                        ' The next value name is the count plus one, moved up past any name already
-                        ' in use: with "1", "2" and "3" present it is "4", and with "1" and "3"
-                        ' it is "4" too. Adding the same name twice stores it twice, and removing
-                        ' deletes every match.
-                        Dim nextIndex As Integer = DisallowCPL_Key.GetValueNames.Length + 1
-                        Do While DisallowCPL_Key.GetValue(nextIndex.ToString) IsNot Nothing
-                            nextIndex += 1
-                        Loop
-                        Dim newCount As String = nextIndex.ToString
-                        DisallowCPL_Key.SetValue(newCount, ApplicationName)
-                    Else
+                        If value = True Then
+                            ' Setting True also turns the DisallowCpl switch on; setting False never
+                            ' turns it off.
+                            Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Policies\Explorer").SetValue("DisallowCpl", 1)
+                            ' The next value name is the count plus one, moved up past any name already
+                            ' in use: with "1", "2" and "3" present it is "4", and with "1" and "3"
+                            ' it is "4" too. Adding the same name twice stores it twice, and removing
+                            ' deletes every match.
+                            Dim nextIndex As Integer = DisallowCPL_Key.GetValueNames.Length + 1
+                            Do While DisallowCPL_Key.GetValue(nextIndex.ToString) IsNot Nothing
+                                nextIndex += 1
+                            Loop
+                            Dim newCount As String = nextIndex.ToString
+                            DisallowCPL_Key.SetValue(newCount, ApplicationName)
+                        Else
 
-                        For Each ValueName As String In DisallowCPL_Key.GetValueNames
-                            Try
-                                If DisallowCPL_Key.GetValue(ValueName).ToString.ToLower = ApplicationName.ToLower Then
-                                    DisallowCPL_Key.DeleteValue(ValueName, False)
-                                End If
-                            Catch ex As Exception
-                            End Try
-                        Next
-                    End If
+                            For Each ValueName As String In DisallowCPL_Key.GetValueNames
+                                Try
+                                    If DisallowCPL_Key.GetValue(ValueName).ToString.ToLower = ApplicationName.ToLower Then
+                                        DisallowCPL_Key.DeleteValue(ValueName, False)
+                                    End If
+                                Catch ex As Exception
+                                End Try
+                            Next
+                        End If
                     End Using
                 Catch ex As Exception
                 End Try

@@ -49,27 +49,27 @@ Public Class frmCompatibleManager
             ' empty Catch then leaves the list empty, and a failure partway through stops the
             ' remaining values from being listed.
             Using myKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers")
-            For Each item In myKey.GetValueNames
-                Dim items(1) As String
-                items(0) = item
-                items(1) = CStr(myKey.GetValue(item, ""))
-                Dim lv As ListViewItem
-                lv = New ListViewItem(items)
-                Dim ico = MyClsIcon.GetDefaultIconByDPI(item, "")
-                If ico IsNot Nothing Then
-                    imgList.Images.Add(ico)
-                    ' This index holds only because images are appended and never removed; items
-                    ' without an icon get no image.
-                    lv.ImageIndex = imgList.Images.Count - 1
-                End If
+                For Each item In myKey.GetValueNames
+                    Dim items(1) As String
+                    items(0) = item
+                    items(1) = CStr(myKey.GetValue(item, ""))
+                    Dim lv As ListViewItem
+                    lv = New ListViewItem(items)
+                    Dim ico = MyClsIcon.GetDefaultIconByDPI(item, "")
+                    If ico IsNot Nothing Then
+                        imgList.Images.Add(ico)
+                        ' This index holds only because images are appended and never removed; items
+                        ' without an icon get no image.
+                        lv.ImageIndex = imgList.Images.Count - 1
+                    End If
 
-                ' Each value name is an executable path; a missing file is shown in red.
-                If Not File.Exists(item) Then
-                    lv.ForeColor = Color.Red
-                End If
+                    ' Each value name is an executable path; a missing file is shown in red.
+                    If Not File.Exists(item) Then
+                        lv.ForeColor = Color.Red
+                    End If
 
-                listView.Items.Add(lv)
-            Next
+                    listView.Items.Add(lv)
+                Next
             End Using
         Catch ex As Exception
         End Try

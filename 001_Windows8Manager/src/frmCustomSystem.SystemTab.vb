@@ -271,19 +271,19 @@ Partial Public Class frmCustomSystem
             ' If the tool cannot be started, the error message is shown to the user.
             Try
                 Using toolProcess = New Process()
-                ' CreateNoWindow only takes effect when UseShellExecute is False.
-                toolProcess.StartInfo.UseShellExecute = False
-                toolProcess.StartInfo.CreateNoWindow = True
-                ' No separator is added after SystemDirectory, so the string must start with one.
-                toolProcess.StartInfo.FileName = Environment.SystemDirectory & App.StringTable.GetString(38689)
-                toolProcess.StartInfo.Arguments = App.StringTable.GetString(38716)
-                toolProcess.Start()
-                ' wait for this process to end
-                While (Not toolProcess.HasExited)
-                    ' Each pass shows a modal box and checks again only after OK is pressed. The
-                    ' user cannot get past this loop until the tool has exited.
-                    MessageBox.Show(App.StringTable.GetString(38761), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                End While
+                    ' CreateNoWindow only takes effect when UseShellExecute is False.
+                    toolProcess.StartInfo.UseShellExecute = False
+                    toolProcess.StartInfo.CreateNoWindow = True
+                    ' No separator is added after SystemDirectory, so the string must start with one.
+                    toolProcess.StartInfo.FileName = Environment.SystemDirectory & App.StringTable.GetString(38689)
+                    toolProcess.StartInfo.Arguments = App.StringTable.GetString(38716)
+                    toolProcess.Start()
+                    ' wait for this process to end
+                    While (Not toolProcess.HasExited)
+                        ' Each pass shows a modal box and checks again only after OK is pressed. The
+                        ' user cannot get past this loop until the tool has exited.
+                        MessageBox.Show(App.StringTable.GetString(38761), App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End While
                 End Using
             Catch ex As Exception
                 MessageBox.Show(ex.Message, App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)

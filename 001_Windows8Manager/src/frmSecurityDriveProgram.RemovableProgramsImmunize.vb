@@ -470,24 +470,24 @@ Partial Public Class frmSecurityDriveProgram
 
 
             Using prc As New Process()
-            prc.StartInfo.FileName = "cacls.exe"
+                prc.StartInfo.FileName = "cacls.exe"
 
-            ' /E edits the existing ACL instead of replacing it, and /P with *S-1-1-0:n sets the
-            ' well-known Everyone SID to no access on the drive root.
-            prc.StartInfo.Arguments = d & ":\ /E /P *S-1-1-0:n"
+                ' /E edits the existing ACL instead of replacing it, and /P with *S-1-1-0:n sets the
+                ' well-known Everyone SID to no access on the drive root.
+                prc.StartInfo.Arguments = d & ":\ /E /P *S-1-1-0:n"
 
-            prc.Start()
+                prc.Start()
 
 
-            ' Pumps messages while cacls runs so the form keeps repainting. Callers continue only
-            ' after the process has exited.
-            While prc.HasExited = False
-                Application.DoEvents()
-            End While
+                ' Pumps messages while cacls runs so the form keeps repainting. Callers continue only
+                ' after the process has exited.
+                While prc.HasExited = False
+                    Application.DoEvents()
+                End While
 
-            If prc.ExitCode <> 0 Then
-                Throw New InvalidOperationException("cacls.exe exited with code " & prc.ExitCode.ToString() & " for drive " & d & ":\")
-            End If
+                If prc.ExitCode <> 0 Then
+                    Throw New InvalidOperationException("cacls.exe exited with code " & prc.ExitCode.ToString() & " for drive " & d & ":\")
+                End If
             End Using
 
         Catch ex As Exception

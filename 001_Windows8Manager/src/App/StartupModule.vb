@@ -43,13 +43,13 @@ Module StartupModule
         End Try
         Try 'Refresh Shortcuts and at logon wait for Desktop
             Using RegKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(StringTable.GetString(147950))
-            If RegKey.GetValue(StringTable.GetString(148033)) = 4 Then
-                Shell(StringTable.GetString(148044), AppWinStyle.Hide)
-                Shell(StringTable.GetString(148125), AppWinStyle.Hide)
-                ' Shell does not wait for the processes, so this gives them three seconds before
-                ' any window opens.
-                System.Threading.Thread.Sleep(3000)
-            End If
+                If RegKey.GetValue(StringTable.GetString(148033)) = 4 Then
+                    Shell(StringTable.GetString(148044), AppWinStyle.Hide)
+                    Shell(StringTable.GetString(148125), AppWinStyle.Hide)
+                    ' Shell does not wait for the processes, so this gives them three seconds before
+                    ' any window opens.
+                    System.Threading.Thread.Sleep(3000)
+                End If
             End Using
         Catch
         End Try

@@ -102,44 +102,44 @@ Public Class frmModernApps
         Dim ritem = New Dictionary(Of String, String)()
         Try
             Using hklmProtocol As RegistryKey = Registry.ClassesRoot.OpenSubKey("Extensions\Protocol")
-            For Each subkey As String In hklmProtocol.GetSubKeyNames()
-                ' Any failure inside one protocol subkey, such as a missing ProtocolList or
-                ' display key, abandons the rest of that subkey and moves on to the next.
-                Try
-                    Using hklmFP As RegistryKey = hklmProtocol.OpenSubKey(subkey & "\ProtocolList")
-                    For Each hkItem As String In hklmFP.GetSubKeyNames()
-                        Using hklmItem As RegistryKey = hklmFP.OpenSubKey(hkItem)
-                        Using hklmValue As RegistryKey = hklmItem.OpenSubKey("shell\open\display")
-                        Dim szValue As String = CStr(hklmValue.GetValue("", ""))
-                        ' The empty check skips entries whose display key has no default value,
-                        ' since GetValue falls back to "".
-                        If szValue <> "" AndAlso szValue.ToLower() = cszProtocol.ToLower() Then
-                            Dim szDisplayName As String = CStr(hklmItem.GetValue("DisplayName"))
-                            Dim szDefaultIcon As String = CStr(hklmItem.GetValue("DefaultIcon"))
-                            ' A missing DisplayName or DefaultIcon value is Nothing here, so
-                            ' StartsWith throws and the per-subkey handler skips this subkey.
-                            If szDisplayName.StartsWith("@") Then
-                                ' Values beginning with "@" are indirect resource references and
-                                ' are resolved to the text or path they point at.
-                                szDisplayName = GetResourceStringFromFile.GetResourceFromIndirectString(szDisplayName)
-                            End If
-                            If szDefaultIcon.StartsWith("@") Then
-                                szDefaultIcon = GetResourceStringFromFile.GetResourceFromIndirectString(szDefaultIcon)
-                            End If
-                            ritem.Add("DisplayName", szDisplayName)
-                            ritem.Add("DefaultIcon", szDefaultIcon)
-                            ' Returning on the first match keeps the two keys unique, so Add
-                            ' cannot throw on a duplicate.
-                            Return ritem
-                        End If
+                For Each subkey As String In hklmProtocol.GetSubKeyNames()
+                    ' Any failure inside one protocol subkey, such as a missing ProtocolList or
+                    ' display key, abandons the rest of that subkey and moves on to the next.
+                    Try
+                        Using hklmFP As RegistryKey = hklmProtocol.OpenSubKey(subkey & "\ProtocolList")
+                            For Each hkItem As String In hklmFP.GetSubKeyNames()
+                                Using hklmItem As RegistryKey = hklmFP.OpenSubKey(hkItem)
+                                    Using hklmValue As RegistryKey = hklmItem.OpenSubKey("shell\open\display")
+                                        Dim szValue As String = CStr(hklmValue.GetValue("", ""))
+                                        ' The empty check skips entries whose display key has no default value,
+                                        ' since GetValue falls back to "".
+                                        If szValue <> "" AndAlso szValue.ToLower() = cszProtocol.ToLower() Then
+                                            Dim szDisplayName As String = CStr(hklmItem.GetValue("DisplayName"))
+                                            Dim szDefaultIcon As String = CStr(hklmItem.GetValue("DefaultIcon"))
+                                            ' A missing DisplayName or DefaultIcon value is Nothing here, so
+                                            ' StartsWith throws and the per-subkey handler skips this subkey.
+                                            If szDisplayName.StartsWith("@") Then
+                                                ' Values beginning with "@" are indirect resource references and
+                                                ' are resolved to the text or path they point at.
+                                                szDisplayName = GetResourceStringFromFile.GetResourceFromIndirectString(szDisplayName)
+                                            End If
+                                            If szDefaultIcon.StartsWith("@") Then
+                                                szDefaultIcon = GetResourceStringFromFile.GetResourceFromIndirectString(szDefaultIcon)
+                                            End If
+                                            ritem.Add("DisplayName", szDisplayName)
+                                            ritem.Add("DefaultIcon", szDefaultIcon)
+                                            ' Returning on the first match keeps the two keys unique, so Add
+                                            ' cannot throw on a duplicate.
+                                            Return ritem
+                                        End If
+                                    End Using
+                                End Using
+                            Next
                         End Using
-                        End Using
-                    Next
-                    End Using
-                Catch ex As Exception
+                    Catch ex As Exception
 
-                End Try
-            Next
+                    End Try
+                Next
             End Using
         Catch ex As Exception
 
