@@ -199,31 +199,31 @@ Partial Public Class frmNetwork
         ' Rows are appended and never cleared here, so callers must clear ListViewNetworks first
         ' or rows will be duplicated.
         Try
-        Dim objWMIService As New System.Management.ManagementObjectSearcher("select * from win32_networkadapter")
-        For Each objItem As Object In objWMIService.Get()
-            arr(0) = objItem("Name").ToString
-            arr(1) = "Startup"
-            arr(2) = objItem("Caption").ToString
-            arr(3) = objItem("Description").ToString
-            LvItem = New ListViewItem(arr)
-            LvItem.ImageIndex = 0
-            ' The Tag marks the row kind. UpdateItemButtons enables the actions only for "Running"
-            ' rows, which are the configuration entries.
-            LvItem.Tag = "Startup"
-            ListViewNetworks.Items.Add(LvItem)
-        Next
+            Dim objWMIService As New System.Management.ManagementObjectSearcher("select * from win32_networkadapter")
+            For Each objItem As Object In objWMIService.Get()
+                arr(0) = objItem("Name").ToString
+                arr(1) = "Startup"
+                arr(2) = objItem("Caption").ToString
+                arr(3) = objItem("Description").ToString
+                LvItem = New ListViewItem(arr)
+                LvItem.ImageIndex = 0
+                ' The Tag marks the row kind. UpdateItemButtons enables the actions only for "Running"
+                ' rows, which are the configuration entries.
+                LvItem.Tag = "Startup"
+                ListViewNetworks.Items.Add(LvItem)
+            Next
 
-        Dim objWMIService1 As New System.Management.ManagementObjectSearcher("select * from Win32_NetworkAdapterConfiguration ")
-        For Each objItem As Object In objWMIService1.Get()
-            arr(0) = objItem("Caption").ToString
-            arr(1) = "Running"
-            arr(2) = objItem("Caption").ToString
-            arr(3) = objItem("Description").ToString
-            LvItem = New ListViewItem(arr)
-            LvItem.ImageIndex = 1
-            LvItem.Tag = "Running"
-            ListViewNetworks.Items.Add(LvItem)
-        Next
+            Dim objWMIService1 As New System.Management.ManagementObjectSearcher("select * from Win32_NetworkAdapterConfiguration ")
+            For Each objItem As Object In objWMIService1.Get()
+                arr(0) = objItem("Caption").ToString
+                arr(1) = "Running"
+                arr(2) = objItem("Caption").ToString
+                arr(3) = objItem("Description").ToString
+                LvItem = New ListViewItem(arr)
+                LvItem.ImageIndex = 1
+                LvItem.Tag = "Running"
+                ListViewNetworks.Items.Add(LvItem)
+            Next
 
         Catch ex As Exception
             ' Without WMI, or when a query fails, the list keeps the rows read so far and the
