@@ -7,7 +7,7 @@ Partial Public Class frmCustomSystem
     ''' Copies the About tab controls into the store. A value inside a disabled control or group is
     ''' not written, so the store keeps its earlier value for it.
     ''' </summary>
-    Private Sub SaveSettings2()
+    Private Sub SaveSecondExplorerTab()
         With _customSystemStore
             .UserDwordFlag5 = AdvancedOptionCheckBox.Checked
             .UserDwordFlag7 = CheckBoxAllowDrag.Checked
@@ -89,7 +89,7 @@ Partial Public Class frmCustomSystem
     ''' <summary>
     ''' Unchecks every box on the About tab, then turns the recommended options back on.
     ''' </summary>
-    Private Sub ResetToDefaults2()
+    Private Sub ResetSecondExplorerTab()
 
         ' This must run first. The Checked assignments below then fire their CheckedChanged
         ' handlers and enable the dependent controls.
@@ -168,7 +168,7 @@ Partial Public Class frmCustomSystem
     ''' The order matters here. CheckBoxCompressBackups is loaded before CheckBoxBackupOnExit, and
     ''' its handler sets whether the second box is enabled.
     ''' </summary>
-    Private Sub LoadSettingsToControls()
+    Private Sub LoadDesktopTab()
         With _customSystemStore
             CheckBoxDeleteOld.Checked = .UserAltKeyFlagTwo
             CheckBoxKeepHistory.Checked = .RunAtStartup
@@ -189,7 +189,7 @@ Partial Public Class frmCustomSystem
     ''' <summary>
     ''' Writes the Backup tab controls to the store.
     ''' </summary>
-    Private Sub SaveControlsToSettings()
+    Private Sub SaveDesktopTab()
         With _customSystemStore
             .UserAltKeyFlagTwo = CheckBoxDeleteOld.Checked
             .RunAtStartup = CheckBoxKeepHistory.Checked
@@ -212,7 +212,7 @@ Partial Public Class frmCustomSystem
 
     End Sub
 
-    Private Sub UncheckAllOptions()
+    Private Sub ResetDesktopTab()
         W8MPCL.SetCheckbox.UncheckAllCheckbox(BackupTabPanel, True)
     End Sub
 
@@ -224,7 +224,7 @@ Partial Public Class frmCustomSystem
     ''' Loads the Startup tab from the store. A value that cannot be shown is skipped and loading
     ''' continues.
     ''' </summary>
-    Private Sub LoadAdvancedSettings()
+    Private Sub LoadTaskbarTab()
         With _customSystemStore
             CheckBoxOption11.Checked = .UserAndMachineFlag
 
@@ -317,7 +317,7 @@ Partial Public Class frmCustomSystem
     ''' Writes the Startup tab to the store. Disabled controls are skipped so that their stored
     ''' values survive.
     ''' </summary>
-    Private Sub SaveAdvancedSettings()
+    Private Sub SaveTaskbarTab()
         With _customSystemStore
             .UserAndMachineFlag = CheckBoxOption11.Checked
 
@@ -398,7 +398,7 @@ Partial Public Class frmCustomSystem
     ''' Unchecks the Startup tab and restores the recommended values: 10, 400, 200, 16, 16, 10, 7
     ''' and 200. Each gating box is checked before its value so that a later save writes it.
     ''' </summary>
-    Private Sub ResetAdvancedDefaults()
+    Private Sub ResetTaskbarTab()
         ' This must run before the boxes below are checked, or it would clear them again.
         W8MPCL.SetCheckbox.UncheckAllCheckbox(StartupTabPanel, True)
 

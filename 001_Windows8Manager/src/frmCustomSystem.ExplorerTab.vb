@@ -63,7 +63,7 @@ Partial Public Class frmCustomSystem
         End If
     End Sub
 
-    Private Sub LoadSettingsIntoControls()
+    Private Sub LoadFirstExplorerTab()
         Dim customize As RegistrySettings.FlagHolder = _customSystemStore
         ' The Checked assignments in this method fire the enable-sync handlers only when a value
         ' differs from the current one. Otherwise the dependent control keeps its existing enabled
@@ -167,10 +167,10 @@ Partial Public Class frmCustomSystem
     End Sub
 
     ''' <summary>
-    ''' Writes the General tab back to the store, the inverse of LoadSettingsIntoControls. A value
+    ''' Writes the General tab back to the store, the inverse of LoadFirstExplorerTab. A value
     ''' inside a disabled control or group is not written, so the store keeps its earlier value.
     ''' </summary>
-    Private Sub SaveOtherSettings()
+    Private Sub SaveFirstExplorerTab()
         Dim customize As RegistrySettings.FlagHolder = _customSystemStore
         customize.BinaryPreference = MinimizeToTrayCheckBox.Checked
 
@@ -250,7 +250,7 @@ Partial Public Class frmCustomSystem
         End If
     End Sub
 
-    Private Sub ApplyDefaultSelections()
+    Private Sub ResetFirstExplorerTab()
 
         ' Clear every checkbox first, so the defaults set below are the only ones left checked.
         SetCheckbox.UncheckAllCheckbox(GeneralTabPanel, False)
@@ -339,10 +339,10 @@ Partial Public Class frmCustomSystem
     End Sub
 
     ''' <summary>
-    ''' This is the same pattern as LoadSettingsIntoControls: plain flags first, then each list
+    ''' This is the same pattern as LoadFirstExplorerTab: plain flags first, then each list
     ''' filled inside its own Try block.
     ''' </summary>
-    Private Sub LoadCachedSettingsIntoControls()
+    Private Sub LoadSecondExplorerTab()
         Dim customize As RegistrySettings.FlagHolder = _customSystemStore
         AdvancedOptionCheckBox.Checked = customize.UserDwordFlag5
         ShowTipsCheckBox.Checked = customize.UserDwordFlag8

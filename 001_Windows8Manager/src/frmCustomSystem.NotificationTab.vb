@@ -40,7 +40,7 @@ Partial Public Class frmCustomSystem
         FourthGroup.Enabled = Not CheckBoxOption9.Checked
     End Sub
 
-    Private Sub LoadSettings()
+    Private Sub LoadNotificationTab()
 
         With _customSystemStore
 
@@ -64,7 +64,7 @@ Partial Public Class frmCustomSystem
 
             CheckBoxOption2.Checked = .Cleaner
 
-            ' This fills the text box and the combo together. SaveSettings3 writes them back as a
+            ' This fills the text box and the combo together. SaveNotificationTab writes them back as a
             ' pair through SetCleanToolData.
             .LoadCleanToolData(KeyTextBox, KeyCombo)
 
@@ -84,7 +84,7 @@ Partial Public Class frmCustomSystem
             ' Items are looked up again by their display text, so each text added to one combo
             ' must be unique. Any failure leaves the list partly filled without reporting it.
             comboBox.Items.Add(itemText)
-            ' The Tag holds the store key. SaveSettings3 reads it back, so load and save use the
+            ' The Tag holds the store key. SaveNotificationTab reads it back, so load and save use the
             ' same key for each item.
             comboBox.CheckBoxItems(itemText).Tag = itemKey
             comboBox.CheckBoxItems(itemText).Checked = _customSystemStore.CleanGUIData(itemKey)
@@ -100,13 +100,13 @@ Partial Public Class frmCustomSystem
 #Region "Save Custom System"
     ''' <summary>
     ''' The item list can only be edited while this box is checked. Its Enabled state also decides
-    ''' whether SaveSettings3 writes the per-item flags.
+    ''' whether SaveNotificationTab writes the per-item flags.
     ''' </summary>
     Private Sub OnItemsCheckChanged(sender As System.Object, e As System.EventArgs) Handles CheckBoxOption3.CheckedChanged
         CheckBoxComboList.Enabled = CheckBoxOption3.Checked
     End Sub
 
-    Private Sub SaveSettings3()
+    Private Sub SaveNotificationTab()
 
         With _customSystemStore
 
@@ -145,7 +145,7 @@ Partial Public Class frmCustomSystem
 
 #Region "Buttons"
 
-    Private Sub ResetFields()
+    Private Sub ResetNotificationTab()
         W8MPCL.SetCheckbox.UncheckAllCheckbox(CheckboxPanel, False) 'uncheck all checkboxes
         ' This is re-checked after the bulk uncheck so that the list stays enabled. Otherwise the
         ' cleared item states would not be written when the reset saves.
@@ -279,12 +279,12 @@ Partial Public Class frmCustomSystem
         ' If any section throws, the cursor stays as the wait cursor and AppSettings.Save is never
         ' reached. Nothing is then persisted, even for sections already copied.
         Me.Cursor = Cursors.WaitCursor
-        SaveSettings()
-        SaveOtherSettings()
-        SaveSettings2()
-        SaveControlsToSettings()
-        SaveAdvancedSettings()
-        SaveSettings3()
+        SaveSystemTab()
+        SaveFirstExplorerTab()
+        SaveSecondExplorerTab()
+        SaveDesktopTab()
+        SaveTaskbarTab()
+        SaveNotificationTab()
         Me.Cursor = Cursors.Default
         ' Persisted once, after all sections have been copied into the settings.
         AppSettings.Save()
@@ -297,12 +297,12 @@ Partial Public Class frmCustomSystem
         End If
         ' Every section is reset first and then saved through the same path as the Save button, so
         ' the defaults are persisted straight away.
-        ResetToDefaults()
-        ApplyDefaultSelections()
-        ResetToDefaults2()
-        UncheckAllOptions()
-        ResetAdvancedDefaults()
-        ResetFields()
+        ResetSystemTab()
+        ResetFirstExplorerTab()
+        ResetSecondExplorerTab()
+        ResetDesktopTab()
+        ResetTaskbarTab()
+        ResetNotificationTab()
         OnPageLoad(Nothing, Nothing)
     End Sub
 

@@ -23,12 +23,12 @@ Partial Public Class frmCustomSystem
 
         AddHandler BalloonTip.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
 
-        Call LoadSettings2()
-        Call LoadSettingsIntoControls()
-        Call LoadCachedSettingsIntoControls()
-        Call LoadSettingsToControls()
-        Call LoadAdvancedSettings()
-        Call LoadSettings()
+        Call LoadSystemTab()
+        Call LoadFirstExplorerTab()
+        Call LoadSecondExplorerTab()
+        Call LoadDesktopTab()
+        Call LoadTaskbarTab()
+        Call LoadNotificationTab()
 
 
         ' The flag is set only after every load step, so SelectedValueChanged events raised while
@@ -60,7 +60,7 @@ Partial Public Class frmCustomSystem
 
     End Sub
 
-    Private Sub LoadSettings2()
+    Private Sub LoadSystemTab()
 
         With _customSystemStore
 
@@ -84,7 +84,7 @@ Partial Public Class frmCustomSystem
             Me.CheckBoxUseProxy.Checked = .UserToggleOne
             Me.CheckBoxCheckUpdates.Checked = .UserToggleTwo
             ' Notifications are read through HasMatchingEntry but written through RunCommand in
-            ' SaveSettings, not through a property.
+            ' SaveSystemTab, not through a property.
             Me.CheckBoxShowNotifications.Checked = .HasMatchingEntry()
             Me.CheckBoxStartMinimized.Checked = .LocalMachineFlag
 
@@ -118,10 +118,10 @@ Partial Public Class frmCustomSystem
 
                 ComboBoxSetting.AddDataToComboBox(PriorityComboBox, itemsPriority)
 
-                ' RoundedSteps goes through text here. SaveSettings turns it back with CInt, so
+                ' RoundedSteps goes through text here. SaveSystemTab turns it back with CInt, so
                 ' the value members must be numeric.
                 Dim value As String = _customSystemStore.RoundedSteps.ToString
-                ' ResetToDefaults selects this same string. Keep the two in step.
+                ' ResetSystemTab selects this same string. Keep the two in step.
                 ComboBoxSetting.MatchComboBoxValueMemberOrDisplayMember(PriorityComboBox, True, False, value, App.StringTable.GetString(37931))
             Catch ex As Exception
 
@@ -169,7 +169,7 @@ Partial Public Class frmCustomSystem
 
 
 #Region "Save config"
-    Private Sub SaveSettings()
+    Private Sub SaveSystemTab()
 
         With _customSystemStore
 
@@ -229,7 +229,7 @@ Partial Public Class frmCustomSystem
 
 #Region "Restore to default"
 
-    Private Sub ResetToDefaults()
+    Private Sub ResetSystemTab()
 
         ' All check boxes in the group are cleared first. The lines below then turn back on the
         ' ones that default to checked, so this call must come first.
@@ -255,7 +255,7 @@ Partial Public Class frmCustomSystem
         Me.ExpertComboBox.SelectedValue = App.StringTable.GetString(38439)
 
         Me.NotifyCheckBox.Checked = True
-        ' Index 0 is the first language entry added in LoadSettings2.
+        ' Index 0 is the first language entry added in LoadSystemTab.
         Me.LanguageComboBox.SelectedIndex = 0
 
     End Sub
@@ -310,7 +310,7 @@ Partial Public Class frmCustomSystem
     End Sub
 
     Private Sub UpdateDelayState(sender As Object, e As EventArgs) Handles CheckBoxEnableLogging.CheckedChanged
-        ' Disabling this group also stops SaveSettings from writing the notification and
+        ' Disabling this group also stops SaveSystemTab from writing the notification and
         ' start-minimized values.
         GroupAdvanced.Enabled = CheckBoxEnableLogging.Checked
     End Sub
