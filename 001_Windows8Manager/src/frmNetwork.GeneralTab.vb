@@ -65,9 +65,9 @@ Handles CheckBoxIpv6.CheckedChanged
 Handles ButtonAction2.Click
         Me.Cursor = Cursors.WaitCursor
 
-        SaveSettings()
-        SaveSettingsFromControls()
-        SaveColumnSettings()
+        SaveSocketBufferTab()
+        SaveTimeoutsTab()
+        SaveNetworkSecurityTab()
         ApplySettings()
 
         Me.Cursor = Cursors.Default
@@ -83,9 +83,9 @@ Handles ButtonAction1.Click
             Return
         End If
 
-        ResetDefaults2()
-        ResetDefaults()
-        ClearCheckboxes()
+        ResetSocketBufferTab()
+        ResetTimeoutsTab()
+        ResetNetworkSecurityTab()
 
         LoadDefaults()
 

@@ -37,9 +37,9 @@ Partial Public Class frmNetwork
 
         '------------------------------------------------------------------------
         'Load Setting
-        LoadSettings()
-        LoadSettingsIntoControls()
-        LoadColumnSettings()
+        LoadSocketBufferTab()
+        LoadTimeoutsTab()
+        LoadNetworkSecurityTab()
         LoadGeneralSettings()
 
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class frmNetwork
 
     End Sub
 
-    Private Sub LoadSettings()
+    Private Sub LoadSocketBufferTab()
         Dim tag As String = App.AppSettings.PathSettings.A_Network_Profile
         For Each ctrl As Control In Me.GroupBoxLogging.Controls
             If TypeOf ctrl Is RadioButton Then
@@ -93,7 +93,7 @@ Partial Public Class frmNetwork
                 Me.NumericUpDownRetries.Value = .MachineCounterSetting
             Catch
             End Try
-            ' The checkbox numbers don't follow the stored setting order; SaveSettings uses the
+            ' The checkbox numbers don't follow the stored setting order; SaveSocketBufferTab uses the
             ' same pairing, so keep both in step.
             Me.CheckBoxFlag2.Checked = .MachineFlagSetting
             Me.CheckBoxFlag3.Checked = .MachineFlagSecond
@@ -101,7 +101,7 @@ Partial Public Class frmNetwork
             Me.CheckBoxFlag1.Checked = .MachineFlagThird
 
             ' -1 marks the static choice, so the numeric limit is only loaded for the other
-            ' choice. SaveSettings writes -1 back under the same rule, so both sides must change
+            ' choice. SaveSocketBufferTab writes -1 back under the same rule, so both sides must change
             ' together.
             If .MachineIntervalSetting = -1 Then
                 Me.RadioButtonStatic.Checked = True
@@ -190,7 +190,7 @@ Partial Public Class frmNetwork
 
 #Region "Save Setting"
 
-    Private Sub SaveSettings()
+    Private Sub SaveSocketBufferTab()
         With _config
             .MTU_INF = Me.NumericUpDownBufferSize.Value
             .MachineDwordSetting = Me.NumericUpDownPort.Value
@@ -226,7 +226,7 @@ Partial Public Class frmNetwork
     ''' Checkboxes are cleared first so that only the values set below remain. Ticking the
     ''' custom-value box means the next save also writes 20.
     ''' </summary>
-    Private Sub ResetDefaults2()
+    Private Sub ResetSocketBufferTab()
         W8MPCL.SetCheckbox.UncheckAllCheckbox(TabPanelMain, False)
         Me.NumericUpDownBufferSize.Value = New Decimal(1500L)
         Me.NumericUpDownPort.Value = New Decimal(32L)

@@ -7,7 +7,7 @@ Partial Public Class frmNetwork
 
 #Region "csv"
 
-    Private Sub LoadSettingsIntoControls()
+    Private Sub LoadTimeoutsTab()
         With _config
             CheckBoxPriority.Checked = .MachineFlagFifth
             CheckBoxFirewall.Checked = .MachineFlagSixth
@@ -92,7 +92,7 @@ Partial Public Class frmNetwork
 
     End Sub
 
-    Private Sub SaveSettingsFromControls()
+    Private Sub SaveTimeoutsTab()
         With _config
             .MachineFlagFifth = CheckBoxPriority.Checked
             .MachineFlagSixth = CheckBoxFirewall.Checked
@@ -124,7 +124,7 @@ Partial Public Class frmNetwork
     ''' Everything on the tab is unchecked first, and then the enabling boxes are re-checked.
     ''' Reversing this order would leave the combos and the timeout unchecked and disabled.
     ''' </summary>
-    Private Sub ResetDefaults()
+    Private Sub ResetTimeoutsTab()
         SetCheckbox.UncheckAllCheckbox(TabPanelFourth, False)
         ' Setting Checked raises CheckedChanged, which re-enables ComboBoxInterface.
         CheckBoxEnableProxy.Checked = True
@@ -158,7 +158,7 @@ Partial Public Class frmNetwork
 
 #Region "IPv4Listview"
 
-    Private Sub LoadColumnSettings()
+    Private Sub LoadNetworkSecurityTab()
         ' Column widths are scaled before the list is filled.
         DPI.SetListViewColumnWidth(ListViewNetworks)
 
@@ -173,7 +173,7 @@ Partial Public Class frmNetwork
         PopulateNetworkList()
     End Sub
 
-    Private Sub SaveColumnSettings()
+    Private Sub SaveNetworkSecurityTab()
         With _config
             .MachineFlagTenth = CheckBoxCache.Checked
             .ListTCPIPv4Running = CheckBoxVerbose.Checked
@@ -183,7 +183,7 @@ Partial Public Class frmNetwork
         End With
     End Sub
 
-    Private Sub ClearCheckboxes()
+    Private Sub ResetNetworkSecurityTab()
         SetCheckbox.UncheckAllCheckbox(GroupBoxPorts, False)
     End Sub
 
