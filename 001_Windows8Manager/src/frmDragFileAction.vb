@@ -12,11 +12,6 @@ Public Class frmDragFileAction
     ''' </summary>
     Dim FinishInit As Boolean
 
-    ''' <summary>
-    ''' Set when a registry write in SetRegValues does not succeed.
-    ''' </summary>
-    Dim ApplyFailed As Boolean
-
     Private Sub frmDragFileAction_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         FileTree.AllowDrop = False
@@ -202,13 +197,13 @@ Public Class frmDragFileAction
         'Apply registry changes
         Dim parentNode As Node = FileTree.Nodes.Item(0)
 
-        ApplyFailed = False
-        SetRegValues(parentNode)
+        ' And, not AndAlso, so every row is written even after one has failed.
+        Dim applied As Boolean = SetRegValues(parentNode)
         For Each childNode As Node In parentNode.Nodes
-            SetRegValues(childNode)
+            applied = SetRegValues(childNode) And applied
         Next
 
-        If ApplyFailed Then
+        If Not applied Then
             MessageBox.Show("Some changes could not be written to the registry." & vbNewLine _
                             & "Administrator rights may be required.", App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
@@ -218,7 +213,10 @@ Public Class frmDragFileAction
                         & "You may try that, or Restart Explorer in Task Manager", App.ApplicationHost.ApplicationInfo.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
-    Private Sub SetRegValues(ByVal node1 As Node)
+    ''' <summary>
+    ''' Writes the row's chosen action; False when the registry write does not succeed.
+    ''' </summary>
+    Private Function SetRegValues(ByVal node1 As Node) As Boolean
         Try
 
             ' Only combos tagged by the user are written, so untouched file types keep their
@@ -243,9 +241,10 @@ Public Class frmDragFileAction
                 End Using
             End If
         Catch ex As Exception
-            ApplyFailed = True
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub AddFileType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
         ' The row starts as "." and has no ProgID until the edit completes.
