@@ -95,27 +95,23 @@ Public Class frmCompatibleManager
                 ' Replaces any data already stored for this path; the status text below must match it.
                 myKey.SetValue(compatibleEXE, "~ RUNASADMIN")
             End Using
-            For Each existing As ListViewItem In listView.Items
-                If String.Equals(existing.Text, compatibleEXE, StringComparison.OrdinalIgnoreCase) Then
-                    existing.SubItems(1).Text = "~ RUNASADMIN"
-                    existing.EnsureVisible()
-                    listView.Focus()
-                    existing.Selected = True
-                    Return
+            ' A path already listed keeps its row, with the status it now has.
+            Dim lv As ListViewItem = listView.Items.Cast(Of ListViewItem).FirstOrDefault(Function(existing) String.Equals(existing.Text, compatibleEXE, StringComparison.OrdinalIgnoreCase))
+            If lv IsNot Nothing Then
+                lv.SubItems(1).Text = "~ RUNASADMIN"
+            Else
+                Dim items(1) As String
+                items(0) = compatibleEXE
+                items(1) = "~ RUNASADMIN"
+                lv = New ListViewItem(items)
+                Dim ico = MyClsIcon.GetDefaultIconByDPI(compatibleEXE, "")
+                If ico IsNot Nothing Then
+                    imgList.Images.Add(ico)
+                    lv.ImageIndex = imgList.Images.Count - 1
                 End If
-            Next
-            Dim items(1) As String
-            items(0) = compatibleEXE
-            items(1) = "~ RUNASADMIN"
-            Dim lv As ListViewItem
-            lv = New ListViewItem(items)
-            Dim ico = MyClsIcon.GetDefaultIconByDPI(compatibleEXE, "")
-            If ico IsNot Nothing Then
-                imgList.Images.Add(ico)
-                lv.ImageIndex = imgList.Images.Count - 1
-            End If
 
-            listView.Items.Add(lv)
+                listView.Items.Add(lv)
+            End If
             lv.EnsureVisible()
             listView.Focus()
             ' Selecting raises SelectedIndexChanged, which enables Delete.
