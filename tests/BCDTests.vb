@@ -113,6 +113,18 @@ Public Class BCDTests
     End Sub
 
     <Fact>
+    Public Sub RefreshAfterADeleteForgetsTheDelete()
+        Dim form = OpenBCD()
+        form.BootList.Items(1).Selected = True
+        Using New Dialogs(Reply(DialogResult.Yes))
+            form.DeleteButton.PerformClick()
+        End Using
+        form.RefreshButton.PerformClick()
+        Save(form)
+        Assert.Equal({"Windows 8", "Windows 7"}, Entries(OpenBCD()))
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesNameMenuStyleAndPartition()
         Dim form = OpenBCD()
         form.BootList.Items(1).Selected = True

@@ -4,7 +4,7 @@ Public Class frmBCD
 
     ''' <summary>
     ''' Hidden ids of entries the user deleted. They are only removed from the boot store when Save
-    ''' runs.
+    ''' runs, and forgotten whenever the list is loaded again from the store.
     ''' </summary>
     Dim DeleteID As New ArrayList
     ''' <summary>
@@ -29,6 +29,7 @@ Public Class frmBCD
 
 
     Private Sub LoadBootEntries()
+        DeleteID.Clear()
         Services.BootStore.GetBootEntryInfo(BootList)
         ' The range is widened past NumericUpDown's default of 100 so that any timeout the store
         ' holds can be shown.
