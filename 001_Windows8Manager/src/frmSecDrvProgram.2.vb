@@ -67,6 +67,8 @@ Partial Public Class frmSecDrvProgram
 
 	Private Sub IniStartupProgram()
 		Me.lvStProgram.SmallImageList = Me.ialStProgram
+		' Fills the list first, so the loop below labels and gives icons to its entries.
+		clsOtherSys.IniStartupProgram(Me.lvStProgram)
 		For Each lvi As ListViewItem In Me.lvStProgram.Items
 			' The item text is compared with DriveInfo.Name, so it must match exactly, including
 			' the trailing backslash (for example "C:\").
@@ -79,9 +81,6 @@ Partial Public Class frmSecDrvProgram
 				lvi.ImageIndex = Me.ialStProgram.Images.Count - 1
 			End If
 		Next
-		' Runs after labels and icons are set, so those columns are already filled when the
-		' entries are read.
-		clsOtherSys.IniStartupProgram(Me.lvStProgram)
 	End Sub
 	Private Function GetDriverLabel(cDrive As String) As String
 		Try
