@@ -10,9 +10,9 @@ Partial Public Class frmSysSecurity
         If grpLogonSecurity.Enabled = True Then
             ' An unchecked auto-logon box clears both stored passwords.
             If chkAutoLogon.Checked = True Then
-                ' Both boxes must be filled. Otherwise the whole save is abandoned before any
-                ' field is written.
-                If txtPassword.Text <> "" AndAlso txtConfirmPassword.Text <> "" Then
+                ' Both boxes must hold the same, non-empty password. Otherwise the whole save is
+                ' abandoned before any field is written.
+                If txtPassword.Text <> "" AndAlso txtPassword.Text = txtConfirmPassword.Text Then
                     objSecuritySetting.Password = txtPassword.Text
                     objSecuritySetting.ConfirmPassword = txtConfirmPassword.Text
                 Else
