@@ -150,9 +150,10 @@ Partial Public Class frmSysSecurity
     End Sub
 
     Private Sub llRestoreDefault_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llRestoreDefault.LinkClicked
-        ' The controls are not reloaded here, so they keep showing the earlier values after the
-        ' defaults are restored.
+        ' The controls are loaded again, so a later save writes the restored defaults.
         ChromeRegReader.RestoreDefault()
+        Initialize()
+        LoadinitializeStartup()
     End Sub
 
     ''' <summary>
