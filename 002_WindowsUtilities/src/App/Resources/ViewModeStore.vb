@@ -2,12 +2,13 @@ Namespace App.Resources
 
 Module ViewModeStore
     ''' <summary>
-    ''' The product name must contain a hyphen, since part 1 of the split is read. For example,
-    ''' "Tools - Utilities" gives "Software\&lt;company&gt;\Tools\Utilities".
+    ''' A hyphen in the product name splits it into two keys. For example, "Tools - Utilities"
+    ''' gives "Software\&lt;company&gt;\Tools\Utilities", and "Windows Utilities" gives
+    ''' "Software\&lt;company&gt;\Windows Utilities".
     ''' </summary>
     Dim RegistryPath As String = "Software\" & Trim(My.Application.Info.CompanyName) _
                                 & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(0)) _
-                                & "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(1))
+                                & If(My.Application.Info.ProductName.Contains("-"), "\" & Trim(My.Application.Info.ProductName.ToString.Split("-"c)(1)), "")
     Public Property ViewMode As View
         Get
             Dim viewName As String = ""
