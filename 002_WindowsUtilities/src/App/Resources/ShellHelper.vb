@@ -12,13 +12,13 @@ Module ShellHelper
     Public Sub AddClassToList(ByVal classId As String, ByVal listView As ListView _
                                                   , ByVal imageList As ImageList)
 
-        AddFileItem(WindowsFolder & "\shell32.dll" _
+        AddFileItem(SystemFolder & "\shell32.dll" _
                  , W8MPCL.GetClassInfoFromClassID.GetClassName(classId) _
                  , listView _
                  , imageList _
                  , "rundll32.exe" & " shell32.dll,Control_RunDLL " & classId _
                  , W8MPCL.GetClassInfoFromClassID.GetClassInfoTip(classId) _
-                 , False, W8MPCL.GetClassInfoFromClassID.GetClassIconPath(classId) _
+                 , True, W8MPCL.GetClassInfoFromClassID.GetClassIconPath(classId) _
                  , W8MPCL.GetClassInfoFromClassID.GetClassIconIndex(classId))
 
     End Sub
